@@ -1,0 +1,852 @@
+Imports System.Data.OleDb
+
+Partial Public Class frmMain
+    Inherits System.Windows.Forms.Form
+
+#Region "Declarations"
+
+#End Region
+
+#Region "Message Handling"
+
+    Private Declare Function SendMessageA Lib "user32" (ByVal hWnd As IntPtr, ByVal msg As Integer, ByVal wParam As Integer, ByVal lParam As String) As Integer
+
+    Private Sub ImportMessages()
+
+        Dim strconn As String
+        Dim PopDate As DateTime
+        Dim dset As DataSet 'This will hold the data read by the cmd object
+        Dim ID As Long
+        Dim SmsType As Long
+        Dim adapter As OleDbDataAdapter
+        Dim cmd As OleDbCommand
+        Dim conn As OleDbConnection = Nothing
+        cmd = Nothing
+        adapter = Nothing
+        Dim SmsTypeText As String = String.Empty
+
+        ' Only indexes 0 to 2 are handled. Any other index leaves SmsType at 0 and SmsTypeText
+        ' empty.
+        Select Case PortSelector.SelectedIndex
+            Case 0
+                SmsType = 7 'sent items
+                SmsTypeText = StringResolver.ResolveString(1411211337)
+            Case 1
+                SmsType = 8 'drafts
+                SmsTypeText = StringResolver.ResolveString(1411211359)
+            Case 2
+                SmsType = 16 'outbox
+                SmsTypeText = StringResolver.ResolveString(1411211347)
+        End Select
+
+        With AttachmentDialog
+            .InitialDirectory = My.Application.Info.DirectoryPath & StringResolver.ResolveString(1411211241)
+            .DefaultExt = StringResolver.ResolveString(1411211248)
+            .Filter = StringResolver.ResolveString(1411209221)
+            .FilterIndex = 1
+            .FileName = String.Empty
+            .Title = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411209371))
+
+            If .ShowDialog() = DialogResult.Cancel Then
+
+                Exit Sub
+
+            End If
+
+        End With
+
+        ' The extension test ignores case and picks one of two connection string forms for the
+        ' chosen file.
+        If AttachmentDialog.FileName.EndsWith(StringResolver.ResolveString(1411209390), True, Nothing) Then
+            strconn = StringResolver.ResolveString(1411191298) & AttachmentDialog.FileName & StringResolver.ResolveString(1411209376) 'setting the connection string to the db file name.
+        Else
+            strconn = StringResolver.ResolveString(1411209455) & AttachmentDialog.FileName & StringResolver.ResolveString(1411209498)
+        End If
+
+        dset = Nothing
+        Try
+            'Connect to the db and get a list of messages
+            conn = New OleDbConnection
+            conn.ConnectionString = strconn
+            cmd = New OleDbCommand
+            cmd.CommandText = StringResolver.ResolveString(1411209536)
+            cmd.Connection = conn
+            adapter = New OleDbDataAdapter(cmd)
+            dset = New DataSet
+            conn.Open()
+            adapter.Fill(dset, StringResolver.ResolveString(1411209574))
+
+            If Not IsNothing(dset) Then
+                For i As Integer = 0 To dset.Tables(0).Rows.Count - 1
+                    ' Each row takes its own timestamp. The same value goes into the saved record
+                    ' and into the list row text.
+                    PopDate = Now
+                    Dim SMSGW As New ArticleService
+                    Dim newSms As New Article
+                    With newSms
+
+                        .SetTitle(StringResolver.ResolveString(1411209589))
+                        .SetSummary(dset.Tables(0).Rows(i).Item(0).ToString)
+                        .SetContent(String.Empty)
+                        .SetUrl(dset.Tables(0).Rows(i).Item(1).ToString)
+                        .SetRank(CInt(SmsType))
+                        .SetPublishedOn(PopDate)
+                        .SetIsFeatured(GetFirstToolStripButton.Checked)
+                        .SetIsHidden(GetSecondToolStripButton.Checked)
+                        SMSGW.SaveArticle(newSms)
+                        ' The id is read only after SaveArticle, so the list row gets whatever id
+                        ' newSms holds once it has been saved.
+                        ID = .GetId()
+
+                    End With
+
+                    SentItems.Add(New DetailRow(ID.ToString, StringResolver.ResolveString(1411209589), dset.Tables(0).Rows(i).Item(0).ToString, String.Empty, dset.Tables(0).Rows(i).Item(1).ToString, PopDate.ToString, SmsTypeText, If(GetFirstToolStripButton.Checked, StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324)), If(GetSecondToolStripButton.Checked, StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324))))
+
+                    ' In virtual mode Items.Count equals VirtualListSize, so the size must be
+                    ' raised before the last item is fetched for TopItem. With the new size, index
+                    ' Count - 1 is the row just added.
+                    ArchiveView.VirtualListSize = SentItems.Count
+                    ArchiveView.TopItem = ArchiveView.Items.Item(ArchiveView.Items.Count - 1)
+                    ArchiveView.Refresh()
+
+                    ' Each imported row is saved twice: once as an Article shown in ArchiveView,
+                    ' and once as a PageRecord shown in GetThirdListView. ID is overwritten with
+                    ' the second record's id.
+                    Dim newMsg As New PageRecord
+                    Dim clsInbox As New ItemManager
+                    With newMsg
+
+                        .SetTitle(StringResolver.ResolveString(1411209589))
+                        .SetBody(dset.Tables(0).Rows(i).Item(0).ToString)
+                        .SetName(dset.Tables(0).Rows(i).Item(1).ToString)
+                        .SetOrder(CInt(SmsType))
+                        .SetCreatedAt(PopDate)
+                        .SetIsPublished(GetFirstToolStripButton.Checked)
+                        .SetIsHidden(GetSecondToolStripButton.Checked)
+                        .SetCategory(StringResolver.ResolveString(1411211815))
+                        .SetNotes(String.Empty)
+                        clsInbox.SetMode(0)
+                        clsInbox.SaveItem(newMsg)
+                        ID = .GetId()
+
+                    End With
+
+                    InboxItems.Add(New InboxMessage(ID.ToString, StringResolver.ResolveString(1411209589), dset.Tables(0).Rows(i).Item(0).ToString, dset.Tables(0).Rows(i).Item(1).ToString, PopDate.ToString, SmsTypeText, If(GetFirstToolStripButton.Checked, StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324)), If(GetSecondToolStripButton.Checked, StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324)), StringResolver.ResolveString(1411211815)))
+
+                    GetThirdListView.VirtualListSize = InboxItems.Count
+                    GetThirdListView.TopItem = GetThirdListView.Items.Item(GetThirdListView.Items.Count - 1)
+                    GetThirdListView.Refresh()
+
+                Next
+
+                ' The count is the number of rows in the table. If any row throws, the Catch skips
+                ' this message, and rows saved before the failure stay saved.
+                MessageBox.Show(dset.Tables(0).Rows.Count.ToString & AppHelper.Resources2.GetString(StringResolver.ResolveString(1411209606)), Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, AppHelper.MessageOptions) 'show the number of messages successfully imported
+            End If
+            Exit Sub
+
+        Catch ex As Exception
+            Dim ex_str As String = StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace
+            AppHelper.LogException(ex_str)
+            Exit Sub
+
+        Finally
+            ' Each object is checked before it is disposed because an exception can occur before
+            ' it was created. The Exit Sub calls in Try and Catch still pass through here.
+            If Not IsNothing(conn) Then
+                conn.Dispose()
+            End If
+            If Not IsNothing(cmd) Then
+                cmd.Dispose()
+            End If
+            If Not IsNothing(adapter) Then
+                adapter.Dispose()
+            End If
+            If Not IsNothing(dset) Then
+                dset.Dispose()
+            End If
+
+        End Try
+
+    End Sub
+
+    Private Sub ImportContacts()
+
+        Dim strconn As String 'holds the complete connection string
+        Dim dset As DataSet
+        Dim qtyimported As Long
+        Dim qtyfound As Long
+        Dim adapter As OleDbDataAdapter
+        Dim cmd As OleDbCommand
+        Dim conn As OleDbConnection = Nothing
+        cmd = Nothing
+        adapter = Nothing
+
+        With AttachmentDialog
+            .InitialDirectory = My.Application.Info.DirectoryPath & StringResolver.ResolveString(1411211241)
+            .DefaultExt = StringResolver.ResolveString(1411211248)
+            .Filter = StringResolver.ResolveString(1411209621)
+            .FilterIndex = 1
+            .FileName = String.Empty
+            .Title = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411209371))
+
+            If .ShowDialog() = DialogResult.Cancel Then
+
+                Exit Sub
+
+            End If
+
+        End With
+
+        If AttachmentDialog.FileName.EndsWith(StringResolver.ResolveString(1411209390), True, Nothing) Then
+            strconn = StringResolver.ResolveString(1411191298) & AttachmentDialog.FileName & StringResolver.ResolveString(1411209376) 'setting the connection string to the db file name.
+        Else
+            strconn = StringResolver.ResolveString(1411209455) & AttachmentDialog.FileName & StringResolver.ResolveString(1411209498)
+        End If
+
+        qtyimported = 0
+        qtyfound = 0
+        dset = Nothing
+        'Connect to the database to get the list
+        conn = New OleDbConnection(strconn)
+        Try
+            conn.Open()
+            cmd = New OleDbCommand
+            cmd.CommandText = StringResolver.ResolveString(1411209536)
+            cmd.Connection = conn
+            adapter = New OleDbDataAdapter(cmd)
+            dset = New DataSet
+            adapter.Fill(dset, StringResolver.ResolveString(1411209574))
+            If Not IsNothing(dset) Then
+
+                ' A single ImportRow is reused for every row. Its fields are overwritten on each
+                ' pass, so the duplicate check sees only the current row's name and number.
+                Dim mbr As New ImportRow
+                Dim mbrList As New CacheHolder
+                Dim newSfx As New SessionHolder
+                For i As Integer = 0 To dset.Tables(0).Rows.Count - 1
+                    mbr.Name = dset.Tables(0).Rows(i).Item(0).ToString
+                    mbr.Number = dset.Tables(0).Rows(i).Item(1).ToString
+                    ' Rows whose name and number already exist are counted as found and not added.
+                    ' Each row adds to exactly one of the two counters.
+                    If Not mbrList.ContainsContact(mbr) Then
+                        mbr.Name = dset.Tables(0).Rows(i).Item(0).ToString
+                        mbr.Number = dset.Tables(0).Rows(i).Item(1).ToString
+                        ' The query must return at least five columns. Item(3) and Item(4) throw
+                        ' otherwise, which ends the import in the Catch.
+                        mbr.Group = dset.Tables(0).Rows(i).Item(3).ToString
+                        mbr.FirstName = dset.Tables(0).Rows(i).Item(4).ToString
+                        mbrList.SetMode(0)
+                        mbrList.AddContact(mbr)
+                        ' This runs after AddContact, so it receives mbr.Id as that call leaves
+                        ' it.
+                        newSfx.AddSuffix(dset.Tables(0).Rows(i).Item(2).ToString, mbr.Id)
+                        qtyimported += 1
+                    Else
+                        qtyfound += 1
+                    End If
+                Next
+
+                ' The first placeholder becomes the imported count and the second the found count.
+                ' For example, 10 rows with 3 duplicates show 7 and 3.
+                MessageBox.Show(Replace(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411186860)).Replace(StringResolver.ResolveString(1411186851), qtyimported.ToString), StringResolver.ResolveString(1411190879), qtyfound), Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, AppHelper.MessageOptions)
+            End If
+            Exit Sub
+        Catch ex As Exception
+            Dim ex_str As String = StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace
+            AppHelper.LogException(ex_str)
+            Exit Sub
+        Finally
+            If Not IsNothing(conn) Then
+                conn.Dispose()
+            End If
+            If Not IsNothing(cmd) Then
+                cmd.Dispose()
+            End If
+            If Not IsNothing(adapter) Then
+                adapter.Dispose()
+            End If
+            If Not IsNothing(dset) Then
+                dset.Dispose()
+            End If
+            ' The call log reloads after every import attempt, whether it succeeded or failed, but
+            ' not when the file dialog is cancelled.
+            LoadCallLog()
+
+        End Try
+    End Sub
+
+    Private Sub OnExportSmsClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim frm As New frmExportSMS
+        frm.ShowDialog()
+    End Sub
+
+    Private Sub OnAddContactsClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        Dim dlg As New frmImportAddressBook
+        dlg.ShowDialog()
+
+        If dlg.DialogResult = DialogResult.OK Then
+            LoadMessages(String.Empty)
+            ' The outbox buttons are refreshed only when the status label is tagged with the same
+            ' key that UpdateOutboxButtons writes into its text.
+            If StatusLabel.Tag = StringResolver.ResolveString(1411212970) Then
+                UpdateOutboxButtons()
+            End If
+
+        End If
+
+    End Sub
+
+    Private Sub OnImportFileClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        ' ImportContacts always returns normally, even on cancel or error, so the reload below
+        ' always runs.
+        ImportContacts()
+
+        LoadMessages(String.Empty)
+        If StatusLabel.Tag = StringResolver.ResolveString(1411212970) Then
+            UpdateOutboxButtons()
+        End If
+
+    End Sub
+
+    Private Sub OnImportDataClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        ImportContacts()
+        LoadMessages(String.Empty)
+        If StatusLabel.Tag = StringResolver.ResolveString(1411212970) Then
+            UpdateOutboxButtons()
+        End If
+
+    End Sub
+
+    Private Sub OnNewContactsClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        Dim dlg As New frmImportAddressBook
+        dlg.ShowDialog()
+
+        If dlg.DialogResult = DialogResult.OK Then
+            LoadMessages(String.Empty)
+            If StatusLabel.Tag = StringResolver.ResolveString(1411212970) Then
+                UpdateOutboxButtons()
+            End If
+
+        End If
+
+    End Sub
+
+#End Region
+
+#Region "Scheduler"
+
+    Private Sub LoadSchedulerReader()
+        Try
+
+            ' The previous reader is closed before it is replaced, so at most one scheduler reader
+            ' is open at a time.
+            If _dbReader IsNot Nothing Then
+                _dbReader.Close()
+            End If
+
+            Dim set1 As New ModalStore
+
+            _dbReader = set1.LoadDailySummary()
+
+        Catch ex As Exception
+            Dim ex_str As String = StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace
+            AppHelper.LogException(ex_str)
+        End Try
+    End Sub
+
+    Private Sub CheckDueSchedules()
+        Try
+
+            Dim CheckCur As DateTime
+            ' Now and each stored time go through the same format before they are compared, so
+            ' both sides have the same precision.
+            Dim Current As DateTime = CDate(Format(Now, StringResolver.ResolveString(1411211584)))
+            LoadSchedulerReader()
+
+            If _dbReader.HasRows Then
+                ' Rows are taken in the order LoadDailySummary returns them, and the first one
+                ' that qualifies wins. If the rows are not sorted by ascending time, a later entry
+                ' can be picked before an earlier one.
+                Do While _dbReader.Read 'looks for a record where the time is the same as the current time
+                    'Retrieve the time
+                    CheckCur = CDate(Format(_dbReader.Item(StringResolver.ResolveString(1411194369)), StringResolver.ResolveString(1411211584)))
+
+                    ' An entry whose time equals _lastPollTime is skipped. Without this, the
+                    ' rescan after an entry fires would pick the same entry again while its
+                    ' formatted time is still current.
+                    If CheckCur >= Current And CheckCur <> _lastPollTime Then 'look for current events only
+
+                        _databasePath = CStr(_dbReader.Item(StringResolver.ResolveString(1411194310)))
+                        ' ToString turns a DBNull field into an empty string, so CStr is only
+                        ' applied to a field that has a value.
+                        If _dbReader.Item(StringResolver.ResolveString(1411194525)).ToString <> String.Empty Then
+                            _draftText = CStr(_dbReader.Item(StringResolver.ResolveString(1411194525)))
+                        Else
+                            _draftText = String.Empty
+                        End If
+                        tmInterval = CheckCur 'set the time of the event
+                        dtInterval = Date.Today 'set the date of the event
+                        ' When an entry is found, only SchedulerTimer runs. GetSecondTimer stays
+                        ' off, as StartScheduler left it, until the entry has been processed.
+                        SchedulerTimer.Enabled = True
+                        Exit Sub
+                    End If
+
+                Loop
+            End If
+
+            'Switch the timer on
+            GetSecondTimer.Enabled = True
+
+        Catch ex As Exception
+            Dim ex_str As String = StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace
+            AppHelper.LogException(ex_str)
+        End Try
+    End Sub
+
+    Public Sub StartScheduler()
+
+        'Switch off the timers
+        Me.SchedulerTimer.Enabled = False 'turns off the timer
+        Me.GetSecondTimer.Enabled = False
+
+        CheckDueSchedules()
+
+    End Sub
+
+    Private Sub OnSchedulerTick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim current As DateTime
+        Try
+            'check date - day switch
+            If Date.Today <> dtInterval Then
+                StartScheduler()
+                Exit Sub
+            End If
+            current = CDate(Format(Now, StringResolver.ResolveString(1411211584)))
+            ' This is an exact match. A tick must land while the formatted current time equals
+            ' tmInterval; if the ticks skip past that value, the entry never fires.
+            If current = tmInterval Then 'Has the time been equal to our set time
+                ' This is recorded before the action runs, so the rescan triggered by any later
+                ' StartScheduler skips this entry.
+                _lastPollTime = tmInterval 'Set the time of the record that has been processed
+                SchedulerTimer.Enabled = False
+                'Process the event
+                Select Case _databasePath
+
+                    Case StringResolver.ResolveString(1411209781)
+                        RequestRefresh(_draftText)
+
+                    Case StringResolver.ResolveString(1411209806)
+                        StartSendThread()
+
+                    Case StringResolver.ResolveString(1411209820)
+                        RequestRefresh(_draftText)
+                        _isConnected = True
+
+                End Select
+                ' A _databasePath that matches no case runs nothing, but the entry still counts as
+                ' processed and polling resumes.
+                GetSecondTimer.Enabled = True
+            End If
+
+        Catch ex As Exception
+            Dim ex_str As String = StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace
+            AppHelper.LogException(ex_str)
+        End Try
+    End Sub
+
+    Private Sub OnStartSchedulerClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StartScheduler()
+    End Sub
+
+#End Region
+
+#Region "Scheduler handling"
+
+    Private Sub OnAddScheduleClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        EditSchedule(False) 'adds a new schedule through the scheduler dialog
+    End Sub
+
+    Private Sub OnReloadClick2(ByVal sender As Object, ByVal e As System.EventArgs)
+        DeleteSelectedDrafts()
+        RefreshTemplateState()
+    End Sub
+
+    Private Sub OnNewScheduleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+        EditSchedule(False)
+    End Sub
+
+    Private Sub OnEditScheduleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+        EditSchedule(True)
+    End Sub
+
+    Private Sub EditSchedule(ByVal editExisting As Boolean)
+        Try
+
+            Dim frm As New frmScheduler
+            frm.FullMode = True
+            If editExisting Then
+                ' At least one row must be selected and its Tag must convert to Integer. Otherwise
+                ' the exception is logged and the reload below is skipped.
+                frm.SetID = CInt(GetSecondListView.Items(GetSecondListView.SelectedIndices(0)).Tag)
+            Else
+                frm.SetID = 0
+            End If
+
+            If frm.ShowDialog() = DialogResult.OK Then
+                Dim store As New ModalStore
+                Dim entry As EntryRecord = frm.GetPendingEntry()
+                ' New entries start with an empty description and status 0 and are saved with mode
+                ' 0. Edits are saved unchanged with mode 1.
+                If Not editExisting Then
+                    entry.SetEntryDescription(String.Empty)
+                    entry.SetEntryStatus(0)
+                    store.SetMode(0)
+                    store.SaveEntry(entry)
+                Else
+                    store.SetMode(1)
+                    store.SaveEntry(entry)
+                End If
+            End If
+
+            ' This runs after the dialog closes, including on Cancel, so the scheduler always
+            ' re-reads the stored entries.
+            LoadSchedules()
+            RefreshTemplateState()
+            StartScheduler()
+
+        Catch ex As Exception
+            Dim ex_str As String = StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace
+            AppHelper.LogException(ex_str)
+        End Try
+    End Sub
+
+    Private Sub OnEditScheduleDoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+        EditSchedule(True)
+    End Sub
+
+#End Region
+
+#Region "Sms lists"
+
+    Private Sub OnColumnClick2(ByVal sender As System.Object, ByVal m As System.Windows.Forms.ColumnClickEventArgs)
+        SortListView(GetSecondListView, m.Column, ListCommand.List)
+    End Sub
+
+    Private Sub OnSortAscendingClick(ByVal sender As Object, ByVal e As System.EventArgs)
+        SetAllSelected(GetSecondListView, True)
+    End Sub
+
+    Private Sub OnSortDescendingClick(ByVal sender As Object, ByVal e As System.EventArgs)
+        SetAllSelected(GetSecondListView, False)
+    End Sub
+
+    Private Sub OnTimerTick(ByVal sender As Object, ByVal e As System.EventArgs)
+
+        ' Busy ticks do not advance the counter, so busy time does not count toward the interval.
+        If _isBusy Then
+            Exit Sub
+        End If
+
+        _autoRefreshTicks = _autoRefreshTicks + 1
+
+        ' Timer1.Tag holds the tick count set by RefreshRetryState. With Tag 5, a send starts on
+        ' the fifth non-busy tick and the counter returns to 0.
+        If _autoRefreshTicks = Timer1.Tag Then
+
+            StartSendThread()
+
+            ' While a callback is pending the counter is kept. It then climbs past Tag, and no
+            ' further send starts from here until the counter is reset elsewhere.
+            If Not _callbackPending Then
+                _autoRefreshTicks = 0
+            End If
+
+        End If
+
+    End Sub
+
+#End Region
+
+#Region "Tool counters"
+
+    ''' <summary>
+    ''' With setCount True, this writes reset to record 0 and returns 0. With setCount False, it
+    ''' returns the stored count only when the flag column is True. Otherwise, with no rows or on
+    ''' error, it returns 0.
+    ''' </summary>
+    Private Function ReadRetryCount(ByVal setCount As Boolean, ByVal reset As Boolean) As Long
+
+        Dim NumCount As Long
+        Try
+
+            Dim SMSCount As New ProfileGateway
+
+            If setCount Then
+                SMSCount.SetMode(1)
+                SMSCount.SaveFlag(reset, 0)
+            Else
+                Using SMSReader As OleDbDataReader = SMSCount.LoadById(0)
+                    If SMSReader.HasRows Then
+                        SMSReader.Read()
+                        If SMSReader(StringResolver.ResolveString(1411193559)) = True Then
+                            NumCount = CLng(SMSReader(StringResolver.ResolveString(1411193586)))
+                        Else
+                            NumCount = 0
+                        End If
+                    End If
+
+                End Using
+            End If
+
+        Catch ex As Exception
+            Dim ex_str As String = StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace
+            AppHelper.LogException(ex_str)
+        End Try
+
+        Return NumCount
+    End Function
+
+    ''' <summary>
+    ''' This follows the same rules as ReadRetryCount but uses record 1.
+    ''' </summary>
+    Private Function ReadDelayCount(ByVal setCount As Boolean, ByVal reset As Boolean) As Long
+        'Set count is true if the value must be set, or false if it must be read.
+
+        Dim NumCount As Long
+        Try
+            Dim SMSCount As New ProfileGateway
+
+            If setCount Then
+                SMSCount.SetMode(1)
+                SMSCount.SaveFlag(reset, 1)
+            Else
+                Using SMSReader As OleDbDataReader = SMSCount.LoadById(1)
+                    If SMSReader.HasRows Then
+                        SMSReader.Read()
+                        If SMSReader(StringResolver.ResolveString(1411193795)) = True Then
+                            NumCount = CLng(SMSReader(StringResolver.ResolveString(1411193844)))
+                        Else
+                            NumCount = 0
+                        End If
+                    End If
+
+                End Using
+            End If
+
+        Catch ex As Exception
+            Dim ex_str As String = StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace
+            AppHelper.LogException(ex_str)
+        End Try
+
+        Return NumCount
+    End Function
+
+#End Region
+
+#Region "Toggle tool buttons"
+
+    Private Sub UpdateOutboxButtons()
+
+        Dim enabled As Boolean
+
+        ' The buttons follow whether InboxView has rows, while the status text counts OutboxItems.
+        If InboxView.Items.Count = 0 Then enabled = False Else enabled = True
+
+        GetClearMenuItem.Enabled = enabled
+        GetSettingsMenuItem.Enabled = enabled
+        GetFirstMenuItem.Enabled = enabled
+        GetSecondMenuItem.Enabled = enabled
+        InboxEditButton.Enabled = enabled
+        GetOpenButton.Enabled = enabled
+        ToolButton10.Enabled = enabled
+
+        StatusLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212970)) & StringResolver.ResolveString(1411210286) & OutboxItems.Count.ToString & StringResolver.ResolveString(1411212469)
+
+    End Sub
+
+    Private Sub UpdateRuleButtons()
+
+        Dim enabled As Boolean
+
+        If ListView1.Items.Count = 0 Then enabled = False Else enabled = True
+
+        ToolMenuItem6.Enabled = enabled
+        ToolMenuItem3.Enabled = enabled
+        ToolMenuItem4.Enabled = enabled
+        ToolButton3.Enabled = enabled
+        ToolButton4.Enabled = enabled
+
+        StatusLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411199908)) & StringResolver.ResolveString(1411210286) & QueueItems.Count.ToString & StringResolver.ResolveString(1411212469)
+
+    End Sub
+
+    Private Sub ToggleOption()
+
+        Dim enabled As Boolean
+
+        ' The new state is the inverse of the current one. It is written before the button
+        ' changes, so if WriteFlag throws, the button keeps its old state.
+        If ToolButton4.Checked Then enabled = False Else enabled = True
+
+        Dim writer As New FlaggedWriter
+        writer.SetEnabledFlag(1)
+        writer.WriteFlag(enabled)
+        ToolButton4.Checked = enabled
+
+    End Sub
+
+#End Region
+
+#Region "CountCheck"
+
+    Private Sub RefreshRetryState()
+
+        Dim NumCount As Long = ReadRetryCount(False, False)
+
+        ' A count of 0, or a failed read, turns the timer off. Both branches reset the tick
+        ' counter so a new interval starts from zero.
+        If NumCount > 0 Then
+            Timer1.Tag = NumCount
+            Timer1.Enabled = True
+
+            ToolButton1.Checked = True
+            _autoRefreshTicks = 0
+            ToolButton1.ToolTipText = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411209833)).Replace(StringResolver.ResolveString(1411190879), NumCount.ToString)
+        Else
+            Timer1.Enabled = False
+            ToolButton1.Checked = False
+            _autoRefreshTicks = 0
+            ToolButton1.ToolTipText = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411209855))
+        End If
+
+    End Sub
+
+    Private Sub RefreshDelayState()
+
+        Dim NumCount As Long = ReadDelayCount(False, False)
+
+        ' Timer2.Tag holds the count. _pendingTicks is reset on both branches, as in
+        ' RefreshRetryState.
+        If NumCount > 0 Then
+            Timer2.Tag = NumCount
+            Timer2.Enabled = True
+
+            ToolButton15.Checked = True
+            _pendingTicks = 0
+            ToolButton15.ToolTipText = StringResolver.ResolveString(1411209869) & NumCount & StringResolver.ResolveString(1411209916)
+        Else
+            Timer2.Enabled = False
+            ToolButton15.Checked = False
+            _pendingTicks = 0
+            ToolButton15.ToolTipText = StringResolver.ResolveString(1411209904)
+        End If
+
+    End Sub
+
+#End Region
+
+#Region "Toggle list tools"
+
+    Private Sub UpdateContactButtons()
+
+        Dim enabled As Boolean
+
+        ' When the list is empty, the three detail boxes are cleared so no stale entry stays
+        ' visible.
+        If EntryListView.Items.Count = 0 Then
+            enabled = False
+            GetFirstRichTextBox.Text = Nothing
+            SecondDetailBox.Text = Nothing
+            ThirdDetailBox.Text = Nothing
+        Else
+            enabled = True
+        End If
+
+        GetSixteenthMenuItem.Enabled = enabled
+        GetSeventeenthMenuItem.Enabled = enabled
+        GetFourteenthMenuItem.Enabled = enabled
+        GetFifteenthMenuItem.Enabled = enabled
+        GetEighteenthMenuItem.Enabled = enabled
+
+        EntrySortAscButton.Enabled = enabled
+        GetRefreshButton.Enabled = enabled
+        EntrySortDescButton.Enabled = enabled
+        StatusLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411187153)) & StringResolver.ResolveString(1411210286) & ArchiveItems.Count.ToString & StringResolver.ResolveString(1411212469)
+
+        ' Nodes(key) returns Nothing for an unknown key, so both folder keys must exist in
+        ' FolderTree. Image 3 marks a folder with entries and image 2 an empty one.
+        If EntryListView.Items.Count > 0 Then
+            FolderTree.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411187153)).SelectedImageIndex = 3
+            FolderTree.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411187153)).ImageIndex = 3
+        Else
+            FolderTree.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411187153)).SelectedImageIndex = 2
+            FolderTree.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411187153)).ImageIndex = 2
+        End If
+
+    End Sub
+
+    Private Sub UpdateTemplateButtons()
+
+        Dim enabled As Boolean
+
+        If TemplatesView.Items.Count = 0 Then enabled = False Else enabled = True
+
+        GetDisconnectMenuItem.Enabled = enabled
+        GetConnectMenuItem.Enabled = enabled
+        GetThirdMenuItem.Enabled = enabled
+        GetFourthMenuItem.Enabled = enabled
+        GetThirdToolbarButton.Enabled = enabled
+        GetExitButton.Enabled = enabled
+
+        StatusLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212987)) & StringResolver.ResolveString(1411210286) & ReportItems.Count.ToString & StringResolver.ResolveString(1411212469)
+
+    End Sub
+
+    Private Sub UpdateGroupButtons()
+
+        Dim enabled As Boolean
+
+        If GetFirstListView.Items.Count = 0 Then
+            enabled = False
+            GetFirstRichTextBox.Text = Nothing
+            SecondDetailBox.Text = Nothing
+            ThirdDetailBox.Text = Nothing
+        Else
+            enabled = True
+        End If
+
+        GetFourthMenuItem2.Enabled = enabled
+        GetFifthMenuItem2.Enabled = enabled
+        GetFirstMenuItem2.Enabled = enabled
+        GetSecondMenuItem2.Enabled = enabled
+        GetThirdMenuItem2.Enabled = enabled
+        GetSeventhMenuItem2.Enabled = enabled
+        GetEighthMenuItem2.Enabled = enabled
+        GetFifthToolStripButton.Enabled = enabled
+        GetSixthToolStripButton.Enabled = enabled
+        GetFourthToolStripButton.Enabled = enabled
+        ToolButton9.Enabled = enabled
+
+        Dim repository As New MessageRepositoryHolder
+        ' This icon follows the repository count, not the rows in GetFirstListView.
+        If repository.GetCount() > 0 Then
+            FolderTree.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411212886)).SelectedImageIndex = 7
+            FolderTree.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411212886)).ImageIndex = 7
+        Else
+            FolderTree.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411212886)).SelectedImageIndex = 2
+            FolderTree.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411212886)).ImageIndex = 2
+        End If
+
+        StatusLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212886)) & StringResolver.ResolveString(1411210286) & MessageItems.Count.ToString & StringResolver.ResolveString(1411212469)
+
+    End Sub
+
+#End Region
+
+End Class

@@ -1,0 +1,654 @@
+Imports System.Threading
+Imports System.IO
+
+Partial Public Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Private Declare Ansi Function SendMessageA Lib "user32" (ByVal hWnd As IntPtr, ByVal wMsg As Integer, ByVal wParam As Integer, ByRef lParam As String) As Integer
+    ''' <summary>
+    ''' Commands that act on items are enabled only while ListView3 has items. The folder node icon
+    ''' follows the record count in the database, not the list: 7 when there are records and 2 when
+    ''' there are none.
+    ''' </summary>
+    Private Sub RefreshGroupState()
+        If ListView3.Items.Count = 0 Then
+            FourthMenuItem.Enabled = False
+            ToolMenuItem9.Enabled = False
+            SecondaryMenuItem.Enabled = False
+            ThirdMenuItem.Enabled = False
+            ToolButton13.Enabled = False
+            ToolButton12.Enabled = False
+        Else
+            FourthMenuItem.Enabled = True
+            ToolMenuItem9.Enabled = True
+            SecondaryMenuItem.Enabled = True
+            ThirdMenuItem.Enabled = True
+            ToolButton13.Enabled = True
+            ToolButton12.Enabled = True
+        End If
+        Dim gateway As New DatabaseGateway
+        If gateway.CountRecords() > 0 Then
+            FolderTreeView.Nodes(StringResolver.ResolveString(1411213132)).SelectedImageIndex = 7
+            FolderTreeView.Nodes(StringResolver.ResolveString(1411213132)).ImageIndex = 7
+        Else
+            FolderTreeView.Nodes(StringResolver.ResolveString(1411213132)).SelectedImageIndex = 2
+            FolderTreeView.Nodes(StringResolver.ResolveString(1411213132)).ImageIndex = 2
+        End If
+        StatusLabel.Text = StringResolver.ResolveString(1411209978) + _contacts.Count.ToString + StringResolver.ResolveString(1411212469)
+    End Sub
+    Private Sub RefreshContactState()
+        ' An empty list also clears the three preview boxes, so no stale text stays on screen.
+        If ArchiveView.Items.Count = 0 Then
+            GetTwelfthMenuItem.Enabled = False
+            GetThirteenthMenuItem.Enabled = False
+            GetTenthMenuItem.Enabled = False
+            GetEleventhMenuItem.Enabled = False
+            GetExtraButton.Enabled = False
+            GetZoomButton.Enabled = False
+            GetFirstRichTextBox.Text = Nothing
+            GetSecondRichTextBox.Text = Nothing
+            GetThirdRichTextBox.Text = Nothing
+        Else
+            GetTwelfthMenuItem.Enabled = True
+            GetThirteenthMenuItem.Enabled = True
+            GetTenthMenuItem.Enabled = True
+            GetEleventhMenuItem.Enabled = True
+            GetExtraButton.Enabled = True
+            GetZoomButton.Enabled = True
+        End If
+        StatusLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212920)) + StringResolver.ResolveString(1411210286) + SentItems.Count.ToString + StringResolver.ResolveString(1411212469)
+    End Sub
+    Private Sub RefreshTemplateState()
+        If GetSecondListView.Items.Count = 0 Then
+            GetTwentiethMenuItem.Enabled = False
+            ToolMenuItem2.Enabled = False
+            GetEighteenthMenuItem2.Enabled = False
+            GetNineteenthMenuItem.Enabled = False
+            GetTenthToolStripButton.Enabled = False
+            GetNinthToolStripButton.Enabled = False
+        Else
+            GetTwentiethMenuItem.Enabled = True
+            ToolMenuItem2.Enabled = True
+            GetEighteenthMenuItem2.Enabled = True
+            GetNineteenthMenuItem.Enabled = True
+            GetTenthToolStripButton.Enabled = True
+            GetNinthToolStripButton.Enabled = True
+        End If
+        StatusLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213006)) + StringResolver.ResolveString(1411210286) + TemplateItems.Count.ToString + StringResolver.ResolveString(1411212469)
+    End Sub
+    Private Sub RefreshArchiveState()
+        If GetFourthListView.Items.Count = 0 Then
+            GetAboutMenuItem.Enabled = False
+            GetPrintMenuItem.Enabled = False
+            GetExitMenuItem.Enabled = False
+            GetFifthMenuItem.Enabled = False
+            GetEighthToolStripButton.Enabled = False
+            GetSendButton.Enabled = False
+            GetFirstRichTextBox.Text = Nothing
+            GetSecondRichTextBox.Text = Nothing
+            GetThirdRichTextBox.Text = Nothing
+        Else
+            GetAboutMenuItem.Enabled = True
+            GetPrintMenuItem.Enabled = True
+            GetExitMenuItem.Enabled = True
+            GetFifthMenuItem.Enabled = True
+            GetEighthToolStripButton.Enabled = True
+            GetSendButton.Enabled = True
+        End If
+        StatusLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212461)) + StringResolver.ResolveString(1411210286) + DraftItems.Count.ToString + StringResolver.ResolveString(1411212469)
+    End Sub
+    Private Sub RefreshQueueState()
+        If GetThirdListView.Items.Count = 0 Then
+            GetEighthMenuItem.Enabled = False
+            GetNinthMenuItem.Enabled = False
+            GetSixthMenuItem.Enabled = False
+            GetSeventhMenuItem.Enabled = False
+            GetSixthToolStripButton.Enabled = False
+            GetCopyButton.Enabled = False
+            GetFirstRichTextBox.Text = Nothing
+            GetSecondRichTextBox.Text = Nothing
+            GetThirdRichTextBox.Text = Nothing
+        Else
+            GetEighthMenuItem.Enabled = True
+            GetNinthMenuItem.Enabled = True
+            GetSixthMenuItem.Enabled = True
+            GetSeventhMenuItem.Enabled = True
+            GetSixthToolStripButton.Enabled = True
+            GetCopyButton.Enabled = True
+        End If
+        StatusLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411187138)) + StringResolver.ResolveString(1411210286) + InboxItems.Count.ToString + StringResolver.ResolveString(1411212469)
+        ' The folder node shows icon 3 while this list has items and icon 2 when it is empty.
+        If GetThirdListView.Items.Count > 0 Then
+            FolderTreeView.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411211917)).SelectedImageIndex = 3
+            FolderTreeView.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411211917)).ImageIndex = 3
+        Else
+            FolderTreeView.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411211917)).SelectedImageIndex = 2
+            FolderTreeView.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411211917)).ImageIndex = 2
+        End If
+    End Sub
+    ''' <summary>
+    ''' Checked means auto refresh is on, so this click turns it off. The button is unchecked here,
+    ''' Timer1 is stopped, and the tick count is zeroed so a restart counts from zero.
+    ''' </summary>
+    Private Sub OnAutoRefreshToggled(ByVal sender As Object, ByVal e As System.EventArgs)
+        If ToolButton1.Checked = True Then
+            ReadRetryCount(True, False)
+            ToolButton1.Checked = False
+            ToolButton1.ToolTipText = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411209855))
+            Timer1.Enabled = False
+            _autoRefreshTicks = 0
+        Else
+            ReadRetryCount(True, True)
+            RefreshRetryState()
+        End If
+    End Sub
+    Private Sub ClearInputFields()
+        ' Resetting to Add makes the next save insert a new record instead of updating the
+        ' selected one.
+        _editMode = EditMode.Add
+        NameTextBox.Text = String.Empty
+        TextBox1.Text = String.Empty
+        CommandTextBox.Text = String.Empty
+        AutoCheckBox.Checked = False
+        NameTextBox.Focus()
+    End Sub
+    Private Sub OnSaveClick(ByVal sender As Object, ByVal e As System.EventArgs)
+        Try
+            Dim profile As New UserProfile
+            Dim service As New UserProfileService
+
+            profile.SetUserName(NameTextBox.Text.Trim)
+            profile.SetDisplayName(TextBox1.Text.Trim)
+
+            ' The third field is kept only when AutoCheckBox is checked; otherwise an empty string
+            ' is saved. The in-memory row below follows the same rule, so the saved profile and
+            ' the list agree.
+            If AutoCheckBox.Checked = True Then
+                profile.SetBio(CommandTextBox.Text)
+            Else
+                profile.SetBio(String.Empty)
+            End If
+
+            service.SetSaveMode(_editMode)
+
+            ' Edit mode updates the selected record. Its id comes from the Tag of the selected
+            ' ListView1 item, so an item must be selected; otherwise the index lookup throws and
+            ' the general handler reports it.
+            If _editMode = EditMode.Edit Then
+                profile.SetId(Convert.ToInt32(ListView1.Items(ListView1.SelectedIndices.Item(0)).Tag))
+                service.SaveProfile(profile)
+
+                ' The row is changed and then stored back at the same index. This keeps QueueItems
+                ' in step whether AddressRow is a class or a structure. ListView1 then redraws
+                ' from QueueItems.
+                Dim row As AddressRow = QueueItems(ListView1.SelectedIndices.Item(0))
+                row.Name = NameTextBox.Text.Trim
+                row.Amount = TextBox1.Text.Trim
+                If AutoCheckBox.Checked = True Then
+                    row.Comment = CommandTextBox.Text
+                Else
+                    row.Comment = String.Empty
+                End If
+                QueueItems(ListView1.SelectedIndices.Item(0)) = row
+                ListView1.Refresh()
+            Else
+                service.SaveProfile(profile)
+                ' The id is read after SaveProfile and becomes the key text of the new row.
+                Dim newId As Long = profile.GetId()
+                QueueItems.Add(New AddressRow(newId.ToString, NameTextBox.Text.Trim, TextBox1.Text.Trim, IIf(AutoCheckBox.Checked = True, CommandTextBox.Text, String.Empty)))
+                ' In virtual mode, VirtualListSize must grow before the last item can be indexed.
+                ' The new row is then scrolled into view and made the only selection.
+                ListView1.VirtualListSize = QueueItems.Count
+                ListView1.TopItem = ListView1.Items(ListView1.Items.Count - 1)
+                ListView1.Refresh()
+                ListView1.SelectedIndices.Clear()
+                ListView1.Items(ListView1.Items.Count - 1).Selected = True
+            End If
+            UpdateRuleButtons()
+        Catch ex As DataAccessException
+            MessageBox.Show(ex.Message, Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, AppHelper.MessageOptions)
+        Catch ex As Exception
+            AppHelper.ReportError(StringResolver.ResolveString(1411188288) + ex.Message + Environment.NewLine + Environment.NewLine + ex.StackTrace)
+        End Try
+    End Sub
+    Private Sub OnClearClick2(ByVal sender As Object, ByVal e As System.EventArgs)
+        ClearInputFields()
+    End Sub
+    Private Sub OnRefreshClick4(ByVal sender As Object, ByVal e As System.EventArgs)
+        DeleteSelectedBlacklist()
+        UpdateRuleButtons()
+    End Sub
+    Private Sub OnColumnClick3(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs)
+        SortListView(ListView1, e.Column, ListCommand.Blacklist)
+    End Sub
+    Private Sub OnItemSelectionChanged2(ByVal sender As Object, ByVal e As System.Windows.Forms.ListViewItemSelectionChangedEventArgs)
+        FillTemplateDetails(e.IsSelected, e.ItemIndex)
+    End Sub
+    ''' <summary>
+    ''' Each row returned is loaded into the compose fields and sent on its own with SendMessages,
+    ''' so one row means one send call.
+    ''' </summary>
+    Private Sub LoadMessageList(ByVal recordId As Long)
+        Try
+            Dim sql As String = String.Empty
+            Dim reader As OleDb.OleDbDataReader
+
+            Dim writer As StreamWriter = Nothing
+
+            If _enableAutoReply = True Then
+                sql = StringResolver.ResolveString(1411209988) & recordId & StringResolver.ResolveString(1411212469)
+            Else
+                sql = StringResolver.ResolveString(1411210066) & recordId & StringResolver.ResolveString(1411212469)
+            End If
+
+            If _filterActive = True Then
+                sql = sql + StringResolver.ResolveString(1411210212)
+            End If
+
+            If _enableLogging = True Then
+                ' Single quotes in the sender value are doubled so the value stays inside the
+                ' quoted SQL literal.
+                sql = sql + StringResolver.ResolveString(1411208217) + Replace(_defaultSender2, "'", "''") + StringResolver.ResolveString(1411208257)
+            End If
+
+            Dim query As New MessageRepositoryHolder
+
+            reader = query.ReadMessages(sql, _filterActive)
+
+            ' With no rows nothing is sent, so the busy flag is cleared here.
+            If reader.HasRows Then
+                If _enableAutoSave = True Then
+                    ' The file named by _defaultRecipient is opened for appending, so earlier
+                    ' lines are kept. It is created if it does not exist.
+                    writer = New StreamWriter(_defaultRecipient, True)
+                End If
+
+                Do While reader.Read
+                    PhoneNumberBox.Text = reader.Item(0).ToString
+                    ' In the Flash and FlashUnicode states, the text gets a prefix before it goes
+                    ' into the box.
+                    If _currentState = ModemState.Flash Or _currentState = ModemState.FlashUnicode Then
+                        NumberFilterBox.Text = StringResolver.ResolveString(1411208283) + reader.Item(1).ToString
+                    Else
+                        NumberFilterBox.Text = reader.Item(1).ToString
+                    End If
+                    RecipientBox.Text = StringResolver.ResolveString(1411213022)
+
+                    ' A non-empty third column checks CheckBox1 and fills TextBox3. An empty one
+                    ' clears both, so a value never carries over from the previous row.
+                    If reader.Item(2).ToString <> String.Empty Then
+                        CheckBox1.Checked = True
+                        TextBox3.Text = reader.Item(2).ToString
+                    Else
+                        CheckBox1.Checked = False
+                        TextBox3.Text = String.Empty
+                    End If
+
+                    SendMessages()
+
+                    If _enableAutoSave = True Then
+                        ' Each line is the number, a separator and the text. Only when the third
+                        ' column has a value is a second separator and that value added.
+                        writer.WriteLine(reader.Item(0).ToString + StringResolver.ResolveString(1411201458) & reader.Item(1).ToString & IIf(reader.Item(2).ToString <> String.Empty, StringResolver.ResolveString(1411201458) + reader.Item(2).ToString, String.Empty))
+                    End If
+                Loop
+
+                If _enableAutoSave = True Then
+                    writer.Close()
+                End If
+
+                RequestRefresh(String.Empty)
+            Else
+                _isBusy = False
+            End If
+            reader.Close()
+        Catch ex As Exception
+            AppHelper.ReportError(StringResolver.ResolveString(1411188288) + ex.Message + Environment.NewLine + Environment.NewLine + ex.StackTrace)
+        End Try
+    End Sub
+    ''' <summary>
+    ''' Same flow as LoadMessageList, but rows have two columns. CheckBox1 and TextBox3 are left as
+    ''' they are, and the saved line has no third field.
+    ''' </summary>
+    Private Sub LoadDetailRecords(ByVal recordId As Long)
+        Try
+            Dim sql As String = String.Empty
+            Dim reader As OleDb.OleDbDataReader
+
+            Dim writer As StreamWriter = Nothing
+
+            sql = StringResolver.ResolveString(1411208313) & recordId & StringResolver.ResolveString(1411212469)
+
+            If _filterActive = True Then
+                sql = sql + StringResolver.ResolveString(1411208380)
+            End If
+
+            If _enableLogging = True Then
+                sql = sql + StringResolver.ResolveString(1411208401) + Replace(_defaultSender2, "'", "''") + StringResolver.ResolveString(1411208257)
+            End If
+
+            Dim gateway As New DatabaseGateway
+
+            reader = gateway.ReadByFilter(sql, _filterActive)
+
+            If reader.HasRows Then
+                If _enableAutoSave = True Then
+                    writer = New StreamWriter(_defaultRecipient, True)
+                End If
+
+                Do While reader.Read
+                    PhoneNumberBox.Text = reader.Item(0).ToString
+                    If _currentState = ModemState.Flash Or _currentState = ModemState.FlashUnicode Then
+                        NumberFilterBox.Text = StringResolver.ResolveString(1411208283) + reader.Item(1).ToString
+                    Else
+                        NumberFilterBox.Text = reader.Item(1).ToString
+                    End If
+                    RecipientBox.Text = StringResolver.ResolveString(1411213022)
+
+                    SendMessages()
+
+                    If _enableAutoSave = True Then
+                        writer.WriteLine(reader.Item(0).ToString + StringResolver.ResolveString(1411201458) + reader.Item(1).ToString)
+                    End If
+                Loop
+
+                If _enableAutoSave = True Then
+                    writer.Close()
+                End If
+
+                RequestRefresh(String.Empty)
+            Else
+                _isBusy = False
+            End If
+            reader.Close()
+        Catch ex As Exception
+            AppHelper.ReportError(StringResolver.ResolveString(1411188288) + ex.Message + Environment.NewLine + Environment.NewLine + ex.StackTrace)
+        End Try
+    End Sub
+    ''' <summary>
+    ''' The dialog opens on tab index 4. Settings and config are reloaded after it closes, however
+    ''' it was closed, and only then is the retry state refreshed.
+    ''' </summary>
+    Private Sub OnOpenSettingsClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim settingsForm As New frmSettings
+        settingsForm.GetSettingsTabControl.SelectTab(4)
+        settingsForm.ShowDialog()
+        LoadSettingsFromDb()
+        LoadConfigFromDb()
+        RefreshRetryState()
+    End Sub
+    Private Sub OnNewClick(ByVal sender As Object, ByVal e As System.EventArgs)
+        ClearInputFields()
+    End Sub
+    Private Sub OnReloadClick3(ByVal sender As Object, ByVal e As System.EventArgs)
+        DeleteSelectedBlacklist()
+        UpdateRuleButtons()
+    End Sub
+    Private Sub OnLoadInboxClick(ByVal sender As Object, ByVal e As System.EventArgs)
+        SetAllSelected(ListView1, True)
+    End Sub
+    Private Sub OnLoadOutboxClick(ByVal sender As Object, ByVal e As System.EventArgs)
+        SetAllSelected(ListView1, False)
+    End Sub
+    Private Sub OnStartClick2(ByVal sender As Object, ByVal e As System.EventArgs)
+        ToggleOption()
+    End Sub
+    Private Sub OnStopClick2(ByVal sender As Object, ByVal e As System.EventArgs)
+        RefreshMessageStatus()
+    End Sub
+    ''' <summary>
+    ''' Runs on ReadSMSComplete. Each finish decrements _activeJobs, and the steps below run only on
+    ''' the call that brings it to zero.
+    ''' </summary>
+    Private Sub OnSendFinished() Handles Me.ReadSMSComplete
+        Try
+            ' While ToolButton4 is checked, every finish marks the form busy again.
+            If ToolButton4.Checked = True Then
+                _isBusy = True
+            End If
+
+            _activeJobs -= 1
+
+            If _activeJobs = 0 Then
+                If ToolButton4.Checked = True Then
+                    ' Invoke runs SetSortColumnKey on the thread that owns the form and waits
+                    ' until it returns.
+                    Invoke(New Action(Of Integer)(AddressOf SetSortColumnKey), _currentIndex)
+                End If
+
+                If _callbackPending = True Then
+                    ' The flag is cleared before the callback runs, so a callback that leads back
+                    ' here cannot fire it twice. A Nothing callback is skipped.
+                    _callbackPending = False
+                    _completionCallback2?.Invoke()
+                End If
+            End If
+        Catch ex As Exception
+            AppHelper.ReportError(StringResolver.ResolveString(1411188288) + ex.Message + Environment.NewLine + Environment.NewLine + ex.StackTrace)
+        End Try
+    End Sub
+    ''' <summary>
+    ''' Runs on SendSMSComplete. _errorCount is read and decremented under MonitorLock. Only the
+    ''' call that brings it to zero does the wrap-up: it clears the busy flag, shows the summary,
+    ''' hides the status strip and calls SetControlsEnabled(False).
+    ''' </summary>
+    Private Sub OnOperationsDrained() Handles Me.SendSMSComplete
+        Try
+            Monitor.Enter(MonitorLock)
+            _errorCount -= 1
+
+            If _errorCount = 0 Then
+                _isBusy = False
+
+                If _columnCount > 0 Then
+                    ' The resource text holds two tokens. The first is replaced with _sentCount
+                    ' and the second with _completedCount. The summary appears only when
+                    ' _columnCount is above zero.
+                    SetStatusText(Replace(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411208473)).Replace(StringResolver.ResolveString(1411186851), _sentCount.ToString), StringResolver.ResolveString(1411190879), _completedCount.ToString))
+                End If
+
+                SetStatusStripVisible(False, False)
+
+                SetControlsEnabled(False)
+
+                If ToolButton1.Checked = True Then
+                    _autoRefreshTicks = 0
+                End If
+
+                ' _isConnected is cleared before StartSendThread, so one setting of the flag
+                ' starts at most one new send run from here.
+                If _isConnected = True Then
+                    _isConnected = False
+                    StartSendThread()
+                End If
+            End If
+            Monitor.Exit(MonitorLock)
+        Catch ex As Exception
+            AppHelper.ReportError(StringResolver.ResolveString(1411188288) + ex.Message + Environment.NewLine + Environment.NewLine + ex.StackTrace)
+        End Try
+    End Sub
+    Private Sub OnClearStatusClick(ByVal sender As Object, ByVal e As System.EventArgs)
+        RequestRefresh(String.Empty)
+    End Sub
+    Private Sub OnStopAllClick(ByVal sender As Object, ByVal e As System.EventArgs)
+        StartSendThread()
+    End Sub
+    Private Sub OnRemoveSelectedClick(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim removedIndex As Integer
+        Try
+            ' Removing from the highest selected index down keeps the lower selected indices
+            ' valid. The loop ends with removedIndex at the lowest removed position.
+            For i As Integer = ListBox1.SelectedItems.Count - 1 To 0 Step -1
+                removedIndex = ListBox1.SelectedIndices(i)
+                ListBox1.Items.RemoveAt(removedIndex)
+            Next
+
+            ' Selects the item that moved into the lowest removed slot, or the new last item if
+            ' that slot is past the end. For example, five items with indices 3 and 4 removed
+            ' leave three; index 3 is past the last index 2, so index 2 is selected.
+            If ListBox1.Items.Count <> 0 Then
+                If removedIndex > ListBox1.Items.Count - 1 Then
+                    removedIndex -= 1
+                End If
+
+                ListBox1.SelectedIndex = removedIndex
+            End If
+
+            ListBox1.Focus()
+            ListBox1.Select()
+        Catch ex As Exception
+            AppHelper.ReportError(StringResolver.ResolveString(1411188288) + ex.Message + Environment.NewLine + Environment.NewLine + ex.StackTrace)
+        End Try
+    End Sub
+    Private Sub OnAddSelectedClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Try
+            ' If a single selected item is already in ListBox1, a message is shown and nothing is
+            ' added. With several selected, duplicates are skipped silently and the rest are
+            ' added.
+            For i As Integer = 0 To ListBox2.SelectedItems.Count - 1
+                If ListBox1.Items.Contains(ListBox2.SelectedItems(i)) Then
+                    If ListBox2.SelectedItems.Count = 1 Then
+                        MessageBox.Show(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411208492)), Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, AppHelper.MessageOptions)
+                        Exit Sub
+                    Else
+                        Continue For
+                    End If
+                Else
+                    ListBox1.Items.Add(ListBox2.SelectedItems(i))
+                End If
+            Next
+        Catch ex As Exception
+            AppHelper.ReportError(StringResolver.ResolveString(1411188288) + ex.Message + Environment.NewLine + Environment.NewLine + ex.StackTrace)
+        End Try
+    End Sub
+    ''' <summary>
+    ''' SetID is reset to 0 and FullMode to False before each showing. Cancel unchecks the button;
+    ''' otherwise the chosen date is kept as text in _lastMessage.
+    ''' </summary>
+    Private Sub OnScheduleToggled(ByVal sender As Object, ByVal e As System.EventArgs)
+        If ToolButton6.Checked = True Then
+            _scheduler.SetID = 0
+            _scheduler.FullMode = False
+            If _scheduler.ShowDialog = DialogResult.Cancel Then
+                _isAutoreplyEnabled = False
+                ToolButton6.Checked = False
+            Else
+                _isAutoreplyEnabled = True
+                _lastMessage = _scheduler.ScheduleDate.ToString
+            End If
+        Else
+            _isAutoreplyEnabled = False
+        End If
+    End Sub
+    Private Sub OnFontIncreaseClick(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim newFont As Font = New Font(NumberFilterBox.Font.FontFamily, NumberFilterBox.Font.Size + 2)
+        NumberFilterBox.Font = newFont
+        newFont = Nothing
+    End Sub
+    Private Sub OnFontDecreaseClick(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim newFont As Font = New Font(NumberFilterBox.Font.FontFamily, NumberFilterBox.Font.Size - 2)
+        ' Shrinking is allowed only while the size is at least 10.25, so the result never falls
+        ' below 8.25. For example, 12 becomes 10, and 10 is then too small to shrink again.
+        If NumberFilterBox.Font.Size >= 10.25 Then
+            NumberFilterBox.Font = newFont
+        End If
+        newFont = Nothing
+    End Sub
+    Private Sub OnOpenSearchClick(ByVal sender As Object, ByVal e As System.EventArgs)
+        Try
+            Dim searchForm As New frmSearch
+            searchForm.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411208483))
+            searchForm.Show(Me)
+            AddHandler searchForm.TextChange, AddressOf OnSearchTextChanged
+        Catch ex As Exception
+            AppHelper.ReportError(StringResolver.ResolveString(1411188288) + ex.Message + Environment.NewLine + Environment.NewLine + ex.StackTrace)
+        End Try
+    End Sub
+    Private Sub OnSearchTextChanged(ByVal searchText As String)
+        LoadSmsList(0, searchText)
+    End Sub
+    Private Sub OnOpenDetailSearchClick(ByVal sender As Object, ByVal e As System.EventArgs)
+        Try
+            Dim searchForm As New frmSearch
+            searchForm.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411208499))
+            searchForm.Show(Me)
+            AddHandler searchForm.TextChange, AddressOf OnDetailSearchTextChanged
+        Catch ex As Exception
+            AppHelper.ReportError(StringResolver.ResolveString(1411188288) + ex.Message + Environment.NewLine + Environment.NewLine + ex.StackTrace)
+        End Try
+    End Sub
+    Private Sub OnDetailSearchTextChanged(ByVal searchText As String)
+        LoadMessages(searchText)
+    End Sub
+    Private Sub OnFilterCheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim isChecked As Boolean = CheckBox1.Checked
+        Label4.Enabled = isChecked
+        TextBox3.Enabled = isChecked
+
+        GetFirstToolStripButton.Enabled = Not isChecked
+        GetSecondToolStripButton.Enabled = Not isChecked
+        PortSelector.Enabled = Not isChecked
+        PortLabel.Enabled = Not isChecked
+    End Sub
+    Private Sub OnDeleteKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+        ' After a delete, the buttons are updated to match what is left in the list.
+        If e.KeyCode = Keys.Delete Then
+            DeleteSelectedGroups()
+            UpdateGroupButtons()
+        End If
+    End Sub
+    ''' <summary>
+    ''' Virtual-mode callback. The entry at e.ItemIndex in MessageItems supplies three columns, its
+    ''' FirstText goes into Tag, and its Style sets the font.
+    ''' </summary>
+    Private Sub RetrieveListItem(ByVal sender As Object, ByVal e As System.Windows.Forms.RetrieveVirtualItemEventArgs)
+        Try
+            Dim entry As GroupEntry = MessageItems(e.ItemIndex)
+            e.Item = New System.Windows.Forms.ListViewItem(New String() {(entry.SecondText), (entry.ThirdText), (entry.FourthText)}) With {.Tag = entry.FirstText, .Font = New Font(GetFirstListView.Font, MessageItems(e.ItemIndex).Style)}
+        Catch ex As Exception
+            AppHelper.ReportError(StringResolver.ResolveString(1411188288) + ex.Message + Environment.NewLine + Environment.NewLine + ex.StackTrace)
+        End Try
+    End Sub
+    ''' <summary>
+    ''' FindIndex starts at the ListView's start index. No match gives -1, which the ListView treats
+    ''' as not found.
+    ''' </summary>
+    Private Sub SearchListItem(ByVal sender As Object, ByVal e As System.Windows.Forms.SearchForVirtualItemEventArgs)
+        Dim searchState As New ImportSearchState
+        searchState.ImportSearchArgs = e
+        Try
+            searchState.ImportSearchArgs.Index = MessageItems.FindIndex(searchState.ImportSearchArgs.StartIndex, AddressOf searchState.MatchesImportText)
+        Catch ex As Exception
+            AppHelper.ReportError(StringResolver.ResolveString(1411188288) + ex.Message + Environment.NewLine + Environment.NewLine + ex.StackTrace)
+        End Try
+    End Sub
+    Private Sub OnDetailDeleteKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+        If e.KeyCode = Keys.Delete Then
+            DeleteSelectedSignatures()
+            RefreshContactState()
+        End If
+    End Sub
+    Private Sub RetrieveDetailItem(ByVal sender As Object, ByVal e As System.Windows.Forms.RetrieveVirtualItemEventArgs)
+        Try
+            Dim row As DetailRow = SentItems(e.ItemIndex)
+            e.Item = New System.Windows.Forms.ListViewItem(New String() {(row.Name), (row.Type), (row.Date), (row.Status), (row.Quantity), (row.Price), (row.Location), (row.Notes)}) With {.Tag = row.Code}
+        Catch ex As Exception
+            AppHelper.ReportError(StringResolver.ResolveString(1411188288) + ex.Message + Environment.NewLine + Environment.NewLine + ex.StackTrace)
+        End Try
+    End Sub
+    Private Sub SearchDetailItem(ByVal sender As Object, ByVal e As System.Windows.Forms.SearchForVirtualItemEventArgs)
+        Dim searchState As New DetailSearchState
+        searchState.DraftSearchArgs = e
+        Try
+            searchState.DraftSearchArgs.Index = SentItems.FindIndex(searchState.DraftSearchArgs.StartIndex, AddressOf searchState.MatchesDraftText)
+        Catch ex As Exception
+            AppHelper.ReportError(StringResolver.ResolveString(1411188288) + ex.Message + Environment.NewLine + Environment.NewLine + ex.StackTrace)
+        End Try
+    End Sub
+    Private Sub OnQueueDeleteKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+        If e.KeyCode = Keys.Delete Then
+            DeleteFromCategory(ListCommand.Inbox)
+            RefreshQueueState()
+        End If
+    End Sub
+End Class

@@ -1,0 +1,766 @@
+Imports LannoRel.com.jalnoto
+Imports System.Threading
+Imports System.Globalization
+Imports System.Data.OleDb
+
+Partial Public Class frmMain
+    Inherits Form
+
+#Region " Private Sub InboxRetrieveItem"
+    ''' <summary>
+    ''' Builds the row the virtual ListView asks for. The array order must match the column order,
+    ''' and the key goes in Tag instead of a visible column. An ItemIndex at or past
+    ''' InboxItems.Count throws and is logged here, so VirtualListSize must not exceed the list's
+    ''' count.
+    ''' </summary>
+    Private Sub InboxRetrieveItem(ByVal sender As Object, _
+            ByVal e As System.Windows.Forms.RetrieveVirtualItemEventArgs)
+        Try
+            Dim info As InboxMessage = InboxItems.Item(e.ItemIndex)
+            Dim arr() As String = New String() _
+                {info.Timestamp, _
+                 info.Sender, _
+                 info.Recipient, _
+                 info.Body, _
+                 info.Status, _
+                 info.Direction, _
+                 info.Reference, _
+                 info.Detail}
+            Dim lvi As ListViewItem = New ListViewItem(arr)
+            lvi.Tag = info.Key
+            e.Item = lvi
+        Catch ex As Exception
+            AppHelper.AppendLog((StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace))
+        End Try
+    End Sub
+#End Region
+
+#Region " Private Sub InboxSearchItem"
+    ''' <summary>
+    ''' Finds the first entry at or after StartIndex whose first column starts with the typed text,
+    ''' ignoring case under the current culture. Empty text matches the entry at StartIndex. When
+    ''' nothing matches, FindIndex returns -1. A StartIndex greater than the count throws, and the
+    ''' exception is logged.
+    ''' </summary>
+    Private Sub InboxSearchItem(ByVal sender As Object, _
+            ByVal e As System.Windows.Forms.SearchForVirtualItemEventArgs)
+        Dim search As New InboxSearchState()
+        search.InboxSearchArgs = e
+        Try
+            ' The search state object carries the event args into the predicate, because
+            ' Predicate(Of T) takes only the entry.
+            search.InboxSearchArgs.Index = InboxItems.FindIndex(search.InboxSearchArgs.StartIndex, _
+                New Predicate(Of InboxMessage)(AddressOf search.MatchesInboxText))
+        Catch ex As Exception
+            AppHelper.AppendLog((StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace))
+        End Try
+    End Sub
+#End Region
+
+#Region " Private Sub HandleInboxDelete"
+    ''' <summary>
+    ''' The entries are deleted first and the dependent state is refreshed afterwards, so the
+    ''' refresh sees the list after deletion.
+    ''' </summary>
+    Private Sub HandleInboxDelete(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+        If (e.KeyCode = Keys.Delete) Then
+            DeleteFromCategory(ListCommand.Inbox)
+            RefreshArchiveState()
+        End If
+    End Sub
+#End Region
+
+#Region " Private Sub OutboxRetrieveItem"
+    ''' <summary>
+    ''' Each field of an ArchiveItem from DraftItems becomes one column, with FirstText kept in Tag.
+    ''' The array order must follow the ListView's column order.
+    ''' </summary>
+    Private Sub OutboxRetrieveItem(ByVal sender As Object, _
+            ByVal e As System.Windows.Forms.RetrieveVirtualItemEventArgs)
+        Try
+            Dim info As ArchiveItem = DraftItems.Item(e.ItemIndex)
+            Dim arr() As String = New String() _
+                {info.SecondText, _
+                 info.ThirdText, _
+                 info.FourthText, _
+                 info.FifthText, _
+                 info.SixthText, _
+                 info.SeventhText, _
+                 info.EighthText, _
+                 info.NinthText, _
+                 info.TenthText}
+            Dim lvi As ListViewItem = New ListViewItem(arr)
+            lvi.Tag = info.FirstText
+            e.Item = lvi
+        Catch ex As Exception
+            AppHelper.AppendLog((StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace))
+        End Try
+    End Sub
+#End Region
+
+#Region " Private Sub OutboxSearchItem"
+    Private Sub OutboxSearchItem(ByVal sender As Object, _
+            ByVal e As System.Windows.Forms.SearchForVirtualItemEventArgs)
+        Dim search As New OutboxSearchState()
+        search.OutboxSearchArgs = e
+        Try
+            search.OutboxSearchArgs.Index = DraftItems.FindIndex(search.OutboxSearchArgs.StartIndex, _
+                New Predicate(Of ArchiveItem)(AddressOf search.MatchesOutboxText))
+        Catch ex As Exception
+            AppHelper.AppendLog((StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace))
+        End Try
+    End Sub
+#End Region
+
+#Region " Private Sub HandleOutboxDelete"
+    Private Sub HandleOutboxDelete(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+        If (e.KeyCode = Keys.Delete) Then
+            DeleteFromCategory(ListCommand.Outbox)
+            UpdateContactButtons()
+        End If
+    End Sub
+#End Region
+
+#Region " Private Sub SentRetrieveItem"
+    ''' <summary>
+    ''' Ten fields of a ContactEntry from ArchiveItems are shown, and Key is kept in Tag.
+    ''' Out-of-range indexes are logged as in the other retrieve handlers.
+    ''' </summary>
+    Private Sub SentRetrieveItem(ByVal sender As Object, _
+            ByVal e As System.Windows.Forms.RetrieveVirtualItemEventArgs)
+        Try
+            Dim info As ContactEntry = ArchiveItems.Item(e.ItemIndex)
+            Dim arr() As String = New String() _
+                {info.Name, _
+                 info.Number, _
+                 info.Email, _
+                 info.Group, _
+                 info.Address, _
+                 info.City, _
+                 info.ZipCode, _
+                 info.Note, _
+                 info.Kind, _
+                 info.Extra}
+            Dim lvi As ListViewItem = New ListViewItem(arr)
+            lvi.Tag = info.Key
+            e.Item = lvi
+        Catch ex As Exception
+            AppHelper.AppendLog((StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace))
+        End Try
+    End Sub
+#End Region
+
+#Region " Private Sub SentSearchItem"
+    Private Sub SentSearchItem(ByVal sender As Object, _
+            ByVal e As System.Windows.Forms.SearchForVirtualItemEventArgs)
+        Dim search As New PrefixFilterRow()
+        search.SearchArgs = e
+        Try
+            search.SearchArgs.Index = ArchiveItems.FindIndex(search.SearchArgs.StartIndex, _
+                New Predicate(Of ContactEntry)(AddressOf search.MatchesPrefix))
+        Catch ex As Exception
+            AppHelper.AppendLog((StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace))
+        End Try
+    End Sub
+#End Region
+
+#Region " Private Sub HandleSentDelete"
+    ''' <summary>
+    ''' Deletes, then updates the outbox buttons to match the remaining selection.
+    ''' </summary>
+    Private Sub HandleSentDelete(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+        If (e.KeyCode = Keys.Delete) Then
+            DeleteSelectedInbox()
+            UpdateOutboxButtons()
+        End If
+    End Sub
+#End Region
+
+#Region " Private Sub DraftRetrieveItem"
+    ''' <summary>
+    ''' Reads from OutboxItems, and Key is kept in Tag. This ListView needs seven columns in this
+    ''' order.
+    ''' </summary>
+    Private Sub DraftRetrieveItem(ByVal sender As Object, _
+            ByVal e As System.Windows.Forms.RetrieveVirtualItemEventArgs)
+        Try
+            Dim info As ContactRow = OutboxItems.Item(e.ItemIndex)
+            Dim arr() As String = New String() _
+                {info.Sender, _
+                 info.Received, _
+                 info.Body, _
+                 info.Status, _
+                 info.Index, _
+                 info.Service, _
+                 info.Tag}
+            Dim lvi As ListViewItem = New ListViewItem(arr)
+            lvi.Tag = info.Key
+            e.Item = lvi
+        Catch ex As Exception
+            AppHelper.AppendLog((StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace))
+        End Try
+    End Sub
+#End Region
+
+#Region " Private Sub DraftSearchItem"
+    Private Sub DraftSearchItem(ByVal sender As Object, _
+            ByVal e As System.Windows.Forms.SearchForVirtualItemEventArgs)
+        Dim search As New PrefixFilterContact()
+        search.SearchArgs = e
+        Try
+            search.SearchArgs.Index = OutboxItems.FindIndex(search.SearchArgs.StartIndex, _
+                New Predicate(Of ContactRow)(AddressOf search.MatchesPrefix))
+        Catch ex As Exception
+            AppHelper.AppendLog((StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace))
+        End Try
+    End Sub
+#End Region
+
+#Region " Private Sub HandleDraftDelete"
+    Private Sub HandleDraftDelete(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+        If (e.KeyCode = Keys.Delete) Then
+            DeleteSelectedSchedules()
+            UpdateTemplateButtons()
+        End If
+    End Sub
+#End Region
+
+#Region " Private Sub TemplateRetrieveItem"
+    ''' <summary>
+    ''' Only SecondText and ThirdText are shown, and FirstText goes in Tag.
+    ''' </summary>
+    Private Sub TemplateRetrieveItem(ByVal sender As Object, _
+            ByVal e As System.Windows.Forms.RetrieveVirtualItemEventArgs)
+        Try
+            Dim info As CallLogEntry = ReportItems.Item(e.ItemIndex)
+            Dim arr() As String = New String() _
+                {info.SecondText, _
+                 info.ThirdText}
+            Dim lvi As ListViewItem = New ListViewItem(arr)
+            lvi.Tag = info.FirstText
+            e.Item = lvi
+        Catch ex As Exception
+            AppHelper.AppendLog((StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace))
+        End Try
+    End Sub
+#End Region
+
+#Region " Private Sub TemplateSearchItem"
+    ''' <summary>
+    ''' The prefix is matched the same way as in the other search handlers, but FindIndex is not
+    ''' wrapped in a Try here, so its exceptions reach the caller.
+    ''' </summary>
+    Private Sub TemplateSearchItem(ByVal sender As Object, _
+            ByVal e As System.Windows.Forms.SearchForVirtualItemEventArgs)
+        Dim search As New PrefixFilterLog()
+        search.SearchArgs = e
+        search.SearchArgs.Index = ReportItems.FindIndex(search.SearchArgs.StartIndex, _
+            New Predicate(Of CallLogEntry)(AddressOf search.MatchesPrefix))
+    End Sub
+#End Region
+
+#Region " Private Sub HandleTemplateDelete"
+    Private Sub HandleTemplateDelete(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+        If (e.KeyCode = Keys.Delete) Then
+            DeleteSelectedDrafts()
+            RefreshTemplateState()
+        End If
+    End Sub
+#End Region
+
+#Region " Private Sub PhonebookRetrieveItem"
+    Private Sub PhonebookRetrieveItem(ByVal sender As Object, _
+            ByVal e As System.Windows.Forms.RetrieveVirtualItemEventArgs)
+        Try
+            Dim info As DraftEntry = TemplateItems.Item(e.ItemIndex)
+            Dim arr() As String = New String() _
+                {info.SecondText, _
+                 info.ThirdText, _
+                 info.FourthText}
+            Dim lvi As ListViewItem = New ListViewItem(arr)
+            lvi.Tag = info.FirstText
+            e.Item = lvi
+        Catch ex As Exception
+            AppHelper.AppendLog((StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace))
+        End Try
+    End Sub
+#End Region
+
+#Region " Private Sub PhonebookSearchItem"
+    Private Sub PhonebookSearchItem(ByVal sender As Object, _
+            ByVal e As System.Windows.Forms.SearchForVirtualItemEventArgs)
+        Dim search As New PhonebookSearchState()
+        search.SearchArgs = e
+        Try
+            search.SearchArgs.Index = TemplateItems.FindIndex(search.SearchArgs.StartIndex, _
+                New Predicate(Of DraftEntry)(AddressOf search.MatchesPrefix))
+        Catch ex As Exception
+            AppHelper.AppendLog((StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace))
+        End Try
+    End Sub
+#End Region
+
+#Region " Private Sub HandlePhonebookDelete"
+    Private Sub HandlePhonebookDelete(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+        If (e.KeyCode = Keys.Delete) Then
+            DeleteSelectedBlacklist()
+            UpdateRuleButtons()
+        End If
+    End Sub
+#End Region
+
+#Region " Private Sub ScheduleRetrieveItem"
+    ''' <summary>
+    ''' Name, Amount and Comment become the columns, and Code is kept in Tag.
+    ''' </summary>
+    Private Sub ScheduleRetrieveItem(ByVal sender As Object, _
+            ByVal e As System.Windows.Forms.RetrieveVirtualItemEventArgs)
+        Try
+            Dim info As AddressRow = QueueItems.Item(e.ItemIndex)
+            Dim arr() As String = New String() _
+                {info.Name, _
+                 info.Amount, _
+                 info.Comment}
+            Dim lvi As ListViewItem = New ListViewItem(arr)
+            lvi.Tag = info.Code
+            e.Item = lvi
+        Catch ex As Exception
+            AppHelper.AppendLog((StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace))
+        End Try
+    End Sub
+#End Region
+
+#Region " Private Sub ScheduleSearchItem"
+    Private Sub ScheduleSearchItem(ByVal sender As Object, _
+            ByVal e As System.Windows.Forms.SearchForVirtualItemEventArgs)
+        Dim search As New PrefixFilterAddress()
+        search.SearchArgs = e
+        Try
+            search.SearchArgs.Index = QueueItems.FindIndex(search.SearchArgs.StartIndex, _
+                New Predicate(Of AddressRow)(AddressOf search.MatchesPrefix))
+        Catch ex As Exception
+            AppHelper.AppendLog((StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace))
+        End Try
+    End Sub
+#End Region
+
+#Region " Private Sub OnShowResumeClick"
+    ''' <summary>
+    ''' Holds any thread waiting on _pauseEvent for as long as the resume dialog is open. The flag
+    ''' is raised before the event is reset and cleared after it is set again, so the flag covers
+    ''' the whole time the event is reset.
+    ''' </summary>
+    Private Sub OnShowResumeClick(ByVal sender As Object, ByVal e As System.EventArgs)
+        _isPaused = True
+        _pauseEvent.Reset()
+        Dim resumeForm As New frmResume()
+        My.Forms.frmResume.ShowDialog()
+        ' Runs only after ShowDialog returns, so waiting threads resume once the dialog is closed.
+        _pauseEvent.Set()
+        _isPaused = False
+    End Sub
+#End Region
+
+#Region " Private Sub OnRestartInLanguageOne"
+    ''' <summary>
+    ''' The language setting is saved before the process exits, so the restarted instance starts
+    ''' with the new value.
+    ''' </summary>
+    Private Sub OnRestartInLanguageOne(ByVal sender As Object, ByVal e As EventArgs)
+        Try
+            My.Settings.Language = StringResolver.ResolveString(1411208542)
+            My.Settings.Save()
+            Application.Exit()
+            Application.Restart()
+        Catch ex As Exception
+            AppHelper.AppendLog((StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace))
+        End Try
+    End Sub
+#End Region
+
+#Region " Private Sub ContactColumnClick"
+    Private Sub ContactColumnClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs)
+        SortListView(ListView3, e.Column, ListCommand.Contacts)
+    End Sub
+#End Region
+
+#Region " Private Sub HandleContactDelete"
+    Private Sub HandleContactDelete(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+        If (e.KeyCode = Keys.Delete) Then
+            DeleteSelectedTemplates()
+            RefreshGroupState()
+        End If
+    End Sub
+#End Region
+
+#Region " Private Sub ContactRetrieveItem"
+    ''' <summary>
+    ''' Value and Detail become the columns, and Title is kept in Tag.
+    ''' </summary>
+    Private Sub ContactRetrieveItem(ByVal sender As Object, _
+            ByVal e As System.Windows.Forms.RetrieveVirtualItemEventArgs)
+        Try
+            Dim info As ContactRecord2 = _contacts.Item(e.ItemIndex)
+            Dim arr() As String = New String() _
+                {info.Value, _
+                 info.Detail}
+            Dim lvi As ListViewItem = New ListViewItem(arr)
+            lvi.Tag = info.Title
+            e.Item = lvi
+        Catch ex As Exception
+            AppHelper.AppendLog((StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace))
+        End Try
+    End Sub
+#End Region
+
+#Region " Private Sub ContactSearchItem"
+    Private Sub ContactSearchItem(ByVal sender As Object, _
+            ByVal e As System.Windows.Forms.SearchForVirtualItemEventArgs)
+        Dim search As New ContactSearchState()
+        search.ContactSearchArgs = e
+        Try
+            search.ContactSearchArgs.Index = _contacts.FindIndex(search.ContactSearchArgs.StartIndex, _
+                New Predicate(Of ContactRecord2)(AddressOf search.MatchesContactName))
+        Catch ex As Exception
+            AppHelper.AppendLog((StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace))
+        End Try
+    End Sub
+#End Region
+
+#Region " Private Sub OnRefreshRequested"
+    Private Sub OnRefreshRequested(ByVal sender As Object, ByVal e As System.EventArgs)
+        StartReceiveThread()
+    End Sub
+#End Region
+
+#Region " Private Sub OnAutoSendCheckedChanged"
+    ''' <summary>
+    ''' While CheckBox2 is checked, the recipient box is locked to a fixed text. Unchecking it
+    ''' clears the box and makes it editable again.
+    ''' </summary>
+    Private Sub OnAutoSendCheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        If CheckBox2.Checked Then
+            RecipientTextBox.Enabled = False
+            RecipientTextBox.Text = StringResolver.ResolveString(1411208529)
+        Else
+            RecipientTextBox.Enabled = True
+            RecipientTextBox.Text = String.Empty
+        End If
+    End Sub
+#End Region
+
+#Region " Private Sub OnClearContactsClick"
+    Private Sub OnClearContactsClick(ByVal sender As Object, ByVal e As System.EventArgs)
+        DeleteSelectedTemplates()
+        RefreshGroupState()
+    End Sub
+#End Region
+
+#Region " Private Sub OnSettingsClick4"
+    ''' <summary>
+    ''' Tab index 2 must exist on the settings tab control. The three reload calls run after the
+    ''' modal dialog closes, so changes made there are in effect before the delay state is
+    ''' refreshed.
+    ''' </summary>
+    Private Sub OnSettingsClick4(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim settingsForm As New frmSettings
+        settingsForm.GetSettingsTabControl.SelectTab(2)
+        settingsForm.ShowDialog()
+        LoadSettingsFromDb()
+        LoadConfigFromDb()
+        RefreshDelayState()
+    End Sub
+#End Region
+
+#Region " Private Sub OnTimerTick2"
+    ''' <summary>
+    ''' Runs once per Timer2 interval and starts a receive after Timer2.Tag ticks. Ticks that arrive
+    ''' while _isBusy is set return before counting, so they do not move the next receive closer.
+    ''' With Tag 5 and no busy ticks, the receive starts on the fifth tick.
+    ''' </summary>
+    Private Sub OnTimerTick2(ByVal sender As Object, ByVal e As System.EventArgs)
+        Try
+            If _isBusy Then
+                Return
+            End If
+            _pendingTicks += 1
+            ' Timer2.Tag holds the number of ticks between receives. It is compared directly
+            ' against the Long counter.
+            If _pendingTicks = Timer2.Tag Then
+                StartReceiveThread()
+                ' The count is reset only when no callback is pending. Otherwise it stays at the
+                ' threshold, and because the test above is an equality, the next tick moves it
+                ' past Tag.
+                If Not _callbackPending Then
+                    _pendingTicks = 0
+                End If
+            End If
+        Catch ex As Exception
+            AppHelper.AppendLog((StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace))
+        End Try
+    End Sub
+#End Region
+
+#Region " Private Sub OnQueueRefresh"
+    Private Sub OnQueueRefresh(ByVal sender As Object, ByVal e As System.EventArgs)
+        LoadSelectedContact()
+    End Sub
+#End Region
+
+#Region " Private Sub OnEnableSelectionClick2"
+    Private Sub OnEnableSelectionClick2(ByVal sender As Object, ByVal e As System.EventArgs)
+        SetAllSelected(ListView3, True)
+    End Sub
+#End Region
+
+#Region " Private Sub OnDisableSelectionClick2"
+    Private Sub OnDisableSelectionClick2(ByVal sender As Object, ByVal e As System.EventArgs)
+        SetAllSelected(GetFirstListView, False)
+    End Sub
+#End Region
+
+#Region " Private Sub OnServiceRefresh"
+    Private Sub OnServiceRefresh(ByVal sender As Object, ByVal e As System.EventArgs)
+        LoadSelectedContact()
+    End Sub
+#End Region
+
+#Region " Private Sub OnClearContactsMenu"
+    Private Sub OnClearContactsMenu(ByVal sender As Object, ByVal e As System.EventArgs)
+        DeleteSelectedTemplates()
+        RefreshGroupState()
+    End Sub
+#End Region
+
+#Region " Private Sub OnAutoTimerToggle"
+    ''' <summary>
+    ''' When the timer is switched off, the counter goes back to zero, so re-enabling it always
+    ''' waits the full Tag count.
+    ''' </summary>
+    Private Sub OnAutoTimerToggle(ByVal sender As Object, ByVal e As System.EventArgs)
+        If ToolButton15.Checked Then
+            ReadDelayCount(True, False)
+            ToolButton15.Checked = False
+            ToolButton15.ToolTipText = StringResolver.ResolveString(1411209904)
+            Timer2.Enabled = False
+            _pendingTicks = 0
+        Else
+            ReadDelayCount(True, True)
+            RefreshDelayState()
+        End If
+    End Sub
+#End Region
+
+#Region " Private Sub OnCheckUpdateClick"
+    ''' <summary>
+    ''' The update check runs on a background thread so the form is not blocked while SmsClient is
+    ''' queried. IsBackground means the thread does not keep the process alive after the main window
+    ''' closes.
+    ''' </summary>
+    Private Sub OnCheckUpdateClick(ByVal sender As Object, ByVal e As System.EventArgs)
+        Try
+            Dim uth As New Thread(AddressOf CheckForUpdate)
+            uth.IsBackground = True
+            ' The thread's UI culture is set to AppHelper.DefaultCulture so resource strings read
+            ' on it use that culture.
+            uth.CurrentUICulture = New CultureInfo(AppHelper.DefaultCulture)
+            uth.Start()
+        Catch ex As Exception
+            AppHelper.AppendLog((StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace))
+        End Try
+    End Sub
+#End Region
+
+#Region " Private Sub CheckForUpdate"
+    Private Sub CheckForUpdate()
+        Try
+            Dim version As String
+            Dim client As SmsClient = New SmsClient
+            ' The version number is built as text from major, separator and minor, then read by
+            ' Convert.ToSingle using the current culture. For example, major 3 and minor 2 give
+            ' 3.2 only when the resolved separator is read as that culture's decimal point.
+            version = client.Version(Convert.ToSingle(CStr(My.Application.Info.Version.Major) & StringResolver.ResolveString(1411208570) & CStr(My.Application.Info.Version.Minor)))
+            ' An empty reply from Version shows the message box and skips the update form.
+            If version = String.Empty Then
+                MessageBox.Show(Replace(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411208562)), StringResolver.ResolveString(1411190879), StringResolver.ResolveString(1411190824)), Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Asterisk, MessageBoxDefaultButton.Button1, AppHelper.MessageOptions)
+                Return
+            End If
+            Dim updateForm As New frmUpdate
+            updateForm.UpdateText = version
+            updateForm.ShowDialog()
+        Catch ex As Exception
+            AppHelper.AppendLog((StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace))
+        End Try
+    End Sub
+#End Region
+
+#Region " Private Sub InstallUpdate"
+    ''' <summary>
+    ''' Installed is set and saved only when Update returns True. Any exception is swallowed, so a
+    ''' failed call leaves the setting as it was.
+    ''' </summary>
+    Private Sub InstallUpdate()
+        Try
+            Dim client As SmsClient = New SmsClient
+            If client.Update(Convert.ToSingle(CStr(My.Application.Info.Version.Major) & StringResolver.ResolveString(1411208570) & CStr(My.Application.Info.Version.Minor))) Then
+                My.Settings.Installed = True
+                My.Settings.Save()
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+#End Region
+
+#Region " Private Sub CheckRegisteredVersion"
+    ''' <summary>
+    ''' Only the first row returned by LoadAll is read. With no rows nothing is checked, and the
+    ''' Using block disposes the reader in both cases.
+    ''' </summary>
+    Private Sub CheckRegisteredVersion()
+        Try
+            Dim gateway As ProfileGateway
+            Dim client As SmsClient = New SmsClient
+            gateway = New ProfileGateway
+            Using reader As OleDbDataReader = gateway.LoadAll()
+                If reader.HasRows Then
+                    reader.Read()
+                    ' RInstalled is set only when NewVersion returns True for the two stored
+                    ' column values and the current version number.
+                    If client.NewVersion(reader(StringResolver.ResolveString(1411192242)).ToString, reader(StringResolver.ResolveString(1411192273)).ToString, Convert.ToSingle(CStr(My.Application.Info.Version.Major) & StringResolver.ResolveString(1411208570) & CStr(My.Application.Info.Version.Minor))) Then
+                        My.Settings.RInstalled = True
+                        My.Settings.Save()
+                    End If
+                End If
+            End Using
+        Catch ex As Exception
+        End Try
+    End Sub
+#End Region
+
+#Region " Private Sub OnSyncEnabledChanged"
+    Private Sub OnSyncEnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        CommandTextBox.Enabled = AutoCheckBox.Checked
+    End Sub
+#End Region
+
+#Region " Private Sub OnSaveWindowSize"
+    ''' <summary>
+    ''' Stores the window size on every resize except while closing. A maximized window is stored as
+    ''' 0 by 0 so its restored size is not overwritten. A minimized window leaves the stored size
+    ''' unchanged, but the settings are still saved.
+    ''' </summary>
+    Private Sub OnSaveWindowSize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.SizeChanged
+        If Not _isClosing Then
+            If WindowState <> FormWindowState.Minimized Then
+                If WindowState = FormWindowState.Maximized Then
+                    My.Settings.MainSize = New Size(0, 0)
+                Else
+                    My.Settings.MainSize = Size
+                End If
+            End If
+            My.Settings.Save()
+        End If
+    End Sub
+#End Region
+
+#Region " Private Sub OnRestartInLanguageTwo"
+    Private Sub OnRestartInLanguageTwo(ByVal sender As Object, ByVal e As EventArgs)
+        Try
+            My.Settings.Language = StringResolver.ResolveString(1411208577)
+            My.Settings.Save()
+            Application.Exit()
+            Application.Restart()
+        Catch ex As Exception
+            AppHelper.AppendLog((StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace))
+        End Try
+    End Sub
+#End Region
+
+#Region " Private Sub OnSelectDefaultNode"
+    ''' <summary>
+    ''' Nodes(1) requires at least two root nodes. The same key selects both the child node and the
+    ''' panel, so they must stay in step.
+    ''' </summary>
+    Private Sub OnSelectDefaultNode(ByVal sender As Object, ByVal e As System.EventArgs)
+        FolderTreeView.SelectedNode = FolderTreeView.Nodes(1).Nodes(StringResolver.ResolveString(1411212970))
+        SelectPanel(StringResolver.ResolveString(1411212970))
+        ResetComposeFields()
+    End Sub
+#End Region
+
+#Region " Class ImportSearchState"
+    ''' <summary>
+    ''' Each search state class keeps the args of one SearchForVirtualItem event so its method can
+    ''' act as the FindIndex predicate. Each match is a current-culture, case-insensitive prefix
+    ''' test on one field.
+    ''' </summary>
+    Friend NotInheritable Class ImportSearchState
+        Public ImportSearchArgs As SearchForVirtualItemEventArgs
+
+        Public Function MatchesImportText(ByVal entry As GroupEntry) As Boolean
+            Return entry _
+                .SecondText _
+                .StartsWith(ImportSearchArgs.Text, StringComparison.CurrentCultureIgnoreCase)
+        End Function
+    End Class
+#End Region
+
+#Region " Class ContactSearchState"
+    Friend NotInheritable Class ContactSearchState
+        Public ContactSearchArgs As SearchForVirtualItemEventArgs
+
+        Public Function MatchesContactName(ByVal entry As ContactRecord2) As Boolean
+            Return entry _
+                .Value _
+                .StartsWith(ContactSearchArgs.Text, StringComparison.CurrentCultureIgnoreCase)
+        End Function
+    End Class
+#End Region
+
+#Region " Class DetailSearchState"
+    Friend NotInheritable Class DetailSearchState
+        Public DraftSearchArgs As SearchForVirtualItemEventArgs
+
+        Public Function MatchesDraftText(ByVal entry As DetailRow) As Boolean
+            Return entry _
+                .Name _
+                .StartsWith(DraftSearchArgs.Text, StringComparison.CurrentCultureIgnoreCase)
+        End Function
+    End Class
+#End Region
+
+#Region " Class OutboxSearchState"
+    Friend NotInheritable Class OutboxSearchState
+        Public OutboxSearchArgs As SearchForVirtualItemEventArgs
+
+        Public Function MatchesOutboxText(ByVal entry As ArchiveItem) As Boolean
+            Return entry _
+                .SecondText _
+                .StartsWith(OutboxSearchArgs.Text, StringComparison.CurrentCultureIgnoreCase)
+        End Function
+    End Class
+#End Region
+
+#Region " Class InboxSearchState"
+    Friend NotInheritable Class InboxSearchState
+        Public InboxSearchArgs As SearchForVirtualItemEventArgs
+
+        ''' <summary>
+        ''' Matches on Timestamp, the first column of the inbox list, rather than on the message
+        ''' body.
+        ''' </summary>
+        Public Function MatchesInboxText(ByVal entry As InboxMessage) As Boolean
+            Return entry _
+                .Timestamp _
+                .StartsWith(InboxSearchArgs.Text, StringComparison.CurrentCultureIgnoreCase)
+        End Function
+    End Class
+#End Region
+
+#Region " Class PrefixFilterRow"
+    Partial Friend NotInheritable Class PrefixFilterRow
+        Public SearchArgs As SearchForVirtualItemEventArgs
+    End Class
+#End Region
+
+End Class

@@ -1,0 +1,54 @@
+Partial Public Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents _outboxListView As System.Windows.Forms.ListView
+    Friend WithEvents _failedListView As System.Windows.Forms.ListView
+    Friend WithEvents _unsentListView As System.Windows.Forms.ListView
+    Friend WithEvents _sentListView As System.Windows.Forms.ListView
+    Friend WithEvents _smsPanel As LannoRel.SettingsPanel
+    Friend WithEvents _addressBookPanel As LannoRel.SettingsPanel
+    Friend WithEvents _topToolBarPanel As LannoRel.SettingsPanel
+    Friend WithEvents _composeToolStrip As System.Windows.Forms.ToolStrip
+    Friend WithEvents _newMessageButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents _saveToOutboxButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents _sendSmsNowButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents _failedToolStrip As System.Windows.Forms.ToolStrip
+    Friend WithEvents _deleteFailedButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents _unsentToolStrip As System.Windows.Forms.ToolStrip
+    Friend WithEvents _deleteUnsentButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents _outboxToolStrip As System.Windows.Forms.ToolStrip
+    Friend WithEvents _deleteOutboxButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents _contactToolStrip As System.Windows.Forms.ToolStrip
+    Friend WithEvents _newContactButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents _deleteContactButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents _groupToolStrip As System.Windows.Forms.ToolStrip
+    Friend WithEvents _newGroupButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents _deleteGroupButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents _sentToolStrip As System.Windows.Forms.ToolStrip
+    Friend WithEvents _deleteSentButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents _backupToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _restoreToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _saveFileDialog1 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents _toolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents _sentContextMenu As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents _selectAllSentItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _deleteSentItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _separator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents _forwardSentItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _contactContextMenu As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents _newContactItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _deleteContactItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _separator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents _composeContactItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _groupContextMenu As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents _newGroupItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _deleteGroupItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _separator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents _composeGroupItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _label8 As System.Windows.Forms.Label
+    Friend WithEvents _enterRegistrationKeyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _forwardUnsentButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents _forwardSentButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents _forwardFailedButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents _forwardOutboxButton As System.Windows.Forms.ToolStripButton
+End Class

@@ -1,0 +1,248 @@
+Imports System.ComponentModel
+Imports System.Globalization
+Imports System.Net.Mail
+Imports System.Runtime.InteropServices
+Imports System.Text
+Imports System.Threading
+Imports System.Reflection
+
+
+Partial Public Class frmMain
+   Inherits Form
+
+#Region " Windows Form Designer generated code "
+   <System.Diagnostics.DebuggerNonUserCode()> _
+   Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
+      Try
+         If disposing Then
+            If (Not (Me._components Is Nothing)) Then
+               Me._components.Dispose()
+            End If
+         End If
+      Finally
+         ' The base Dispose sits in Finally so it still runs if disposing the components throws.
+         MyBase.Dispose(disposing)
+      End Try
+   End Sub
+   'Required by the Windows Form Designer
+
+#End Region
+
+#Region "Class Members"
+   ''' <summary>
+   ''' These lock objects are Shared, so every frmMain instance uses the same lock.
+   ''' </summary>
+   Public Shared MonitorLock As New Object
+   Public Shared MonitorLock2 As New Object
+
+
+#End Region
+   Private _isClosing As Boolean = True
+   ''' <summary>
+   ''' The event starts unsignaled, so anything waiting on it blocks until Set is called.
+   ''' </summary>
+   Private _pauseEvent As New ManualResetEvent(False)
+   Private _isPaused As Boolean = False
+#Region " Constructor "
+   Sub New()
+      Try
+
+
+         ' The UI culture has to be set before InitializeComponent, because the designer code
+         ' reads localized resources using the current UI culture.
+         Thread.CurrentThread.CurrentUICulture = New CultureInfo(AppHelper.DefaultCulture)
+         Me.InitializeComponent()
+
+         ' This check runs after InitializeComponent because the panels it switches to
+         ' right-to-left must already exist.
+         If (Thread.CurrentThread.CurrentUICulture.TextInfo.IsRightToLeft) Then
+            AppHelper.MessageOptions = MessageBoxOptions.RightAlign Or MessageBoxOptions.RtlReading
+            Me.RightToLeft = Windows.Forms.RightToLeft.Yes
+            GetSecondaryPanel.SetRightToLeft(True)
+            HostPanel.SetRightToLeft(True)
+            PreviewPanel.SetRightToLeft(True)
+            LogPanel.SetRightToLeft(True)
+            GetModemPort.SetRightToLeft(True)
+            ContentPanel.SetRightToLeft(True)
+            GetPrimaryPanel.SetRightToLeft(True)
+            GetTertiaryPanel.SetRightToLeft(True)
+            ConfigurationPanel.SetRightToLeft(True)
+
+         Else
+            ' Left-to-right cultures reset the message box options to none, so no right-align or
+            ' RTL-reading flags carry over.
+            AppHelper.MessageOptions = 0
+         End If
+
+
+         Me.Text = StringResolver.ResolveString(1411190824)
+         ' Start 1 and count -1 replace every occurrence, and the comparison is case-sensitive.
+         lblXtraLabel.Text = Replace(StringResolver.ResolveString(1411190885), StringResolver.ResolveString(1411186959), "", 1, -1, CompareMethod.Binary)
+         GetFifthLabel.Text = StringResolver.ResolveString(1411186975)
+         ' Each status message is set before the step it names, so a failure leaves the status
+         ' pointing at the stage that failed.
+         AppHelper.StatusMessage = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411186996))
+         BuildNodeTree()
+         InitializeListViews()
+
+        ' If PortSelector has no items, this throws. The Catch below then skips every remaining
+        ' load step, so the form opens only partly filled.
+        PortSelector.SelectedIndex=0
+
+         ' Settings and configuration load before any message list.
+         LoadSettingsFromDb()
+         LoadConfigFromDb()
+         AppHelper.StatusMessage = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411187018))
+         LoadSmsList(0, String.Empty)
+         AppHelper.StatusMessage = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411187032))
+         LoadScheduledMessages()
+         AppHelper.StatusMessage = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411187054))
+         LoadInboxMessages()
+         AppHelper.StatusMessage = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411187068))
+         LoadSentMessages()
+         AppHelper.StatusMessage = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411187058))
+         LoadMessages()
+         AppHelper.StatusMessage = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411187072))
+         LoadMessages(String.Empty)
+         AppHelper.StatusMessage = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411187094))
+         LoadCallLog()
+         AppHelper.StatusMessage = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411187108))
+         LoadSchedules()
+         AppHelper.StatusMessage = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411187130))
+         LoadTemplates()
+         RefreshRetryState()
+
+         ' These icon updates rely on the list views the loads above have just filled. They
+         ' reflect the counts only at construction time.
+         If GetThirdListView.Items.Count > 0 Then
+            TreeView1.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411187138)).SelectedImageIndex = 3
+            TreeView1.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411187138)).ImageIndex = 3
+         Else
+            TreeView1.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411187138)).SelectedImageIndex = 2
+            TreeView1.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411187138)).ImageIndex = 2
+         End If
+
+         If MContextTelP2P.Items.Count > 0 Then
+            TreeView1.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411187153)).SelectedImageIndex = 3
+            TreeView1.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411187153)).ImageIndex = 3
+         Else
+            TreeView1.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411187153)).SelectedImageIndex = 2
+            TreeView1.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411187153)).ImageIndex = 2
+
+         End If
+
+         ' Set up Menu Renderer for all tool strips.
+         Dim myRenderer As ToolStripProfessionalRenderer = New ToolStripProfessionalRenderer(New OrangeColorTable)
+
+         GetMainToolStrip.Renderer = myRenderer
+         ToolBar.Renderer = myRenderer
+         GetFileToolStrip.Renderer = myRenderer
+         GetNavToolStrip.Renderer = myRenderer
+         GetHelpToolStrip.Renderer = myRenderer
+         GetViewToolStrip.Renderer = myRenderer
+         GetEditToolStrip.Renderer = myRenderer
+         GetSendToolStrip.Renderer = myRenderer
+         GetFirstToolStrip.Renderer = myRenderer
+         ToolStrip1.Renderer = myRenderer
+         GetSecondToolStrip.Renderer = myRenderer
+         ToolStrip2.Renderer = myRenderer
+
+         ' Point is a value type, so each Location assignment gets its own copy, and reusing p1
+         ' links no toolstrips together.
+         Dim p1 As New Point(0, -8)
+
+         GetMainToolStrip.Location = p1
+         ToolBar.Location = New Point(0, 111)
+         GetFileToolStrip.Location = p1
+         GetNavToolStrip.Location = p1
+         GetHelpToolStrip.Location = p1
+         GetViewToolStrip.Location = p1
+         GetEditToolStrip.Location = p1
+         GetSendToolStrip.Location = p1
+         GetFirstToolStrip.Location = p1
+         ToolStrip1.Location = p1
+         GetSecondToolStrip.Location = p1
+         ToolStrip2.Location = p1
+      Catch ex As Exception
+         AppHelper.ShowError(StringResolver.ResolveString(1411188288) & _
+            ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
+      End Try
+
+   End Sub
+
+#End Region
+
+#Region " Class Events "
+
+   Private _isConnected As Boolean = False
+   Private _isBusy As Boolean = False
+   Private _currentState As ModemState = ModemState.Normal
+
+   Private _commandCallback As New BoolPairHandler(AddressOf SetStatusStripVisible)
+   Private _responseCallback As New IntHandler(AddressOf SetProgressValue)
+   Private _errorCallback As New ErrorCallback(AddressOf SetProgressRange)
+   Private _portReader As New ActionHandler(AddressOf SendMessage)
+   Private _portWriter As New ListViewAddItemHandler(AddressOf AddListViewItem)
+   Private _completionCallback As New CompletionCallback3(AddressOf SetListViewSubItemText)
+
+   Private _logAction As New Action(Of String)(AddressOf SetStatusText)
+   Private _displayAction As New Action(Of String)(AddressOf SetSecondaryStatusText)
+
+   Private _refreshInvoker As New MethodInvoker(AddressOf RefreshInboxView)
+   Private _locationInvoker As New MethodInvoker(AddressOf RefreshPollView)
+   Private _loadInvoker As New MethodInvoker(AddressOf RefreshMissCallView)
+
+   Private _enableAction As New Action(Of Boolean)(AddressOf SetControlsEnabled)
+
+#End Region
+
+#Region "Save Outgoing Message"
+   Private _pendingCount As Integer = 0
+   Private _activeJobs As Integer = 0
+   Private _errorCount As Integer = 0
+#End Region
+
+#Region "Declarations"
+
+   Private _scheduler As New frmScheduler
+#End Region
+
+#Region " Send Normal SMS declarations "
+
+   ''' <summary>
+   ''' VB array bounds are inclusive, so this is one row of 14 columns.
+   ''' </summary>
+   Private _contactTable(0, 13) As [String]
+   Private _contactTableTicks As Long = 0
+#End Region
+#Region " Send Outbox-Send Parameters "
+
+   ''' <summary>
+   ''' One row of 11 columns, because the bounds are inclusive.
+   ''' </summary>
+   Private _groupTable(0, 10) As [String]
+   Private _groupTableTicks As Long = -1
+#End Region
+#Region "Independent Code "
+
+   Private _lastCommand As String = String.Empty
+#End Region
+
+
+   Private _callbackPending As Boolean = False
+   Private _draftText As String = String.Empty
+
+   Private _modemReply As String = String.Empty
+
+
+   ''' <summary>
+   ''' Ansi marshals lParam as an ANSI string, so characters outside the system code page are lost.
+   ''' </summary>
+   Private Declare Ansi Function SendMessageA Lib "user32" _
+            Alias "SendMessageA" _
+            (ByVal hWnd As IntPtr, _
+             ByVal wMsg As Integer, _
+             ByVal wParam As Integer, _
+             ByVal lParam As String) As Integer
+
+End Class

@@ -1,0 +1,56 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents label22 As System.Windows.Forms.Label
+    Friend WithEvents label23 As System.Windows.Forms.Label
+    Friend WithEvents label24 As System.Windows.Forms.Label
+    Friend WithEvents label28 As System.Windows.Forms.Label
+    Friend WithEvents label27 As System.Windows.Forms.Label
+    Friend WithEvents label25 As System.Windows.Forms.Label
+    Friend WithEvents addressBookContactLinkLabel As System.Windows.Forms.LinkLabel
+    Friend WithEvents treeViewImageList As System.Windows.Forms.ImageList
+    Friend WithEvents alertButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents concatenateButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents sortImageList As System.Windows.Forms.ImageList
+    Friend WithEvents inboxToolStrip As System.Windows.Forms.ToolStrip
+    Friend WithEvents readSmsInboxButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents inboxListView As System.Windows.Forms.ListView
+    Friend WithEvents inboxContextMenu As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents selectAllInboxItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents unselectAllInboxItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents toolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents replyInboxItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents forwardInboxItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents deleteInboxItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents receiveToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents replyInboxButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents forwardInboxButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents toolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents deleteInboxButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents markReadInboxItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents markUnreadInboxItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents settingsInboxButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents smsUnreadLinkLabel As System.Windows.Forms.LinkLabel
+    Friend WithEvents convertDatabaseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents toolStripMenuItem5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents inboxReadOnlyRichTextBox As System.Windows.Forms.RichTextBox
+    Friend WithEvents importSmsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents exportSmsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents contactsExcelFileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents contactsCsvFileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents importSplitButton As System.Windows.Forms.ToolStripSplitButton
+    Friend WithEvents excelContactsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csvContactsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents scheduleTimer As System.Windows.Forms.Timer
+    Friend WithEvents queryTimer As System.Windows.Forms.Timer
+    Friend WithEvents schedulerListView As System.Windows.Forms.ListView
+    Friend WithEvents schedulerToolStrip As System.Windows.Forms.ToolStrip
+    Friend WithEvents newScheduleButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents editScheduleButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents deleteScheduleButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents scheduleContextMenu As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents newScheduleItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents editScheduleItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents deleteScheduleItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents selectAllSchedulerItem As System.Windows.Forms.ToolStripMenuItem
+End Class

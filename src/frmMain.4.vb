@@ -1,0 +1,399 @@
+#If DEBUG Then
+Imports System.Diagnostics
+#End If
+Imports System.Runtime.InteropServices
+Imports System.Threading
+
+Partial Public Class frmMain
+    Inherits Form
+
+#Region "Public Property"
+
+    Friend WithEvents PrimaryMenuItem As ToolStripMenuItem
+
+    Friend WithEvents SecondaryMenuItem As ToolStripMenuItem
+
+    Friend WithEvents MenuSeparator As ToolStripSeparator
+
+    Friend WithEvents ThirdMenuItem As ToolStripMenuItem
+
+    Friend WithEvents FourthMenuItem As ToolStripMenuItem
+
+    Friend WithEvents FifthMenuItem As ToolStripMenuItem
+
+    Friend WithEvents CommandTextBox As TextBox
+
+    Friend WithEvents AutoCheckBox As CheckBox
+
+    Friend WithEvents SixthMenuItem As ToolStripMenuItem
+
+    Friend WithEvents ConfigurationPanel As RightToLeftLayoutPanel
+
+    Friend WithEvents TitleLabel As Label
+
+    Friend WithEvents PortComboBox As ComboBox
+
+    Friend WithEvents SendButton2 As Button
+
+    Friend WithEvents ReadButton As Button
+
+    Friend WithEvents DeleteButton As Button
+
+    Friend WithEvents PhoneNumberTextBox As TextBox
+
+    Friend WithEvents StatusLabel2 As Label
+
+    Friend WithEvents MessageTextBox As TextBox
+
+    Friend WithEvents CountLabel2 As Label
+
+    Friend WithEvents SenderTextBox As TextBox
+
+    Friend WithEvents DateLabel As Label
+
+    Friend WithEvents BodyTextBox As TextBox
+
+    Friend WithEvents ModeLabel As Label
+
+    Friend WithEvents NoteTextBox As TextBox
+
+    Friend WithEvents TimeLabel As Label
+
+    Friend WithEvents SignalLabel As Label
+#End Region
+#Region "Event"
+    Public Event ReadPollSMSComplete As CompletionCallback2
+    Public Event SendSMSComplete As SendSmsCompleteHandler
+    Public Event ReadSMSComplete As ReadSmsCompleteHandler
+    Public Event ReadMissCallComplete As CompletionCallback
+#End Region
+
+#Region "Private Method"
+    Private Sub SetControlsEnabled(ByVal enabled As Boolean)
+
+        Try
+            ' Off the UI thread, the call is handed through Invoke with the same argument and this
+            ' call returns. Invoke blocks until the UI thread has run it.
+            If (InvokeRequired) Then
+                Me.Invoke(_enableAction, enabled)
+                Return
+            End If
+
+            Button4.Enabled = enabled
+
+        Catch ex As Exception
+            AppHelper.pt(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
+        End Try
+    End Sub
+
+    Private Sub SetStatusStripVisible(ByVal progressVisible As Boolean, ByVal statusVisible As Boolean)
+
+        Try
+            If (StatusBar.InvokeRequired) Then
+                StatusBar.Invoke(_commandCallback, progressVisible, statusVisible)
+                Return
+            End If
+
+            GetProgressBar.Visible = progressVisible
+            SecondaryStatusLabel.Visible = statusVisible
+
+        Catch ex As Exception
+            AppHelper.pt(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
+        End Try
+    End Sub
+
+    Private Sub SetProgressRange(ByVal minimum As Integer, ByVal maximum As Integer)
+
+        Try
+            If (StatusBar.InvokeRequired) Then
+                StatusBar.Invoke(_errorCallback, minimum, maximum)
+                Return
+            End If
+
+            ' Minimum is set before Maximum. A new range entirely above the old one may still fail
+            ' on Minimum, and the error is then logged here.
+            GetProgressBar.Minimum = minimum
+            GetProgressBar.Maximum = maximum
+
+        Catch ex As Exception
+            AppHelper.pt(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
+        End Try
+    End Sub
+
+    Private Sub SetProgressValue(ByVal value As Integer)
+
+        Try
+            If (StatusBar.InvokeRequired) Then
+                StatusBar.Invoke(_responseCallback, value)
+                Return
+            End If
+
+            ' A value outside Minimum..Maximum throws; it is caught and reported through
+            ' AppHelper.pt instead of reaching the calling thread.
+            GetProgressBar.Value = value
+
+        Catch ex As Exception
+            AppHelper.pt(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
+        End Try
+    End Sub
+
+    Private Sub InitializeListColumns()
+
+        Try
+            If (InvokeRequired) Then
+                Invoke(_portReader)
+                Return
+            End If
+
+            ' Clear removes the columns as well as the rows, so they are rebuilt with widths 60,
+            ' 300 and 40 before the second tab is selected.
+            ListView2.Clear()
+            ListView2.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212415)), 60, HorizontalAlignment.Left)
+            ListView2.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212403)), 300, HorizontalAlignment.Left)
+            ListView2.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212441)), 40, HorizontalAlignment.Left)
+            TabControl1.SelectTab(1)
+
+        Catch ex As Exception
+            AppHelper.pt(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
+        End Try
+    End Sub
+
+    Private Sub AddListViewItem(ByVal text As String, ByVal index As Integer, ByVal content As String, ByVal status As String)
+
+        If (ListView2.InvokeRequired) Then
+            ListView2.Invoke(_portWriter, text, index, content, status)
+            Return
+        End If
+
+        ' index must be the position the new row takes, which is the item count before the Add,
+        ' because the sub-items are attached by that index. This method has no handler, so errors
+        ' reach the caller.
+        ListView2.Items.Add(text)
+        ListView2.Items(index).SubItems.Add(content)
+        ListView2.Items(index).SubItems.Add(status)
+    End Sub
+
+    Private Sub SetListViewSubItemText(ByVal itemIndex As Integer, ByVal subItemIndex As Integer, ByVal text As String)
+
+        If (ListView2.InvokeRequired) Then
+            ListView2.Invoke(_completionCallback, itemIndex, subItemIndex, text)
+            Return
+        End If
+
+        ListView2.Items(itemIndex).SubItems(subItemIndex).Text = text
+    End Sub
+
+    Private Sub SetStatusText(ByVal message As String)
+
+        If (InvokeRequired) Then
+            Invoke(_logAction, message)
+            Return
+        End If
+
+        GetFirstStatusLabel.Text = message
+    End Sub
+
+    Private Sub SetSecondaryStatusText(ByVal message As String)
+
+        If (InvokeRequired) Then
+            Invoke(_displayAction, message)
+            Return
+        End If
+
+        SecondaryStatusLabel.Text = message
+    End Sub
+
+    Private Sub RefreshInboxView()
+
+        If (InvokeRequired) Then
+            Invoke(_refreshInvoker)
+            Return
+        End If
+
+        ' Assumes DraftItems is not empty: TopItem is set to the last row, and this method has no
+        ' handler for a failing index.
+        GetFourthListView.VirtualListSize = DraftItems.Count
+        GetFourthListView.TopItem = GetFourthListView.Items(GetFourthListView.Items.Count - 1)
+        GetFourthListView.Refresh()
+
+        ' The count is shown only while StatusLabel.Tag marks this list as the current view.
+        If (StatusLabel.Tag = StringResolver.ResolveString(1411212461)) Then
+            StatusLabel.Text = StringResolver.ResolveString(1411212454) & DraftItems.Count.ToString() & StringResolver.ResolveString(1411212469)
+        End If
+    End Sub
+
+    Private Sub RefreshPollView()
+
+        If (InvokeRequired) Then
+            Invoke(_locationInvoker)
+            Return
+        End If
+
+        GetThirdListView.VirtualListSize = InboxItems.Count
+        GetThirdListView.Refresh()
+
+        If (StatusLabel.Tag = StringResolver.ResolveString(1411187138)) Then
+            StatusLabel.Text = StringResolver.ResolveString(1411212493) & InboxItems.Count.ToString() & StringResolver.ResolveString(1411212469)
+        End If
+    End Sub
+
+    Private Sub RefreshMissCallView()
+
+        If (InvokeRequired) Then
+            Invoke(_loadInvoker)
+            Return
+        End If
+
+        ' Assumes ArchiveItems is not empty; the list is scrolled to its last row.
+        ArchiveListView.VirtualListSize = ArchiveItems.Count
+        ArchiveListView.TopItem = ArchiveListView.Items(ArchiveListView.Items.Count - 1)
+
+        ArchiveListView.Refresh()
+
+        If (StatusLabel.Tag = StringResolver.ResolveString(1411187153)) Then
+            StatusLabel.Text = StringResolver.ResolveString(1411212482) & ArchiveItems.Count.ToString() & StringResolver.ResolveString(1411212469)
+        End If
+    End Sub
+
+#End Region
+#Region "Event handle"
+    Private Sub OnFormClosed(ByVal sender As Object,
+                              ByVal e As FormClosedEventArgs) Handles Me.FormClosed
+        ' Exiting the application also ends every other open form and the message loop, not only
+        ' this window.
+        AppHelper.ps.Dispose()
+        Application.Exit()
+    End Sub
+
+    Private Sub OnFormClosing(ByVal sender As Object,
+                              ByVal e As FormClosingEventArgs) Handles Me.FormClosing
+
+    End Sub
+
+
+    ''' <summary>
+    ''' Runs on key release despite its name: F3 requests a refresh and F4 starts the send thread.
+    ''' </summary>
+    Private Sub OnKeyDown(ByVal sender As Object,
+                              ByVal e As KeyEventArgs) Handles Me.KeyUp
+        Select Case e.KeyCode
+            Case Keys.F3
+                RequestRefresh(String.Empty)
+            Case Keys.F4
+                StartSendThread()
+        End Select
+    End Sub
+
+    Private Sub OnFormLoad(ByVal sender As Object,
+                              ByVal e As EventArgs) Handles MyBase.Load
+
+        Try
+            Dim info = String.Empty
+            Dim config As New ConfigLoader
+            Dim lines = config.cfh()
+            Dim line As String
+            AppHelper.pp = StringResolver.ResolveString(1411212499)
+            Activate()
+
+            ' Element 0 is the executable path, so more than one element means real arguments. The
+            ' whole array, path included, is passed on.
+            If Environment.GetCommandLineArgs().Length > 1 Then
+                ProcessCommands(Environment.GetCommandLineArgs())
+                ResetForm()
+            End If
+
+            ' The auto-refresh counter is reset before StartScheduler so the schedule counts from
+            ' zero.
+            _autoRefreshTicks = 0
+
+            ' Both conditions are always evaluated because this uses And, not AndAlso. The check
+            ' runs on a background thread so it does not hold up loading or keep the process alive
+            ' on exit.
+            If Not AppSettings.qc().RInstalled And Not _lblSendReadSMSStatus.Text = StringResolver.ResolveString(1411212516) Then
+                Dim registerThread = New Thread(AddressOf CheckRegisteredVersion)
+                registerThread.IsBackground = True
+                registerThread.Start()
+            End If
+
+            If Not AppSettings.qc().Installed Then
+                Dim installThread = New Thread(AddressOf InstallUpdate)
+                installThread.IsBackground = True
+                installThread.Start()
+            End If
+
+            If Not AppSettings.qc().RunFirst Then
+                If MessageBox.Show(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212557)).Replace(StringResolver.ResolveString(1411190879), Environment.NewLine),
+                                   Application.ProductName, MessageBoxButtons.YesNo, MessageBoxIcon.Question,
+                                   MessageBoxDefaultButton.Button1, AppHelper.MessageOptions) = Windows.Forms.DialogResult.Yes Then
+                    Dim sf = New frmSettings()
+                    sf.AutoDetect = True
+                    sf.ShowDialog()
+                End If
+
+                ' RunFirst is set and saved whatever the answer, so the first-run prompt appears
+                ' only once.
+                AppSettings.qc().RunFirst = True
+                AppSettings.qc().Save()
+            End If
+
+            For Each line In lines
+                If line IsNot Nothing Then
+                    info &= StringResolver.ResolveString(1411201458) & line
+                End If
+            Next
+
+            ' Each non-null line was prefixed with the separator, and Substring(1) drops one
+            ' leading character. For lines A and B with separator S, "SASB" becomes "ASB", which
+            ' holds only while the separator is one character long.
+            If info.Length <> 0 Then
+                info = info.Substring(1)
+                Dim batch = New RegistrationService()
+                batch.DeleteRegistrationsByKey(info)
+            End If
+
+            StartScheduler()
+
+            ' A saved size of 0 x 0 means no size was stored, so the window opens maximized.
+            ' Otherwise the saved size and location are restored together.
+            If (AppSettings.qc().MainSize.Equals(New Size(0, 0))) Then
+                WindowState = FormWindowState.Maximized
+            Else
+                WindowState = FormWindowState.Normal
+                Size = AppSettings.qc().MainSize
+                Location = AppSettings.qc().MainLocation
+            End If
+
+            GetFifthLabel.Text = StringResolver.ResolveString(1411190824).Replace(StringResolver.ResolveString(1411212545), StringResolver.ResolveString(1411212561))
+            _isClosing = False
+        Catch ex As Exception
+            AppHelper.pt(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Messages with this number carry a CopyDataPayload in lParam; its qf text is split into
+    ''' tokens and run as commands like command-line arguments. All other messages go to the base
+    ''' handler.
+    ''' </summary>
+    Protected Overrides Sub DefWndProc(ByRef m As Message)
+        Const WM_Restore As Integer = &H4A
+
+        Select Case m.Msg
+
+            Case WM_Restore
+                Dim cd As New AppHelper.CopyDataPayload
+                Dim data = CType(m.GetLParam(cd.GetType), AppHelper.CopyDataPayload).qf
+                Dim topics = Split(data, StringResolver.ResolveString(1411212577))
+
+                ProcessCommands(topics)
+                ResetForm()
+
+                ' Brings this window forward after handling commands sent by another running copy.
+                Activate()
+            Case Else
+                MyBase.DefWndProc(m)
+        End Select
+    End Sub
+
+#End Region
+End Class

@@ -1,0 +1,632 @@
+Imports System.Data.OleDb
+Imports System.Globalization
+Imports System.Text
+
+Partial Public Class frmMain
+    Inherits Form
+
+#Region "Form"
+
+    Private Declare Function SendMessageA Lib "user32" Alias "SendMessageA" (ByVal hwnd As IntPtr, ByVal wMsg As Integer, ByVal wParam As Integer, ByVal lParam As String) As Integer
+
+    Private Sub InitializeModem()
+        Dim gsmCommand As New ConfigLoader
+        Dim gsmReader As OleDbDataReader
+        Dim strSms, strDeviceName, strPortName As String
+        Dim strPortSet As String
+        Dim strBaud As String
+        Dim intMissCall As Integer
+        Dim callback As CompletionCallback
+
+        Try
+            strSms = String.Empty
+            strDeviceName = String.Empty
+            strPortName = String.Empty
+
+            Dim setDate As GregorianCalendar
+            setDate = New GregorianCalendar
+
+            Dim gsmStorage As New DatabaseGateway()
+            ' The row count becomes _progressValue, which is used later as a folder index. An
+            ' empty string gives 0.
+            strPortSet = CStr(gsmStorage.CountRows())
+
+            If strPortSet.Length = 0 Then
+                _progressValue = 0
+            Else
+                _progressValue = Convert.ToInt32(strPortSet)
+            End If
+
+            Dim setDSettings As New ProfileGateway
+            gsmReader = setDSettings.LoadAll()
+            With gsmReader
+                If .HasRows Then
+                    .Read()
+
+                    ' A baud state is set only when the port and speed, passed through
+                    ' ReplaceSpace, equal setName. A speed outside the listed cases leaves
+                    ' _currentState as it was.
+                    If AppHelper.ReplaceSpace(.Item("setPort").ToString, .Item("setPortSpeed").ToString) = .Item("setName").ToString & String.Empty Then
+                        strBaud = .Item("setPortSpeed").ToString
+                        Select Case strBaud
+                            Case "110" : _currentState = ModemState.Baud110
+                            Case "300" : _currentState = ModemState.Baud300
+                            Case "1200" : _currentState = ModemState.Baud1200
+                            Case "2400" : _currentState = ModemState.Baud2400
+                            Case "9600" : _currentState = ModemState.Baud9600
+                            Case "19200" : _currentState = ModemState.Baud19200
+                        End Select
+                    Else
+                        _currentState = ModemState.Unknown
+                    End If
+
+                    ' SendInit is called only for the 1200 and 19200 states.
+                    If _currentState = ModemState.Baud1200 Or _currentState = ModemState.Baud19200 Then
+                        gsmCommand.SendInit(StringResolver.ResolveString(1411212155), StringResolver.ResolveString(1411212210), StringResolver.ResolveString(1411212254))
+                    End If
+                End If
+            End With
+            ' The reader must be closed before the variable is reused for the registration query.
+            gsmReader.Close()
+
+            Dim devConfigs As New RegistrationService
+            gsmReader = devConfigs.ListRegistrationsFiltered(True, True)
+
+            With gsmReader
+                If .HasRows Then
+                    .Read()
+                    strDeviceName = CStr(.Item("cnfName"))
+                    SetSecondaryStatusText(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212115)) + strDeviceName)
+                    gsmCommand.SetDeviceName(strDeviceName)
+                    gsmCommand.SetPortNumber(CInt(.Item(StringResolver.ResolveString(1411196510))))
+                    gsmCommand.SetBaudRate(CInt(.Item(StringResolver.ResolveString(1411196543))))
+                    gsmCommand.SetParity(CStr(.Item(StringResolver.ResolveString(1411196546))))
+                    gsmCommand.SetStopBits(CStr(.Item(StringResolver.ResolveString(1411196577))))
+                    gsmCommand.SetDataBits(CInt(.Item(StringResolver.ResolveString(1411196611))))
+                    strPortName = CStr(.Item(StringResolver.ResolveString(1411196646)))
+                    gsmCommand.SetTimeout(CInt(.Item(StringResolver.ResolveString(1411196694))))
+                    ' Logging is turned on only when _lastCommand is non-empty. The log file name
+                    ' is built from it, a resolved separator, a column value and "txt".
+                    If _lastCommand.Length > 0 Then
+                        gsmCommand.SetLogging(True)
+                        gsmCommand.SetLogFile(CStr(_lastCommand + StringResolver.ResolveString(1411199805) & .Item(StringResolver.ResolveString(1411197028)) & "txt"))
+                    End If
+                Else
+                    ' With no registered device, the reader is closed and the settings dialog
+                    ' opens on its third tab. The method then returns without connecting.
+                    gsmReader.Close()
+                    MessageBox.Show(AppHelper.Resources2.GetString("Please setup your device before you can start to send SMS's."), AppHelper.Resources2.GetString("Device not found."), MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, AppHelper.MessageOptions)
+                    Dim setSettings As New frmSettings
+                    setSettings.GetSettingsTabControl.SelectTab(2)
+                    setSettings.ShowDialog()
+
+                    callback = _completionCallback3
+                    If callback IsNot Nothing Then callback.Invoke()
+                    Exit Sub
+                End If
+            End With
+            gsmReader.Close()
+
+            Call SetStatusStripVisible(False, True)
+
+            ' A stored port name means an explicit connect. Otherwise AutoConnect probes for the
+            ' device.
+            If strPortName <> String.Empty Then
+                SetSecondaryStatusText(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212115)) + strDeviceName)
+                gsmCommand.Connect(strPortName)
+
+                ' GetResults returns 0 on success. Any other value is followed by GetLastError for
+                ' the message.
+                If gsmCommand.GetResults() = 0 Then
+                    SetStatusText(Replace(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212258)).Replace(StringResolver.ResolveString(1411186851), strDeviceName), StringResolver.ResolveString(1411190879), Now.ToLongTimeString().ToString()))
+                Else
+                    SetSecondaryStatusText(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212273)))
+                    callback = _completionCallback3
+                    If callback IsNot Nothing Then callback.Invoke()
+                    Exit Sub
+                End If
+            ElseIf gsmCommand.AutoConnect() Then
+                SetSecondaryStatusText(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212115)) + strDeviceName)
+                SetStatusText(Replace(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212258)).Replace(StringResolver.ResolveString(1411186851), strDeviceName), StringResolver.ResolveString(1411190879), Now.ToLongTimeString().ToString()))
+            Else
+                SetSecondaryStatusText(Replace(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411210244)).Replace(StringResolver.ResolveString(1411186851), strDeviceName), StringResolver.ResolveString(1411190879), gsmCommand.GetLastError()))
+                callback = _completionCallback3
+                If callback IsNot Nothing Then callback.Invoke()
+                Exit Sub
+            End If
+
+            ' The relative file name resolves against the process's current directory.
+            gsmCommand.ImportSettings("sms.ini")
+            SetSecondaryStatusText(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411210327)))
+
+            ' Each failed device step re-enables the form and returns before later steps run.
+            If gsmCommand.GetResults() <> 0 Then
+                SetSecondaryStatusText(gsmCommand.GetLastError())
+                Me.Enabled = True
+                callback = _completionCallback3
+                If callback IsNot Nothing Then callback.Invoke()
+                Exit Sub
+            End If
+
+            ' Unknown is set when the stored port and speed did not match setName. The user is
+            ' only told, and the import goes on.
+            If _currentState = ModemState.Unknown Then
+                MessageBox.Show(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411210346)), AppHelper.Resources2.GetString(StringResolver.ResolveString(1411210366)), MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, AppHelper.MessageOptions)
+            End If
+
+            SetSecondaryStatusText(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411210394)))
+            gsmCommand.FlushStorage()
+
+            If gsmCommand.GetResults() <> 0 Then
+                SetSecondaryStatusText(gsmCommand.GetLastError())
+                Me.Enabled = True
+                callback = _completionCallback3
+                If callback IsNot Nothing Then callback.Invoke()
+                Exit Sub
+            End If
+
+            Dim fntOld As New Font(GetFirstListView.Font, FontStyle.Bold)
+            ' The data set is read before the new MissedCalls rows are added to it. ProcessDataSet
+            ' below then handles the existing and new rows together.
+            Dim gsmData As DataSet = gsmStorage.ReadAll()
+
+            ' The device reports missed calls newest first, at index 1. MissCallPhone holds the
+            ' index-1 number saved on the previous run. Only calls before that number are new.
+            ' Example: 5 calls with the saved number at index 3 gives intMissCall = 2, so indices
+            ' 2 and 1 are recorded. With no saved number, all 5 are recorded.
+            If gsmCommand.CheckMissCall() > 0 Then
+                Dim strPhoneNumber As String = String.Empty
+                intMissCall = gsmCommand.CheckMissCall()
+                If My.Settings.MissCallPhone.Length > 0 Then
+                    strPhoneNumber = My.Settings.MissCallPhone
+                    For Count As Integer = 1 To intMissCall
+                        ' Matching is by number only and the first equal index ends the scan. If
+                        ' there is no match, the full count is kept.
+                        If strPhoneNumber = gsmCommand.GetNumber(Count) Then
+                            intMissCall = Count - 1
+                            Exit For
+                        End If
+                    Next
+                End If
+                ' The newest number is saved right away as the marker for the next run, even if a
+                ' row below fails to add.
+                My.Settings.MissCallPhone = gsmCommand.GetNumber(1)
+                My.Settings.Save()
+                ' Going from intMissCall down to 1 adds the oldest new call first.
+                For counter As Integer = intMissCall To 1 Step -1
+                    Try
+                        Dim intYear As Integer
+                        intYear = setDate.ToFourDigitYear(Now.Year)
+                        ' The timestamp is the time of import, not the time of the call. Rows
+                        ' added in one pass may share the same second.
+                        Dim setTime As DateTime = New DateTime(intYear, Now.Month, Now.Day, Now.Hour, Now.Minute, Now.Second)
+
+                        Dim missNumber As DataRow
+                        missNumber = gsmData.Tables("MissedCalls").NewRow
+
+                        ' Columns are set by position. Column 0 is not set here.
+                        missNumber.Item(1) = gsmCommand.GetNumber(counter)
+                        missNumber.Item(2) = setTime
+
+                        gsmData.Tables("MissedCalls").Rows.Add(missNumber)
+                    Catch ex As Exception
+
+                    Finally
+                    End Try
+                Next
+            End If
+
+            gsmStorage.SetMode(1)
+            gsmStorage.ProcessDataSet(gsmData)
+
+            SetSecondaryStatusText(AppHelper.Resources2.GetString("Importing stored messages"))
+
+            If intMissCall > 0 Then
+
+                ' Invoke runs SelectFolderByIndex on the UI thread and waits for it. The index
+                ' comes from the row count read at the start.
+                Me.Invoke(New Action(Of Integer)(AddressOf SelectFolderByIndex), _progressValue)
+
+            End If
+
+            SetSecondaryStatusText(AppHelper.Resources2.GetString("Please wait loading card..."))
+
+            If intMissCall > 0 Then
+                ' The resolved placeholders are replaced with the device name, the time and the
+                ' count of new missed calls.
+                SetStatusText(Replace(Replace(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411210482)).Replace(StringResolver.ResolveString(1411210496), strDeviceName), StringResolver.ResolveString(1411186851), Now.ToLongTimeString().ToString()), StringResolver.ResolveString(1411190879), intMissCall.ToString()))
+            Else
+                SetStatusText(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411210522)))
+            End If
+
+            SetSecondaryStatusText(String.Empty)
+
+            Return
+
+        Catch ex As Exception
+
+            ' Exceptions are only written to the log. The user sees just the status text already
+            ' set.
+            Dim strMessage As String = "EXECEPTION TEXT: " + ex.Message + Environment.NewLine + Environment.NewLine + ex.StackTrace
+            AppHelper.WriteException(strMessage)
+
+        Finally
+            ' Finally runs on every exit, including each Exit Sub in the Try block, so the device
+            ' object is always disposed here.
+            gsmCommand.Dispose()
+
+            callback = _completionCallback3
+            If callback IsNot Nothing Then callback.Invoke()
+        End Try
+
+    End Sub
+
+    Private Sub DeleteSelectedInbox()
+        Try
+            If MessageBox.Show("Are you sure you want to delete the selected Block No's?", Application.ProductName, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
+
+                Dim deleteBlocklist As New ImportRow
+                Dim delBlocklist As New CacheHolder
+
+                ' Selected indices are walked from last to first, so RemoveAt does not shift the
+                ' positions still to be handled.
+                For i As Integer = InboxView.SelectedIndices.Count - 1 To 0 Step -1
+
+                    ' MessageList feeds number completion for PhoneNumberBox, so removing the
+                    ' entry stops it being offered.
+                    MessageList.Items.Remove(InboxView.Items(InboxView.SelectedIndices(i)).SubItems(0).Text)
+                    ListBox1.Items.Remove(InboxView.Items(InboxView.SelectedIndices(i)).SubItems(0).Text)
+                    ListBox2.Items.Remove(InboxView.Items(InboxView.SelectedIndices(i)).SubItems(0).Text)
+
+                    ' Tag holds the database id. The database row is deleted before the in-memory
+                    ' item, so an exception stops the loop with later items untouched.
+                    deleteBlocklist.SetId(Convert.ToInt32(InboxView.Items(InboxView.SelectedIndices(i)).Tag))
+                    delBlocklist.DeleteRow(deleteBlocklist)
+                    OutboxItems.RemoveAt(InboxView.SelectedIndices(i))
+                    ' The virtual list must always report the same count as its backing list.
+                    InboxView.VirtualListSize = OutboxItems.Count
+                Next
+
+            End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    Private Sub DeleteSelectedSchedules()
+        Try
+            If MessageBox.Show("Are you sure you want to delete the selected No's?", Application.ProductName, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
+
+                Dim callSigdelete As New ErrorInfo
+                Dim delSignature As New SessionHolder
+
+                For i As Integer = ScheduleView.SelectedIndices.Count - 1 To 0 Step -1
+
+                    ' ContactList feeds number completion for MessageInput.
+                    ContactList.Items.Remove(ScheduleView.Items(ScheduleView.SelectedIndices(i)).SubItems(0).Text)
+                    callSigdelete.SetId(Convert.ToInt32(ScheduleView.Items(ScheduleView.SelectedIndices(i)).Tag))
+                    delSignature.DeleteEntry(callSigdelete)
+                    ReportItems.RemoveAt(ScheduleView.SelectedIndices(i))
+                    ScheduleView.VirtualListSize = ReportItems.Count
+                Next
+
+            End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    Private Sub DeleteSelectedGroups()
+        Try
+            If MessageBox.Show("Are you sure you want to delete the selected Sms(s)?", Application.ProductName, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
+
+                Dim convErase As New Message2
+                Dim delConversation As New MessageRepositoryHolder
+
+                For i As Integer = GetFirstListView.SelectedIndices.Count - 1 To 0 Step -1
+
+                    convErase.SetId(Convert.ToInt32(GetFirstListView.Items(GetFirstListView.SelectedIndices(i)).Tag))
+                    delConversation.DeleteMessage(convErase)
+                    MessageItems.RemoveAt(GetFirstListView.SelectedIndices(i))
+                    GetFirstListView.VirtualListSize = MessageItems.Count
+                Next
+
+            End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message + Environment.NewLine + ex.StackTrace)
+        End Try
+    End Sub
+
+    Private Sub DeleteSelectedTemplates()
+        Try
+            If MessageBox.Show("Are you sure you want to delete the selected Sms(s)?", Application.ProductName, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
+
+                Dim deleteHistory As New LogEntry
+                Dim delSentSms As New DatabaseGateway
+
+                For i As Integer = ListView3.SelectedIndices.Count - 1 To 0 Step -1
+
+                    deleteHistory.SetId(Convert.ToInt32(ListView3.Items(ListView3.SelectedIndices(i)).Tag))
+                    delSentSms.SaveEntry(deleteHistory)
+                    _contacts.RemoveAt(ListView3.SelectedIndices(i))
+                    ListView3.VirtualListSize = _contacts.Count
+                Next
+
+            End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message + Environment.NewLine + ex.StackTrace)
+        End Try
+    End Sub
+
+    Private Sub DeleteSelectedBlacklist()
+        Try
+            If MessageBox.Show("Are you sure you want to delete the selected Sms(s)?", Application.ProductName, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
+
+                Dim deleteHistory As New UserProfile
+                Dim delSentSms As New UserProfileService
+
+                For i As Integer = ListView1.SelectedIndices.Count - 1 To 0 Step -1
+
+                    deleteHistory.SetId(Convert.ToInt32(ListView1.Items(ListView1.SelectedIndices(i)).Tag))
+                    delSentSms.DeleteProfile(deleteHistory)
+                    QueueItems.RemoveAt(ListView1.SelectedIndices(i))
+                    ListView1.VirtualListSize = QueueItems.Count
+                Next
+
+            End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message + Environment.NewLine + ex.StackTrace)
+        End Try
+    End Sub
+
+    Private Sub DeleteFromCategory(ByVal e As ListCommand)
+        Try
+            If MessageBox.Show("Are you sure you want to delete the selected Sms(s)?", Application.ProductName, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
+
+                Dim deleteHistory As New PageRecord
+                Dim delSms As New ItemManager
+
+                ' One entity object is reused for every id. Any other ListCommand value deletes
+                ' nothing.
+                Select Case e
+                    Case ListCommand.Inbox
+                        For i As Integer = GetThirdListView.SelectedIndices.Count - 1 To 0 Step -1
+
+                            deleteHistory.SetId(Convert.ToInt32(GetThirdListView.Items(GetThirdListView.SelectedIndices(i)).Tag))
+                            delSms.DeleteItem(deleteHistory)
+                            InboxItems.RemoveAt(GetThirdListView.SelectedIndices(i))
+                            GetThirdListView.VirtualListSize = InboxItems.Count
+
+                        Next
+                    Case ListCommand.Drafts
+                        For i As Integer = GetFourthListView.SelectedIndices.Count - 1 To 0 Step -1
+
+                            deleteHistory.SetId(Convert.ToInt32(GetFourthListView.Items(GetFourthListView.SelectedIndices(i)).Tag))
+                            delSms.DeleteItem(deleteHistory)
+                            DraftItems.RemoveAt(GetFourthListView.SelectedIndices(i))
+                            GetFourthListView.VirtualListSize = DraftItems.Count
+
+                        Next
+                    Case ListCommand.Archive
+                        For i As Integer = GetFifthListView.SelectedIndices.Count - 1 To 0 Step -1
+
+                            deleteHistory.SetId(Convert.ToInt32(GetFifthListView.Items(GetFifthListView.SelectedIndices(i)).Tag))
+                            delSms.DeleteItem(deleteHistory)
+                            ArchiveItems.RemoveAt(GetFifthListView.SelectedIndices(i))
+                            GetFifthListView.VirtualListSize = ArchiveItems.Count
+
+                        Next
+                End Select
+
+            End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message + Environment.NewLine + ex.StackTrace)
+        End Try
+    End Sub
+
+    Private Sub DeleteSelectedSignatures()
+        Try
+            If MessageBox.Show("Are you sure you want to delete the selected Sms(s)?", Application.ProductName, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
+
+                Dim deleteInbox As New Article
+                Dim delRefuseList As New ArticleService
+
+                For i As Integer = ArchiveView.SelectedIndices.Count - 1 To 0 Step -1
+
+                    deleteInbox.SetId(Convert.ToInt32(ArchiveView.Items(ArchiveView.SelectedIndices(i)).Tag))
+                    delRefuseList.DeleteArticle(deleteInbox)
+                    SentItems.RemoveAt(ArchiveView.SelectedIndices(i))
+                    ArchiveView.VirtualListSize = SentItems.Count
+
+                Next
+
+            End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message + Environment.NewLine + ex.StackTrace)
+        End Try
+    End Sub
+
+    Private Sub DeleteSelectedDrafts()
+        Try
+            If MessageBox.Show("Are you sure you want to delete the selected Template?", Application.ProductName, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
+
+                Dim deleteTemplate As New EntryRecord
+                Dim delTemplateList As New ModalStore
+
+                For i As Integer = GetSecondListView.SelectedIndices.Count - 1 To 0 Step -1
+
+                    deleteTemplate.SetEntryId(Convert.ToInt32(GetSecondListView.Items(GetSecondListView.SelectedIndices(i)).Tag))
+                    delTemplateList.DeleteEntry(deleteTemplate)
+                    TemplateItems.RemoveAt(GetSecondListView.SelectedIndices(i))
+                    GetSecondListView.VirtualListSize = TemplateItems.Count
+                Next
+
+            End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message + Environment.NewLine + ex.StackTrace)
+        End Try
+
+    End Sub
+
+    Private Sub OpenTextFile(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim bolUniCode As Boolean
+        Dim strFileName, strUniCode As String
+        Dim sw As IO.BinaryReader
+        Dim readBytes() As Byte
+        Dim encoder As UnicodeEncoding
+
+        Try
+            Dim opnFileDialog As OpenFileDialog = AttachmentDialog
+            ' Replace changes every occurrence of "bin" in the path, not only the last folder.
+            opnFileDialog.InitialDirectory = Replace(My.Application.Info.DirectoryPath, "bin", StringResolver.ResolveString(1411210958)) + StringResolver.ResolveString(1411210988)
+            opnFileDialog.DefaultExt = "txt"
+            opnFileDialog.Filter = "All files (*.*)|*.*"
+            opnFileDialog.FilterIndex = 1
+            opnFileDialog.FileName = String.Empty
+            If opnFileDialog.ShowDialog() = Windows.Forms.DialogResult.Cancel Then Exit Sub
+            opnFileDialog = Nothing
+            strUniCode = String.Empty
+            ' AttachmentDialog is the same dialog object as opnFileDialog, so the chosen name is
+            ' still there after the local is cleared.
+            strFileName = AttachmentDialog.FileName
+            sw = New IO.BinaryReader(IO.File.OpenRead(strFileName))
+            ' The whole file is read at once. CInt limits the length to Int32.
+            readBytes = sw.ReadBytes(CInt(sw.BaseStream.Length))
+            sw.Close()
+
+            ' Only UTF-16 little-endian text with a byte order mark (FF FE) is accepted. A file of
+            ' the mark alone, 2 bytes, is rejected.
+            If readBytes.Length > 2 Then
+                If readBytes(0) = &HFF And readBytes(1) = &HFE Then
+                    bolUniCode = True
+                End If
+            End If
+
+            If bolUniCode Then
+                encoder = New UnicodeEncoding
+                ' GetString keeps the mark as U+FEFF, so Substring(1) drops it. Example: bytes FF
+                ' FE 41 00 decode to U+FEFF "A", leaving "A".
+                strUniCode = encoder.GetString(readBytes).Substring(1)
+            Else
+                MessageBox.Show(AppHelper.Resources2.GetString("The file format is not supported."), Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1, AppHelper.MessageOptions)
+                strUniCode = String.Empty
+            End If
+
+            NumberFilterBox.Text = strUniCode
+
+        Catch ex As Exception
+
+            Dim strMessage As String = "EXECEPTION TEXT: " + ex.Message + Environment.NewLine + Environment.NewLine + ex.StackTrace
+            AppHelper.WriteException(strMessage)
+
+        End Try
+    End Sub
+
+    Private Sub PasteSnippetOne(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        NumberFilterBox.Paste(StringResolver.ResolveString(1411211838))
+    End Sub
+
+    Private Sub PasteSnippetTwo(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        NumberFilterBox.Paste(StringResolver.ResolveString(1411211843))
+    End Sub
+
+    Private Sub PasteSnippetThree(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        NumberFilterBox.Paste(StringResolver.ResolveString(1411211853))
+    End Sub
+
+    Private Sub PasteSnippetFour(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        NumberFilterBox.Paste(StringResolver.ResolveString(1411211856))
+    End Sub
+
+    Private Sub ToggleExtraPanel(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ' The quick-send button is shown only for the third port selector entry.
+        If PortSelector.SelectedIndex = 2 Then
+            QuickSendButton.Visible = True
+        Else
+            QuickSendButton.Visible = False
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Completes only the text after the last separator, or the whole text when there is none. The
+    ''' completed tail is left selected, so the next keystroke replaces it.
+    ''' </summary>
+    Private Sub CompleteFromList(ByVal txtNum As TextBox, ByVal lstName As ListBox)
+        ' InStrRev is 1-based and returns 0 when the separator is absent.
+        Dim CursorStart As Long = InStrRev(txtNum.Text, StringResolver.ResolveString(1411201458))
+        Select Case CursorStart
+            Case Is > 0
+                Dim TypedString As String = Mid(txtNum.Text, CInt(CursorStart + 1))
+                ' &H18F is LB_FINDSTRING. With wParam -1 it searches the whole list for the first
+                ' item starting with the text, ignoring case. It returns -1 on no match, which
+                ' clears the selection. The string is passed as ANSI.
+                lstName.SelectedIndex = SendMessageA(lstName.Handle, &H18F, -1, TypedString)
+
+                If (lstName.SelectedIndex <> -1) Then
+                    Dim CursorPosition As Long = txtNum.TextLength
+                    ' The typed characters are kept as entered, and only the rest of the matched
+                    ' item is appended.
+                    txtNum.Text = (txtNum.Text.Substring(0, InStrRev(txtNum.Text, StringResolver.ResolveString(1411201458))) + TypedString) & Mid(lstName.Text, Len(TypedString) + 1)
+                    txtNum.SelectionStart = CInt(CursorPosition)
+                    txtNum.SelectionLength = CInt(txtNum.TextLength - CursorPosition)
+                End If
+            Case Else
+                Dim TypedString As String = txtNum.Text
+                lstName.SelectedIndex = SendMessageA(lstName.Handle, &H18F, -1, TypedString)
+                If (lstName.SelectedIndex <> -1) Then
+                    Dim CursorPosition As Long = txtNum.TextLength
+                    ' Example: typed "Jo" matching "John" gives "John", with SelectionStart 2 and
+                    ' SelectionLength 2.
+                    txtNum.Text = TypedString + Mid(lstName.Text, Len(TypedString) + 1)
+                    txtNum.SelectionStart = CInt(CursorPosition)
+                    txtNum.SelectionLength = CInt(txtNum.TextLength - CursorPosition)
+                End If
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' Backspace and Delete set the flag, so the next TextChanged skips completion. Otherwise
+    ''' removing the selected tail would refill it at once.
+    ''' </summary>
+    Private Sub OnMessageKeyDown(sender As Object, e As KeyEventArgs)
+
+        If e.KeyCode = Keys.Back Or e.KeyCode = Keys.Delete Then
+            _deleteKeyPressed = True
+        End If
+
+    End Sub
+
+    Private Sub OnMessageTextChanged(sender As Object, e As EventArgs)
+
+        ' The flag is shared by both boxes and cleared by whichever TextChanged comes first.
+        If _deleteKeyPressed Then
+            _deleteKeyPressed = False
+            Exit Sub
+        End If
+
+        Call CompleteFromList(PhoneNumberBox, MessageList)
+
+    End Sub
+
+    Private Sub OnPhoneKeyDown(sender As Object, e As KeyEventArgs)
+
+        If e.KeyCode = Keys.Back Or e.KeyCode = Keys.Delete Then
+            _deleteKeyPressed = True
+        End If
+
+    End Sub
+
+    Private Sub OnPhoneTextChanged(sender As Object, e As EventArgs)
+
+        If _deleteKeyPressed Then
+            _deleteKeyPressed = False
+            Exit Sub
+        End If
+
+        Call CompleteFromList(MessageInput, ContactList)
+
+    End Sub
+
+#End Region
+
+End Class

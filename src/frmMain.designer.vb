@@ -1,0 +1,59 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents StatusBar As System.Windows.Forms.StatusStrip
+    Friend WithEvents MainMenu As System.Windows.Forms.MenuStrip
+    Friend WithEvents MainSplitter As System.Windows.Forms.SplitContainer
+    Friend WithEvents FolderTree As System.Windows.Forms.TreeView
+    Friend WithEvents StatusLabel As System.Windows.Forms.Label
+    Friend WithEvents ContentPanel As SettingsPanel
+    Friend WithEvents PhoneNumberBox As System.Windows.Forms.TextBox
+    Friend WithEvents MessageInput As System.Windows.Forms.TextBox
+    Friend WithEvents MessageLabel As System.Windows.Forms.Label
+    Friend WithEvents RecipientBox As System.Windows.Forms.TextBox
+    Friend WithEvents RecipientLabel As System.Windows.Forms.Label
+    Friend WithEvents CountLabel As System.Windows.Forms.Label
+    Friend WithEvents AttachmentDialog As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents FileMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ConnectMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DisconnectMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SettingsMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SendMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ReceiveMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExitMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AboutMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolBar As System.Windows.Forms.ToolStrip
+    Friend WithEvents StatusToolLabel As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents PortLabel As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents PortSelector As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents PortDropDown As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents SaveMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OpenMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PrintMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents QuickSendButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ContactList As System.Windows.Forms.ListBox
+    Friend WithEvents MessageList As System.Windows.Forms.ListBox
+    Friend WithEvents NumberFilterBox As System.Windows.Forms.TextBox
+    Friend WithEvents PreviewPanel As SettingsPanel
+    Friend WithEvents SearchBox As System.Windows.Forms.TextBox
+    Friend WithEvents SearchLabel As System.Windows.Forms.Label
+    Friend WithEvents SendButton As System.Windows.Forms.Button
+    Friend WithEvents PinBox As System.Windows.Forms.TextBox
+    Friend WithEvents PinLabel As System.Windows.Forms.Label
+    Friend WithEvents ServiceCenterBox As System.Windows.Forms.TextBox
+    Friend WithEvents ServiceCenterLabel As System.Windows.Forms.Label
+    Friend WithEvents KeyFilterBox As System.Windows.Forms.TextBox
+    Friend WithEvents KeyFilterLabel As System.Windows.Forms.Label
+    Friend WithEvents TimeoutBox As System.Windows.Forms.TextBox
+    Friend WithEvents TimeoutLabel As System.Windows.Forms.Label
+    Friend WithEvents LogPanel As SettingsPanel
+    Friend WithEvents LogBox As System.Windows.Forms.TextBox
+    Friend WithEvents LogLabel As System.Windows.Forms.Label
+    Friend WithEvents ClearButton As System.Windows.Forms.Button
+    Friend WithEvents InboxView As System.Windows.Forms.ListView
+    Friend WithEvents OutboxView As System.Windows.Forms.ListView
+    Friend WithEvents ArchiveView As System.Windows.Forms.ListView
+
+End Class
