@@ -17,7 +17,7 @@ Friend NotInheritable Class MessageRepository
 
     Public Function FillMessages(ByRef p_data As DataSet) As Object
         Try
-            Return AppHelper.Database.FillDataSet(StringResolver.ResolveString(1411200456), StringResolver.ResolveString(1411200495), p_data)
+            Return AppHelper.Database.UpdateDataSet(StringResolver.ResolveString(1411200456), StringResolver.ResolveString(1411200495), p_data)
         Catch ex As Exception
             Throw
         End Try

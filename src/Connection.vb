@@ -242,8 +242,8 @@ Friend NotInheritable Class PageRepository
             parameters(8).Value = page.GetNotes()
             ' The new id is read back only when exactly one row was inserted. Otherwise the page
             ' keeps its old id.
-            If AppHelper.Db.Execute(StringResolver.ResolveString(1411198770), parameters) = 1 Then
-                page.SetId(AppHelper.Db.Execute(Of Integer)(StringResolver.ResolveString(1411202257), New OleDbParameter() {}))
+            If AppHelper.Database.ExecuteNonQuery(StringResolver.ResolveString(1411198770), parameters) = 1 Then
+                page.SetId(AppHelper.Database.ExecuteScalar(Of Integer)(StringResolver.ResolveString(1411202257), New OleDbParameter() {}))
             End If
         Catch ex As Exception
             Throw
@@ -267,7 +267,7 @@ Friend NotInheritable Class PageRepository
             parameters(4) = New OleDbParameter(StringResolver.ResolveString(1411202297), OleDbType.Integer)
             parameters(4).SourceColumn = StringResolver.ResolveString(1411202291)
             parameters(4).Value = page.GetId()
-            AppHelper.Db.Execute(StringResolver.ResolveString(1411197077), parameters)
+            AppHelper.Database.ExecuteNonQuery(StringResolver.ResolveString(1411197077), parameters)
         Catch ex As Exception
             Throw
         End Try
@@ -279,7 +279,7 @@ Friend NotInheritable Class PageRepository
             parameters(0) = New OleDbParameter(StringResolver.ResolveString(1411202297), OleDbType.Integer)
             parameters(0).SourceColumn = StringResolver.ResolveString(1411202291)
             parameters(0).Value = page.GetId()
-            AppHelper.Db.Execute(StringResolver.ResolveString(1411197185), parameters)
+            AppHelper.Database.ExecuteNonQuery(StringResolver.ResolveString(1411197185), parameters)
         Catch ex As Exception
             Throw
         End Try
@@ -292,7 +292,7 @@ Friend NotInheritable Class PageRepository
             parameters(0) = New OleDbParameter(StringResolver.ResolveString(1411196947), OleDbType.Integer)
             parameters(0).SourceColumn = StringResolver.ResolveString(1411196961)
             parameters(0).Value = id
-            reader = AppHelper.Db.ExecuteReader(StringResolver.ResolveString(1411197242), parameters)
+            reader = AppHelper.Database.ExecuteReader(StringResolver.ResolveString(1411197242), parameters)
         Catch ex As Exception
             Throw
         End Try
@@ -322,7 +322,7 @@ Friend NotInheritable Class PageRepository
                     sql.Append(name)
                 Next
                 sql.Append(StringResolver.ResolveString(1411197473))
-                Return AppHelper.Db.ExecuteReader(sql.ToString(), parameters)
+                Return AppHelper.Database.ExecuteReader(sql.ToString(), parameters)
             End If
 
             Dim firstList() As String = ids.Split(","c)
@@ -353,7 +353,7 @@ Friend NotInheritable Class PageRepository
                 query.Append(paramName)
             Next
             query.Append(StringResolver.ResolveString(1411197552))
-            Return AppHelper.Db.ExecuteReader(query.ToString(), allParameters)
+            Return AppHelper.Database.ExecuteReader(query.ToString(), allParameters)
         Catch ex As Exception
             Throw
         End Try
@@ -378,7 +378,7 @@ Friend NotInheritable Class PageRepository
                     sql.Append(name)
                 Next
                 sql.Append(StringResolver.ResolveString(1411197661))
-                Return AppHelper.Db.Execute(Of Integer)(sql.ToString(), parameters)
+                Return AppHelper.Database.ExecuteScalar(Of Integer)(sql.ToString(), parameters)
             End If
 
             Dim firstList() As String = ids.Split(","c)
@@ -407,7 +407,7 @@ Friend NotInheritable Class PageRepository
             ' The two-list count statement is closed with a literal bracket instead of a resolved
             ' suffix.
             query.Append(")"c)
-            Return AppHelper.Db.Execute(Of Integer)(query.ToString(), allParameters)
+            Return AppHelper.Database.ExecuteScalar(Of Integer)(query.ToString(), allParameters)
         Catch ex As Exception
             Throw
         End Try
@@ -418,7 +418,7 @@ Friend NotInheritable Class PageRepository
 End Class
 
 ''' <summary>
-''' Writes and reads profile rows through AppHelper.Db; each parameter array is order-sensitive like
+''' Writes and reads profile rows through AppHelper.Database; each parameter array is order-sensitive like
 ''' those in PageRepository.
 ''' </summary>
 Friend NotInheritable Class ProfileStore
@@ -475,7 +475,7 @@ Friend NotInheritable Class ProfileStore
             parameters(15) = New OleDbParameter(StringResolver.ResolveString(1411193836), OleDbType.Integer)
             parameters(15).SourceColumn = StringResolver.ResolveString(1411193844)
             parameters(15).Value = profile.GetVersion()
-            AppHelper.Db.Execute(StringResolver.ResolveString(1411191837), parameters)
+            AppHelper.Database.ExecuteNonQuery(StringResolver.ResolveString(1411191837), parameters)
         Catch ex As Exception
             Throw
         End Try
@@ -492,12 +492,12 @@ Friend NotInheritable Class ProfileStore
                 parameters(0) = New OleDbParameter(StringResolver.ResolveString(1411193540), OleDbType.Boolean)
                 parameters(0).SourceColumn = StringResolver.ResolveString(1411193559)
                 parameters(0).Value = value
-                AppHelper.Db.Execute(StringResolver.ResolveString(1411192139), parameters)
+                AppHelper.Database.ExecuteNonQuery(StringResolver.ResolveString(1411192139), parameters)
             Else
                 parameters(0) = New OleDbParameter(StringResolver.ResolveString(1411193783), OleDbType.Boolean)
                 parameters(0).SourceColumn = StringResolver.ResolveString(1411193795)
                 parameters(0).Value = value
-                AppHelper.Db.Execute(StringResolver.ResolveString(1411192181), parameters)
+                AppHelper.Database.ExecuteNonQuery(StringResolver.ResolveString(1411192181), parameters)
             End If
         Catch ex As Exception
             Throw
@@ -516,7 +516,7 @@ Friend NotInheritable Class ProfileStore
             parameters(1).Value = profile.GetTag()
             parameters(2) = New OleDbParameter(StringResolver.ResolveString(1411192295), OleDbType.VarWChar, 50, StringResolver.ResolveString(1411192309))
             parameters(2).Value = profile.GetSummary()
-            AppHelper.Db.Execute(StringResolver.ResolveString(1411192328), parameters)
+            AppHelper.Database.ExecuteNonQuery(StringResolver.ResolveString(1411192328), parameters)
         Catch ex As Exception
             Throw
         End Try
@@ -524,7 +524,7 @@ Friend NotInheritable Class ProfileStore
 
     Public Function ReadAll() As OleDbDataReader
         Try
-            Return AppHelper.Db.ExecuteReader(StringResolver.ResolveString(1411192414), New OleDbParameter() {})
+            Return AppHelper.Database.ExecuteReader(StringResolver.ResolveString(1411192414), New OleDbParameter() {})
         Catch ex As Exception
             Throw
         End Try
@@ -536,9 +536,9 @@ Friend NotInheritable Class ProfileStore
     Public Function ReadById(ByRef id As Integer) As OleDbDataReader
         Try
             If id = 0 Then
-                Return AppHelper.Db.ExecuteReader(StringResolver.ResolveString(1411192446), New OleDbParameter() {})
+                Return AppHelper.Database.ExecuteReader(StringResolver.ResolveString(1411192446), New OleDbParameter() {})
             End If
-            Return AppHelper.Db.ExecuteReader(StringResolver.ResolveString(1411192484), New OleDbParameter() {})
+            Return AppHelper.Database.ExecuteReader(StringResolver.ResolveString(1411192484), New OleDbParameter() {})
         Catch ex As Exception
             Throw
         End Try
@@ -549,7 +549,7 @@ Friend NotInheritable Class ProfileStore
     ''' </summary>
     Public Function ReadSummary() As String
         Try
-            Return AppHelper.Db.Execute(Of String)(StringResolver.ResolveString(1411192552), New OleDbParameter() {})
+            Return AppHelper.Database.ExecuteScalar(Of String)(StringResolver.ResolveString(1411192552), New OleDbParameter() {})
         Catch ex As Exception
             Throw
         End Try

@@ -7,7 +7,7 @@ Friend NotInheritable Class OleDbRepository
 
     Public Function FetchDataSet(ByRef dset As DataSet) As Object
         Try
-            Return AppHelper.pvt_dba.dso_fill_dset(StringResolver.ResolveString(1411197682), _
+            Return AppHelper.Database.UpdateDataSet(StringResolver.ResolveString(1411197682), _
                                         StringResolver.ResolveString(1411197714), _
                                         dset)
         Catch ex As Exception
@@ -23,7 +23,7 @@ Friend NotInheritable Class OleDbRepository
             param(0).SourceColumn() = StringResolver.ResolveString(1411202291)
             param(0).Value = entry.GetId()
 
-            AppHelper.pvt_dba.dso_exe(StringResolver.ResolveString(1411197756), param)
+            AppHelper.Database.ExecuteNonQuery(StringResolver.ResolveString(1411197756), param)
         Catch ex As Exception
             Throw
         End Try
@@ -31,8 +31,8 @@ Friend NotInheritable Class OleDbRepository
 
     Public Function FetchAll() As DataSet
         Try
-            Return AppHelper.pvt_dba.dso_fill_dset(StringResolver.ResolveString(1411197682), _
-                                         StringResolver.ResolveString(1411197714))
+            Return AppHelper.Database.FillDataSet(StringResolver.ResolveString(1411197682), _
+                                         StringResolver.ResolveString(1411197714), New OleDbParameter() {})
         Catch ex As Exception
             Throw
         End Try
@@ -41,7 +41,7 @@ Friend NotInheritable Class OleDbRepository
     Public Function ReadRecord(ByRef id As Integer) As OleDbDataReader
         Try
             If id = 0 Then
-                Return AppHelper.pvt_dba.dso_drr(StringResolver.ResolveString(1411197777))
+                Return AppHelper.Database.ExecuteReader(StringResolver.ResolveString(1411197777), New OleDbParameter() {})
             End If
 
             Dim param(0) As OleDbParameter
@@ -50,7 +50,7 @@ Friend NotInheritable Class OleDbRepository
             param(0).SourceColumn() = StringResolver.ResolveString(1411202291)
             param(0).Value = id
 
-            Return AppHelper.pvt_dba.dso_drr(StringResolver.ResolveString(1411197916), param)
+            Return AppHelper.Database.ExecuteReader(StringResolver.ResolveString(1411197916), param)
         Catch ex As Exception
             Throw
         End Try
@@ -58,9 +58,9 @@ Friend NotInheritable Class OleDbRepository
 
     Public Function ReadWithFilter(ByRef status As String, ByVal all As Boolean) As OleDbDataReader
         Try
-            Return AppHelper.pvt_dba.dso_drr(StringResolver.ResolveString(1411195998) & _
+            Return AppHelper.Database.ExecuteReader(StringResolver.ResolveString(1411195998) & _
                                          IIf(all, StringResolver.ResolveString(1411199027), String.Empty) & _
-                                         StringResolver.ResolveString(1411199066) & status & StringResolver.ResolveString(1411199080))
+                                         StringResolver.ResolveString(1411199066) & status & StringResolver.ResolveString(1411199080), New OleDbParameter() {})
         Catch ex As Exception
             Throw
         End Try
@@ -68,14 +68,14 @@ Friend NotInheritable Class OleDbRepository
 
     Public Function CountRows() As Integer
         Try
-            Return AppHelper.pvt_dba.dso_fill_exe(Of Integer)(StringResolver.ResolveString(1411196051))
+            Return AppHelper.Database.ExecuteScalar(Of Integer)(StringResolver.ResolveString(1411196051), New OleDbParameter() {})
         Catch ex As Exception
             Throw
         End Try
     End Function
     Public Function CountAllRows() As Integer
         Try
-            Return AppHelper.pvt_dba.dso_fill_exe(Of Integer)(StringResolver.ResolveString(1411196104))
+            Return AppHelper.Database.ExecuteScalar(Of Integer)(StringResolver.ResolveString(1411196104), New OleDbParameter() {})
         Catch ex As Exception
             Throw
         End Try

@@ -181,7 +181,7 @@ Public Class frmConvert
         If MessageBox.Show(AppHelper.Resources2.GetString("MSG58"), Application.ProductName, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1, AppHelper.MessageOptions) = Windows.Forms.DialogResult.Yes Then
             ' The connection is closed first so that strBkup can be copied and deleted.
             objConn.Close()
-            AppHelper.gobjRegistry.Dispose()
+            AppHelper.Database.Dispose()
             ' Any file already at the destination is overwritten.
             System.IO.File.Copy(strBkup, Replace(Application.UserAppDataPath, Application.ProductVersion, String.Empty) & StringResolver.ResolveString(1411189673), True)
             System.IO.File.Delete(strBkup)

@@ -23,7 +23,7 @@ Partial Class frmExportSMS
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmExportSMS))
-        Me.Panel2 = New LannoRel.SettingsPanel
+        Me.Panel2 = New LannoRel.RightToLeftLayoutPanel
         Me.Label2 = New System.Windows.Forms.Label
         Me.UnicodeTextRadio = New System.Windows.Forms.RadioButton
         Me.TextFileRadio = New System.Windows.Forms.RadioButton
@@ -31,18 +31,18 @@ Partial Class frmExportSMS
         Me.NextButton = New System.Windows.Forms.Button
         Me.CancelButton = New System.Windows.Forms.Button
         Me.BackButton = New System.Windows.Forms.Button
-        Me.Panel3 = New LannoRel.SettingsPanel
+        Me.Panel3 = New LannoRel.RightToLeftLayoutPanel
         Me.OpenFileCheck = New System.Windows.Forms.CheckBox
         Me.BrowseButton = New System.Windows.Forms.Button
         Me.Label5 = New System.Windows.Forms.Label
         Me.FileNameBox = New System.Windows.Forms.TextBox
         Me.Label3 = New System.Windows.Forms.Label
-        Me.Panel4 = New LannoRel.SettingsPanel
+        Me.Panel4 = New LannoRel.RightToLeftLayoutPanel
         Me.ExportLabel = New System.Windows.Forms.Label
         Me.Label4 = New System.Windows.Forms.Label
         Me.ExportButton = New System.Windows.Forms.Button
         Me.SaveDialog = New System.Windows.Forms.SaveFileDialog
-        Me.Panel1 = New LannoRel.SettingsPanel
+        Me.Panel1 = New LannoRel.RightToLeftLayoutPanel
         Me.Label7 = New System.Windows.Forms.Label
         Me.OutboxRadio = New System.Windows.Forms.RadioButton
         Me.InboxRadio = New System.Windows.Forms.RadioButton
@@ -334,14 +334,14 @@ Partial Class frmExportSMS
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents Panel2 As LannoRel.SettingsPanel
+    Friend WithEvents Panel2 As LannoRel.RightToLeftLayoutPanel
     Friend WithEvents NextButton As System.Windows.Forms.Button
     Friend Shadows WithEvents CancelButton As System.Windows.Forms.Button
     Friend WithEvents BackButton As System.Windows.Forms.Button
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents Panel3 As LannoRel.SettingsPanel
+    Friend WithEvents Panel3 As LannoRel.RightToLeftLayoutPanel
     Friend WithEvents Label3 As System.Windows.Forms.Label
-    Friend WithEvents Panel4 As LannoRel.SettingsPanel
+    Friend WithEvents Panel4 As LannoRel.RightToLeftLayoutPanel
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents ExportButton As System.Windows.Forms.Button
     Friend WithEvents UnicodeTextRadio As System.Windows.Forms.RadioButton
@@ -352,7 +352,7 @@ Partial Class frmExportSMS
     Friend WithEvents FileNameBox As System.Windows.Forms.TextBox
     Friend WithEvents SaveDialog As System.Windows.Forms.SaveFileDialog
     Friend WithEvents Label2 As System.Windows.Forms.Label
-    Friend WithEvents Panel1 As LannoRel.SettingsPanel
+    Friend WithEvents Panel1 As LannoRel.RightToLeftLayoutPanel
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents Label7 As System.Windows.Forms.Label
     Friend WithEvents OutboxRadio As System.Windows.Forms.RadioButton

@@ -14,16 +14,16 @@ Public Class frmExportSMS
     Sub New()
 
         ' Set configuartion information for the thread.
-        Threading.Thread.CurrentThread.CurrentUICulture = New CultureInfo(AppConfig.DefaultCulture)
+        Threading.Thread.CurrentThread.CurrentUICulture = New CultureInfo(AppHelper.DefaultCulture)
 
         ' This call is required by the Windows Form Designer.
         InitializeComponent()
 
         ' Find out language of windows.
         If (Threading.Thread.CurrentThread.CurrentUICulture.TextInfo.IsRightToLeft) Then
-            ' AppConfig.MessageOptions is shared and used by every message box, so it is set on
+            ' AppHelper.MessageOptions is shared and used by every message box, so it is set on
             ' both branches to clear any right-to-left flags left from an earlier culture.
-            AppConfig.MessageOptions = MessageBoxOptions.RightAlign Or MessageBoxOptions.RtlReading
+            AppHelper.MessageOptions = MessageBoxOptions.RightAlign Or MessageBoxOptions.RtlReading
             Me.RightToLeft = Windows.Forms.RightToLeft.Yes
             ' The designer creates each panel with SetRightToLeftLayout(False), so each page panel
             ' is mirrored here one by one.
@@ -32,7 +32,7 @@ Public Class frmExportSMS
             Panel3.SetRightToLeftLayout(True)
             Panel4.SetRightToLeftLayout(True)
         Else
-            AppConfig.MessageOptions = 0
+            AppHelper.MessageOptions = 0
         End If
 
     End Sub
@@ -56,7 +56,7 @@ Public Class frmExportSMS
         ' can fill it.
         If (page = 3 And FileNameBox.TextLength = 0) Then
             'File is not selected
-            MessageBox.Show(AppConfig.Resources2.GetString("CP_SelectFileName"), Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, AppConfig.MessageOptions)
+            MessageBox.Show(AppHelper.Resources2.GetString("CP_SelectFileName"), Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, AppHelper.MessageOptions)
             BrowseButton.Focus()
             Exit Sub
         ElseIf page + 1 = 4 Then
@@ -131,7 +131,7 @@ Public Class frmExportSMS
                     End While
                 Else
                     'Message is empty
-                    MessageBox.Show(AppConfig.Resources2.GetString("CP_NoMessageFound"), Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, AppConfig.MessageOptions)
+                    MessageBox.Show(AppHelper.Resources2.GetString("CP_NoMessageFound"), Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, AppHelper.MessageOptions)
                     swFile.Close()
                     Exit Sub
                 End If
@@ -140,7 +140,7 @@ Public Class frmExportSMS
                 If OpenFileCheck.Checked = True Then
                     Process.Start(FileNameBox.Text)
                 End If
-                MessageBox.Show(AppConfig.Resources2.GetString("CP_MessagesExported"), Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, AppConfig.MessageOptions)
+                MessageBox.Show(AppHelper.Resources2.GetString("CP_MessagesExported"), Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, AppHelper.MessageOptions)
             Else
 
                 swFile.WriteLine("Status" & vbTab & "Date" & vbTab & "SMS Center" & vbTab & "Sender" & vbTab & "Destination" & vbTab & "Message" & vbTab & "Group")
@@ -153,7 +153,7 @@ Public Class frmExportSMS
                     End While
                 Else
                     'Message is empty
-                    MessageBox.Show(AppConfig.Resources2.GetString("CP_NoMessageFound"), Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, AppConfig.MessageOptions)
+                    MessageBox.Show(AppHelper.Resources2.GetString("CP_NoMessageFound"), Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, AppHelper.MessageOptions)
                     swFile.Close()
                     Exit Sub
                 End If
@@ -161,13 +161,13 @@ Public Class frmExportSMS
                 If OpenFileCheck.Checked = True Then
                     Process.Start(FileNameBox.Text)
                 End If
-                MessageBox.Show(AppConfig.Resources2.GetString("CP_MessagesExported"), Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, AppConfig.MessageOptions)
+                MessageBox.Show(AppHelper.Resources2.GetString("CP_MessagesExported"), Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, AppHelper.MessageOptions)
             End If
             ' The form closes only after a successful export; on an exception the error is logged
             ' and the form stays open.
             Me.Close()
         Catch ex As Exception
-            AppConfig.WriteException("Export messages: " & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
+            AppHelper.AppendLog("Export messages: " & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
         End Try
     End Sub
 

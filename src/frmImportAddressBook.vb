@@ -154,7 +154,7 @@ Public Class frmImportAddressBook
 
 
         Catch ex As Exception
-            AppHelper.MsgError("tx_file_err" & ex.Message & System.Environment.NewLine & System.Environment.NewLine & ex.StackTrace)
+            AppHelper.ReportError("tx_file_err" & ex.Message & System.Environment.NewLine & System.Environment.NewLine & ex.StackTrace)
         End Try
     End Sub
 
@@ -259,7 +259,7 @@ skipadd:
             Me.DialogResult = Windows.Forms.DialogResult.OK 'Force return to sender
             Me.Close()
         Catch ex As Exception
-            AppHelper.MsgError("tx_file_err" & ex.Message & System.Environment.NewLine & System.Environment.NewLine & ex.StackTrace)
+            AppHelper.ReportError("tx_file_err" & ex.Message & System.Environment.NewLine & System.Environment.NewLine & ex.StackTrace)
         End Try
 
     End Sub

@@ -9,7 +9,6 @@ Partial Public Class frmMain
 
 #Region "Message Handling"
 
-    Private Declare Function SendMessageA Lib "user32" (ByVal hWnd As IntPtr, ByVal msg As Integer, ByVal wParam As Integer, ByVal lParam As String) As Integer
 
     Private Sub ImportMessages()
 
@@ -147,7 +146,7 @@ Partial Public Class frmMain
 
         Catch ex As Exception
             Dim ex_str As String = StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace
-            AppHelper.LogException(ex_str)
+            AppHelper.AppendLog(ex_str)
             Exit Sub
 
         Finally
@@ -254,7 +253,7 @@ Partial Public Class frmMain
             Exit Sub
         Catch ex As Exception
             Dim ex_str As String = StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace
-            AppHelper.LogException(ex_str)
+            AppHelper.AppendLog(ex_str)
             Exit Sub
         Finally
             If Not IsNothing(conn) Then
@@ -355,7 +354,7 @@ Partial Public Class frmMain
 
         Catch ex As Exception
             Dim ex_str As String = StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace
-            AppHelper.LogException(ex_str)
+            AppHelper.AppendLog(ex_str)
         End Try
     End Sub
 
@@ -405,7 +404,7 @@ Partial Public Class frmMain
 
         Catch ex As Exception
             Dim ex_str As String = StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace
-            AppHelper.LogException(ex_str)
+            AppHelper.AppendLog(ex_str)
         End Try
     End Sub
 
@@ -456,7 +455,7 @@ Partial Public Class frmMain
 
         Catch ex As Exception
             Dim ex_str As String = StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace
-            AppHelper.LogException(ex_str)
+            AppHelper.AppendLog(ex_str)
         End Try
     End Sub
 
@@ -522,7 +521,7 @@ Partial Public Class frmMain
 
         Catch ex As Exception
             Dim ex_str As String = StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace
-            AppHelper.LogException(ex_str)
+            AppHelper.AppendLog(ex_str)
         End Try
     End Sub
 
@@ -606,7 +605,7 @@ Partial Public Class frmMain
 
         Catch ex As Exception
             Dim ex_str As String = StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace
-            AppHelper.LogException(ex_str)
+            AppHelper.AppendLog(ex_str)
         End Try
 
         Return NumCount
@@ -641,7 +640,7 @@ Partial Public Class frmMain
 
         Catch ex As Exception
             Dim ex_str As String = StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace
-            AppHelper.LogException(ex_str)
+            AppHelper.AppendLog(ex_str)
         End Try
 
         Return NumCount

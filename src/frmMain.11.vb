@@ -4,7 +4,6 @@ Imports System.IO
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
-    Private Declare Ansi Function SendMessageA Lib "user32" (ByVal hWnd As IntPtr, ByVal wMsg As Integer, ByVal wParam As Integer, ByRef lParam As String) As Integer
     ''' <summary>
     ''' Commands that act on items are enabled only while ListView3 has items. The folder node icon
     ''' follows the record count in the database, not the list: 7 when there are records and 2 when

@@ -58,15 +58,15 @@ Partial Public Class frmMain
          If (Thread.CurrentThread.CurrentUICulture.TextInfo.IsRightToLeft) Then
             AppHelper.MessageOptions = MessageBoxOptions.RightAlign Or MessageBoxOptions.RtlReading
             Me.RightToLeft = Windows.Forms.RightToLeft.Yes
-            GetSecondaryPanel.SetRightToLeft(True)
-            HostPanel.SetRightToLeft(True)
-            PreviewPanel.SetRightToLeft(True)
-            LogPanel.SetRightToLeft(True)
-            GetModemPort.SetRightToLeft(True)
-            ContentPanel.SetRightToLeft(True)
-            GetPrimaryPanel.SetRightToLeft(True)
-            GetTertiaryPanel.SetRightToLeft(True)
-            ConfigurationPanel.SetRightToLeft(True)
+            GetSecondaryPanel.SetRightToLeftLayout(True)
+            HostPanel.SetRightToLeftLayout(True)
+            PreviewPanel.SetRightToLeftLayout(True)
+            LogPanel.SetRightToLeftLayout(True)
+            GetModemPort.SetRightToLeftLayout(True)
+            ContentPanel.SetRightToLeftLayout(True)
+            GetPrimaryPanel.SetRightToLeftLayout(True)
+            GetTertiaryPanel.SetRightToLeftLayout(True)
+            ConfigurationPanel.SetRightToLeftLayout(True)
 
          Else
             ' Left-to-right cultures reset the message box options to none, so no right-align or
@@ -164,7 +164,7 @@ Partial Public Class frmMain
          GetSecondToolStrip.Location = p1
          ToolStrip2.Location = p1
       Catch ex As Exception
-         AppHelper.ShowError(StringResolver.ResolveString(1411188288) & _
+         AppHelper.ReportError(StringResolver.ResolveString(1411188288) & _
             ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
       End Try
 
@@ -235,14 +235,5 @@ Partial Public Class frmMain
    Private _modemReply As String = String.Empty
 
 
-   ''' <summary>
-   ''' Ansi marshals lParam as an ANSI string, so characters outside the system code page are lost.
-   ''' </summary>
-   Private Declare Ansi Function SendMessageA Lib "user32" _
-            Alias "SendMessageA" _
-            (ByVal hWnd As IntPtr, _
-             ByVal wMsg As Integer, _
-             ByVal wParam As Integer, _
-             ByVal lParam As String) As Integer
 
 End Class

@@ -32,7 +32,7 @@ Partial Class frmMain
     Friend WithEvents forwardFailedItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents deleteFailedItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents resendFailedItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents bottomMessagesPanel As SettingsPanel
+    Friend WithEvents bottomMessagesPanel As RightToLeftLayoutPanel
     Friend WithEvents messageReadOnlyLabel2 As System.Windows.Forms.Label
     Friend WithEvents messageReadOnlyLabel1 As System.Windows.Forms.Label
     Friend WithEvents messageDetailsLabel2 As System.Windows.Forms.Label

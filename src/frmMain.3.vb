@@ -13,7 +13,7 @@ Partial Public Class frmMain
   Friend WithEvents ToolButton2 As ToolStripButton
   Friend WithEvents ToolButton3 As ToolStripButton
   Friend WithEvents ToolButton4 As ToolStripButton
-  Friend WithEvents HostPanel As SettingsPanel
+  Friend WithEvents HostPanel As RightToLeftLayoutPanel
   Friend WithEvents Button1 As Button
   Friend WithEvents TextBox1 As TextBox
   Friend WithEvents TextBox2 As TextBox

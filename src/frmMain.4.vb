@@ -29,8 +29,6 @@ Partial Public Class frmMain
 
     Friend WithEvents ConfigurationPanel As RightToLeftLayoutPanel
 
-    Friend WithEvents TitleLabel As Label
-
     Friend WithEvents PortComboBox As ComboBox
 
     Friend WithEvents SendButton2 As Button
@@ -43,8 +41,6 @@ Partial Public Class frmMain
 
     Friend WithEvents StatusLabel2 As Label
 
-    Friend WithEvents MessageTextBox As TextBox
-
     Friend WithEvents CountLabel2 As Label
 
     Friend WithEvents SenderTextBox As TextBox
@@ -52,8 +48,6 @@ Partial Public Class frmMain
     Friend WithEvents DateLabel As Label
 
     Friend WithEvents BodyTextBox As TextBox
-
-    Friend WithEvents ModeLabel As Label
 
     Friend WithEvents NoteTextBox As TextBox
 
@@ -82,7 +76,7 @@ Partial Public Class frmMain
             Button4.Enabled = enabled
 
         Catch ex As Exception
-            AppHelper.pt(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
+            AppHelper.ReportError(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
         End Try
     End Sub
 
@@ -98,7 +92,7 @@ Partial Public Class frmMain
             SecondaryStatusLabel.Visible = statusVisible
 
         Catch ex As Exception
-            AppHelper.pt(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
+            AppHelper.ReportError(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
         End Try
     End Sub
 
@@ -116,7 +110,7 @@ Partial Public Class frmMain
             GetProgressBar.Maximum = maximum
 
         Catch ex As Exception
-            AppHelper.pt(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
+            AppHelper.ReportError(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
         End Try
     End Sub
 
@@ -129,11 +123,11 @@ Partial Public Class frmMain
             End If
 
             ' A value outside Minimum..Maximum throws; it is caught and reported through
-            ' AppHelper.pt instead of reaching the calling thread.
+            ' AppHelper.ReportError instead of reaching the calling thread.
             GetProgressBar.Value = value
 
         Catch ex As Exception
-            AppHelper.pt(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
+            AppHelper.ReportError(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
         End Try
     End Sub
 
@@ -154,7 +148,7 @@ Partial Public Class frmMain
             TabControl1.SelectTab(1)
 
         Catch ex As Exception
-            AppHelper.pt(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
+            AppHelper.ReportError(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
         End Try
     End Sub
 
@@ -261,7 +255,7 @@ Partial Public Class frmMain
                               ByVal e As FormClosedEventArgs) Handles Me.FormClosed
         ' Exiting the application also ends every other open form and the message loop, not only
         ' this window.
-        AppHelper.ps.Dispose()
+        AppHelper.Database.Dispose()
         Application.Exit()
     End Sub
 
@@ -309,19 +303,19 @@ Partial Public Class frmMain
             ' Both conditions are always evaluated because this uses And, not AndAlso. The check
             ' runs on a background thread so it does not hold up loading or keep the process alive
             ' on exit.
-            If Not AppSettings.qc().RInstalled And Not _lblSendReadSMSStatus.Text = StringResolver.ResolveString(1411212516) Then
+            If Not My.Settings.RInstalled And Not _lblSendReadSMSStatus.Text = StringResolver.ResolveString(1411212516) Then
                 Dim registerThread = New Thread(AddressOf CheckRegisteredVersion)
                 registerThread.IsBackground = True
                 registerThread.Start()
             End If
 
-            If Not AppSettings.qc().Installed Then
+            If Not My.Settings.Installed Then
                 Dim installThread = New Thread(AddressOf InstallUpdate)
                 installThread.IsBackground = True
                 installThread.Start()
             End If
 
-            If Not AppSettings.qc().RunFirst Then
+            If Not My.Settings.RunFirst Then
                 If MessageBox.Show(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212557)).Replace(StringResolver.ResolveString(1411190879), Environment.NewLine),
                                    Application.ProductName, MessageBoxButtons.YesNo, MessageBoxIcon.Question,
                                    MessageBoxDefaultButton.Button1, AppHelper.MessageOptions) = Windows.Forms.DialogResult.Yes Then
@@ -332,8 +326,8 @@ Partial Public Class frmMain
 
                 ' RunFirst is set and saved whatever the answer, so the first-run prompt appears
                 ' only once.
-                AppSettings.qc().RunFirst = True
-                AppSettings.qc().Save()
+                My.Settings.RunFirst = True
+                My.Settings.Save()
             End If
 
             For Each line In lines
@@ -355,18 +349,18 @@ Partial Public Class frmMain
 
             ' A saved size of 0 x 0 means no size was stored, so the window opens maximized.
             ' Otherwise the saved size and location are restored together.
-            If (AppSettings.qc().MainSize.Equals(New Size(0, 0))) Then
+            If (My.Settings.MainSize.Equals(New Size(0, 0))) Then
                 WindowState = FormWindowState.Maximized
             Else
                 WindowState = FormWindowState.Normal
-                Size = AppSettings.qc().MainSize
-                Location = AppSettings.qc().MainLocation
+                Size = My.Settings.MainSize
+                Location = My.Settings.MainLocation
             End If
 
             GetFifthLabel.Text = StringResolver.ResolveString(1411190824).Replace(StringResolver.ResolveString(1411212545), StringResolver.ResolveString(1411212561))
             _isClosing = False
         Catch ex As Exception
-            AppHelper.pt(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
+            AppHelper.ReportError(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
         End Try
     End Sub
 

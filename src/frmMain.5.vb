@@ -10,11 +10,6 @@ Imports System.Resources
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
-    Private Declare Function SendMessageA Lib "user32"  _
-                 Alias "SendMessageA" _
-                 (ByVal p0 As IntPtr, _
-                  ByVal p1 As Int32, _
-                  ByVal p2 As Int32, ByVal p3 As String) As Int32
 
     Private Sub ProcessCommands(ByVal e As String())
         Dim i As Long
@@ -86,7 +81,7 @@ Partial Public Class frmMain
                                 Case StringResolver.ResolveString(1411212830)
                                     ' A missing or unreadable file throws into the handler below
                                     ' and stops all further processing.
-                                    Dim FileContent As String = AppContextProvider.qb().FileSystem.ReadAllText(Value)
+                                    Dim FileContent As String = My.Computer.FileSystem.ReadAllText(Value)
                                     NumberFilterBox.Text = FileContent
                                 Case StringResolver.ResolveString(1411212840)
                                     ErrorString = Value
@@ -200,7 +195,7 @@ Partial Public Class frmMain
         Catch ex As Exception
             ' Any failure ends processing here and reports the message together with the stack
             ' trace.
-            Call AppHelper.pt(StringResolver.ResolveString(1411188288) & ex.Message & System.Environment.NewLine & System.Environment.NewLine & ex.StackTrace)
+            Call AppHelper.ReportError(StringResolver.ResolveString(1411188288) & ex.Message & System.Environment.NewLine & System.Environment.NewLine & ex.StackTrace)
         End Try
     End Sub
 

@@ -3,13 +3,6 @@ Imports System.Runtime.InteropServices
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' VBByRefStr passes the string by reference, so text written into the buffer by the native
-    ''' side comes back in lParam.
-    ''' </summary>
-    Private Declare Function SendMessageA Lib "user32" Alias "SendMessageA" ( _
-ByVal hWnd As IntPtr, ByVal Msg As Int32, ByVal wParam As Int32, _
-<MarshalAs(UnmanagedType.VBByRefStr)> ByRef lParam As String) As Int32
 
     ''' <summary>
     ''' Each case sets the visibility of every panel and list view, so no earlier section's controls
@@ -413,7 +406,7 @@ ByVal hWnd As IntPtr, ByVal Msg As Int32, ByVal wParam As Int32, _
         Catch ex As Exception
             ' Errors are logged and not rethrown. Visibility changes made before the failure stay
             ' in effect, so a half-switched layout is possible.
-            AppHelper.LogError(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
+            AppHelper.AppendLog(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
         End Try
     End Sub
 
@@ -520,7 +513,7 @@ ByVal hWnd As IntPtr, ByVal Msg As Int32, ByVal wParam As Int32, _
         Catch ex As Exception
             ' Logs and swallows the error. The view keeps whatever rows were loaded before the
             ' failure, and its size stays at 0 if the failure came before the size was set.
-            AppHelper.LogError(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
+            AppHelper.AppendLog(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
         End Try
     End Sub
 

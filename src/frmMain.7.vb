@@ -3,11 +3,6 @@ Imports System.Data.OleDb
 Partial Public Class frmMain
     Inherits Form
 
-    ''' <summary>
-    ''' The declaration has no Ansi or Unicode modifier, so the String lParam is marshalled as ANSI,
-    ''' matching the A entry point.
-    ''' </summary>
-    Private Declare Function SendMessageA Lib "user32" Alias "SendMessageA" (ByVal hwnd As IntPtr, ByVal wMsg As Int32, ByVal wParam As Int32, ByVal lParam As String) As Int32
 
 #Region "Outbox Msg and Template Msg"
     Private Sub LoadCallLog()
@@ -49,7 +44,7 @@ Partial Public Class frmMain
         Catch ex As Exception
             ' Errors are only logged. If a read fails part way, VirtualListSize is still 0 and the
             ' backing list holds the rows read so far.
-            AppHelper.PrintLog(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
+            AppHelper.AppendLog(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
         End Try
     End Sub
 
@@ -98,7 +93,7 @@ Partial Public Class frmMain
                 ArchiveView.Items(ArchiveView.Items.Count - 1).Selected = True
             End If
         Catch ex As Exception
-            AppHelper.PrintLog(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
+            AppHelper.AppendLog(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
         End Try
     End Sub
 #End Region
@@ -171,7 +166,7 @@ Partial Public Class frmMain
                 End If
             End If
         Catch ex As Exception
-            AppHelper.PrintLog(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
+            AppHelper.AppendLog(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
         End Try
     End Sub
 
@@ -223,7 +218,7 @@ Partial Public Class frmMain
                 End If
             End If
         Catch ex As Exception
-            AppHelper.PrintLog(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
+            AppHelper.AppendLog(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
         End Try
     End Sub
 #End Region
@@ -293,7 +288,7 @@ Partial Public Class frmMain
                 GetFourthListView().Items(GetFourthListView().Items.Count - 1).Selected = True
             End If
         Catch ex As Exception
-            AppHelper.PrintLog(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
+            AppHelper.AppendLog(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
         End Try
     End Sub
 #End Region
@@ -356,7 +351,7 @@ Partial Public Class frmMain
                 GetThirdListView().Items(GetThirdListView().Items.Count - 1).Selected = True
             End If
         Catch ex As Exception
-            AppHelper.PrintLog(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
+            AppHelper.AppendLog(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
         End Try
     End Sub
 #End Region

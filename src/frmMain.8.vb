@@ -253,7 +253,7 @@ Partial Public Class frmMain
             SetListViewSubItemText(groupIndex, 1, Replace(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411210296)).Replace(StringResolver.ResolveString(1411186851), portName), StringResolver.ResolveString(1411190879), Now.ToLongTimeString.ToString, 1, -1))
         Catch ex As Exception
             Dim errorText As String = StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace
-            AppHelper.pt(errorText)
+            AppHelper.ReportError(errorText)
         Finally
             ' This runs on every exit, including the early Returns after a failed connection. The
             ' modem is always disposed and _failureCallback always fires.
@@ -279,7 +279,7 @@ Partial Public Class frmMain
             worker.Start()
         Catch ex As Exception
             Dim errorText As String = StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace
-            AppHelper.pt(errorText)
+            AppHelper.ReportError(errorText)
         End Try
     End Sub
 
@@ -321,10 +321,10 @@ Partial Public Class frmMain
             Using profileReader As OleDbDataReader = profiles.LoadAll()
                 If profileReader.HasRows Then
                     profileReader.Read()
-                    ' Only the first profile row is read. When chl of the two fields equals the
+                    ' Only the first profile row is read. When ValidateLicKey of the two fields equals the
                     ' third, the edition field picks the state. An edition matching none of the
                     ' six leaves _currentState as it was, and so does a missing profile row.
-                    If AppHelper.chl(profileReader(StringResolver.ResolveString(1411192242)).ToString, profileReader(StringResolver.ResolveString(1411192273)).ToString) = profileReader(StringResolver.ResolveString(1411192309)).ToString & String.Empty Then
+                    If AppHelper.ValidateLicKey(profileReader(StringResolver.ResolveString(1411192242)).ToString, profileReader(StringResolver.ResolveString(1411192273)).ToString) = profileReader(StringResolver.ResolveString(1411192309)).ToString & String.Empty Then
                         Dim edition As String
                         edition = profileReader(StringResolver.ResolveString(1411192273)).ToString
                         If edition = StringResolver.ResolveString(1411211904) Then
@@ -541,7 +541,7 @@ Partial Public Class frmMain
             SetSecondaryStatusText(String.Empty)
         Catch ex As Exception
             Dim errorText As String = StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace
-            AppHelper.pt(errorText)
+            AppHelper.ReportError(errorText)
         Finally
             ' This runs on every exit, including the early Exit Subs, so the modem is disposed and
             ' _receiveFinished fires each time.
@@ -562,7 +562,7 @@ Partial Public Class frmMain
             worker.Start()
         Catch ex As Exception
             Dim errorText As String = StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace
-            AppHelper.pt(errorText)
+            AppHelper.ReportError(errorText)
         End Try
     End Sub
 

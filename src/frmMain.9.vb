@@ -44,9 +44,9 @@ Partial Public Class frmMain
                     .Read()
 
                     ' A baud state is set only when the port and speed, passed through
-                    ' ReplaceSpace, equal setName. A speed outside the listed cases leaves
+                    ' ValidateLicKey, equal setName. A speed outside the listed cases leaves
                     ' _currentState as it was.
-                    If AppHelper.ReplaceSpace(.Item("setPort").ToString, .Item("setPortSpeed").ToString) = .Item("setName").ToString & String.Empty Then
+                    If AppHelper.ValidateLicKey(.Item("setPort").ToString, .Item("setPortSpeed").ToString) = .Item("setName").ToString & String.Empty Then
                         strBaud = .Item("setPortSpeed").ToString
                         Select Case strBaud
                             Case "110" : _currentState = ModemState.Baud110
@@ -248,7 +248,7 @@ Partial Public Class frmMain
             ' Exceptions are only written to the log. The user sees just the status text already
             ' set.
             Dim strMessage As String = "EXECEPTION TEXT: " + ex.Message + Environment.NewLine + Environment.NewLine + ex.StackTrace
-            AppHelper.WriteException(strMessage)
+            AppHelper.AppendLog(strMessage)
 
         Finally
             ' Finally runs on every exit, including each Exit Sub in the Try block, so the device
@@ -517,7 +517,7 @@ Partial Public Class frmMain
         Catch ex As Exception
 
             Dim strMessage As String = "EXECEPTION TEXT: " + ex.Message + Environment.NewLine + Environment.NewLine + ex.StackTrace
-            AppHelper.WriteException(strMessage)
+            AppHelper.AppendLog(strMessage)
 
         End Try
     End Sub

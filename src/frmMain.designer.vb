@@ -6,7 +6,7 @@ Partial Class frmMain
     Friend WithEvents MainSplitter As System.Windows.Forms.SplitContainer
     Friend WithEvents FolderTree As System.Windows.Forms.TreeView
     Friend WithEvents StatusLabel As System.Windows.Forms.Label
-    Friend WithEvents ContentPanel As SettingsPanel
+    Friend WithEvents ContentPanel As RightToLeftLayoutPanel
     Friend WithEvents PhoneNumberBox As System.Windows.Forms.TextBox
     Friend WithEvents MessageInput As System.Windows.Forms.TextBox
     Friend WithEvents MessageLabel As System.Windows.Forms.Label
@@ -36,7 +36,7 @@ Partial Class frmMain
     Friend WithEvents ContactList As System.Windows.Forms.ListBox
     Friend WithEvents MessageList As System.Windows.Forms.ListBox
     Friend WithEvents NumberFilterBox As System.Windows.Forms.TextBox
-    Friend WithEvents PreviewPanel As SettingsPanel
+    Friend WithEvents PreviewPanel As RightToLeftLayoutPanel
     Friend WithEvents SearchBox As System.Windows.Forms.TextBox
     Friend WithEvents SearchLabel As System.Windows.Forms.Label
     Friend WithEvents SendButton As System.Windows.Forms.Button
@@ -48,7 +48,7 @@ Partial Class frmMain
     Friend WithEvents KeyFilterLabel As System.Windows.Forms.Label
     Friend WithEvents TimeoutBox As System.Windows.Forms.TextBox
     Friend WithEvents TimeoutLabel As System.Windows.Forms.Label
-    Friend WithEvents LogPanel As SettingsPanel
+    Friend WithEvents LogPanel As RightToLeftLayoutPanel
     Friend WithEvents LogBox As System.Windows.Forms.TextBox
     Friend WithEvents LogLabel As System.Windows.Forms.Label
     Friend WithEvents ClearButton As System.Windows.Forms.Button

@@ -31,7 +31,7 @@ Partial Public Class frmMain
    Friend WithEvents splitContainer1 As SplitContainer
    Friend WithEvents treeViewMain As TreeView
    Friend WithEvents modeLabel As Label
-   Friend WithEvents messagePanel As SettingsPanel
+   Friend WithEvents messagePanel As RightToLeftLayoutPanel
    Friend WithEvents toContactTextBox As TextBox
    Friend WithEvents toGroupTextBox As TextBox
    Friend WithEvents toNumbersLabel As Label
@@ -61,7 +61,7 @@ Partial Public Class frmMain
    Friend WithEvents groupListBox As ListBox
    Friend WithEvents contactListBox As ListBox
    Friend WithEvents messageTextBox As TextBox
-   Friend WithEvents bottomContactPanel As SettingsPanel
+   Friend WithEvents bottomContactPanel As RightToLeftLayoutPanel
    Friend WithEvents groupTextBox As TextBox
    Friend WithEvents label1 As Label
    Friend WithEvents saveContactButton As Button
@@ -73,7 +73,7 @@ Partial Public Class frmMain
    Friend WithEvents label6 As Label
    Friend WithEvents nameTextBox As TextBox
    Friend WithEvents label7 As Label
-   Friend WithEvents bottomGroupPanel As SettingsPanel
+   Friend WithEvents bottomGroupPanel As RightToLeftLayoutPanel
    Friend WithEvents groupNameTextBox As TextBox
    Friend WithEvents label3 As Label
    Friend WithEvents saveGroupButton As Button
@@ -83,9 +83,9 @@ Partial Public Class frmMain
    Friend WithEvents failedListView As ListView
    Friend WithEvents unsentListView As ListView
    Friend WithEvents sentListView As ListView
-   Friend WithEvents smsPanel As SettingsPanel
-   Friend WithEvents addressBookPanel As SettingsPanel
-   Friend WithEvents topToolBarPanel As SettingsPanel
+   Friend WithEvents smsPanel As RightToLeftLayoutPanel
+   Friend WithEvents addressBookPanel As RightToLeftLayoutPanel
+   Friend WithEvents topToolBarPanel As RightToLeftLayoutPanel
    Friend WithEvents composeToolStrip As ToolStrip
    Friend WithEvents newMessageButton As ToolStripButton
    Friend WithEvents saveToOutboxButton As ToolStripButton
@@ -135,7 +135,7 @@ Partial Public Class frmMain
    Friend WithEvents newKeywordButton As ToolStripButton
    Friend WithEvents deleteKeywordButton As ToolStripButton
    Friend WithEvents autoreplyButton As ToolStripButton
-   Friend WithEvents autoreplyPanel As SettingsPanel
+   Friend WithEvents autoreplyPanel As RightToLeftLayoutPanel
    Friend WithEvents saveKeywordButton As Button
    Friend WithEvents autoReplyMessageTextBox As TextBox
    Friend WithEvents autoReplyMessageLabel As Label
@@ -197,7 +197,7 @@ Partial Public Class frmMain
    Friend WithEvents autoReplyWapPushUrlTextBox As TextBox
    Friend WithEvents autoReplyWpUrlCheckBox As CheckBox
    Friend WithEvents arabicToolStripMenuItem As ToolStripMenuItem
-   Friend WithEvents modemInfoPanel As SettingsPanel
+   Friend WithEvents modemInfoPanel As RightToLeftLayoutPanel
    Friend WithEvents label2 As Label
    Friend WithEvents terminalModemComboBox As ComboBox
    Friend WithEvents readSmsButton As Button
@@ -289,14 +289,6 @@ Partial Public Class frmMain
    Private _defaultSender2 As String
    Private _filterActive As Boolean
 
-   ''' <summary>
-   ''' Declare statements are implicitly Shared, so this can be called without a form instance.
-   ''' Ansi marshals the string arguments through the system ANSI code page, so characters
-   ''' outside that page do not reach the target window intact. SendMessage is synchronous: the
-   ''' call waits until the receiving window procedure has handled the message, so a target
-   ''' window whose thread is busy or hung stalls the caller.
-   ''' </summary>
-   Private Declare Ansi Function SendMessageA Lib "user32" (ByVal hWnd As IntPtr, ByVal wMsg As Integer, ByVal wParam As Integer, ByRef lParam As String) As Integer
 
 #End Region
 

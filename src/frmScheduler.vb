@@ -239,7 +239,7 @@ Public Class frmScheduler
             SendReceiveRadio.Enabled = mblnFullMode
         Catch ex As Exception
             ' Any load error is reported and the form stays open with whatever was filled so far.
-            AppHelper.ShowMessage("msg1" & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
+            AppHelper.ReportError("msg1" & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
         End Try
     End Sub
 
@@ -311,7 +311,7 @@ Public Class frmScheduler
             SetPendingEntry(obc)
             c = Nothing
         Catch ex As Exception
-            AppHelper.ShowMessage("msg1" & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
+            AppHelper.ReportError("msg1" & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
         End Try
     End Sub
 

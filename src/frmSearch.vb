@@ -27,7 +27,7 @@ Public Class frmSearch
             RaiseEvent TextChange(spLikeSolution(Me.txtSearch.Text))
         Catch ex As Exception
             ' An exception thrown by a listener is logged here, not passed on.
-            AppHelper.WriteLog(ADMIN_LOG_DESCRIPTION & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
+            AppHelper.AppendLog(ADMIN_LOG_DESCRIPTION & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
         End Try
     End Sub
 

@@ -7,13 +7,13 @@ Partial Class frmSettings
     Friend WithEvents _openFileDialog As System.Windows.Forms.OpenFileDialog
     Friend WithEvents _saveFileDialog As System.Windows.Forms.SaveFileDialog
     Friend WithEvents _autoReplyTab As System.Windows.Forms.TabPage
-    Friend WithEvents _autoReplyRestrictionsGroup As ControlGroup
+    Friend WithEvents _autoReplyRestrictionsGroup As RightToLeftGroupBox
     Friend WithEvents _autoReplyNationalCodeTextBox As System.Windows.Forms.TextBox
     Friend WithEvents _autoReplyNationalCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents _browseAutoReplyBlacklistButton As System.Windows.Forms.Button
     Friend WithEvents _autoReplyBlacklistFileTextBox As System.Windows.Forms.TextBox
     Friend WithEvents _autoReplyBlacklistCheckBox As System.Windows.Forms.CheckBox
-    Friend WithEvents _autoReplySettingsGroup As ControlGroup
+    Friend WithEvents _autoReplySettingsGroup As RightToLeftGroupBox
     Friend WithEvents _browseAutoReplyLogButton As System.Windows.Forms.Button
     Friend WithEvents _autoReplyLogFileTextBox As System.Windows.Forms.TextBox
     Friend WithEvents _autoReplyLogCheckBox As System.Windows.Forms.CheckBox
@@ -22,7 +22,7 @@ Partial Class frmSettings
     Friend WithEvents _autoReplyAddressBookCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents _terminalTab As System.Windows.Forms.TabPage
     Friend WithEvents _readTab As System.Windows.Forms.TabPage
-    Friend WithEvents _readSmsSettingsGroup As ControlGroup
+    Friend WithEvents _readSmsSettingsGroup As RightToLeftGroupBox
     Friend WithEvents _deleteInboxMessageCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents _inboxConcatenateCheckBox As System.Windows.Forms.CheckBox
     Public WithEvents Label3 As System.Windows.Forms.Label
@@ -30,13 +30,13 @@ Partial Class frmSettings
     Public WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents _messageMemoryComboBox As System.Windows.Forms.ComboBox
     Friend WithEvents _sendTab As System.Windows.Forms.TabPage
-    Friend WithEvents _messageSendingGroup As ControlGroup
+    Friend WithEvents _messageSendingGroup As RightToLeftGroupBox
     Public WithEvents txtSMSRetry As System.Windows.Forms.TextBox
     Public WithEvents txtSMSDelay As System.Windows.Forms.TextBox
     Public WithEvents lblIntervalRange As System.Windows.Forms.Label
     Public WithEvents lblSMSRetry As System.Windows.Forms.Label
     Public WithEvents lblSMSInterval As System.Windows.Forms.Label
-    Friend WithEvents _messageSettingsGroup As ControlGroup
+    Friend WithEvents _messageSettingsGroup As RightToLeftGroupBox
     Public WithEvents cboValidity As System.Windows.Forms.ComboBox
     Public WithEvents txtValidityPeriod As System.Windows.Forms.TextBox
     Public WithEvents lblEncoding As System.Windows.Forms.Label
@@ -49,7 +49,7 @@ Partial Class frmSettings
     Friend WithEvents _modemDetectPanel As System.Windows.Forms.Panel
     Friend WithEvents _detectModemLabel As System.Windows.Forms.Label
     Friend WithEvents _modemDetectProgressBar As System.Windows.Forms.ProgressBar
-    Friend WithEvents _portModemGroup As ControlGroup
+    Friend WithEvents _portModemGroup As RightToLeftGroupBox
     Friend WithEvents _flowControlLabel As System.Windows.Forms.Label
     Friend WithEvents _stopBitsLabel As System.Windows.Forms.Label
     Friend WithEvents _flowControlComboBox As System.Windows.Forms.ComboBox

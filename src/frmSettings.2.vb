@@ -23,12 +23,12 @@ Partial Public Class frmSettings
     Public WithEvents lblPIN As System.Windows.Forms.Label
     Friend WithEvents getModemNameLinkLabel As System.Windows.Forms.LinkLabel
     Friend WithEvents modemNameHintLabel As System.Windows.Forms.Label
-    Friend WithEvents wpSettingsGroup As ControlGroup
+    Friend WithEvents wpSettingsGroup As RightToLeftGroupBox
     Public WithEvents cboWPExpiry As System.Windows.Forms.ComboBox
     Public WithEvents txtWPExpiry As System.Windows.Forms.TextBox
     Friend WithEvents wpCreatedCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents miscTab As System.Windows.Forms.TabPage
-    Friend WithEvents modemLogGroup As ControlGroup
+    Friend WithEvents modemLogGroup As RightToLeftGroupBox
     Friend WithEvents modemLogButton As System.Windows.Forms.Button
     Friend WithEvents modemLogTextBox As System.Windows.Forms.TextBox
     Friend WithEvents modemLogCheckBox As System.Windows.Forms.CheckBox
@@ -39,7 +39,7 @@ Partial Public Class frmSettings
     Friend WithEvents pollMissCallsCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents readMissCallsCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents missCallsModemComboBox As System.Windows.Forms.ComboBox
-    Friend WithEvents terminalUssdPanel As SettingsPanel
+    Friend WithEvents terminalUssdPanel As RightToLeftLayoutPanel
     Friend WithEvents ussdPromptLabel As System.Windows.Forms.Label
     Friend WithEvents ussdOutputEncodingLabel As System.Windows.Forms.Label
     Friend WithEvents ussdInputEncodingLabel As System.Windows.Forms.Label
@@ -57,7 +57,7 @@ Partial Public Class frmSettings
     Friend WithEvents ussdButton As System.Windows.Forms.Button
     Friend WithEvents terminalCommandLabel As System.Windows.Forms.Label
     Friend WithEvents readHintLabel As System.Windows.Forms.Label
-    Friend WithEvents readPanel As SettingsPanel
+    Friend WithEvents readPanel As RightToLeftLayoutPanel
     Friend WithEvents pollLabel As System.Windows.Forms.Label
     Friend WithEvents pollTextBox As System.Windows.Forms.TextBox
     Friend WithEvents pollCheckBox As System.Windows.Forms.CheckBox

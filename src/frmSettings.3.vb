@@ -200,7 +200,7 @@ Partial Public Class frmSettings
 
         Catch ex As Exception
             Dim strMessage As String = StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace
-            AppHelper.pt(strMessage)
+            AppHelper.ReportError(strMessage)
         Finally
             ' Only the last reader assigned is disposed here. The earlier ones are closed
             ' explicitly after use.
@@ -416,7 +416,7 @@ Partial Public Class frmSettings
             Me.Close()
         Catch ex As Exception
             Dim strError As String = StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace
-            AppHelper.pt(strError)
+            AppHelper.ReportError(strError)
         End Try
     End Sub
 
@@ -642,7 +642,7 @@ Partial Public Class frmSettings
             GetValidityPanel().Visible = False
         Catch ex As Exception
             Dim strMessage As String = StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace
-            AppHelper.pt(strMessage)
+            AppHelper.ReportError(strMessage)
         Finally
             oPort.Dispose()
             ' This runs after an exception too, so a scan that failed before finding a port still

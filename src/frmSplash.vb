@@ -31,10 +31,10 @@ Public NotInheritable Class frmSplash
     Private Sub SplashTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SplashTimer.Tick
 
         ' Only the exact text READY closes the form; any other status is shown.
-        If AppHelper.STATUS_MESSAGE = "READY" Then
+        If AppHelper.StatusMessage = "READY" Then
             Me.Close()
         Else
-            Me.StatusLabel.Text = AppHelper.STATUS_MESSAGE
+            Me.StatusLabel.Text = AppHelper.StatusMessage
         End If
     End Sub
 

@@ -70,7 +70,7 @@ Public Class frmUnlock
             Me.DialogResult = Windows.Forms.DialogResult.OK
             Me.Close()
         Catch ex
-            AppHelper.LogErr("Error:" & ex.Message & System.Environment.NewLine & System.Environment.NewLine & ex.StackTrace)
+            AppHelper.AppendLog("Error:" & ex.Message & System.Environment.NewLine & System.Environment.NewLine & ex.StackTrace)
         End Try
     End Sub
 

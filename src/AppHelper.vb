@@ -1,0 +1,77 @@
+Imports System.IO
+Imports System.Resources
+Imports System.Runtime.InteropServices
+
+''' <summary>
+''' The program's globals: the resource set and message options every form shares, the load status
+''' the splash shows, the one database, the error log and report, and the licence key check.
+''' </summary>
+Friend Module AppHelper
+
+    Public Resources2 As ResourceManager
+    Public MessageOptions As MessageBoxOptions
+    ' The Language setting's default.
+    Public DefaultCulture As String = "en-US"
+    Public StatusMessage As String = String.Empty
+    Public pp As String
+
+    Private m_pDatabase As OleDbDataAccess
+    Private ReadOnly m_pLogLock As New Object
+
+    ''' <summary>
+    ''' The COPYDATASTRUCT that another running copy sends with WM_COPYDATA; qf is its text.
+    ''' </summary>
+    <StructLayout(LayoutKind.Sequential)> _
+    Public Structure CopyDataPayload
+        Public dwData As IntPtr
+        Public cbData As Integer
+        <MarshalAs(UnmanagedType.LPStr)> Public qf As String
+    End Structure
+
+    ''' <summary>
+    ''' The folder every version shares, where frmConvert installs a converted database.
+    ''' </summary>
+    Public Function DataFolder() As String
+        Return Replace(Application.UserAppDataPath, Application.ProductVersion, String.Empty)
+    End Function
+
+    ''' <summary>
+    ''' Made on first use; released by Dispose before the file is replaced and on exit.
+    ''' </summary>
+    Public ReadOnly Property Database() As OleDbDataAccess
+        Get
+            If m_pDatabase Is Nothing Then
+                m_pDatabase = New OleDbDataAccess(DataFolder() & StringResolver.ResolveString(1411189673), False)
+            End If
+            Return m_pDatabase
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Writes an error to the log file only; the user sees nothing.
+    ''' </summary>
+    Public Sub AppendLog(ByVal message As String)
+        SyncLock m_pLogLock
+            File.AppendAllText(DataFolder() & "LannoRel.log", Now.ToString() & " " & message & Environment.NewLine)
+        End SyncLock
+    End Sub
+
+    ''' <summary>
+    ''' Logs an error and shows it to the user in the error report.
+    ''' </summary>
+    Public Sub ReportError(ByVal message As String)
+        AppendLog(message)
+        Dim report As New frmErrorReport
+        report.ErrorText = message
+        report.Show()
+    End Sub
+
+    ''' <summary>
+    ''' The key for a name and a licence type. The key algorithm is not in the files, so no key is
+    ''' made: the text returned is one no user can enter, and every entered or stored key is refused.
+    ''' </summary>
+    Public Function ValidateLicKey(ByVal name As String, ByVal licType As String) As String
+        Return vbNullChar
+    End Function
+
+End Module

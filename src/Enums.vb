@@ -1,0 +1,41 @@
+''' <summary>
+''' The state frmMain keeps in one field: the edition the stored licence gives (the Baud names are
+''' the same editions under the names frmMain.9 uses), and the class of the message to send.
+''' </summary>
+Friend Enum ModemState
+    Normal
+    None
+    Basic
+    Standard
+    Professional
+    Enterprise
+    Corporate
+    Ultimate
+    Flash
+    FlashUnicode
+    Unknown = None
+    Baud110 = Basic
+    Baud300 = Standard
+    Baud1200 = Professional
+    Baud2400 = Enterprise
+    Baud9600 = Corporate
+    Baud19200 = Ultimate
+End Enum
+
+''' <summary>
+''' The list a sort or a delete acts on.
+''' </summary>
+Friend Enum ListCommand
+    Inbox
+    Drafts
+    Archive
+    Outbox
+    Blacklist
+    Contacts
+    List
+End Enum
+
+Friend Enum EditMode
+    Add
+    Edit
+End Enum
