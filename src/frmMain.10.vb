@@ -26,7 +26,7 @@ Partial Public Class frmMain
 
         ' Only indexes 0 to 2 are handled. Any other index leaves SmsType at 0 and SmsTypeText
         ' empty.
-        Select Case PortSelector.SelectedIndex
+        Select Case characterToolStripComboBox.SelectedIndex
             Case 0
                 SmsType = 7 'sent items
                 SmsTypeText = StringResolver.ResolveString(1411211337)
@@ -38,7 +38,7 @@ Partial Public Class frmMain
                 SmsTypeText = StringResolver.ResolveString(1411211347)
         End Select
 
-        With AttachmentDialog
+        With openFileDialog1
             .InitialDirectory = My.Application.Info.DirectoryPath & StringResolver.ResolveString(1411211241)
             .DefaultExt = StringResolver.ResolveString(1411211248)
             .Filter = StringResolver.ResolveString(1411209221)
@@ -56,10 +56,10 @@ Partial Public Class frmMain
 
         ' The extension test ignores case and picks one of two connection string forms for the
         ' chosen file.
-        If AttachmentDialog.FileName.EndsWith(StringResolver.ResolveString(1411209390), True, Nothing) Then
-            strconn = StringResolver.ResolveString(1411191298) & AttachmentDialog.FileName & StringResolver.ResolveString(1411209376) 'setting the connection string to the db file name.
+        If openFileDialog1.FileName.EndsWith(StringResolver.ResolveString(1411209390), True, Nothing) Then
+            strconn = StringResolver.ResolveString(1411191298) & openFileDialog1.FileName & StringResolver.ResolveString(1411209376) 'setting the connection string to the db file name.
         Else
-            strconn = StringResolver.ResolveString(1411209455) & AttachmentDialog.FileName & StringResolver.ResolveString(1411209498)
+            strconn = StringResolver.ResolveString(1411209455) & openFileDialog1.FileName & StringResolver.ResolveString(1411209498)
         End If
 
         dset = Nothing
@@ -90,8 +90,8 @@ Partial Public Class frmMain
                         .SetUrl(dset.Tables(0).Rows(i).Item(1).ToString)
                         .SetRank(CInt(SmsType))
                         .SetPublishedOn(PopDate)
-                        .SetIsFeatured(GetFirstToolStripButton.Checked)
-                        .SetIsHidden(GetSecondToolStripButton.Checked)
+                        .SetIsFeatured(alertButton.Checked)
+                        .SetIsHidden(concatenateButton.Checked)
                         SMSGW.SaveArticle(newSms)
                         ' The id is read only after SaveArticle, so the list row gets whatever id
                         ' newSms holds once it has been saved.
@@ -99,17 +99,17 @@ Partial Public Class frmMain
 
                     End With
 
-                    SentItems.Add(New DetailRow(ID.ToString, StringResolver.ResolveString(1411209589), dset.Tables(0).Rows(i).Item(0).ToString, String.Empty, dset.Tables(0).Rows(i).Item(1).ToString, PopDate.ToString, SmsTypeText, If(GetFirstToolStripButton.Checked, StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324)), If(GetSecondToolStripButton.Checked, StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324))))
+                    SentItems.Add(New DetailRow(ID.ToString, StringResolver.ResolveString(1411209589), dset.Tables(0).Rows(i).Item(0).ToString, String.Empty, dset.Tables(0).Rows(i).Item(1).ToString, PopDate.ToString, SmsTypeText, If(alertButton.Checked, StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324)), If(concatenateButton.Checked, StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324))))
 
                     ' In virtual mode Items.Count equals VirtualListSize, so the size must be
                     ' raised before the last item is fetched for TopItem. With the new size, index
                     ' Count - 1 is the row just added.
-                    ArchiveView.VirtualListSize = SentItems.Count
-                    ArchiveView.TopItem = ArchiveView.Items.Item(ArchiveView.Items.Count - 1)
-                    ArchiveView.Refresh()
+                    outboxListView.VirtualListSize = SentItems.Count
+                    outboxListView.TopItem = outboxListView.Items.Item(outboxListView.Items.Count - 1)
+                    outboxListView.Refresh()
 
-                    ' Each imported row is saved twice: once as an Article shown in ArchiveView,
-                    ' and once as a PageRecord shown in GetThirdListView. ID is overwritten with
+                    ' Each imported row is saved twice: once as an Article shown in outboxListView,
+                    ' and once as a PageRecord shown in unsentListView. ID is overwritten with
                     ' the second record's id.
                     Dim newMsg As New PageRecord
                     Dim clsInbox As New ItemManager
@@ -120,8 +120,8 @@ Partial Public Class frmMain
                         .SetName(dset.Tables(0).Rows(i).Item(1).ToString)
                         .SetOrder(CInt(SmsType))
                         .SetCreatedAt(PopDate)
-                        .SetIsPublished(GetFirstToolStripButton.Checked)
-                        .SetIsHidden(GetSecondToolStripButton.Checked)
+                        .SetIsPublished(alertButton.Checked)
+                        .SetIsHidden(concatenateButton.Checked)
                         .SetCategory(StringResolver.ResolveString(1411211815))
                         .SetNotes(String.Empty)
                         clsInbox.SetMode(0)
@@ -130,11 +130,11 @@ Partial Public Class frmMain
 
                     End With
 
-                    InboxItems.Add(New InboxMessage(ID.ToString, StringResolver.ResolveString(1411209589), dset.Tables(0).Rows(i).Item(0).ToString, dset.Tables(0).Rows(i).Item(1).ToString, PopDate.ToString, SmsTypeText, If(GetFirstToolStripButton.Checked, StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324)), If(GetSecondToolStripButton.Checked, StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324)), StringResolver.ResolveString(1411211815)))
+                    InboxItems.Add(New InboxMessage(ID.ToString, StringResolver.ResolveString(1411209589), dset.Tables(0).Rows(i).Item(0).ToString, dset.Tables(0).Rows(i).Item(1).ToString, PopDate.ToString, SmsTypeText, If(alertButton.Checked, StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324)), If(concatenateButton.Checked, StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324)), StringResolver.ResolveString(1411211815)))
 
-                    GetThirdListView.VirtualListSize = InboxItems.Count
-                    GetThirdListView.TopItem = GetThirdListView.Items.Item(GetThirdListView.Items.Count - 1)
-                    GetThirdListView.Refresh()
+                    unsentListView.VirtualListSize = InboxItems.Count
+                    unsentListView.TopItem = unsentListView.Items.Item(unsentListView.Items.Count - 1)
+                    unsentListView.Refresh()
 
                 Next
 
@@ -181,7 +181,7 @@ Partial Public Class frmMain
         cmd = Nothing
         adapter = Nothing
 
-        With AttachmentDialog
+        With openFileDialog1
             .InitialDirectory = My.Application.Info.DirectoryPath & StringResolver.ResolveString(1411211241)
             .DefaultExt = StringResolver.ResolveString(1411211248)
             .Filter = StringResolver.ResolveString(1411209621)
@@ -197,10 +197,10 @@ Partial Public Class frmMain
 
         End With
 
-        If AttachmentDialog.FileName.EndsWith(StringResolver.ResolveString(1411209390), True, Nothing) Then
-            strconn = StringResolver.ResolveString(1411191298) & AttachmentDialog.FileName & StringResolver.ResolveString(1411209376) 'setting the connection string to the db file name.
+        If openFileDialog1.FileName.EndsWith(StringResolver.ResolveString(1411209390), True, Nothing) Then
+            strconn = StringResolver.ResolveString(1411191298) & openFileDialog1.FileName & StringResolver.ResolveString(1411209376) 'setting the connection string to the db file name.
         Else
-            strconn = StringResolver.ResolveString(1411209455) & AttachmentDialog.FileName & StringResolver.ResolveString(1411209498)
+            strconn = StringResolver.ResolveString(1411209455) & openFileDialog1.FileName & StringResolver.ResolveString(1411209498)
         End If
 
         qtyimported = 0
@@ -289,7 +289,7 @@ Partial Public Class frmMain
             LoadMessages(String.Empty)
             ' The outbox buttons are refreshed only when the status label is tagged with the same
             ' key that UpdateOutboxButtons writes into its text.
-            If StatusLabel.Tag = StringResolver.ResolveString(1411212970) Then
+            If modeLabel.Tag = StringResolver.ResolveString(1411212970) Then
                 UpdateOutboxButtons()
             End If
 
@@ -304,7 +304,7 @@ Partial Public Class frmMain
         ImportContacts()
 
         LoadMessages(String.Empty)
-        If StatusLabel.Tag = StringResolver.ResolveString(1411212970) Then
+        If modeLabel.Tag = StringResolver.ResolveString(1411212970) Then
             UpdateOutboxButtons()
         End If
 
@@ -314,7 +314,7 @@ Partial Public Class frmMain
 
         ImportContacts()
         LoadMessages(String.Empty)
-        If StatusLabel.Tag = StringResolver.ResolveString(1411212970) Then
+        If modeLabel.Tag = StringResolver.ResolveString(1411212970) Then
             UpdateOutboxButtons()
         End If
 
@@ -327,7 +327,7 @@ Partial Public Class frmMain
 
         If dlg.DialogResult = DialogResult.OK Then
             LoadMessages(String.Empty)
-            If StatusLabel.Tag = StringResolver.ResolveString(1411212970) Then
+            If modeLabel.Tag = StringResolver.ResolveString(1411212970) Then
                 UpdateOutboxButtons()
             End If
 
@@ -390,9 +390,9 @@ Partial Public Class frmMain
                         End If
                         tmInterval = CheckCur 'set the time of the event
                         dtInterval = Date.Today 'set the date of the event
-                        ' When an entry is found, only SchedulerTimer runs. GetSecondTimer stays
+                        ' When an entry is found, only scheduleTimer runs. queryTimer stays
                         ' off, as StartScheduler left it, until the entry has been processed.
-                        SchedulerTimer.Enabled = True
+                        scheduleTimer.Enabled = True
                         Exit Sub
                     End If
 
@@ -400,7 +400,7 @@ Partial Public Class frmMain
             End If
 
             'Switch the timer on
-            GetSecondTimer.Enabled = True
+            queryTimer.Enabled = True
 
         Catch ex As Exception
             Dim ex_str As String = StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace
@@ -411,8 +411,8 @@ Partial Public Class frmMain
     Public Sub StartScheduler()
 
         'Switch off the timers
-        Me.SchedulerTimer.Enabled = False 'turns off the timer
-        Me.GetSecondTimer.Enabled = False
+        Me.scheduleTimer.Enabled = False 'turns off the timer
+        Me.queryTimer.Enabled = False
 
         CheckDueSchedules()
 
@@ -433,7 +433,7 @@ Partial Public Class frmMain
                 ' This is recorded before the action runs, so the rescan triggered by any later
                 ' StartScheduler skips this entry.
                 _lastPollTime = tmInterval 'Set the time of the record that has been processed
-                SchedulerTimer.Enabled = False
+                scheduleTimer.Enabled = False
                 'Process the event
                 Select Case _databasePath
 
@@ -450,7 +450,7 @@ Partial Public Class frmMain
                 End Select
                 ' A _databasePath that matches no case runs nothing, but the entry still counts as
                 ' processed and polling resumes.
-                GetSecondTimer.Enabled = True
+                queryTimer.Enabled = True
             End If
 
         Catch ex As Exception
@@ -492,7 +492,7 @@ Partial Public Class frmMain
             If editExisting Then
                 ' At least one row must be selected and its Tag must convert to Integer. Otherwise
                 ' the exception is logged and the reload below is skipped.
-                frm.SetID = CInt(GetSecondListView.Items(GetSecondListView.SelectedIndices(0)).Tag)
+                frm.SetID = CInt(schedulerListView.Items(schedulerListView.SelectedIndices(0)).Tag)
             Else
                 frm.SetID = 0
             End If
@@ -534,15 +534,40 @@ Partial Public Class frmMain
 #Region "Sms lists"
 
     Private Sub OnColumnClick2(ByVal sender As System.Object, ByVal m As System.Windows.Forms.ColumnClickEventArgs)
-        SortListView(GetSecondListView, m.Column, ListCommand.List)
+        SortListView(schedulerListView, m.Column, ListCommand.List)
     End Sub
 
     Private Sub OnSortAscendingClick(ByVal sender As Object, ByVal e As System.EventArgs)
-        SetAllSelected(GetSecondListView, True)
+        SetAllSelected(schedulerListView, True)
     End Sub
 
     Private Sub OnSortDescendingClick(ByVal sender As Object, ByVal e As System.EventArgs)
-        SetAllSelected(GetSecondListView, False)
+        SetAllSelected(schedulerListView, False)
+    End Sub
+
+    ''' <summary>
+    ''' Sorts the list behind a virtual list view by the clicked column, with the comparer for that
+    ''' list's rows, and redraws the view. The column remembers its order in its Tag, so the next
+    ''' click on it sorts the other way.
+    ''' </summary>
+    Private Sub SortListView(ByVal lv As ListView, ByVal column As Integer, ByVal kind As ListCommand)
+        Dim order As SortOrder = If(Equals(lv.Columns(column).Tag, SortOrder.Ascending), SortOrder.Descending, SortOrder.Ascending)
+        lv.Columns(column).Tag = order
+        Select Case kind
+            Case ListCommand.List
+                TemplateItems.Sort(New DataRowComparer(column, order))
+            Case ListCommand.Blacklist
+                QueueItems.Sort(New AddressRowComparer(column, order))
+            Case ListCommand.Contacts
+                _contacts.Sort(New LogEntryComparer(column, order))
+        End Select
+        lv.Refresh()
+    End Sub
+
+    Private Sub SetAllSelected(ByVal lv As ListView, ByVal selected As Boolean)
+        For index As Integer = 0 To lv.Items.Count - 1
+            lv.Items(index).Selected = selected
+        Next
     End Sub
 
     Private Sub OnTimerTick(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -554,9 +579,9 @@ Partial Public Class frmMain
 
         _autoRefreshTicks = _autoRefreshTicks + 1
 
-        ' Timer1.Tag holds the tick count set by RefreshRetryState. With Tag 5, a send starts on
+        ' inboxTimer.Tag holds the tick count set by RefreshRetryState. With Tag 5, a send starts on
         ' the fifth non-busy tick and the counter returns to 0.
-        If _autoRefreshTicks = Timer1.Tag Then
+        If _autoRefreshTicks = inboxTimer.Tag Then
 
             StartSendThread()
 
@@ -654,18 +679,18 @@ Partial Public Class frmMain
 
         Dim enabled As Boolean
 
-        ' The buttons follow whether InboxView has rows, while the status text counts OutboxItems.
-        If InboxView.Items.Count = 0 Then enabled = False Else enabled = True
+        ' The buttons follow whether contactListView has rows, while the status text counts OutboxItems.
+        If contactListView.Items.Count = 0 Then enabled = False Else enabled = True
 
-        GetClearMenuItem.Enabled = enabled
-        GetSettingsMenuItem.Enabled = enabled
-        GetFirstMenuItem.Enabled = enabled
-        GetSecondMenuItem.Enabled = enabled
-        InboxEditButton.Enabled = enabled
-        GetOpenButton.Enabled = enabled
-        ToolButton10.Enabled = enabled
+        composeContactItem.Enabled = enabled
+        deleteContactItem.Enabled = enabled
+        selectAllContactItem.Enabled = enabled
+        unselectAllContactItem.Enabled = enabled
+        composeContactButton.Enabled = enabled
+        deleteContactButton.Enabled = enabled
+        searchContactButton.Enabled = enabled
 
-        StatusLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212970)) & StringResolver.ResolveString(1411210286) & OutboxItems.Count.ToString & StringResolver.ResolveString(1411212469)
+        modeLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212970)) & StringResolver.ResolveString(1411210286) & OutboxItems.Count.ToString & StringResolver.ResolveString(1411212469)
 
     End Sub
 
@@ -673,15 +698,15 @@ Partial Public Class frmMain
 
         Dim enabled As Boolean
 
-        If ListView1.Items.Count = 0 Then enabled = False Else enabled = True
+        If autoreplyListView.Items.Count = 0 Then enabled = False Else enabled = True
 
-        ToolMenuItem6.Enabled = enabled
-        ToolMenuItem3.Enabled = enabled
-        ToolMenuItem4.Enabled = enabled
-        ToolButton3.Enabled = enabled
-        ToolButton4.Enabled = enabled
+        deleteKeywordItem.Enabled = enabled
+        selectAllKeywordItem.Enabled = enabled
+        unselectAllKeywordItem.Enabled = enabled
+        deleteKeywordButton.Enabled = enabled
+        autoreplyButton.Enabled = enabled
 
-        StatusLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411199908)) & StringResolver.ResolveString(1411210286) & QueueItems.Count.ToString & StringResolver.ResolveString(1411212469)
+        modeLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411199908)) & StringResolver.ResolveString(1411210286) & QueueItems.Count.ToString & StringResolver.ResolveString(1411212469)
 
     End Sub
 
@@ -691,12 +716,12 @@ Partial Public Class frmMain
 
         ' The new state is the inverse of the current one. It is written before the button
         ' changes, so if WriteFlag throws, the button keeps its old state.
-        If ToolButton4.Checked Then enabled = False Else enabled = True
+        If autoreplyButton.Checked Then enabled = False Else enabled = True
 
         Dim writer As New FlaggedWriter
         writer.SetEnabledFlag(1)
         writer.WriteFlag(enabled)
-        ToolButton4.Checked = enabled
+        autoreplyButton.Checked = enabled
 
     End Sub
 
@@ -711,17 +736,17 @@ Partial Public Class frmMain
         ' A count of 0, or a failed read, turns the timer off. Both branches reset the tick
         ' counter so a new interval starts from zero.
         If NumCount > 0 Then
-            Timer1.Tag = NumCount
-            Timer1.Enabled = True
+            inboxTimer.Tag = NumCount
+            inboxTimer.Enabled = True
 
-            ToolButton1.Checked = True
+            pollInboxButton.Checked = True
             _autoRefreshTicks = 0
-            ToolButton1.ToolTipText = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411209833)).Replace(StringResolver.ResolveString(1411190879), NumCount.ToString)
+            pollInboxButton.ToolTipText = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411209833)).Replace(StringResolver.ResolveString(1411190879), NumCount.ToString)
         Else
-            Timer1.Enabled = False
-            ToolButton1.Checked = False
+            inboxTimer.Enabled = False
+            pollInboxButton.Checked = False
             _autoRefreshTicks = 0
-            ToolButton1.ToolTipText = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411209855))
+            pollInboxButton.ToolTipText = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411209855))
         End If
 
     End Sub
@@ -730,20 +755,20 @@ Partial Public Class frmMain
 
         Dim NumCount As Long = ReadDelayCount(False, False)
 
-        ' Timer2.Tag holds the count. _pendingTicks is reset on both branches, as in
+        ' missCallTimer.Tag holds the count. _pendingTicks is reset on both branches, as in
         ' RefreshRetryState.
         If NumCount > 0 Then
-            Timer2.Tag = NumCount
-            Timer2.Enabled = True
+            missCallTimer.Tag = NumCount
+            missCallTimer.Enabled = True
 
-            ToolButton15.Checked = True
+            pollMissCallButton.Checked = True
             _pendingTicks = 0
-            ToolButton15.ToolTipText = StringResolver.ResolveString(1411209869) & NumCount & StringResolver.ResolveString(1411209916)
+            pollMissCallButton.ToolTipText = StringResolver.ResolveString(1411209869) & NumCount & StringResolver.ResolveString(1411209916)
         Else
-            Timer2.Enabled = False
-            ToolButton15.Checked = False
+            missCallTimer.Enabled = False
+            pollMissCallButton.Checked = False
             _pendingTicks = 0
-            ToolButton15.ToolTipText = StringResolver.ResolveString(1411209904)
+            pollMissCallButton.ToolTipText = StringResolver.ResolveString(1411209904)
         End If
 
     End Sub
@@ -758,34 +783,34 @@ Partial Public Class frmMain
 
         ' When the list is empty, the three detail boxes are cleared so no stale entry stays
         ' visible.
-        If EntryListView.Items.Count = 0 Then
+        If failedListView.Items.Count = 0 Then
             enabled = False
-            GetFirstRichTextBox.Text = Nothing
-            SecondDetailBox.Text = Nothing
-            ThirdDetailBox.Text = Nothing
+            inboxReadOnlyRichTextBox.Text = Nothing
+            messageReadOnlyLabel1.Text = Nothing
+            messageReadOnlyLabel2.Text = Nothing
         Else
             enabled = True
         End If
 
-        GetSixteenthMenuItem.Enabled = enabled
-        GetSeventeenthMenuItem.Enabled = enabled
-        GetFourteenthMenuItem.Enabled = enabled
-        GetFifteenthMenuItem.Enabled = enabled
-        GetEighteenthMenuItem.Enabled = enabled
+        forwardFailedItem.Enabled = enabled
+        deleteFailedItem.Enabled = enabled
+        selectAllFailedItem.Enabled = enabled
+        unselectAllFailedItem.Enabled = enabled
+        resendFailedItem.Enabled = enabled
 
-        EntrySortAscButton.Enabled = enabled
-        GetRefreshButton.Enabled = enabled
-        EntrySortDescButton.Enabled = enabled
-        StatusLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411187153)) & StringResolver.ResolveString(1411210286) & ArchiveItems.Count.ToString & StringResolver.ResolveString(1411212469)
+        forwardFailedButton.Enabled = enabled
+        deleteFailedButton.Enabled = enabled
+        resendFailedButton.Enabled = enabled
+        modeLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411187153)) & StringResolver.ResolveString(1411210286) & ArchiveItems.Count.ToString & StringResolver.ResolveString(1411212469)
 
         ' Nodes(key) returns Nothing for an unknown key, so both folder keys must exist in
-        ' FolderTree. Image 3 marks a folder with entries and image 2 an empty one.
-        If EntryListView.Items.Count > 0 Then
-            FolderTree.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411187153)).SelectedImageIndex = 3
-            FolderTree.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411187153)).ImageIndex = 3
+        ' treeViewMain. Image 3 marks a folder with entries and image 2 an empty one.
+        If failedListView.Items.Count > 0 Then
+            treeViewMain.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411187153)).SelectedImageIndex = 3
+            treeViewMain.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411187153)).ImageIndex = 3
         Else
-            FolderTree.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411187153)).SelectedImageIndex = 2
-            FolderTree.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411187153)).ImageIndex = 2
+            treeViewMain.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411187153)).SelectedImageIndex = 2
+            treeViewMain.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411187153)).ImageIndex = 2
         End If
 
     End Sub
@@ -794,16 +819,16 @@ Partial Public Class frmMain
 
         Dim enabled As Boolean
 
-        If TemplatesView.Items.Count = 0 Then enabled = False Else enabled = True
+        If groupListView.Items.Count = 0 Then enabled = False Else enabled = True
 
-        GetDisconnectMenuItem.Enabled = enabled
-        GetConnectMenuItem.Enabled = enabled
-        GetThirdMenuItem.Enabled = enabled
-        GetFourthMenuItem.Enabled = enabled
-        GetThirdToolbarButton.Enabled = enabled
-        GetExitButton.Enabled = enabled
+        composeGroupItem.Enabled = enabled
+        deleteGroupItem.Enabled = enabled
+        selectAllGroupItem.Enabled = enabled
+        unselectAllGroupItem.Enabled = enabled
+        composeGroupButton.Enabled = enabled
+        deleteGroupButton.Enabled = enabled
 
-        StatusLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212987)) & StringResolver.ResolveString(1411210286) & ReportItems.Count.ToString & StringResolver.ResolveString(1411212469)
+        modeLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212987)) & StringResolver.ResolveString(1411210286) & ReportItems.Count.ToString & StringResolver.ResolveString(1411212469)
 
     End Sub
 
@@ -811,39 +836,94 @@ Partial Public Class frmMain
 
         Dim enabled As Boolean
 
-        If GetFirstListView.Items.Count = 0 Then
+        If inboxListView.Items.Count = 0 Then
             enabled = False
-            GetFirstRichTextBox.Text = Nothing
-            SecondDetailBox.Text = Nothing
-            ThirdDetailBox.Text = Nothing
+            inboxReadOnlyRichTextBox.Text = Nothing
+            messageReadOnlyLabel1.Text = Nothing
+            messageReadOnlyLabel2.Text = Nothing
         Else
             enabled = True
         End If
 
-        GetFourthMenuItem2.Enabled = enabled
-        GetFifthMenuItem2.Enabled = enabled
-        GetFirstMenuItem2.Enabled = enabled
-        GetSecondMenuItem2.Enabled = enabled
-        GetThirdMenuItem2.Enabled = enabled
-        GetSeventhMenuItem2.Enabled = enabled
-        GetEighthMenuItem2.Enabled = enabled
-        GetFifthToolStripButton.Enabled = enabled
-        GetSixthToolStripButton.Enabled = enabled
-        GetFourthToolStripButton.Enabled = enabled
-        ToolButton9.Enabled = enabled
+        forwardInboxItem.Enabled = enabled
+        deleteInboxItem.Enabled = enabled
+        selectAllInboxItem.Enabled = enabled
+        unselectAllInboxItem.Enabled = enabled
+        replyInboxItem.Enabled = enabled
+        markReadInboxItem.Enabled = enabled
+        markUnreadInboxItem.Enabled = enabled
+        forwardInboxButton.Enabled = enabled
+        deleteInboxButton.Enabled = enabled
+        replyInboxButton.Enabled = enabled
+        searchInboxButton.Enabled = enabled
 
         Dim repository As New MessageRepositoryHolder
-        ' This icon follows the repository count, not the rows in GetFirstListView.
+        ' This icon follows the repository count, not the rows in inboxListView.
         If repository.GetCount() > 0 Then
-            FolderTree.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411212886)).SelectedImageIndex = 7
-            FolderTree.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411212886)).ImageIndex = 7
+            treeViewMain.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411212886)).SelectedImageIndex = 7
+            treeViewMain.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411212886)).ImageIndex = 7
         Else
-            FolderTree.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411212886)).SelectedImageIndex = 2
-            FolderTree.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411212886)).ImageIndex = 2
+            treeViewMain.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411212886)).SelectedImageIndex = 2
+            treeViewMain.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411212886)).ImageIndex = 2
         End If
 
-        StatusLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212886)) & StringResolver.ResolveString(1411210286) & MessageItems.Count.ToString & StringResolver.ResolveString(1411212469)
+        modeLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212886)) & StringResolver.ResolveString(1411210286) & MessageItems.Count.ToString & StringResolver.ResolveString(1411212469)
 
+    End Sub
+
+#End Region
+
+
+#Region "Stored settings"
+
+    ''' <summary>
+    ''' The sending settings of the profile row: the values every send worker hands to the modem,
+    ''' and the modem log folder (empty when the log is off).
+    ''' </summary>
+    Private Sub LoadSettingsFromDb()
+        Try
+            Dim gateway As New ProfileGateway
+            Using reader As OleDbDataReader = gateway.LoadAll()
+                If reader.HasRows Then
+                    reader.Read()
+                    _autoSend = CBool(reader(StringResolver.ResolveString(1411198721)))
+                    _deliveryReport = CBool(reader(StringResolver.ResolveString(1411193443)))
+                    _defaultSender = reader(StringResolver.ResolveString(1411193527)).ToString
+                    _retryCount = CInt(reader(StringResolver.ResolveString(1411193359)))
+                    _maxRetries = CInt(reader(StringResolver.ResolveString(1411193385)))
+                    _connectionString = reader(StringResolver.ResolveString(1411193766)).ToString
+                    _lastCommand = If(CBool(reader(StringResolver.ResolveString(1411193646))), reader(StringResolver.ResolveString(1411193675)).ToString, String.Empty)
+                End If
+            End Using
+        Catch ex As Exception
+            Dim ex_str As String = StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace
+            AppHelper.AppendLog(ex_str)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The auto-reply settings: whether it is on, how keywords match, the reply log file, and the
+    ''' address-book and national-code filters that LoadMessageList adds to its query.
+    ''' </summary>
+    Private Sub LoadConfigFromDb()
+        Try
+            Dim writer As New FlaggedWriter
+            Using reader As OleDbDataReader = writer.ReadRecords()
+                If reader.HasRows Then
+                    reader.Read()
+                    autoreplyButton.Checked = CBool(reader(StringResolver.ResolveString(1411199908)))
+                    _enableAutoReply = CBool(reader(StringResolver.ResolveString(1411199936)))
+                    _enableAutoSave = CBool(reader(StringResolver.ResolveString(1411199996)))
+                    _defaultRecipient = reader(StringResolver.ResolveString(1411197977)).ToString
+                    _filterActive = CBool(reader(StringResolver.ResolveString(1411198003)))
+                    _enableLogging = CBool(reader(StringResolver.ResolveString(1411198129)))
+                    _defaultSender2 = reader(StringResolver.ResolveString(1411198185)).ToString
+                End If
+            End Using
+        Catch ex As Exception
+            Dim ex_str As String = StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace
+            AppHelper.AppendLog(ex_str)
+        End Try
     End Sub
 
 #End Region

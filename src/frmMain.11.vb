@@ -5,136 +5,136 @@ Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Commands that act on items are enabled only while ListView3 has items. The folder node icon
+    ''' Commands that act on items are enabled only while missCallListView has items. The folder node icon
     ''' follows the record count in the database, not the list: 7 when there are records and 2 when
     ''' there are none.
     ''' </summary>
     Private Sub RefreshGroupState()
-        If ListView3.Items.Count = 0 Then
-            FourthMenuItem.Enabled = False
-            ToolMenuItem9.Enabled = False
-            SecondaryMenuItem.Enabled = False
-            ThirdMenuItem.Enabled = False
-            ToolButton13.Enabled = False
-            ToolButton12.Enabled = False
+        If missCallListView.Items.Count = 0 Then
+            deleteMissCallItem.Enabled = False
+            selectAllMissCallItem.Enabled = False
+            unselectAllMissCallItem.Enabled = False
+            replyMissCallItem.Enabled = False
+            deleteMissCallButton.Enabled = False
+            replyMissCallButton.Enabled = False
         Else
-            FourthMenuItem.Enabled = True
-            ToolMenuItem9.Enabled = True
-            SecondaryMenuItem.Enabled = True
-            ThirdMenuItem.Enabled = True
-            ToolButton13.Enabled = True
-            ToolButton12.Enabled = True
+            deleteMissCallItem.Enabled = True
+            selectAllMissCallItem.Enabled = True
+            unselectAllMissCallItem.Enabled = True
+            replyMissCallItem.Enabled = True
+            deleteMissCallButton.Enabled = True
+            replyMissCallButton.Enabled = True
         End If
         Dim gateway As New DatabaseGateway
         If gateway.CountRecords() > 0 Then
-            FolderTreeView.Nodes(StringResolver.ResolveString(1411213132)).SelectedImageIndex = 7
-            FolderTreeView.Nodes(StringResolver.ResolveString(1411213132)).ImageIndex = 7
+            treeViewMain.Nodes(StringResolver.ResolveString(1411213132)).SelectedImageIndex = 7
+            treeViewMain.Nodes(StringResolver.ResolveString(1411213132)).ImageIndex = 7
         Else
-            FolderTreeView.Nodes(StringResolver.ResolveString(1411213132)).SelectedImageIndex = 2
-            FolderTreeView.Nodes(StringResolver.ResolveString(1411213132)).ImageIndex = 2
+            treeViewMain.Nodes(StringResolver.ResolveString(1411213132)).SelectedImageIndex = 2
+            treeViewMain.Nodes(StringResolver.ResolveString(1411213132)).ImageIndex = 2
         End If
-        StatusLabel.Text = StringResolver.ResolveString(1411209978) + _contacts.Count.ToString + StringResolver.ResolveString(1411212469)
+        modeLabel.Text = StringResolver.ResolveString(1411209978) + _contacts.Count.ToString + StringResolver.ResolveString(1411212469)
     End Sub
     Private Sub RefreshContactState()
         ' An empty list also clears the three preview boxes, so no stale text stays on screen.
-        If ArchiveView.Items.Count = 0 Then
-            GetTwelfthMenuItem.Enabled = False
-            GetThirteenthMenuItem.Enabled = False
-            GetTenthMenuItem.Enabled = False
-            GetEleventhMenuItem.Enabled = False
-            GetExtraButton.Enabled = False
-            GetZoomButton.Enabled = False
-            GetFirstRichTextBox.Text = Nothing
-            GetSecondRichTextBox.Text = Nothing
-            GetThirdRichTextBox.Text = Nothing
+        If outboxListView.Items.Count = 0 Then
+            forwardOutboxItem.Enabled = False
+            deleteOutboxItem.Enabled = False
+            selectAllOutboxItem.Enabled = False
+            unselectAllOutboxItem.Enabled = False
+            forwardOutboxButton.Enabled = False
+            deleteOutboxButton.Enabled = False
+            inboxReadOnlyRichTextBox.Text = Nothing
+            messageReadOnlyLabel1.Text = Nothing
+            messageReadOnlyLabel2.Text = Nothing
         Else
-            GetTwelfthMenuItem.Enabled = True
-            GetThirteenthMenuItem.Enabled = True
-            GetTenthMenuItem.Enabled = True
-            GetEleventhMenuItem.Enabled = True
-            GetExtraButton.Enabled = True
-            GetZoomButton.Enabled = True
+            forwardOutboxItem.Enabled = True
+            deleteOutboxItem.Enabled = True
+            selectAllOutboxItem.Enabled = True
+            unselectAllOutboxItem.Enabled = True
+            forwardOutboxButton.Enabled = True
+            deleteOutboxButton.Enabled = True
         End If
-        StatusLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212920)) + StringResolver.ResolveString(1411210286) + SentItems.Count.ToString + StringResolver.ResolveString(1411212469)
+        modeLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212920)) + StringResolver.ResolveString(1411210286) + SentItems.Count.ToString + StringResolver.ResolveString(1411212469)
     End Sub
     Private Sub RefreshTemplateState()
-        If GetSecondListView.Items.Count = 0 Then
-            GetTwentiethMenuItem.Enabled = False
-            ToolMenuItem2.Enabled = False
-            GetEighteenthMenuItem2.Enabled = False
-            GetNineteenthMenuItem.Enabled = False
-            GetTenthToolStripButton.Enabled = False
-            GetNinthToolStripButton.Enabled = False
+        If schedulerListView.Items.Count = 0 Then
+            selectAllSchedulerItem.Enabled = False
+            unselectAllSchedulerItem.Enabled = False
+            editScheduleItem.Enabled = False
+            deleteScheduleItem.Enabled = False
+            deleteScheduleButton.Enabled = False
+            editScheduleButton.Enabled = False
         Else
-            GetTwentiethMenuItem.Enabled = True
-            ToolMenuItem2.Enabled = True
-            GetEighteenthMenuItem2.Enabled = True
-            GetNineteenthMenuItem.Enabled = True
-            GetTenthToolStripButton.Enabled = True
-            GetNinthToolStripButton.Enabled = True
+            selectAllSchedulerItem.Enabled = True
+            unselectAllSchedulerItem.Enabled = True
+            editScheduleItem.Enabled = True
+            deleteScheduleItem.Enabled = True
+            deleteScheduleButton.Enabled = True
+            editScheduleButton.Enabled = True
         End If
-        StatusLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213006)) + StringResolver.ResolveString(1411210286) + TemplateItems.Count.ToString + StringResolver.ResolveString(1411212469)
+        modeLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213006)) + StringResolver.ResolveString(1411210286) + TemplateItems.Count.ToString + StringResolver.ResolveString(1411212469)
     End Sub
     Private Sub RefreshArchiveState()
-        If GetFourthListView.Items.Count = 0 Then
-            GetAboutMenuItem.Enabled = False
-            GetPrintMenuItem.Enabled = False
-            GetExitMenuItem.Enabled = False
-            GetFifthMenuItem.Enabled = False
-            GetEighthToolStripButton.Enabled = False
-            GetSendButton.Enabled = False
-            GetFirstRichTextBox.Text = Nothing
-            GetSecondRichTextBox.Text = Nothing
-            GetThirdRichTextBox.Text = Nothing
+        If sentListView.Items.Count = 0 Then
+            forwardSentItem.Enabled = False
+            deleteSentItem.Enabled = False
+            selectAllSentItem.Enabled = False
+            unselectAllSentItem.Enabled = False
+            forwardSentButton.Enabled = False
+            deleteSentButton.Enabled = False
+            inboxReadOnlyRichTextBox.Text = Nothing
+            messageReadOnlyLabel1.Text = Nothing
+            messageReadOnlyLabel2.Text = Nothing
         Else
-            GetAboutMenuItem.Enabled = True
-            GetPrintMenuItem.Enabled = True
-            GetExitMenuItem.Enabled = True
-            GetFifthMenuItem.Enabled = True
-            GetEighthToolStripButton.Enabled = True
-            GetSendButton.Enabled = True
+            forwardSentItem.Enabled = True
+            deleteSentItem.Enabled = True
+            selectAllSentItem.Enabled = True
+            unselectAllSentItem.Enabled = True
+            forwardSentButton.Enabled = True
+            deleteSentButton.Enabled = True
         End If
-        StatusLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212461)) + StringResolver.ResolveString(1411210286) + DraftItems.Count.ToString + StringResolver.ResolveString(1411212469)
+        modeLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212461)) + StringResolver.ResolveString(1411210286) + DraftItems.Count.ToString + StringResolver.ResolveString(1411212469)
     End Sub
     Private Sub RefreshQueueState()
-        If GetThirdListView.Items.Count = 0 Then
-            GetEighthMenuItem.Enabled = False
-            GetNinthMenuItem.Enabled = False
-            GetSixthMenuItem.Enabled = False
-            GetSeventhMenuItem.Enabled = False
-            GetSixthToolStripButton.Enabled = False
-            GetCopyButton.Enabled = False
-            GetFirstRichTextBox.Text = Nothing
-            GetSecondRichTextBox.Text = Nothing
-            GetThirdRichTextBox.Text = Nothing
+        If unsentListView.Items.Count = 0 Then
+            forwardUnsentItem.Enabled = False
+            deleteUnsentItem.Enabled = False
+            selectAllUnsentItem.Enabled = False
+            unselectAllUnsentItem.Enabled = False
+            forwardUnsentButton.Enabled = False
+            deleteUnsentButton.Enabled = False
+            inboxReadOnlyRichTextBox.Text = Nothing
+            messageReadOnlyLabel1.Text = Nothing
+            messageReadOnlyLabel2.Text = Nothing
         Else
-            GetEighthMenuItem.Enabled = True
-            GetNinthMenuItem.Enabled = True
-            GetSixthMenuItem.Enabled = True
-            GetSeventhMenuItem.Enabled = True
-            GetSixthToolStripButton.Enabled = True
-            GetCopyButton.Enabled = True
+            forwardUnsentItem.Enabled = True
+            deleteUnsentItem.Enabled = True
+            selectAllUnsentItem.Enabled = True
+            unselectAllUnsentItem.Enabled = True
+            forwardUnsentButton.Enabled = True
+            deleteUnsentButton.Enabled = True
         End If
-        StatusLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411187138)) + StringResolver.ResolveString(1411210286) + InboxItems.Count.ToString + StringResolver.ResolveString(1411212469)
+        modeLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411187138)) + StringResolver.ResolveString(1411210286) + InboxItems.Count.ToString + StringResolver.ResolveString(1411212469)
         ' The folder node shows icon 3 while this list has items and icon 2 when it is empty.
-        If GetThirdListView.Items.Count > 0 Then
-            FolderTreeView.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411211917)).SelectedImageIndex = 3
-            FolderTreeView.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411211917)).ImageIndex = 3
+        If unsentListView.Items.Count > 0 Then
+            treeViewMain.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411211917)).SelectedImageIndex = 3
+            treeViewMain.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411211917)).ImageIndex = 3
         Else
-            FolderTreeView.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411211917)).SelectedImageIndex = 2
-            FolderTreeView.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411211917)).ImageIndex = 2
+            treeViewMain.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411211917)).SelectedImageIndex = 2
+            treeViewMain.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411211917)).ImageIndex = 2
         End If
     End Sub
     ''' <summary>
     ''' Checked means auto refresh is on, so this click turns it off. The button is unchecked here,
-    ''' Timer1 is stopped, and the tick count is zeroed so a restart counts from zero.
+    ''' inboxTimer is stopped, and the tick count is zeroed so a restart counts from zero.
     ''' </summary>
     Private Sub OnAutoRefreshToggled(ByVal sender As Object, ByVal e As System.EventArgs)
-        If ToolButton1.Checked = True Then
+        If pollInboxButton.Checked = True Then
             ReadRetryCount(True, False)
-            ToolButton1.Checked = False
-            ToolButton1.ToolTipText = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411209855))
-            Timer1.Enabled = False
+            pollInboxButton.Checked = False
+            pollInboxButton.ToolTipText = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411209855))
+            inboxTimer.Enabled = False
             _autoRefreshTicks = 0
         Else
             ReadRetryCount(True, True)
@@ -145,25 +145,50 @@ Partial Public Class frmMain
         ' Resetting to Add makes the next save insert a new record instead of updating the
         ' selected one.
         _editMode = EditMode.Add
-        NameTextBox.Text = String.Empty
-        TextBox1.Text = String.Empty
-        CommandTextBox.Text = String.Empty
-        AutoCheckBox.Checked = False
-        NameTextBox.Focus()
+        autoreplyKeywordTextBox.Text = String.Empty
+        autoReplyMessageTextBox.Text = String.Empty
+        autoReplyWapPushUrlTextBox.Text = String.Empty
+        autoReplyWpUrlCheckBox.Checked = False
+        autoreplyKeywordTextBox.Focus()
+    End Sub
+    ''' <summary>
+    ''' A keyword row selected in the list goes into the editor, and the next save updates it. When
+    ''' the row is unselected the editor is cleared for a new keyword.
+    ''' </summary>
+    Private Sub FillTemplateDetails(ByVal isSelected As Boolean, ByVal index As Integer)
+        If Not isSelected Then
+            ClearInputFields()
+            Return
+        End If
+        _editMode = EditMode.Edit
+        autoreplyKeywordTextBox.Text = QueueItems(index).Name
+        autoReplyMessageTextBox.Text = QueueItems(index).Amount
+        autoReplyWapPushUrlTextBox.Text = QueueItems(index).Comment
+        autoReplyWpUrlCheckBox.Checked = QueueItems(index).Comment <> String.Empty
+    End Sub
+    ''' <summary>
+    ''' Reads the stored settings again and brings the polling timers and the auto-reply state in
+    ''' line with them.
+    ''' </summary>
+    Private Sub RefreshMessageStatus()
+        LoadSettingsFromDb()
+        LoadConfigFromDb()
+        RefreshRetryState()
+        RefreshDelayState()
     End Sub
     Private Sub OnSaveClick(ByVal sender As Object, ByVal e As System.EventArgs)
         Try
             Dim profile As New UserProfile
             Dim service As New UserProfileService
 
-            profile.SetUserName(NameTextBox.Text.Trim)
-            profile.SetDisplayName(TextBox1.Text.Trim)
+            profile.SetUserName(autoreplyKeywordTextBox.Text.Trim)
+            profile.SetDisplayName(autoReplyMessageTextBox.Text.Trim)
 
-            ' The third field is kept only when AutoCheckBox is checked; otherwise an empty string
+            ' The third field is kept only when autoReplyWpUrlCheckBox is checked; otherwise an empty string
             ' is saved. The in-memory row below follows the same rule, so the saved profile and
             ' the list agree.
-            If AutoCheckBox.Checked = True Then
-                profile.SetBio(CommandTextBox.Text)
+            If autoReplyWpUrlCheckBox.Checked = True Then
+                profile.SetBio(autoReplyWapPushUrlTextBox.Text)
             Else
                 profile.SetBio(String.Empty)
             End If
@@ -171,37 +196,37 @@ Partial Public Class frmMain
             service.SetSaveMode(_editMode)
 
             ' Edit mode updates the selected record. Its id comes from the Tag of the selected
-            ' ListView1 item, so an item must be selected; otherwise the index lookup throws and
+            ' autoreplyListView item, so an item must be selected; otherwise the index lookup throws and
             ' the general handler reports it.
             If _editMode = EditMode.Edit Then
-                profile.SetId(Convert.ToInt32(ListView1.Items(ListView1.SelectedIndices.Item(0)).Tag))
+                profile.SetId(Convert.ToInt32(autoreplyListView.Items(autoreplyListView.SelectedIndices.Item(0)).Tag))
                 service.SaveProfile(profile)
 
                 ' The row is changed and then stored back at the same index. This keeps QueueItems
-                ' in step whether AddressRow is a class or a structure. ListView1 then redraws
+                ' in step whether AddressRow is a class or a structure. autoreplyListView then redraws
                 ' from QueueItems.
-                Dim row As AddressRow = QueueItems(ListView1.SelectedIndices.Item(0))
-                row.Name = NameTextBox.Text.Trim
-                row.Amount = TextBox1.Text.Trim
-                If AutoCheckBox.Checked = True Then
-                    row.Comment = CommandTextBox.Text
+                Dim row As AddressRow = QueueItems(autoreplyListView.SelectedIndices.Item(0))
+                row.Name = autoreplyKeywordTextBox.Text.Trim
+                row.Amount = autoReplyMessageTextBox.Text.Trim
+                If autoReplyWpUrlCheckBox.Checked = True Then
+                    row.Comment = autoReplyWapPushUrlTextBox.Text
                 Else
                     row.Comment = String.Empty
                 End If
-                QueueItems(ListView1.SelectedIndices.Item(0)) = row
-                ListView1.Refresh()
+                QueueItems(autoreplyListView.SelectedIndices.Item(0)) = row
+                autoreplyListView.Refresh()
             Else
                 service.SaveProfile(profile)
                 ' The id is read after SaveProfile and becomes the key text of the new row.
                 Dim newId As Long = profile.GetId()
-                QueueItems.Add(New AddressRow(newId.ToString, NameTextBox.Text.Trim, TextBox1.Text.Trim, IIf(AutoCheckBox.Checked = True, CommandTextBox.Text, String.Empty)))
+                QueueItems.Add(New AddressRow(newId.ToString, autoreplyKeywordTextBox.Text.Trim, autoReplyMessageTextBox.Text.Trim, IIf(autoReplyWpUrlCheckBox.Checked = True, autoReplyWapPushUrlTextBox.Text, String.Empty)))
                 ' In virtual mode, VirtualListSize must grow before the last item can be indexed.
                 ' The new row is then scrolled into view and made the only selection.
-                ListView1.VirtualListSize = QueueItems.Count
-                ListView1.TopItem = ListView1.Items(ListView1.Items.Count - 1)
-                ListView1.Refresh()
-                ListView1.SelectedIndices.Clear()
-                ListView1.Items(ListView1.Items.Count - 1).Selected = True
+                autoreplyListView.VirtualListSize = QueueItems.Count
+                autoreplyListView.TopItem = autoreplyListView.Items(autoreplyListView.Items.Count - 1)
+                autoreplyListView.Refresh()
+                autoreplyListView.SelectedIndices.Clear()
+                autoreplyListView.Items(autoreplyListView.Items.Count - 1).Selected = True
             End If
             UpdateRuleButtons()
         Catch ex As DataAccessException
@@ -218,7 +243,7 @@ Partial Public Class frmMain
         UpdateRuleButtons()
     End Sub
     Private Sub OnColumnClick3(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs)
-        SortListView(ListView1, e.Column, ListCommand.Blacklist)
+        SortListView(autoreplyListView, e.Column, ListCommand.Blacklist)
     End Sub
     Private Sub OnItemSelectionChanged2(ByVal sender As Object, ByVal e As System.Windows.Forms.ListViewItemSelectionChangedEventArgs)
         FillTemplateDetails(e.IsSelected, e.ItemIndex)
@@ -263,24 +288,24 @@ Partial Public Class frmMain
                 End If
 
                 Do While reader.Read
-                    PhoneNumberBox.Text = reader.Item(0).ToString
+                    toContactTextBox.Text = reader.Item(0).ToString
                     ' In the Flash and FlashUnicode states, the text gets a prefix before it goes
                     ' into the box.
                     If _currentState = ModemState.Flash Or _currentState = ModemState.FlashUnicode Then
-                        NumberFilterBox.Text = StringResolver.ResolveString(1411208283) + reader.Item(1).ToString
+                        messageTextBox.Text = StringResolver.ResolveString(1411208283) + reader.Item(1).ToString
                     Else
-                        NumberFilterBox.Text = reader.Item(1).ToString
+                        messageTextBox.Text = reader.Item(1).ToString
                     End If
-                    RecipientBox.Text = StringResolver.ResolveString(1411213022)
+                    titleTextBox.Text = StringResolver.ResolveString(1411213022)
 
-                    ' A non-empty third column checks CheckBox1 and fills TextBox3. An empty one
+                    ' A non-empty third column checks wapPushCheckBox and fills wpUrlTextBox. An empty one
                     ' clears both, so a value never carries over from the previous row.
                     If reader.Item(2).ToString <> String.Empty Then
-                        CheckBox1.Checked = True
-                        TextBox3.Text = reader.Item(2).ToString
+                        wapPushCheckBox.Checked = True
+                        wpUrlTextBox.Text = reader.Item(2).ToString
                     Else
-                        CheckBox1.Checked = False
-                        TextBox3.Text = String.Empty
+                        wapPushCheckBox.Checked = False
+                        wpUrlTextBox.Text = String.Empty
                     End If
 
                     SendMessages()
@@ -306,7 +331,7 @@ Partial Public Class frmMain
         End Try
     End Sub
     ''' <summary>
-    ''' Same flow as LoadMessageList, but rows have two columns. CheckBox1 and TextBox3 are left as
+    ''' Same flow as LoadMessageList, but rows have two columns. wapPushCheckBox and wpUrlTextBox are left as
     ''' they are, and the saved line has no third field.
     ''' </summary>
     Private Sub LoadDetailRecords(ByVal recordId As Long)
@@ -336,13 +361,13 @@ Partial Public Class frmMain
                 End If
 
                 Do While reader.Read
-                    PhoneNumberBox.Text = reader.Item(0).ToString
+                    toContactTextBox.Text = reader.Item(0).ToString
                     If _currentState = ModemState.Flash Or _currentState = ModemState.FlashUnicode Then
-                        NumberFilterBox.Text = StringResolver.ResolveString(1411208283) + reader.Item(1).ToString
+                        messageTextBox.Text = StringResolver.ResolveString(1411208283) + reader.Item(1).ToString
                     Else
-                        NumberFilterBox.Text = reader.Item(1).ToString
+                        messageTextBox.Text = reader.Item(1).ToString
                     End If
-                    RecipientBox.Text = StringResolver.ResolveString(1411213022)
+                    titleTextBox.Text = StringResolver.ResolveString(1411213022)
 
                     SendMessages()
 
@@ -384,10 +409,10 @@ Partial Public Class frmMain
         UpdateRuleButtons()
     End Sub
     Private Sub OnLoadInboxClick(ByVal sender As Object, ByVal e As System.EventArgs)
-        SetAllSelected(ListView1, True)
+        SetAllSelected(autoreplyListView, True)
     End Sub
     Private Sub OnLoadOutboxClick(ByVal sender As Object, ByVal e As System.EventArgs)
-        SetAllSelected(ListView1, False)
+        SetAllSelected(autoreplyListView, False)
     End Sub
     Private Sub OnStartClick2(ByVal sender As Object, ByVal e As System.EventArgs)
         ToggleOption()
@@ -401,18 +426,18 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub OnSendFinished() Handles Me.ReadSMSComplete
         Try
-            ' While ToolButton4 is checked, every finish marks the form busy again.
-            If ToolButton4.Checked = True Then
+            ' While autoreplyButton is checked, every finish marks the form busy again.
+            If autoreplyButton.Checked = True Then
                 _isBusy = True
             End If
 
             _activeJobs -= 1
 
             If _activeJobs = 0 Then
-                If ToolButton4.Checked = True Then
-                    ' Invoke runs SetSortColumnKey on the thread that owns the form and waits
-                    ' until it returns.
-                    Invoke(New Action(Of Integer)(AddressOf SetSortColumnKey), _currentIndex)
+                If autoreplyButton.Checked = True Then
+                    ' Invoke runs LoadMessageList, the auto-reply to the messages just read, on the
+                    ' thread that owns the form and waits until it returns.
+                    Invoke(New Action(Of Integer)(AddressOf LoadMessageList), _currentIndex)
                 End If
 
                 If _callbackPending = True Then
@@ -450,7 +475,7 @@ Partial Public Class frmMain
 
                 SetControlsEnabled(False)
 
-                If ToolButton1.Checked = True Then
+                If pollInboxButton.Checked = True Then
                     _autoRefreshTicks = 0
                 End If
 
@@ -477,43 +502,43 @@ Partial Public Class frmMain
         Try
             ' Removing from the highest selected index down keeps the lower selected indices
             ' valid. The loop ends with removedIndex at the lowest removed position.
-            For i As Integer = ListBox1.SelectedItems.Count - 1 To 0 Step -1
-                removedIndex = ListBox1.SelectedIndices(i)
-                ListBox1.Items.RemoveAt(removedIndex)
+            For i As Integer = groupContactsListBox.SelectedItems.Count - 1 To 0 Step -1
+                removedIndex = groupContactsListBox.SelectedIndices(i)
+                groupContactsListBox.Items.RemoveAt(removedIndex)
             Next
 
             ' Selects the item that moved into the lowest removed slot, or the new last item if
             ' that slot is past the end. For example, five items with indices 3 and 4 removed
             ' leave three; index 3 is past the last index 2, so index 2 is selected.
-            If ListBox1.Items.Count <> 0 Then
-                If removedIndex > ListBox1.Items.Count - 1 Then
+            If groupContactsListBox.Items.Count <> 0 Then
+                If removedIndex > groupContactsListBox.Items.Count - 1 Then
                     removedIndex -= 1
                 End If
 
-                ListBox1.SelectedIndex = removedIndex
+                groupContactsListBox.SelectedIndex = removedIndex
             End If
 
-            ListBox1.Focus()
-            ListBox1.Select()
+            groupContactsListBox.Focus()
+            groupContactsListBox.Select()
         Catch ex As Exception
             AppHelper.ReportError(StringResolver.ResolveString(1411188288) + ex.Message + Environment.NewLine + Environment.NewLine + ex.StackTrace)
         End Try
     End Sub
     Private Sub OnAddSelectedClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Try
-            ' If a single selected item is already in ListBox1, a message is shown and nothing is
+            ' If a single selected item is already in groupContactsListBox, a message is shown and nothing is
             ' added. With several selected, duplicates are skipped silently and the rest are
             ' added.
-            For i As Integer = 0 To ListBox2.SelectedItems.Count - 1
-                If ListBox1.Items.Contains(ListBox2.SelectedItems(i)) Then
-                    If ListBox2.SelectedItems.Count = 1 Then
+            For i As Integer = 0 To fullContactsListBox.SelectedItems.Count - 1
+                If groupContactsListBox.Items.Contains(fullContactsListBox.SelectedItems(i)) Then
+                    If fullContactsListBox.SelectedItems.Count = 1 Then
                         MessageBox.Show(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411208492)), Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, AppHelper.MessageOptions)
                         Exit Sub
                     Else
                         Continue For
                     End If
                 Else
-                    ListBox1.Items.Add(ListBox2.SelectedItems(i))
+                    groupContactsListBox.Items.Add(fullContactsListBox.SelectedItems(i))
                 End If
             Next
         Catch ex As Exception
@@ -525,12 +550,12 @@ Partial Public Class frmMain
     ''' otherwise the chosen date is kept as text in _lastMessage.
     ''' </summary>
     Private Sub OnScheduleToggled(ByVal sender As Object, ByVal e As System.EventArgs)
-        If ToolButton6.Checked = True Then
+        If scheduleMessageButton.Checked = True Then
             _scheduler.SetID = 0
             _scheduler.FullMode = False
             If _scheduler.ShowDialog = DialogResult.Cancel Then
                 _isAutoreplyEnabled = False
-                ToolButton6.Checked = False
+                scheduleMessageButton.Checked = False
             Else
                 _isAutoreplyEnabled = True
                 _lastMessage = _scheduler.ScheduleDate.ToString
@@ -540,16 +565,16 @@ Partial Public Class frmMain
         End If
     End Sub
     Private Sub OnFontIncreaseClick(ByVal sender As Object, ByVal e As System.EventArgs)
-        Dim newFont As Font = New Font(NumberFilterBox.Font.FontFamily, NumberFilterBox.Font.Size + 2)
-        NumberFilterBox.Font = newFont
+        Dim newFont As Font = New Font(messageTextBox.Font.FontFamily, messageTextBox.Font.Size + 2)
+        messageTextBox.Font = newFont
         newFont = Nothing
     End Sub
     Private Sub OnFontDecreaseClick(ByVal sender As Object, ByVal e As System.EventArgs)
-        Dim newFont As Font = New Font(NumberFilterBox.Font.FontFamily, NumberFilterBox.Font.Size - 2)
+        Dim newFont As Font = New Font(messageTextBox.Font.FontFamily, messageTextBox.Font.Size - 2)
         ' Shrinking is allowed only while the size is at least 10.25, so the result never falls
         ' below 8.25. For example, 12 becomes 10, and 10 is then too small to shrink again.
-        If NumberFilterBox.Font.Size >= 10.25 Then
-            NumberFilterBox.Font = newFont
+        If messageTextBox.Font.Size >= 10.25 Then
+            messageTextBox.Font = newFont
         End If
         newFont = Nothing
     End Sub
@@ -580,14 +605,14 @@ Partial Public Class frmMain
         LoadMessages(searchText)
     End Sub
     Private Sub OnFilterCheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
-        Dim isChecked As Boolean = CheckBox1.Checked
-        Label4.Enabled = isChecked
-        TextBox3.Enabled = isChecked
+        Dim isChecked As Boolean = wapPushCheckBox.Checked
+        wpUrlLabel.Enabled = isChecked
+        wpUrlTextBox.Enabled = isChecked
 
-        GetFirstToolStripButton.Enabled = Not isChecked
-        GetSecondToolStripButton.Enabled = Not isChecked
-        PortSelector.Enabled = Not isChecked
-        PortLabel.Enabled = Not isChecked
+        alertButton.Enabled = Not isChecked
+        concatenateButton.Enabled = Not isChecked
+        characterToolStripComboBox.Enabled = Not isChecked
+        encodingToolStripLabel.Enabled = Not isChecked
     End Sub
     Private Sub OnDeleteKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         ' After a delete, the buttons are updated to match what is left in the list.
@@ -603,7 +628,7 @@ Partial Public Class frmMain
     Private Sub RetrieveListItem(ByVal sender As Object, ByVal e As System.Windows.Forms.RetrieveVirtualItemEventArgs)
         Try
             Dim entry As GroupEntry = MessageItems(e.ItemIndex)
-            e.Item = New System.Windows.Forms.ListViewItem(New String() {(entry.SecondText), (entry.ThirdText), (entry.FourthText)}) With {.Tag = entry.FirstText, .Font = New Font(GetFirstListView.Font, MessageItems(e.ItemIndex).Style)}
+            e.Item = New System.Windows.Forms.ListViewItem(New String() {(entry.SecondText), (entry.ThirdText), (entry.FourthText)}) With {.Tag = entry.FirstText, .Font = New Font(inboxListView.Font, MessageItems(e.ItemIndex).Style)}
         Catch ex As Exception
             AppHelper.ReportError(StringResolver.ResolveString(1411188288) + ex.Message + Environment.NewLine + Environment.NewLine + ex.StackTrace)
         End Try

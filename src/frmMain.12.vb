@@ -194,7 +194,7 @@ Partial Public Class frmMain
                  info.Service, _
                  info.Tag}
             Dim lvi As ListViewItem = New ListViewItem(arr)
-            lvi.Tag = info.Key
+            lvi.Tag = info.GroupID
             e.Item = lvi
         Catch ex As Exception
             AppHelper.AppendLog((StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace))
@@ -380,7 +380,7 @@ Partial Public Class frmMain
 
 #Region " Private Sub ContactColumnClick"
     Private Sub ContactColumnClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs)
-        SortListView(ListView3, e.Column, ListCommand.Contacts)
+        SortListView(missCallListView, e.Column, ListCommand.Contacts)
     End Sub
 #End Region
 
@@ -435,16 +435,16 @@ Partial Public Class frmMain
 
 #Region " Private Sub OnAutoSendCheckedChanged"
     ''' <summary>
-    ''' While CheckBox2 is checked, the recipient box is locked to a fixed text. Unchecking it
+    ''' While missCallAutoreplyCheckBox is checked, the recipient box is locked to a fixed text. Unchecking it
     ''' clears the box and makes it editable again.
     ''' </summary>
     Private Sub OnAutoSendCheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
-        If CheckBox2.Checked Then
-            RecipientTextBox.Enabled = False
-            RecipientTextBox.Text = StringResolver.ResolveString(1411208529)
+        If missCallAutoreplyCheckBox.Checked Then
+            autoreplyKeywordTextBox.Enabled = False
+            autoreplyKeywordTextBox.Text = StringResolver.ResolveString(1411208529)
         Else
-            RecipientTextBox.Enabled = True
-            RecipientTextBox.Text = String.Empty
+            autoreplyKeywordTextBox.Enabled = True
+            autoreplyKeywordTextBox.Text = String.Empty
         End If
     End Sub
 #End Region
@@ -474,7 +474,7 @@ Partial Public Class frmMain
 
 #Region " Private Sub OnTimerTick2"
     ''' <summary>
-    ''' Runs once per Timer2 interval and starts a receive after Timer2.Tag ticks. Ticks that arrive
+    ''' Runs once per missCallTimer interval and starts a receive after missCallTimer.Tag ticks. Ticks that arrive
     ''' while _isBusy is set return before counting, so they do not move the next receive closer.
     ''' With Tag 5 and no busy ticks, the receive starts on the fifth tick.
     ''' </summary>
@@ -484,9 +484,9 @@ Partial Public Class frmMain
                 Return
             End If
             _pendingTicks += 1
-            ' Timer2.Tag holds the number of ticks between receives. It is compared directly
+            ' missCallTimer.Tag holds the number of ticks between receives. It is compared directly
             ' against the Long counter.
-            If _pendingTicks = Timer2.Tag Then
+            If _pendingTicks = missCallTimer.Tag Then
                 StartReceiveThread()
                 ' The count is reset only when no callback is pending. Otherwise it stays at the
                 ' threshold, and because the test above is an equality, the next tick moves it
@@ -509,13 +509,13 @@ Partial Public Class frmMain
 
 #Region " Private Sub OnEnableSelectionClick2"
     Private Sub OnEnableSelectionClick2(ByVal sender As Object, ByVal e As System.EventArgs)
-        SetAllSelected(ListView3, True)
+        SetAllSelected(missCallListView, True)
     End Sub
 #End Region
 
 #Region " Private Sub OnDisableSelectionClick2"
     Private Sub OnDisableSelectionClick2(ByVal sender As Object, ByVal e As System.EventArgs)
-        SetAllSelected(GetFirstListView, False)
+        SetAllSelected(missCallListView, False)
     End Sub
 #End Region
 
@@ -538,11 +538,11 @@ Partial Public Class frmMain
     ''' waits the full Tag count.
     ''' </summary>
     Private Sub OnAutoTimerToggle(ByVal sender As Object, ByVal e As System.EventArgs)
-        If ToolButton15.Checked Then
+        If pollMissCallButton.Checked Then
             ReadDelayCount(True, False)
-            ToolButton15.Checked = False
-            ToolButton15.ToolTipText = StringResolver.ResolveString(1411209904)
-            Timer2.Enabled = False
+            pollMissCallButton.Checked = False
+            pollMissCallButton.ToolTipText = StringResolver.ResolveString(1411209904)
+            missCallTimer.Enabled = False
             _pendingTicks = 0
         Else
             ReadDelayCount(True, True)
@@ -639,7 +639,7 @@ Partial Public Class frmMain
 
 #Region " Private Sub OnSyncEnabledChanged"
     Private Sub OnSyncEnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs)
-        CommandTextBox.Enabled = AutoCheckBox.Checked
+        autoReplyWapPushUrlTextBox.Enabled = autoReplyWpUrlCheckBox.Checked
     End Sub
 #End Region
 
@@ -682,9 +682,47 @@ Partial Public Class frmMain
     ''' panel, so they must stay in step.
     ''' </summary>
     Private Sub OnSelectDefaultNode(ByVal sender As Object, ByVal e As System.EventArgs)
-        FolderTreeView.SelectedNode = FolderTreeView.Nodes(1).Nodes(StringResolver.ResolveString(1411212970))
+        treeViewMain.SelectedNode = treeViewMain.Nodes(1).Nodes(StringResolver.ResolveString(1411212970))
         SelectPanel(StringResolver.ResolveString(1411212970))
         ResetComposeFields()
+    End Sub
+#End Region
+
+#Region " Private Sub LoadSelectedContact"
+    ''' <summary>
+    ''' Starts a reply to the selected missed calls: their numbers, joined with the separator the
+    ''' number completion uses, become the recipients, and the compose panel opens.
+    ''' </summary>
+    Private Sub LoadSelectedContact()
+        Dim numbers As New List(Of String)
+        For Each index As Integer In missCallListView.SelectedIndices
+            numbers.Add(_contacts(index).Value)
+        Next
+        toContactTextBox.Text = String.Join(StringResolver.ResolveString(1411201458), numbers.ToArray())
+        ResetForm()
+    End Sub
+#End Region
+
+#Region " Private Sub ResetForm"
+    ''' <summary>
+    ''' Selects the compose folder, so the message that commands or a reply filled in is on screen.
+    ''' </summary>
+    Private Sub ResetForm()
+        treeViewMain.SelectedNode = treeViewMain.Nodes(0).Nodes(StringResolver.ResolveString(1411212906))
+    End Sub
+#End Region
+
+#Region " Private Sub ResetComposeFields"
+    ''' <summary>
+    ''' Empties the compose panel: recipients, groups, title, message and the WAP push address.
+    ''' </summary>
+    Private Sub ResetComposeFields()
+        toContactTextBox.Text = String.Empty
+        toGroupTextBox.Text = String.Empty
+        titleTextBox.Text = String.Empty
+        messageTextBox.Text = String.Empty
+        wapPushCheckBox.Checked = False
+        wpUrlTextBox.Text = String.Empty
     End Sub
 #End Region
 

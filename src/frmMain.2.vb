@@ -58,15 +58,15 @@ Partial Public Class frmMain
          If (Thread.CurrentThread.CurrentUICulture.TextInfo.IsRightToLeft) Then
             AppHelper.MessageOptions = MessageBoxOptions.RightAlign Or MessageBoxOptions.RtlReading
             Me.RightToLeft = Windows.Forms.RightToLeft.Yes
-            GetSecondaryPanel.SetRightToLeftLayout(True)
-            HostPanel.SetRightToLeftLayout(True)
-            PreviewPanel.SetRightToLeftLayout(True)
-            LogPanel.SetRightToLeftLayout(True)
-            GetModemPort.SetRightToLeftLayout(True)
-            ContentPanel.SetRightToLeftLayout(True)
-            GetPrimaryPanel.SetRightToLeftLayout(True)
-            GetTertiaryPanel.SetRightToLeftLayout(True)
-            ConfigurationPanel.SetRightToLeftLayout(True)
+            addressBookPanel.SetRightToLeftLayout(True)
+            autoreplyPanel.SetRightToLeftLayout(True)
+            bottomContactPanel.SetRightToLeftLayout(True)
+            bottomGroupPanel.SetRightToLeftLayout(True)
+            bottomMessagesPanel.SetRightToLeftLayout(True)
+            messagePanel.SetRightToLeftLayout(True)
+            smsPanel.SetRightToLeftLayout(True)
+            topToolBarPanel.SetRightToLeftLayout(True)
+            modemInfoPanel.SetRightToLeftLayout(True)
 
          Else
             ' Left-to-right cultures reset the message box options to none, so no right-align or
@@ -77,17 +77,17 @@ Partial Public Class frmMain
 
          Me.Text = StringResolver.ResolveString(1411190824)
          ' Start 1 and count -1 replace every occurrence, and the comparison is case-sensitive.
-         lblXtraLabel.Text = Replace(StringResolver.ResolveString(1411190885), StringResolver.ResolveString(1411186959), "", 1, -1, CompareMethod.Binary)
-         GetFifthLabel.Text = StringResolver.ResolveString(1411186975)
+         profileNameLabel1.Text = Replace(StringResolver.ResolveString(1411190885), StringResolver.ResolveString(1411186959), "", 1, -1, CompareMethod.Binary)
+         profileNameLabel2.Text = StringResolver.ResolveString(1411186975)
          ' Each status message is set before the step it names, so a failure leaves the status
          ' pointing at the stage that failed.
          AppHelper.StatusMessage = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411186996))
          BuildNodeTree()
          InitializeListViews()
 
-        ' If PortSelector has no items, this throws. The Catch below then skips every remaining
+        ' If characterToolStripComboBox has no items, this throws. The Catch below then skips every remaining
         ' load step, so the form opens only partly filled.
-        PortSelector.SelectedIndex=0
+        characterToolStripComboBox.SelectedIndex=0
 
          ' Settings and configuration load before any message list.
          LoadSettingsFromDb()
@@ -114,55 +114,55 @@ Partial Public Class frmMain
 
          ' These icon updates rely on the list views the loads above have just filled. They
          ' reflect the counts only at construction time.
-         If GetThirdListView.Items.Count > 0 Then
-            TreeView1.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411187138)).SelectedImageIndex = 3
-            TreeView1.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411187138)).ImageIndex = 3
+         If unsentListView.Items.Count > 0 Then
+            treeViewMain.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411187138)).SelectedImageIndex = 3
+            treeViewMain.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411187138)).ImageIndex = 3
          Else
-            TreeView1.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411187138)).SelectedImageIndex = 2
-            TreeView1.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411187138)).ImageIndex = 2
+            treeViewMain.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411187138)).SelectedImageIndex = 2
+            treeViewMain.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411187138)).ImageIndex = 2
          End If
 
-         If MContextTelP2P.Items.Count > 0 Then
-            TreeView1.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411187153)).SelectedImageIndex = 3
-            TreeView1.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411187153)).ImageIndex = 3
+         If failedListView.Items.Count > 0 Then
+            treeViewMain.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411187153)).SelectedImageIndex = 3
+            treeViewMain.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411187153)).ImageIndex = 3
          Else
-            TreeView1.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411187153)).SelectedImageIndex = 2
-            TreeView1.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411187153)).ImageIndex = 2
+            treeViewMain.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411187153)).SelectedImageIndex = 2
+            treeViewMain.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411187153)).ImageIndex = 2
 
          End If
 
          ' Set up Menu Renderer for all tool strips.
          Dim myRenderer As ToolStripProfessionalRenderer = New ToolStripProfessionalRenderer(New OrangeColorTable)
 
-         GetMainToolStrip.Renderer = myRenderer
-         ToolBar.Renderer = myRenderer
-         GetFileToolStrip.Renderer = myRenderer
-         GetNavToolStrip.Renderer = myRenderer
-         GetHelpToolStrip.Renderer = myRenderer
-         GetViewToolStrip.Renderer = myRenderer
-         GetEditToolStrip.Renderer = myRenderer
-         GetSendToolStrip.Renderer = myRenderer
-         GetFirstToolStrip.Renderer = myRenderer
-         ToolStrip1.Renderer = myRenderer
-         GetSecondToolStrip.Renderer = myRenderer
-         ToolStrip2.Renderer = myRenderer
+         composeToolStrip.Renderer = myRenderer
+         composeMiddleToolStrip.Renderer = myRenderer
+         contactToolStrip.Renderer = myRenderer
+         failedToolStrip.Renderer = myRenderer
+         groupToolStrip.Renderer = myRenderer
+         outboxToolStrip.Renderer = myRenderer
+         unsentToolStrip.Renderer = myRenderer
+         sentToolStrip.Renderer = myRenderer
+         inboxToolStrip.Renderer = myRenderer
+         autoreplyToolStrip.Renderer = myRenderer
+         schedulerToolStrip.Renderer = myRenderer
+         missCallToolStrip.Renderer = myRenderer
 
          ' Point is a value type, so each Location assignment gets its own copy, and reusing p1
          ' links no toolstrips together.
          Dim p1 As New Point(0, -8)
 
-         GetMainToolStrip.Location = p1
-         ToolBar.Location = New Point(0, 111)
-         GetFileToolStrip.Location = p1
-         GetNavToolStrip.Location = p1
-         GetHelpToolStrip.Location = p1
-         GetViewToolStrip.Location = p1
-         GetEditToolStrip.Location = p1
-         GetSendToolStrip.Location = p1
-         GetFirstToolStrip.Location = p1
-         ToolStrip1.Location = p1
-         GetSecondToolStrip.Location = p1
-         ToolStrip2.Location = p1
+         composeToolStrip.Location = p1
+         composeMiddleToolStrip.Location = New Point(0, 111)
+         contactToolStrip.Location = p1
+         failedToolStrip.Location = p1
+         groupToolStrip.Location = p1
+         outboxToolStrip.Location = p1
+         unsentToolStrip.Location = p1
+         sentToolStrip.Location = p1
+         inboxToolStrip.Location = p1
+         autoreplyToolStrip.Location = p1
+         schedulerToolStrip.Location = p1
+         missCallToolStrip.Location = p1
       Catch ex As Exception
          AppHelper.ReportError(StringResolver.ResolveString(1411188288) & _
             ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
@@ -181,7 +181,7 @@ Partial Public Class frmMain
    Private _commandCallback As New BoolPairHandler(AddressOf SetStatusStripVisible)
    Private _responseCallback As New IntHandler(AddressOf SetProgressValue)
    Private _errorCallback As New ErrorCallback(AddressOf SetProgressRange)
-   Private _portReader As New ActionHandler(AddressOf SendMessage)
+   Private _portReader As New ActionHandler(AddressOf InitializeListColumns)
    Private _portWriter As New ListViewAddItemHandler(AddressOf AddListViewItem)
    Private _completionCallback As New CompletionCallback3(AddressOf SetListViewSubItemText)
 

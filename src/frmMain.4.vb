@@ -73,7 +73,7 @@ Partial Public Class frmMain
                 Return
             End If
 
-            Button4.Enabled = enabled
+            pauseSendingButton.Enabled = enabled
 
         Catch ex As Exception
             AppHelper.ReportError(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
@@ -83,13 +83,13 @@ Partial Public Class frmMain
     Private Sub SetStatusStripVisible(ByVal progressVisible As Boolean, ByVal statusVisible As Boolean)
 
         Try
-            If (StatusBar.InvokeRequired) Then
-                StatusBar.Invoke(_commandCallback, progressVisible, statusVisible)
+            If (statusStrip1.InvokeRequired) Then
+                statusStrip1.Invoke(_commandCallback, progressVisible, statusVisible)
                 Return
             End If
 
-            GetProgressBar.Visible = progressVisible
-            SecondaryStatusLabel.Visible = statusVisible
+            sendingSmsProgressBar.Visible = progressVisible
+            sendingMessagesStatusLabel.Visible = statusVisible
 
         Catch ex As Exception
             AppHelper.ReportError(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
@@ -99,15 +99,15 @@ Partial Public Class frmMain
     Private Sub SetProgressRange(ByVal minimum As Integer, ByVal maximum As Integer)
 
         Try
-            If (StatusBar.InvokeRequired) Then
-                StatusBar.Invoke(_errorCallback, minimum, maximum)
+            If (statusStrip1.InvokeRequired) Then
+                statusStrip1.Invoke(_errorCallback, minimum, maximum)
                 Return
             End If
 
             ' Minimum is set before Maximum. A new range entirely above the old one may still fail
             ' on Minimum, and the error is then logged here.
-            GetProgressBar.Minimum = minimum
-            GetProgressBar.Maximum = maximum
+            sendingSmsProgressBar.Minimum = minimum
+            sendingSmsProgressBar.Maximum = maximum
 
         Catch ex As Exception
             AppHelper.ReportError(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
@@ -117,14 +117,14 @@ Partial Public Class frmMain
     Private Sub SetProgressValue(ByVal value As Integer)
 
         Try
-            If (StatusBar.InvokeRequired) Then
-                StatusBar.Invoke(_responseCallback, value)
+            If (statusStrip1.InvokeRequired) Then
+                statusStrip1.Invoke(_responseCallback, value)
                 Return
             End If
 
             ' A value outside Minimum..Maximum throws; it is caught and reported through
             ' AppHelper.ReportError instead of reaching the calling thread.
-            GetProgressBar.Value = value
+            sendingSmsProgressBar.Value = value
 
         Catch ex As Exception
             AppHelper.ReportError(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
@@ -141,11 +141,11 @@ Partial Public Class frmMain
 
             ' Clear removes the columns as well as the rows, so they are rebuilt with widths 60,
             ' 300 and 40 before the second tab is selected.
-            ListView2.Clear()
-            ListView2.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212415)), 60, HorizontalAlignment.Left)
-            ListView2.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212403)), 300, HorizontalAlignment.Left)
-            ListView2.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212441)), 40, HorizontalAlignment.Left)
-            TabControl1.SelectTab(1)
+            progressListView.Clear()
+            progressListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212415)), 60, HorizontalAlignment.Left)
+            progressListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212403)), 300, HorizontalAlignment.Left)
+            progressListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212441)), 40, HorizontalAlignment.Left)
+            modemProgressTabControl.SelectTab(1)
 
         Catch ex As Exception
             AppHelper.ReportError(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
@@ -154,27 +154,27 @@ Partial Public Class frmMain
 
     Private Sub AddListViewItem(ByVal text As String, ByVal index As Integer, ByVal content As String, ByVal status As String)
 
-        If (ListView2.InvokeRequired) Then
-            ListView2.Invoke(_portWriter, text, index, content, status)
+        If (progressListView.InvokeRequired) Then
+            progressListView.Invoke(_portWriter, text, index, content, status)
             Return
         End If
 
         ' index must be the position the new row takes, which is the item count before the Add,
         ' because the sub-items are attached by that index. This method has no handler, so errors
         ' reach the caller.
-        ListView2.Items.Add(text)
-        ListView2.Items(index).SubItems.Add(content)
-        ListView2.Items(index).SubItems.Add(status)
+        progressListView.Items.Add(text)
+        progressListView.Items(index).SubItems.Add(content)
+        progressListView.Items(index).SubItems.Add(status)
     End Sub
 
     Private Sub SetListViewSubItemText(ByVal itemIndex As Integer, ByVal subItemIndex As Integer, ByVal text As String)
 
-        If (ListView2.InvokeRequired) Then
-            ListView2.Invoke(_completionCallback, itemIndex, subItemIndex, text)
+        If (progressListView.InvokeRequired) Then
+            progressListView.Invoke(_completionCallback, itemIndex, subItemIndex, text)
             Return
         End If
 
-        ListView2.Items(itemIndex).SubItems(subItemIndex).Text = text
+        progressListView.Items(itemIndex).SubItems(subItemIndex).Text = text
     End Sub
 
     Private Sub SetStatusText(ByVal message As String)
@@ -184,7 +184,7 @@ Partial Public Class frmMain
             Return
         End If
 
-        GetFirstStatusLabel.Text = message
+        modemStatusLabel.Text = message
     End Sub
 
     Private Sub SetSecondaryStatusText(ByVal message As String)
@@ -194,7 +194,7 @@ Partial Public Class frmMain
             Return
         End If
 
-        SecondaryStatusLabel.Text = message
+        sendingMessagesStatusLabel.Text = message
     End Sub
 
     Private Sub RefreshInboxView()
@@ -206,13 +206,13 @@ Partial Public Class frmMain
 
         ' Assumes DraftItems is not empty: TopItem is set to the last row, and this method has no
         ' handler for a failing index.
-        GetFourthListView.VirtualListSize = DraftItems.Count
-        GetFourthListView.TopItem = GetFourthListView.Items(GetFourthListView.Items.Count - 1)
-        GetFourthListView.Refresh()
+        sentListView.VirtualListSize = DraftItems.Count
+        sentListView.TopItem = sentListView.Items(sentListView.Items.Count - 1)
+        sentListView.Refresh()
 
-        ' The count is shown only while StatusLabel.Tag marks this list as the current view.
-        If (StatusLabel.Tag = StringResolver.ResolveString(1411212461)) Then
-            StatusLabel.Text = StringResolver.ResolveString(1411212454) & DraftItems.Count.ToString() & StringResolver.ResolveString(1411212469)
+        ' The count is shown only while modeLabel.Tag marks this list as the current view.
+        If (modeLabel.Tag = StringResolver.ResolveString(1411212461)) Then
+            modeLabel.Text = StringResolver.ResolveString(1411212454) & DraftItems.Count.ToString() & StringResolver.ResolveString(1411212469)
         End If
     End Sub
 
@@ -223,11 +223,11 @@ Partial Public Class frmMain
             Return
         End If
 
-        GetThirdListView.VirtualListSize = InboxItems.Count
-        GetThirdListView.Refresh()
+        unsentListView.VirtualListSize = InboxItems.Count
+        unsentListView.Refresh()
 
-        If (StatusLabel.Tag = StringResolver.ResolveString(1411187138)) Then
-            StatusLabel.Text = StringResolver.ResolveString(1411212493) & InboxItems.Count.ToString() & StringResolver.ResolveString(1411212469)
+        If (modeLabel.Tag = StringResolver.ResolveString(1411187138)) Then
+            modeLabel.Text = StringResolver.ResolveString(1411212493) & InboxItems.Count.ToString() & StringResolver.ResolveString(1411212469)
         End If
     End Sub
 
@@ -239,13 +239,13 @@ Partial Public Class frmMain
         End If
 
         ' Assumes ArchiveItems is not empty; the list is scrolled to its last row.
-        ArchiveListView.VirtualListSize = ArchiveItems.Count
-        ArchiveListView.TopItem = ArchiveListView.Items(ArchiveListView.Items.Count - 1)
+        failedListView.VirtualListSize = ArchiveItems.Count
+        failedListView.TopItem = failedListView.Items(failedListView.Items.Count - 1)
 
-        ArchiveListView.Refresh()
+        failedListView.Refresh()
 
-        If (StatusLabel.Tag = StringResolver.ResolveString(1411187153)) Then
-            StatusLabel.Text = StringResolver.ResolveString(1411212482) & ArchiveItems.Count.ToString() & StringResolver.ResolveString(1411212469)
+        If (modeLabel.Tag = StringResolver.ResolveString(1411187153)) Then
+            modeLabel.Text = StringResolver.ResolveString(1411212482) & ArchiveItems.Count.ToString() & StringResolver.ResolveString(1411212469)
         End If
     End Sub
 
@@ -303,7 +303,7 @@ Partial Public Class frmMain
             ' Both conditions are always evaluated because this uses And, not AndAlso. The check
             ' runs on a background thread so it does not hold up loading or keep the process alive
             ' on exit.
-            If Not My.Settings.RInstalled And Not _lblSendReadSMSStatus.Text = StringResolver.ResolveString(1411212516) Then
+            If Not My.Settings.RInstalled And Not registeredNameLabel.Text = StringResolver.ResolveString(1411212516) Then
                 Dim registerThread = New Thread(AddressOf CheckRegisteredVersion)
                 registerThread.IsBackground = True
                 registerThread.Start()
@@ -357,11 +357,14 @@ Partial Public Class frmMain
                 Location = My.Settings.MainLocation
             End If
 
-            GetFifthLabel.Text = StringResolver.ResolveString(1411190824).Replace(StringResolver.ResolveString(1411212545), StringResolver.ResolveString(1411212561))
+            profileNameLabel2.Text = StringResolver.ResolveString(1411190824).Replace(StringResolver.ResolveString(1411212545), StringResolver.ResolveString(1411212561))
             _isClosing = False
         Catch ex As Exception
             AppHelper.ReportError(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
         End Try
+
+        ' The splash screen closes on this status, however far the load above got.
+        AppHelper.StatusMessage = "READY"
     End Sub
 
     ''' <summary>

@@ -36,15 +36,15 @@ Partial Public Class frmMain
                     Case StringResolver.ResolveString(1411212601)
                         SendMode = True
                     Case StringResolver.ResolveString(1411212613)
-                        PortSelector.SelectedIndex = 0
+                        characterToolStripComboBox.SelectedIndex = 0
                     Case StringResolver.ResolveString(1411212636)
-                        PortSelector.SelectedIndex = 1
+                        characterToolStripComboBox.SelectedIndex = 1
                     Case StringResolver.ResolveString(1411212631)
-                        PortSelector.SelectedIndex = 2
+                        characterToolStripComboBox.SelectedIndex = 2
                     Case StringResolver.ResolveString(1411212649)
-                        GetFirstToolStripButton.Checked = True
+                        alertButton.Checked = True
                     Case StringResolver.ResolveString(1411212668)
-                        GetSecondToolStripButton.Checked = True
+                        concatenateButton.Checked = True
                     Case StringResolver.ResolveString(1411212681)
                         AlertMode = True
                     Case StringResolver.ResolveString(1411212702)
@@ -65,16 +65,16 @@ Partial Public Class frmMain
                             ' ignored.
                             Select Case P1
                                 Case StringResolver.ResolveString(1411212714)
-                                    PhoneNumberBox.Text = Value
+                                    toContactTextBox.Text = Value
                                 Case StringResolver.ResolveString(1411212729)
-                                    MessageInput.Text = Value
+                                    toGroupTextBox.Text = Value
                                 Case StringResolver.ResolveString(1411212748)
                                     ' The replacements run in this order, and each pass works on
                                     ' the result of the previous one.
                                     Value = Replace(Value, StringResolver.ResolveString(1411212737), StringResolver.ResolveString(1411212762))
                                     Value = Replace(Value, StringResolver.ResolveString(1411212754), StringResolver.ResolveString(1411212775))
                                     Value = Replace(Value, StringResolver.ResolveString(1411212799), StringResolver.ResolveString(1411212784))
-                                    NumberFilterBox.Text = Value
+                                    messageTextBox.Text = Value
                                 Case StringResolver.ResolveString(1411212808)
                                     FileString = Value
                                     TakeFile = True
@@ -82,15 +82,15 @@ Partial Public Class frmMain
                                     ' A missing or unreadable file throws into the handler below
                                     ' and stops all further processing.
                                     Dim FileContent As String = My.Computer.FileSystem.ReadAllText(Value)
-                                    NumberFilterBox.Text = FileContent
+                                    messageTextBox.Text = FileContent
                                 Case StringResolver.ResolveString(1411212840)
                                     ErrorString = Value
                                     SpoolFile = True
                                 Case StringResolver.ResolveString(1411212857)
-                                    RecipientBox.Text = Value
+                                    titleTextBox.Text = Value
                                 Case StringResolver.ResolveString(1411212876)
-                                    CheckBox1.Checked = True
-                                    TextBox3.Text = Value
+                                    wapPushCheckBox.Checked = True
+                                    wpUrlTextBox.Text = Value
                             End Select
                         Else
                             MessageBox.Show(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212866)) & CmdLine, Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, AppHelper.MessageOptions)
@@ -104,7 +104,7 @@ Partial Public Class frmMain
                 ' The recipient text from the options is captured once and restored before every
                 ' row, so each row starts from the same value.
                 Dim DeliverTask As String = ErrorString
-                Dim DeliverTemplate As String = RecipientBox.Text
+                Dim DeliverTemplate As String = titleTextBox.Text
                 ' An empty list path ends processing without sending anything.
                 If ErrorString.Length = 0 Then
                     Return
@@ -120,17 +120,17 @@ Partial Public Class frmMain
 
                         ' Each row needs at least two fields. A shorter row throws into the
                         ' handler below, and the remaining rows are not processed.
-                        PhoneNumberBox.Text = currentRow(0)
-                        NumberFilterBox.Text = currentRow(1)
+                        toContactTextBox.Text = currentRow(0)
+                        messageTextBox.Text = currentRow(1)
                         ' Only exactly three fields set the extra value. Four or more fields clear
                         ' the check box like two do.
                         If currentRow.Length = 3 Then
-                            CheckBox1.Checked = True
-                            TextBox3.Text = currentRow(2)
+                            wapPushCheckBox.Checked = True
+                            wpUrlTextBox.Text = currentRow(2)
                         Else
-                            CheckBox1.Checked = False
+                            wapPushCheckBox.Checked = False
                         End If
-                        RecipientBox.Text = DeliverTemplate
+                        titleTextBox.Text = DeliverTemplate
 
                         ' Without send or alert mode the rows only fill the fields, and the last
                         ' row's values stay on screen.
@@ -163,7 +163,7 @@ Partial Public Class frmMain
                 End While
                 sr.Close()
 
-                PhoneNumberBox.Text = SmsText
+                toContactTextBox.Text = SmsText
                 If SendMode Or AlertMode Then
                     Call SendMessages()
                 End If
@@ -204,7 +204,7 @@ Partial Public Class frmMain
     ''' order of the root nodes must stay fixed.
     ''' </summary>
     Private Sub BuildNodeTree()
-        With tvMain
+        With treeViewMain
             .Nodes.Clear()
 
             ' The two numbers are the normal and the selected image index in the tree's image

@@ -14,36 +14,36 @@ Partial Public Class frmMain
             Select Case e
 
                 Case StringResolver.ResolveString(1411187144)
-                    ContentPanel().Visible = False
-                    GetSecondaryPanel().Visible = False
-                    PreviewPanel().Visible = False
-                    LogPanel().Visible = False
-                    GetModemPort().Visible = False
-                    GetPrimaryPanel().Visible = True
-                    HostPanel().Visible = False
-                    GetTertiaryPanel().Visible = False
-                    InboxView().Visible = False
-                    TemplateListView().Visible = False
-                    ArchiveView().Visible = False
-                    ContactListView().Visible = False
-                    GetFourthListView().Visible = False
-                    GetThirdListView().Visible = False
-                    GetFirstListView().Visible = False
-                    ListView1().Visible = False
-                    GetSecondListView().Visible = False
-                    ListView3().Visible = False
+                    messagePanel.Visible = False
+                    addressBookPanel.Visible = False
+                    bottomContactPanel.Visible = False
+                    bottomGroupPanel.Visible = False
+                    bottomMessagesPanel.Visible = False
+                    smsPanel.Visible = True
+                    autoreplyPanel.Visible = False
+                    topToolBarPanel.Visible = False
+                    contactListView.Visible = False
+                    groupListView.Visible = False
+                    outboxListView.Visible = False
+                    failedListView.Visible = False
+                    sentListView.Visible = False
+                    unsentListView.Visible = False
+                    inboxListView.Visible = False
+                    autoreplyListView.Visible = False
+                    schedulerListView.Visible = False
+                    missCallListView.Visible = False
 
                     ' Text is the localized caption, while Tag keeps the raw section key so other
                     ' code can tell which section is active.
-                    StatusLabel().Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411187144))
-                    StatusLabel().Tag = StringResolver.ResolveString(1411187144)
+                    modeLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411187144))
+                    modeLabel.Tag = StringResolver.ResolveString(1411187144)
 
                     ' The count shown is the number of items now loaded in the list view, not a
                     ' fresh database count. The placeholder token in the resource text is replaced
                     ' by that number, so 12 loaded items put "12" where the token was.
-                    GetFirstLinkLabel().Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213033)).Replace(StringResolver.ResolveString(1411190879), GetThirdListView().Items.Count.ToString)
+                    smsUnsentLinkLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213033)).Replace(StringResolver.ResolveString(1411190879), unsentListView.Items.Count.ToString)
 
-                    GetBookLinkLabel().Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213055)).Replace(StringResolver.ResolveString(1411190879), ContactListView().Items.Count.ToString)
+                    smsFailedLinkLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213055)).Replace(StringResolver.ResolveString(1411190879), failedListView.Items.Count.ToString)
 
 
                     ' The group count is read from the database each time this section is shown,
@@ -51,7 +51,7 @@ Partial Public Class frmMain
                     Dim oGroup As New InboxQuery
                     Dim lGroup As Long = oGroup.GetGroupCount
 
-                    GetSecondLinkLabel().Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213069)).Replace(StringResolver.ResolveString(1411190879), lGroup.ToString)
+                    smsUnreadLinkLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213069)).Replace(StringResolver.ResolveString(1411190879), lGroup.ToString)
 
                     ' Sets the child node's icon to image 7 when at least one group exists and to
                     ' image 2 when there are none. Both the normal and selected index are set so
@@ -59,348 +59,348 @@ Partial Public Class frmMain
                     ' missing, Item returns Nothing and the access throws into the Catch, skipping
                     ' the rest of this case.
                     If lGroup > 0 Then
-                        GetNavTreeView().Nodes.Item(StringResolver.ResolveString(1411187144)).Nodes.Item(StringResolver.ResolveString(1411212886)).SelectedImageIndex = 7
-                        GetNavTreeView().Nodes.Item(StringResolver.ResolveString(1411187144)).Nodes.Item(StringResolver.ResolveString(1411212886)).ImageIndex = 7
+                        treeViewMain.Nodes.Item(StringResolver.ResolveString(1411187144)).Nodes.Item(StringResolver.ResolveString(1411212886)).SelectedImageIndex = 7
+                        treeViewMain.Nodes.Item(StringResolver.ResolveString(1411187144)).Nodes.Item(StringResolver.ResolveString(1411212886)).ImageIndex = 7
                     Else
-                        GetNavTreeView().Nodes.Item(StringResolver.ResolveString(1411187144)).Nodes.Item(StringResolver.ResolveString(1411212886)).SelectedImageIndex = 2
-                        GetNavTreeView().Nodes.Item(StringResolver.ResolveString(1411187144)).Nodes.Item(StringResolver.ResolveString(1411212886)).ImageIndex = 2
+                        treeViewMain.Nodes.Item(StringResolver.ResolveString(1411187144)).Nodes.Item(StringResolver.ResolveString(1411212886)).SelectedImageIndex = 2
+                        treeViewMain.Nodes.Item(StringResolver.ResolveString(1411187144)).Nodes.Item(StringResolver.ResolveString(1411212886)).ImageIndex = 2
                     End If
 
                 Case StringResolver.ResolveString(1411212943)
-                    ContentPanel().Visible = False
-                    GetSecondaryPanel().Visible = True
-                    PreviewPanel().Visible = False
-                    LogPanel().Visible = False
-                    GetModemPort().Visible = False
-                    GetPrimaryPanel().Visible = False
-                    HostPanel().Visible = False
-                    GetTertiaryPanel().Visible = False
-                    InboxView().Visible = False
-                    TemplateListView().Visible = False
-                    ArchiveView().Visible = False
-                    ContactListView().Visible = False
-                    GetFourthListView().Visible = False
-                    GetThirdListView().Visible = False
-                    GetFirstListView().Visible = False
-                    ListView1().Visible = False
-                    GetSecondListView().Visible = False
-                    ListView3().Visible = False
+                    messagePanel.Visible = False
+                    addressBookPanel.Visible = True
+                    bottomContactPanel.Visible = False
+                    bottomGroupPanel.Visible = False
+                    bottomMessagesPanel.Visible = False
+                    smsPanel.Visible = False
+                    autoreplyPanel.Visible = False
+                    topToolBarPanel.Visible = False
+                    contactListView.Visible = False
+                    groupListView.Visible = False
+                    outboxListView.Visible = False
+                    failedListView.Visible = False
+                    sentListView.Visible = False
+                    unsentListView.Visible = False
+                    inboxListView.Visible = False
+                    autoreplyListView.Visible = False
+                    schedulerListView.Visible = False
+                    missCallListView.Visible = False
 
 
-                    StatusLabel().Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212952))
-                    StatusLabel().Tag = StringResolver.ResolveString(1411212943)
+                    modeLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212952))
+                    modeLabel.Tag = StringResolver.ResolveString(1411212943)
 
-                    GetTenthLinkLabel().Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213059)).Replace(StringResolver.ResolveString(1411190879), InboxView().Items.Count.ToString)
+                    addressBookContactCountLinkLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213059)).Replace(StringResolver.ResolveString(1411190879), contactListView.Items.Count.ToString)
 
-                    GetNinthLinkLabel().Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213073)).Replace(StringResolver.ResolveString(1411190879), TemplateListView().Items.Count.ToString)
+                    addressBookGroupCountLinkLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213073)).Replace(StringResolver.ResolveString(1411190879), groupListView.Items.Count.ToString)
 
                 Case StringResolver.ResolveString(1411212886)
-                    ContentPanel().Visible = False
-                    GetSecondaryPanel().Visible = False
-                    PreviewPanel().Visible = False
-                    LogPanel().Visible = False
-                    GetModemPort().Visible = True
-                    GetPrimaryPanel().Visible = False
-                    HostPanel().Visible = False
-                    GetTertiaryPanel().Visible = True
+                    messagePanel.Visible = False
+                    addressBookPanel.Visible = False
+                    bottomContactPanel.Visible = False
+                    bottomGroupPanel.Visible = False
+                    bottomMessagesPanel.Visible = True
+                    smsPanel.Visible = False
+                    autoreplyPanel.Visible = False
+                    topToolBarPanel.Visible = True
                     ' The tool strips share one container and are not hidden. Bringing this
                     ' section's strip to the front is what makes it the one shown.
-                    GetFirstToolStrip().BringToFront()
-                    InboxView().Visible = False
-                    TemplateListView().Visible = False
-                    ArchiveView().Visible = False
-                    ContactListView().Visible = False
-                    GetFourthListView().Visible = False
-                    GetThirdListView().Visible = False
-                    GetFirstListView().Visible = True
-                    ListView1().Visible = False
-                    GetSecondListView().Visible = False
-                    ListView3().Visible = False
+                    inboxToolStrip.BringToFront()
+                    contactListView.Visible = False
+                    groupListView.Visible = False
+                    outboxListView.Visible = False
+                    failedListView.Visible = False
+                    sentListView.Visible = False
+                    unsentListView.Visible = False
+                    inboxListView.Visible = True
+                    autoreplyListView.Visible = False
+                    schedulerListView.Visible = False
+                    missCallListView.Visible = False
 
                     ' The label is the localized resource text followed by a fixed suffix token
                     ' that is not localized.
-                    GetSendToLabel().Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213095)) & StringResolver.ResolveString(1411212690)
-                    GetListTitleLabel().Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213112)) & StringResolver.ResolveString(1411212690)
+                    messageDetailsLabel1.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213095)) & StringResolver.ResolveString(1411212690)
+                    messageDetailsLabel2.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213112)) & StringResolver.ResolveString(1411212690)
 
-                    StatusLabel().Tag = StringResolver.ResolveString(1411212886)
+                    modeLabel.Tag = StringResolver.ResolveString(1411212886)
                     Call UpdateGroupButtons()
 
                     ' Coming back to a section redisplays its current selection. SelectedIndices
                     ' lists indexes in ascending order, so Item(0) is the lowest selected row.
-                    If GetFirstListView().SelectedIndices.Count > 0 Then
-                        Call LoadSelectedMessage(True, GetFirstListView().SelectedIndices.Item(0))
+                    If inboxListView.SelectedIndices.Count > 0 Then
+                        Call LoadSelectedMessage(True, inboxListView.SelectedIndices.Item(0))
                     End If
 
                 Case StringResolver.ResolveString(1411213132)
-                    ContentPanel().Visible = False
-                    GetSecondaryPanel().Visible = False
-                    PreviewPanel().Visible = False
-                    LogPanel().Visible = False
-                    GetModemPort().Visible = False
-                    GetPrimaryPanel().Visible = False
-                    HostPanel().Visible = False
-                    GetTertiaryPanel().Visible = True
-                    ToolStrip2().BringToFront()
-                    InboxView().Visible = False
-                    TemplateListView().Visible = False
-                    ArchiveView().Visible = False
-                    ContactListView().Visible = False
-                    GetFourthListView().Visible = False
-                    GetThirdListView().Visible = False
-                    GetFirstListView().Visible = False
-                    ListView1().Visible = False
-                    GetSecondListView().Visible = False
-                    ListView3().Visible = True
+                    messagePanel.Visible = False
+                    addressBookPanel.Visible = False
+                    bottomContactPanel.Visible = False
+                    bottomGroupPanel.Visible = False
+                    bottomMessagesPanel.Visible = False
+                    smsPanel.Visible = False
+                    autoreplyPanel.Visible = False
+                    topToolBarPanel.Visible = True
+                    missCallToolStrip.BringToFront()
+                    contactListView.Visible = False
+                    groupListView.Visible = False
+                    outboxListView.Visible = False
+                    failedListView.Visible = False
+                    sentListView.Visible = False
+                    unsentListView.Visible = False
+                    inboxListView.Visible = False
+                    autoreplyListView.Visible = False
+                    schedulerListView.Visible = False
+                    missCallListView.Visible = True
 
-                    StatusLabel().Tag = StringResolver.ResolveString(1411213149)
+                    modeLabel.Tag = StringResolver.ResolveString(1411213149)
                     ' Refreshes this section's button state after its list is made visible.
                     Call RefreshGroupState()
 
 
                 Case StringResolver.ResolveString(1411212906)
-                    ContentPanel().Visible = True
-                    GetSecondaryPanel().Visible = False
-                    PreviewPanel().Visible = False
-                    LogPanel().Visible = False
-                    GetModemPort().Visible = False
-                    GetPrimaryPanel().Visible = False
-                    HostPanel().Visible = False
-                    GetTertiaryPanel().Visible = True
-                    GetMainToolStrip().BringToFront()
-                    InboxView().Visible = False
-                    TemplateListView().Visible = False
-                    ArchiveView().Visible = False
-                    ContactListView().Visible = False
-                    GetFourthListView().Visible = False
-                    GetThirdListView().Visible = False
-                    GetFirstListView().Visible = False
-                    ListView1().Visible = False
-                    GetSecondListView().Visible = False
-                    ListView3().Visible = False
+                    messagePanel.Visible = True
+                    addressBookPanel.Visible = False
+                    bottomContactPanel.Visible = False
+                    bottomGroupPanel.Visible = False
+                    bottomMessagesPanel.Visible = False
+                    smsPanel.Visible = False
+                    autoreplyPanel.Visible = False
+                    topToolBarPanel.Visible = True
+                    composeToolStrip.BringToFront()
+                    contactListView.Visible = False
+                    groupListView.Visible = False
+                    outboxListView.Visible = False
+                    failedListView.Visible = False
+                    sentListView.Visible = False
+                    unsentListView.Visible = False
+                    inboxListView.Visible = False
+                    autoreplyListView.Visible = False
+                    schedulerListView.Visible = False
+                    missCallListView.Visible = False
 
-                    StatusLabel().Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212906))
-                    StatusLabel().Tag = StringResolver.ResolveString(1411212906)
+                    modeLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212906))
+                    modeLabel.Tag = StringResolver.ResolveString(1411212906)
 
                 Case StringResolver.ResolveString(1411212920)
-                    ContentPanel().Visible = False
-                    GetSecondaryPanel().Visible = False
-                    PreviewPanel().Visible = False
-                    LogPanel().Visible = False
-                    GetModemPort().Visible = True
-                    GetPrimaryPanel().Visible = False
-                    HostPanel().Visible = False
-                    GetTertiaryPanel().Visible = True
-                    GetViewToolStrip().BringToFront()
-                    InboxView().Visible = False
-                    TemplateListView().Visible = False
-                    ArchiveView().Visible = True
-                    ContactListView().Visible = False
-                    GetFourthListView().Visible = False
-                    GetThirdListView().Visible = False
-                    GetFirstListView().Visible = False
-                    ListView1().Visible = False
-                    GetSecondListView().Visible = False
-                    ListView3().Visible = False
+                    messagePanel.Visible = False
+                    addressBookPanel.Visible = False
+                    bottomContactPanel.Visible = False
+                    bottomGroupPanel.Visible = False
+                    bottomMessagesPanel.Visible = True
+                    smsPanel.Visible = False
+                    autoreplyPanel.Visible = False
+                    topToolBarPanel.Visible = True
+                    outboxToolStrip.BringToFront()
+                    contactListView.Visible = False
+                    groupListView.Visible = False
+                    outboxListView.Visible = True
+                    failedListView.Visible = False
+                    sentListView.Visible = False
+                    unsentListView.Visible = False
+                    inboxListView.Visible = False
+                    autoreplyListView.Visible = False
+                    schedulerListView.Visible = False
+                    missCallListView.Visible = False
 
-                    GetSendToLabel().Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213165)) & StringResolver.ResolveString(1411212690)
-                    GetListTitleLabel().Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213159)) & StringResolver.ResolveString(1411212690)
+                    messageDetailsLabel1.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213165)) & StringResolver.ResolveString(1411212690)
+                    messageDetailsLabel2.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213159)) & StringResolver.ResolveString(1411212690)
 
-                    StatusLabel().Tag = StringResolver.ResolveString(1411212920)
+                    modeLabel.Tag = StringResolver.ResolveString(1411212920)
                     Call RefreshContactState()
 
                     ' Detail loading only runs when a row is selected. With no selection the
                     ' detail area keeps whatever it showed before.
-                    If ArchiveView().SelectedIndices.Count > 0 Then
-                        Call ShowItemDetails(True, ArchiveView().SelectedIndices.Item(0))
+                    If outboxListView.SelectedIndices.Count > 0 Then
+                        Call ShowItemDetails(True, outboxListView.SelectedIndices.Item(0))
                     End If
 
                 Case StringResolver.ResolveString(1411187138)
-                    ContentPanel().Visible = False
-                    GetSecondaryPanel().Visible = False
-                    PreviewPanel().Visible = False
-                    LogPanel().Visible = False
-                    GetModemPort().Visible = True
-                    GetPrimaryPanel().Visible = False
-                    HostPanel().Visible = False
-                    GetTertiaryPanel().Visible = True
-                    InboxView().Visible = False
-                    TemplateListView().Visible = False
-                    ArchiveView().Visible = False
-                    ContactListView().Visible = False
-                    GetFourthListView().Visible = False
-                    GetThirdListView().Visible = True
-                    GetFirstListView().Visible = False
-                    ListView1().Visible = False
-                    GetSecondListView().Visible = False
-                    ListView3().Visible = False
+                    messagePanel.Visible = False
+                    addressBookPanel.Visible = False
+                    bottomContactPanel.Visible = False
+                    bottomGroupPanel.Visible = False
+                    bottomMessagesPanel.Visible = True
+                    smsPanel.Visible = False
+                    autoreplyPanel.Visible = False
+                    topToolBarPanel.Visible = True
+                    contactListView.Visible = False
+                    groupListView.Visible = False
+                    outboxListView.Visible = False
+                    failedListView.Visible = False
+                    sentListView.Visible = False
+                    unsentListView.Visible = True
+                    inboxListView.Visible = False
+                    autoreplyListView.Visible = False
+                    schedulerListView.Visible = False
+                    missCallListView.Visible = False
 
-                    GetSendToLabel().Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213165)) & StringResolver.ResolveString(1411212690)
-                    GetListTitleLabel().Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213159)) & StringResolver.ResolveString(1411212690)
-                    GetEditToolStrip().BringToFront()
+                    messageDetailsLabel1.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213165)) & StringResolver.ResolveString(1411212690)
+                    messageDetailsLabel2.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213159)) & StringResolver.ResolveString(1411212690)
+                    unsentToolStrip.BringToFront()
 
-                    StatusLabel().Tag = StringResolver.ResolveString(1411187138)
+                    modeLabel.Tag = StringResolver.ResolveString(1411187138)
                     Call RefreshQueueState()
 
-                    If GetThirdListView().SelectedIndices.Count > 0 Then
-                        Call ShowListItemDetails(True, GetThirdListView().SelectedIndices.Item(0), GetThirdListView())
+                    If unsentListView.SelectedIndices.Count > 0 Then
+                        Call ShowListItemDetails(True, unsentListView.SelectedIndices.Item(0), unsentListView)
                     End If
 
                 Case StringResolver.ResolveString(1411212461)
-                    ContentPanel().Visible = False
-                    GetSecondaryPanel().Visible = False
-                    PreviewPanel().Visible = False
-                    LogPanel().Visible = False
-                    GetModemPort().Visible = True
-                    GetPrimaryPanel().Visible = False
-                    HostPanel().Visible = False
-                    GetTertiaryPanel().Visible = True
-                    InboxView().Visible = False
-                    TemplateListView().Visible = False
-                    ArchiveView().Visible = False
-                    ContactListView().Visible = False
-                    GetFourthListView().Visible = True
-                    GetThirdListView().Visible = False
-                    GetFirstListView().Visible = False
-                    ListView1().Visible = False
-                    GetSecondListView().Visible = False
-                    ListView3().Visible = False
+                    messagePanel.Visible = False
+                    addressBookPanel.Visible = False
+                    bottomContactPanel.Visible = False
+                    bottomGroupPanel.Visible = False
+                    bottomMessagesPanel.Visible = True
+                    smsPanel.Visible = False
+                    autoreplyPanel.Visible = False
+                    topToolBarPanel.Visible = True
+                    contactListView.Visible = False
+                    groupListView.Visible = False
+                    outboxListView.Visible = False
+                    failedListView.Visible = False
+                    sentListView.Visible = True
+                    unsentListView.Visible = False
+                    inboxListView.Visible = False
+                    autoreplyListView.Visible = False
+                    schedulerListView.Visible = False
+                    missCallListView.Visible = False
 
-                    GetSendToLabel().Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213165)) & StringResolver.ResolveString(1411212690)
-                    GetListTitleLabel().Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213159)) & StringResolver.ResolveString(1411212690)
-                    GetSendToolStrip().BringToFront()
+                    messageDetailsLabel1.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213165)) & StringResolver.ResolveString(1411212690)
+                    messageDetailsLabel2.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213159)) & StringResolver.ResolveString(1411212690)
+                    sentToolStrip.BringToFront()
 
-                    StatusLabel().Tag = StringResolver.ResolveString(1411212461)
+                    modeLabel.Tag = StringResolver.ResolveString(1411212461)
                     Call RefreshArchiveState()
 
-                    If GetFourthListView().SelectedIndices.Count > 0 Then
-                        Call ShowListItemDetails(True, GetFourthListView().SelectedIndices.Item(0), GetFourthListView())
+                    If sentListView.SelectedIndices.Count > 0 Then
+                        Call ShowListItemDetails(True, sentListView.SelectedIndices.Item(0), sentListView)
                     End If
 
                 Case StringResolver.ResolveString(1411187153)
-                    ContentPanel().Visible = False
-                    GetSecondaryPanel().Visible = False
-                    PreviewPanel().Visible = False
-                    LogPanel().Visible = False
-                    GetModemPort().Visible = True
-                    GetPrimaryPanel().Visible = False
-                    HostPanel().Visible = False
-                    GetTertiaryPanel().Visible = True
-                    InboxView().Visible = False
-                    TemplateListView().Visible = False
-                    ArchiveView().Visible = False
-                    ContactListView().Visible = True
-                    GetFourthListView().Visible = False
-                    GetThirdListView().Visible = False
-                    GetFirstListView().Visible = False
-                    ListView1().Visible = False
-                    GetSecondListView().Visible = False
-                    ListView3().Visible = False
+                    messagePanel.Visible = False
+                    addressBookPanel.Visible = False
+                    bottomContactPanel.Visible = False
+                    bottomGroupPanel.Visible = False
+                    bottomMessagesPanel.Visible = True
+                    smsPanel.Visible = False
+                    autoreplyPanel.Visible = False
+                    topToolBarPanel.Visible = True
+                    contactListView.Visible = False
+                    groupListView.Visible = False
+                    outboxListView.Visible = False
+                    failedListView.Visible = True
+                    sentListView.Visible = False
+                    unsentListView.Visible = False
+                    inboxListView.Visible = False
+                    autoreplyListView.Visible = False
+                    schedulerListView.Visible = False
+                    missCallListView.Visible = False
 
-                    GetSendToLabel().Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213165)) & StringResolver.ResolveString(1411212690)
-                    GetListTitleLabel().Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213159)) & StringResolver.ResolveString(1411212690)
-                    GetNavToolStrip().BringToFront()
+                    messageDetailsLabel1.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213165)) & StringResolver.ResolveString(1411212690)
+                    messageDetailsLabel2.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213159)) & StringResolver.ResolveString(1411212690)
+                    failedToolStrip.BringToFront()
 
-                    StatusLabel().Tag = StringResolver.ResolveString(1411187153)
+                    modeLabel.Tag = StringResolver.ResolveString(1411187153)
                     Call UpdateContactButtons()
 
-                    If ContactListView().SelectedIndices.Count > 0 Then
-                        Call ShowListItemDetails(True, ContactListView().SelectedIndices.Item(0), ContactListView())
+                    If failedListView.SelectedIndices.Count > 0 Then
+                        Call ShowListItemDetails(True, failedListView.SelectedIndices.Item(0), failedListView)
                     End If
 
                 Case StringResolver.ResolveString(1411212970)
-                    ContentPanel().Visible = False
-                    GetSecondaryPanel().Visible = False
-                    PreviewPanel().Visible = True
-                    LogPanel().Visible = False
-                    GetModemPort().Visible = False
-                    GetPrimaryPanel().Visible = False
-                    HostPanel().Visible = False
-                    GetTertiaryPanel().Visible = True
-                    InboxView().Visible = True
-                    TemplateListView().Visible = False
-                    ArchiveView().Visible = False
-                    ContactListView().Visible = False
-                    GetFourthListView().Visible = False
-                    GetThirdListView().Visible = False
-                    GetFirstListView().Visible = False
-                    ListView1().Visible = False
-                    GetSecondListView().Visible = False
-                    ListView3().Visible = False
-                    GetFileToolStrip().BringToFront()
+                    messagePanel.Visible = False
+                    addressBookPanel.Visible = False
+                    bottomContactPanel.Visible = True
+                    bottomGroupPanel.Visible = False
+                    bottomMessagesPanel.Visible = False
+                    smsPanel.Visible = False
+                    autoreplyPanel.Visible = False
+                    topToolBarPanel.Visible = True
+                    contactListView.Visible = True
+                    groupListView.Visible = False
+                    outboxListView.Visible = False
+                    failedListView.Visible = False
+                    sentListView.Visible = False
+                    unsentListView.Visible = False
+                    inboxListView.Visible = False
+                    autoreplyListView.Visible = False
+                    schedulerListView.Visible = False
+                    missCallListView.Visible = False
+                    contactToolStrip.BringToFront()
 
-                    StatusLabel().Tag = StringResolver.ResolveString(1411212970)
+                    modeLabel.Tag = StringResolver.ResolveString(1411212970)
                     Call UpdateOutboxButtons()
 
                 Case StringResolver.ResolveString(1411212987)
-                    ContentPanel().Visible = False
-                    GetSecondaryPanel().Visible = False
-                    PreviewPanel().Visible = False
-                    LogPanel().Visible = True
-                    GetModemPort().Visible = False
-                    GetPrimaryPanel().Visible = False
-                    HostPanel().Visible = False
-                    GetTertiaryPanel().Visible = True
-                    InboxView().Visible = False
-                    TemplateListView().Visible = True
-                    ArchiveView().Visible = False
-                    ContactListView().Visible = False
-                    GetFourthListView().Visible = False
-                    GetThirdListView().Visible = False
-                    GetFirstListView().Visible = False
-                    ListView1().Visible = False
-                    GetSecondListView().Visible = False
-                    ListView3().Visible = False
-                    GetHelpToolStrip().BringToFront()
+                    messagePanel.Visible = False
+                    addressBookPanel.Visible = False
+                    bottomContactPanel.Visible = False
+                    bottomGroupPanel.Visible = True
+                    bottomMessagesPanel.Visible = False
+                    smsPanel.Visible = False
+                    autoreplyPanel.Visible = False
+                    topToolBarPanel.Visible = True
+                    contactListView.Visible = False
+                    groupListView.Visible = True
+                    outboxListView.Visible = False
+                    failedListView.Visible = False
+                    sentListView.Visible = False
+                    unsentListView.Visible = False
+                    inboxListView.Visible = False
+                    autoreplyListView.Visible = False
+                    schedulerListView.Visible = False
+                    missCallListView.Visible = False
+                    groupToolStrip.BringToFront()
 
-                    StatusLabel().Tag = StringResolver.ResolveString(1411212987)
+                    modeLabel.Tag = StringResolver.ResolveString(1411212987)
                     Call UpdateTemplateButtons()
 
                 Case StringResolver.ResolveString(1411213006)
-                    ContentPanel().Visible = False
-                    GetSecondaryPanel().Visible = False
-                    PreviewPanel().Visible = False
-                    LogPanel().Visible = False
-                    GetModemPort().Visible = False
-                    GetPrimaryPanel().Visible = False
-                    HostPanel().Visible = False
-                    GetTertiaryPanel().Visible = True
-                    InboxView().Visible = False
-                    TemplateListView().Visible = False
-                    ArchiveView().Visible = False
-                    ContactListView().Visible = False
-                    GetFourthListView().Visible = False
-                    GetThirdListView().Visible = False
-                    GetFirstListView().Visible = False
-                    ListView1().Visible = False
-                    GetSecondListView().Visible = True
-                    ListView3().Visible = False
-                    GetSecondToolStrip().BringToFront()
+                    messagePanel.Visible = False
+                    addressBookPanel.Visible = False
+                    bottomContactPanel.Visible = False
+                    bottomGroupPanel.Visible = False
+                    bottomMessagesPanel.Visible = False
+                    smsPanel.Visible = False
+                    autoreplyPanel.Visible = False
+                    topToolBarPanel.Visible = True
+                    contactListView.Visible = False
+                    groupListView.Visible = False
+                    outboxListView.Visible = False
+                    failedListView.Visible = False
+                    sentListView.Visible = False
+                    unsentListView.Visible = False
+                    inboxListView.Visible = False
+                    autoreplyListView.Visible = False
+                    schedulerListView.Visible = True
+                    missCallListView.Visible = False
+                    schedulerToolStrip.BringToFront()
 
-                    StatusLabel().Tag = StringResolver.ResolveString(1411213179)
+                    modeLabel.Tag = StringResolver.ResolveString(1411213179)
                     Call RefreshTemplateState()
 
                 Case StringResolver.ResolveString(1411213022)
-                    ContentPanel().Visible = False
-                    GetSecondaryPanel().Visible = False
-                    PreviewPanel().Visible = False
-                    LogPanel().Visible = False
-                    GetModemPort().Visible = False
-                    GetPrimaryPanel().Visible = False
-                    HostPanel().Visible = True
-                    GetTertiaryPanel().Visible = True
-                    InboxView().Visible = False
-                    TemplateListView().Visible = False
-                    ArchiveView().Visible = False
-                    ContactListView().Visible = False
-                    GetFourthListView().Visible = False
-                    GetThirdListView().Visible = False
-                    GetFirstListView().Visible = False
-                    GetSecondListView().Visible = False
-                    ListView3().Visible = False
-                    ListView1().Visible = True
-                    ToolStrip1().BringToFront()
+                    messagePanel.Visible = False
+                    addressBookPanel.Visible = False
+                    bottomContactPanel.Visible = False
+                    bottomGroupPanel.Visible = False
+                    bottomMessagesPanel.Visible = False
+                    smsPanel.Visible = False
+                    autoreplyPanel.Visible = True
+                    topToolBarPanel.Visible = True
+                    contactListView.Visible = False
+                    groupListView.Visible = False
+                    outboxListView.Visible = False
+                    failedListView.Visible = False
+                    sentListView.Visible = False
+                    unsentListView.Visible = False
+                    inboxListView.Visible = False
+                    schedulerListView.Visible = False
+                    missCallListView.Visible = False
+                    autoreplyListView.Visible = True
+                    autoreplyToolStrip.BringToFront()
 
-                    StatusLabel().Tag = StringResolver.ResolveString(1411213022)
+                    modeLabel.Tag = StringResolver.ResolveString(1411213022)
                     Call UpdateRuleButtons()
             End Select
         Catch ex As Exception
@@ -414,8 +414,46 @@ Partial Public Class frmMain
     ''' The node's Name is the section key, so tree node names must equal the resolved keys tested
     ''' in SelectPanel.
     ''' </summary>
-    Private Sub OnTreeNodeSelected(ByVal sender As Object, ByVal e As TreeViewEventArgs)
+    Private Sub OnTreeNodeSelected(ByVal sender As Object, ByVal e As TreeViewEventArgs) Handles treeViewMain.AfterSelect
         Call SelectPanel(e.Node.Name)
+    End Sub
+
+    ''' <summary>
+    ''' Shows one message in the detail area under the message lists: its number and date in the two
+    ''' labels beside the captions SelectPanel sets, and its text in the box. A row that is no longer
+    ''' selected clears them.
+    ''' </summary>
+    Private Sub ShowMessageDetails(ByVal isSelected As Boolean, ByVal number As String, ByVal text As String, ByVal sentOn As String)
+        messageReadOnlyLabel1.Text = If(isSelected, number, Nothing)
+        messageReadOnlyLabel2.Text = If(isSelected, sentOn, Nothing)
+        inboxReadOnlyRichTextBox.Text = If(isSelected, text, Nothing)
+    End Sub
+
+    ''' <summary>
+    ''' The inbox row at index: sender, message and date.
+    ''' </summary>
+    Private Sub LoadSelectedMessage(ByVal isSelected As Boolean, ByVal index As Integer)
+        ShowMessageDetails(isSelected, MessageItems(index).SecondText, MessageItems(index).ThirdText, MessageItems(index).FourthText)
+    End Sub
+
+    ''' <summary>
+    ''' The outbox row at index.
+    ''' </summary>
+    Private Sub ShowItemDetails(ByVal isSelected As Boolean, ByVal index As Integer)
+        ShowMessageDetails(isSelected, SentItems(index).Type, SentItems(index).Status, SentItems(index).Quantity)
+    End Sub
+
+    ''' <summary>
+    ''' The row at index of the unsent, sent or failed list view, read from the list behind it.
+    ''' </summary>
+    Private Sub ShowListItemDetails(ByVal isSelected As Boolean, ByVal index As Integer, ByVal lv As ListView)
+        If lv Is unsentListView Then
+            ShowMessageDetails(isSelected, InboxItems(index).Sender, InboxItems(index).Recipient, InboxItems(index).Body)
+        ElseIf lv Is sentListView Then
+            ShowMessageDetails(isSelected, DraftItems(index).ThirdText, DraftItems(index).FourthText, DraftItems(index).SeventhText)
+        Else
+            ShowMessageDetails(isSelected, ArchiveItems(index).Number, ArchiveItems(index).Email, ArchiveItems(index).City)
+        End If
     End Sub
 
     Private Sub LoadMessages(ByVal e As String)
@@ -424,24 +462,24 @@ Partial Public Class frmMain
 
             ' Both list boxes get the same display column in the same order, so their indexes
             ' match each other and the contact order.
-            MessageList().Items.Clear()
-            ListBox2().Items.Clear()
+            contactListBox.Items.Clear()
+            fullContactsListBox.Items.Clear()
 
             ' Clear removes columns as well as items, so the seven columns are rebuilt on every
             ' load in this fixed order. The widths are in pixels.
-            InboxView().Clear()
-            InboxView().Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411202087)), 130, HorizontalAlignment.Left)
-            InboxView().Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213192)), 110, HorizontalAlignment.Left)
-            InboxView().Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213205)), 100, HorizontalAlignment.Left)
-            InboxView().Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411202128)), 100, HorizontalAlignment.Left)
-            InboxView().Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213225)), 100, HorizontalAlignment.Left)
-            InboxView().Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213238)), 70, HorizontalAlignment.Left)
-            InboxView().Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411201371)), 130, HorizontalAlignment.Left)
+            contactListView.Clear()
+            contactListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411202087)), 130, HorizontalAlignment.Left)
+            contactListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213192)), 110, HorizontalAlignment.Left)
+            contactListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213205)), 100, HorizontalAlignment.Left)
+            contactListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411202128)), 100, HorizontalAlignment.Left)
+            contactListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213225)), 100, HorizontalAlignment.Left)
+            contactListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213238)), 70, HorizontalAlignment.Left)
+            contactListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411201371)), 130, HorizontalAlignment.Left)
 
             ' The view reads its rows from OutboxItems by index, so its size drops to 0 before
             ' that list is emptied. A redraw in between then cannot ask for a row that no longer
             ' exists.
-            InboxView().VirtualListSize = 0
+            contactListView.VirtualListSize = 0
             OutboxItems.Clear()
 
             Dim oContacts As New Database
@@ -462,8 +500,8 @@ Partial Public Class frmMain
             If oSelectRead.HasRows = True Then
                 While oSelectRead.Read = True
 
-                    MessageList().Items.Add(oSelectRead.Item(1))
-                    ListBox2().Items.Add(oSelectRead.Item(1))
+                    contactListBox.Items.Add(oSelectRead.Item(1))
+                    fullContactsListBox.Items.Add(oSelectRead.Item(1))
 
                     oRead = oGroups.GetGroupsForID(oSelectRead.Item(0))
 
@@ -501,14 +539,14 @@ Partial Public Class frmMain
 
             ' The size is set only after every contact is loaded, so each index the view requests,
             ' from 0 to Count - 1, already has a ContactRow behind it.
-            InboxView().VirtualListSize = OutboxItems.Count
+            contactListView.VirtualListSize = OutboxItems.Count
 
             ' Selects and scrolls to the last row. The selection is cleared first, so only that
             ' row ends up selected.
-            If InboxView().Items.Count > 0 Then
-                InboxView().SelectedIndices.Clear()
-                InboxView().TopItem = InboxView().Items.Item(InboxView().Items.Count - 1)
-                InboxView().Items.Item(InboxView().Items.Count - 1).Selected = True
+            If contactListView.Items.Count > 0 Then
+                contactListView.SelectedIndices.Clear()
+                contactListView.TopItem = contactListView.Items.Item(contactListView.Items.Count - 1)
+                contactListView.Items.Item(contactListView.Items.Count - 1).Selected = True
             End If
         Catch ex As Exception
             ' Logs and swallows the error. The view keeps whatever rows were loaded before the

@@ -8,23 +8,23 @@ Partial Public Class frmMain
     Private Sub LoadCallLog()
         Try
             Dim strTemp As String = String.Empty
-            ContactList.Items.Clear()
+            groupListBox.Items.Clear()
             ' ListView.Clear also removes the columns, which is why they are added again right
             ' after.
-            GetSecondListView().Clear()
-            GetSecondListView().Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213254)), 330, HorizontalAlignment.Left)
-            GetSecondListView().Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213270)), 100, HorizontalAlignment.Left)
+            groupListView.Clear()
+            groupListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213254)), 330, HorizontalAlignment.Left)
+            groupListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213270)), 100, HorizontalAlignment.Left)
             ' The size is reset before ReportItems is cleared, for the same reason as in the other
             ' loaders.
-            GetSecondListView().VirtualListSize = 0
+            groupListView.VirtualListSize = 0
             ReportItems.Clear()
             Dim Conn As New SessionHolder
             Dim ClsTempContDetail As OleDbDataReader = Conn.GetTemplateDetailList
             If ClsTempContDetail.HasRows Then
                 While ClsTempContDetail.Read
-                    ' ContactList gets column 1 in the same order as ReportItems, so index i
+                    ' groupListBox gets column 1 in the same order as ReportItems, so index i
                     ' refers to the same row in both.
-                    ContactList.Items.Add(ClsTempContDetail(1))
+                    groupListBox.Items.Add(ClsTempContDetail(1))
                     ' One extra count query runs per row, keyed by column 0 converted to Integer.
                     ' The result becomes the third field of the entry.
                     Dim tempCount As Long = Conn.PBCContactDetailCount(CInt(ClsTempContDetail(0)))
@@ -33,13 +33,13 @@ Partial Public Class frmMain
                 End While
             End If
             ClsTempContDetail.Close()
-            GetSecondListView().VirtualListSize = ReportItems.Count
+            groupListView.VirtualListSize = ReportItems.Count
             ' With no rows, Items(Count - 1) would ask for index -1, so selection is skipped.
             ' TopItem brings the last row into view first, then that row is selected.
-            If GetSecondListView().Items.Count > 0 Then
-                GetSecondListView().SelectedIndices.Clear()
-                GetSecondListView().TopItem = GetSecondListView().Items(GetSecondListView().Items.Count - 1)
-                GetSecondListView().Items(GetSecondListView().Items.Count - 1).Selected = True
+            If groupListView.Items.Count > 0 Then
+                groupListView.SelectedIndices.Clear()
+                groupListView.TopItem = groupListView.Items(groupListView.Items.Count - 1)
+                groupListView.Items(groupListView.Items.Count - 1).Selected = True
             End If
         Catch ex As Exception
             ' Errors are only logged. If a read fails part way, VirtualListSize is still 0 and the
@@ -50,19 +50,19 @@ Partial Public Class frmMain
 
     Private Sub LoadScheduledMessages()
         Try
-            ArchiveView.Clear()
-            ArchiveView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213282)), 100, HorizontalAlignment.Left)
-            ArchiveView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411211279)), 100, HorizontalAlignment.Left)
-            ArchiveView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411211294)), 100, HorizontalAlignment.Left)
-            ArchiveView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411198621)), 100, HorizontalAlignment.Left)
-            ArchiveView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411198659)), 130, HorizontalAlignment.Left)
-            ArchiveView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411211311)), 70, HorizontalAlignment.Left)
-            ArchiveView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411198688)), 60, HorizontalAlignment.Left)
-            ArchiveView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411198721)), 100, HorizontalAlignment.Left)
+            outboxListView.Clear()
+            outboxListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213282)), 100, HorizontalAlignment.Left)
+            outboxListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411211279)), 100, HorizontalAlignment.Left)
+            outboxListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411211294)), 100, HorizontalAlignment.Left)
+            outboxListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411198621)), 100, HorizontalAlignment.Left)
+            outboxListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411198659)), 130, HorizontalAlignment.Left)
+            outboxListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411211311)), 70, HorizontalAlignment.Left)
+            outboxListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411198688)), 60, HorizontalAlignment.Left)
+            outboxListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411198721)), 100, HorizontalAlignment.Left)
             ' The size drops to 0 before SentItems is cleared, so the virtual view is not asked
             ' for a row the emptied list no longer holds. The real count is set only after the
             ' reader is fully read.
-            ArchiveView.VirtualListSize = 0
+            outboxListView.VirtualListSize = 0
             SentItems.Clear()
             Dim Conn As New ArticleService
             Dim tmpData As OleDbDataReader = Conn.ListArticles
@@ -86,11 +86,11 @@ Partial Public Class frmMain
                 End While
             End If
             tmpData.Close()
-            ArchiveView.VirtualListSize = SentItems.Count
-            If ArchiveView.Items.Count > 0 Then
-                ArchiveView.SelectedIndices.Clear()
-                ArchiveView.TopItem = ArchiveView.Items(ArchiveView.Items.Count - 1)
-                ArchiveView.Items(ArchiveView.Items.Count - 1).Selected = True
+            outboxListView.VirtualListSize = SentItems.Count
+            If outboxListView.Items.Count > 0 Then
+                outboxListView.SelectedIndices.Clear()
+                outboxListView.TopItem = outboxListView.Items(outboxListView.Items.Count - 1)
+                outboxListView.Items(outboxListView.Items.Count - 1).Selected = True
             End If
         Catch ex As Exception
             AppHelper.AppendLog(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
@@ -115,21 +115,21 @@ Partial Public Class frmMain
             If GroupName.Length > 0 Then
                 PBCData = Conn.GetPhoneBookContactList(GroupName)
 
-                GetFirstListView().Clear()
-                GetFirstListView().Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213095)), 140, HorizontalAlignment.Left)
-                GetFirstListView().Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411198621)), 450, HorizontalAlignment.Left)
-                GetFirstListView().Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411211382)), 150, HorizontalAlignment.Left)
-                GetFirstListView().VirtualListSize = 0
+                inboxListView.Clear()
+                inboxListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213095)), 140, HorizontalAlignment.Left)
+                inboxListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411198621)), 450, HorizontalAlignment.Left)
+                inboxListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411211382)), 150, HorizontalAlignment.Left)
+                inboxListView.VirtualListSize = 0
                 MessageItems.Clear()
             Else
                 If index = 0 Then
                     PBCData = Conn.GetPhoneBookContactList(0)
 
-                    GetFirstListView().Clear()
-                    GetFirstListView().Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213095)), 140, HorizontalAlignment.Left)
-                    GetFirstListView().Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411198621)), 450, HorizontalAlignment.Left)
-                    GetFirstListView().Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411211382)), 150, HorizontalAlignment.Left)
-                    GetFirstListView().VirtualListSize = 0
+                    inboxListView.Clear()
+                    inboxListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213095)), 140, HorizontalAlignment.Left)
+                    inboxListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411198621)), 450, HorizontalAlignment.Left)
+                    inboxListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411211382)), 150, HorizontalAlignment.Left)
+                    inboxListView.VirtualListSize = 0
                     MessageItems.Clear()
                 Else
                     PBCData = Conn.GetPhoneBookContactList(index)
@@ -150,19 +150,19 @@ Partial Public Class frmMain
                 End While
             End If
             PBCData.Close()
-            GetFirstListView().VirtualListSize = MessageItems.Count
+            inboxListView.VirtualListSize = MessageItems.Count
             If GroupName.Length > 0 Or index = 0 Then
-                If GetFirstListView().Items.Count > 0 Then
-                    GetFirstListView().SelectedIndices.Clear()
-                    GetFirstListView().TopItem = GetFirstListView().Items(GetFirstListView().Items.Count - 1)
-                    GetFirstListView().Items(GetFirstListView().Items.Count - 1).Selected = True
+                If inboxListView.Items.Count > 0 Then
+                    inboxListView.SelectedIndices.Clear()
+                    inboxListView.TopItem = inboxListView.Items(inboxListView.Items.Count - 1)
+                    inboxListView.Items(inboxListView.Items.Count - 1).Selected = True
                 End If
             Else
                 ' In the append branch the last row is only scrolled into view, not selected, so
                 ' the current selection survives.
-                GetFirstListView().TopItem = GetFirstListView().Items(GetFirstListView().Items.Count - 1)
-                If FolderTree.SelectedNode.Text = StringResolver.ResolveString(1411212886) Then
-                    StatusLabel.Text = StringResolver.ResolveString(1411211412) & MessageItems.Count.ToString & StringResolver.ResolveString(1411212469)
+                inboxListView.TopItem = inboxListView.Items(inboxListView.Items.Count - 1)
+                If treeViewMain.SelectedNode.Text = StringResolver.ResolveString(1411212886) Then
+                    modeLabel.Text = StringResolver.ResolveString(1411211412) & MessageItems.Count.ToString & StringResolver.ResolveString(1411212469)
                 End If
             End If
         Catch ex As Exception
@@ -181,12 +181,12 @@ Partial Public Class frmMain
             Dim strText As String
             If index = 0 Then
                 ContactInfoData = Conn.ReadById(0)
-                ListView3.Clear()
+                missCallListView.Clear()
                 ' These headers take the resolved strings as they are, without the Resources2
                 ' lookup the other lists use.
-                ListView3.Columns.Add(StringResolver.ResolveString(1411211434), 140, HorizontalAlignment.Left)
-                ListView3.Columns.Add(StringResolver.ResolveString(1411211449), 150, HorizontalAlignment.Left)
-                ListView3.VirtualListSize = 0
+                missCallListView.Columns.Add(StringResolver.ResolveString(1411211434), 140, HorizontalAlignment.Left)
+                missCallListView.Columns.Add(StringResolver.ResolveString(1411211449), 150, HorizontalAlignment.Left)
+                missCallListView.VirtualListSize = 0
                 _contacts.Clear()
             Else
                 ContactInfoData = Conn.ReadById(index)
@@ -202,19 +202,19 @@ Partial Public Class frmMain
                 End While
             End If
             ContactInfoData.Close()
-            ListView3.VirtualListSize = _contacts.Count
+            missCallListView.VirtualListSize = _contacts.Count
             ' GroupName only decides whether the last row is reselected or just scrolled into
             ' view.
             If GroupName.Length > 0 Or index = 0 Then
-                If ListView3.Items.Count > 0 Then
-                    ListView3.SelectedIndices.Clear()
-                    ListView3.TopItem = ListView3.Items(ListView3.Items.Count - 1)
-                    ListView3.Items(ListView3.Items.Count - 1).Selected = True
+                If missCallListView.Items.Count > 0 Then
+                    missCallListView.SelectedIndices.Clear()
+                    missCallListView.TopItem = missCallListView.Items(missCallListView.Items.Count - 1)
+                    missCallListView.Items(missCallListView.Items.Count - 1).Selected = True
                 End If
             Else
-                ListView3.TopItem = ListView3.Items(ListView3.Items.Count - 1)
-                If FolderTree.SelectedNode.Text = StringResolver.ResolveString(1411213149) Then
-                    StatusLabel.Text = StringResolver.ResolveString(1411211412) & _contacts.Count.ToString & StringResolver.ResolveString(1411212469)
+                missCallListView.TopItem = missCallListView.Items(missCallListView.Items.Count - 1)
+                If treeViewMain.SelectedNode.Text = StringResolver.ResolveString(1411213149) Then
+                    modeLabel.Text = StringResolver.ResolveString(1411211412) & _contacts.Count.ToString & StringResolver.ResolveString(1411212469)
                 End If
             End If
         Catch ex As Exception
@@ -235,17 +235,17 @@ Partial Public Class frmMain
             Dim ContactInfoData As OleDbDataReader
             Dim strText, strContent, strStatus, strRead, strType As String
 
-            GetFourthListView().Clear()
-            GetFourthListView().Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213282)), 100, HorizontalAlignment.Left)
-            GetFourthListView().Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411198605)), 100, HorizontalAlignment.Left)
-            GetFourthListView().Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411198621)), 185, HorizontalAlignment.Left)
-            GetFourthListView().Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212415)), 60, HorizontalAlignment.Left)
-            GetFourthListView().Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411198659)), 140, HorizontalAlignment.Left)
-            GetFourthListView().Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411196996)), 140, HorizontalAlignment.Left)
-            GetFourthListView().Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411211311)), 70, HorizontalAlignment.Left)
-            GetFourthListView().Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411198688)), 60, HorizontalAlignment.Left)
-            GetFourthListView().Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411198721)), 100, HorizontalAlignment.Left)
-            GetFourthListView().VirtualListSize = 0
+            sentListView.Clear()
+            sentListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213282)), 100, HorizontalAlignment.Left)
+            sentListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411198605)), 100, HorizontalAlignment.Left)
+            sentListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411198621)), 185, HorizontalAlignment.Left)
+            sentListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212415)), 60, HorizontalAlignment.Left)
+            sentListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411198659)), 140, HorizontalAlignment.Left)
+            sentListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411196996)), 140, HorizontalAlignment.Left)
+            sentListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411211311)), 70, HorizontalAlignment.Left)
+            sentListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411198688)), 60, HorizontalAlignment.Left)
+            sentListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411198721)), 100, HorizontalAlignment.Left)
+            sentListView.VirtualListSize = 0
             DraftItems.Clear()
 
             Conn = New ItemManager
@@ -281,11 +281,11 @@ Partial Public Class frmMain
                 End While
             End If
             ContactInfoData.Close()
-            GetFourthListView().VirtualListSize = DraftItems.Count
-            If GetFourthListView().Items.Count > 0 Then
-                GetFourthListView().SelectedIndices.Clear()
-                GetFourthListView().TopItem = GetFourthListView().Items(GetFourthListView().Items.Count - 1)
-                GetFourthListView().Items(GetFourthListView().Items.Count - 1).Selected = True
+            sentListView.VirtualListSize = DraftItems.Count
+            If sentListView.Items.Count > 0 Then
+                sentListView.SelectedIndices.Clear()
+                sentListView.TopItem = sentListView.Items(sentListView.Items.Count - 1)
+                sentListView.Items(sentListView.Items.Count - 1).Selected = True
             End If
         Catch ex As Exception
             AppHelper.AppendLog(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
@@ -305,16 +305,16 @@ Partial Public Class frmMain
             Dim ContactInfoData As OleDbDataReader
             Dim strText, strContent, strStatus, strRead, strType, strGroup As String
 
-            GetThirdListView().Clear()
-            GetThirdListView().Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213282)), 100, HorizontalAlignment.Left)
-            GetThirdListView().Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411198605)), 100, HorizontalAlignment.Left)
-            GetThirdListView().Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411198621)), 175, HorizontalAlignment.Left)
-            GetThirdListView().Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411198659)), 140, HorizontalAlignment.Left)
-            GetThirdListView().Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411211311)), 70, HorizontalAlignment.Left)
-            GetThirdListView().Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411198688)), 60, HorizontalAlignment.Left)
-            GetThirdListView().Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411198721)), 100, HorizontalAlignment.Left)
-            GetThirdListView().Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411211484)), 140, HorizontalAlignment.Left)
-            GetThirdListView().VirtualListSize = 0
+            unsentListView.Clear()
+            unsentListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213282)), 100, HorizontalAlignment.Left)
+            unsentListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411198605)), 100, HorizontalAlignment.Left)
+            unsentListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411198621)), 175, HorizontalAlignment.Left)
+            unsentListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411198659)), 140, HorizontalAlignment.Left)
+            unsentListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411211311)), 70, HorizontalAlignment.Left)
+            unsentListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411198688)), 60, HorizontalAlignment.Left)
+            unsentListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411198721)), 100, HorizontalAlignment.Left)
+            unsentListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411211484)), 140, HorizontalAlignment.Left)
+            unsentListView.VirtualListSize = 0
             InboxItems.Clear()
 
             Conn = New ItemManager
@@ -344,11 +344,11 @@ Partial Public Class frmMain
                 End While
             End If
             ContactInfoData.Close()
-            GetThirdListView().VirtualListSize = InboxItems.Count
-            If GetThirdListView().Items.Count > 0 Then
-                GetThirdListView().SelectedIndices.Clear()
-                GetThirdListView().TopItem = GetThirdListView().Items(GetThirdListView().Items.Count - 1)
-                GetThirdListView().Items(GetThirdListView().Items.Count - 1).Selected = True
+            unsentListView.VirtualListSize = InboxItems.Count
+            If unsentListView.Items.Count > 0 Then
+                unsentListView.SelectedIndices.Clear()
+                unsentListView.TopItem = unsentListView.Items(unsentListView.Items.Count - 1)
+                unsentListView.Items(unsentListView.Items.Count - 1).Selected = True
             End If
         Catch ex As Exception
             AppHelper.AppendLog(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
@@ -356,4 +356,96 @@ Partial Public Class frmMain
     End Sub
 #End Region
 
+#Region "List views and Failed, Template and Schedule Lists"
+
+    ''' <summary>
+    ''' Creates the backing lists the loaders fill, and sets up the list views that show them. Each
+    ''' of these views is virtual: it asks for the row at an index of its list, so its
+    ''' VirtualListSize must follow that list's Count.
+    ''' </summary>
+    Private Sub InitializeListViews()
+        _contacts = New List(Of ContactRecord2)
+        MessageItems = New List(Of GroupEntry)
+        SentItems = New List(Of DetailRow)
+        InboxItems = New List(Of InboxMessage)
+        DraftItems = New List(Of ArchiveItem)
+        ArchiveItems = New List(Of ContactEntry)
+        OutboxItems = New List(Of ContactRow)
+        ReportItems = New List(Of CallLogEntry)
+        TemplateItems = New List(Of DraftEntry)
+        QueueItems = New List(Of AddressRow)
+
+        For Each lv As ListView In New ListView() {inboxListView, outboxListView, unsentListView, sentListView, failedListView, contactListView, groupListView, schedulerListView, autoreplyListView, missCallListView}
+            lv.View = View.Details
+            lv.FullRowSelect = True
+            lv.HideSelection = False
+            lv.VirtualMode = True
+        Next
+        progressListView.View = View.Details
+    End Sub
+
+    ''' <summary>
+    ''' Rows come from LoadItemById(2), the messages whose send failed, and go to ArchiveItems as
+    ''' ContactEntry, shown in the failed list view with the modem's error after the send time.
+    ''' </summary>
+    Private Sub LoadMessages()
+        Try
+            Dim strText, strStatus As String
+
+            failedListView.Clear()
+            For Each column As Integer In New Integer() {1411213282, 1411198605, 1411198621, 1411212415, 1411198659, 1411196996, 1411197060, 1411211311, 1411198688, 1411198721}
+                failedListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(column)), 100, HorizontalAlignment.Left)
+            Next
+            failedListView.VirtualListSize = 0
+            ArchiveItems.Clear()
+
+            Dim Conn As New ItemManager
+            Using ContactInfoData As OleDbDataReader = Conn.LoadItemById(2)
+                While ContactInfoData.Read
+                    strText = ContactInfoData(StringResolver.ResolveString(1411211395)).ToString
+                    If strText = String.Empty Then strText = CStr(ContactInfoData(2))
+                    Select Case CInt(ContactInfoData(4))
+                        Case 7 : strStatus = StringResolver.ResolveString(1411211337)
+                        Case 8 : strStatus = StringResolver.ResolveString(1411211359)
+                        Case 16 : strStatus = StringResolver.ResolveString(1411211347)
+                        Case Else : strStatus = StringResolver.ResolveString(1411211361)
+                    End Select
+                    ArchiveItems.Add(New ContactEntry(CStr(ContactInfoData(0)), CStr(ContactInfoData(1)), strText, _
+                    ContactInfoData(3).ToString & If(ContactInfoData(4) = 32, StringResolver.ResolveString(1411211461) & ContactInfoData(13), String.Empty), _
+                    ContactInfoData(11).ToString, CStr(ContactInfoData(5)), ContactInfoData(6).ToString, ContactInfoData(StringResolver.ResolveString(1411197060)).ToString, strStatus, _
+                    If(CBool(ContactInfoData(9)), StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324)), _
+                    If(CBool(ContactInfoData(10)), StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324))))
+                End While
+            End Using
+            failedListView.VirtualListSize = ArchiveItems.Count
+        Catch ex As Exception
+            AppHelper.AppendLog(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The auto-reply keywords: each row is a keyword, its reply and the WAP push address sent with
+    ''' it, kept in QueueItems as AddressRow with the record id as Code.
+    ''' </summary>
+    Private Sub LoadTemplates()
+        Try
+            autoreplyListView.Clear()
+            autoreplyListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411199237)), 150, HorizontalAlignment.Left)
+            autoreplyListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411199270)), 300, HorizontalAlignment.Left)
+            autoreplyListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411199297)), 200, HorizontalAlignment.Left)
+            autoreplyListView.VirtualListSize = 0
+            QueueItems.Clear()
+
+            Dim service As New UserProfileService
+            Using reader As OleDbDataReader = service.GetProfiles()
+                While reader.Read
+                    QueueItems.Add(New AddressRow(reader(0).ToString, reader(1).ToString, reader(2).ToString, reader(3).ToString))
+                End While
+            End Using
+            autoreplyListView.VirtualListSize = QueueItems.Count
+        Catch ex As Exception
+            AppHelper.AppendLog(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
+        End Try
+    End Sub
+#End Region
 End Class

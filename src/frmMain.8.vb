@@ -162,11 +162,11 @@ Partial Public Class frmMain
                         Dim cacheHolder As CacheHolder = New CacheHolder
                         cacheHolder.dq(phoneNumber)
 
-                        ' An error while reading or updating the matching InboxView row is ignored
+                        ' An error while reading or updating the matching contactListView row is ignored
                         ' so the send loop goes on. Subitem 5 is a running count, so "3" becomes
                         ' "4". Subitem 6 takes the last send time.
                         Try
-                            Dim contactItem As ListViewItem = InboxView.FindItemWithText(phoneNumber, True, 0, False)
+                            Dim contactItem As ListViewItem = contactListView.FindItemWithText(phoneNumber, True, 0, False)
                             If contactItem IsNot Nothing Then
                                 contactItem.SubItems(5).Text = CStr(CDbl(contactItem.SubItems(5).Text) + 1)
                                 contactItem.SubItems(6).Text = CStr(sentTime)
@@ -237,8 +237,8 @@ Partial Public Class frmMain
                     ' InboxItems is removed at the same index as the matching item in the third
                     ' list view, so the list and the view must keep the same order and length. The
                     ' backward walk stops at the first item whose Tag equals messageId.
-                    For listIndex = GetThirdListView().Items.Count - 1 To 0 Step -1
-                        If CLng(GetThirdListView().Items(listIndex).Tag) = messageId Then
+                    For listIndex = unsentListView.Items.Count - 1 To 0 Step -1
+                        If CLng(unsentListView.Items(listIndex).Tag) = messageId Then
                             InboxItems.RemoveAt(listIndex)
                             RefreshPollView()
                             Exit For
@@ -259,6 +259,128 @@ Partial Public Class frmMain
             ' modem is always disposed and _failureCallback always fires.
             modem.Dispose()
             _failureCallback?.Invoke()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Puts the message of the compose panel in the Unsent folder, once per recipient: each number
+    ''' or contact name of the number box, and each member of the groups named in the group box,
+    ''' with the group as its category. RequestRefresh sends what is queued.
+    ''' </summary>
+    Private Sub SendMessages()
+        Try
+            Dim separator As String = StringResolver.ResolveString(1411201458)
+            Dim recipients As New List(Of String())
+            For Each name As String In Split(toContactTextBox.Text, separator)
+                Dim contact As Integer = OutboxItems.FindIndex(Function(row) row.Sender = name.Trim)
+                If name.Trim <> String.Empty Then recipients.Add(New String() {If(contact < 0, name.Trim, OutboxItems(contact).Received), String.Empty})
+            Next
+            For Each group As String In Split(toGroupTextBox.Text, separator)
+                For Each row As ContactRow In OutboxItems
+                    If group.Trim <> String.Empty AndAlso Array.IndexOf(Split(row.Body, separator), group.Trim) >= 0 Then recipients.Add(New String() {row.Received, group.Trim})
+                Next
+            Next
+
+            Dim manager As New ItemManager
+            manager.SetMode(0)
+            For Each recipient As String() In recipients
+                Dim record As New PageRecord
+                record.SetTitle(titleTextBox.Text)
+                record.SetBody(messageTextBox.Text)
+                record.SetName(recipient(0))
+                record.SetOrder(If(wapPushCheckBox.Checked, 32, New Integer() {7, 8, 16}(characterToolStripComboBox.SelectedIndex)))
+                record.SetCreatedAt(Now)
+                record.SetIsPublished(alertButton.Checked)
+                record.SetIsHidden(concatenateButton.Checked)
+                record.SetCategory(recipient(1))
+                record.SetNotes(If(wapPushCheckBox.Checked, wpUrlTextBox.Text, String.Empty))
+                manager.SaveItem(record)
+            Next
+            LoadSentMessages()
+        Catch ex As Exception
+            Dim errorText As String = StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace
+            AppHelper.ReportError(errorText)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Sends the Unsent folder, or only the messages whose ids the comma-separated list names. Each
+    ''' message becomes a row of _contactTable, each modem set up for sending a row of _groupTable,
+    ''' and one SendQueuedMessages worker starts per modem; the workers share the message rows.
+    ''' While a send run is going (_errorCount counts its workers) nothing new starts.
+    ''' </summary>
+    Private Sub RequestRefresh(ByVal ids As String)
+        Try
+            If _errorCount > 0 Then Exit Sub
+            Dim messages As New List(Of String())
+            Dim manager As New ItemManager
+            Using reader As OleDbDataReader = manager.LoadItemById(0)
+                While reader.Read
+                    If ids.Length = 0 OrElse Array.IndexOf(ids.Split(","c), reader(0).ToString) >= 0 Then
+                        ' Status, then the page's columns 0 to 10, its WAP push address and the
+                        ' contact name.
+                        Dim row(13) As String
+                        row(0) = StringResolver.ResolveString(1411193272)
+                        For column As Integer = 1 To 11
+                            row(column) = reader(column - 1).ToString
+                        Next
+                        row(12) = reader(13).ToString
+                        row(13) = reader(StringResolver.ResolveString(1411211395)).ToString
+                        messages.Add(row)
+                    End If
+                End While
+            End Using
+
+            ' The modem rows hold the port settings in the order the worker reads them.
+            Dim modems As New List(Of String())
+            Dim registrations As New RegistrationService
+            Using reader As OleDbDataReader = registrations.ListRegistrationsByFlag(False)
+                While reader.Read
+                    Dim row(10) As String
+                    For column As Integer = 0 To 10
+                        row(column) = reader(column).ToString
+                    Next
+                    modems.Add(row)
+                End While
+            End Using
+            If modems.Count = 0 Then
+                SetStatusText(AppHelper.Resources2.GetString("Please setup your device before you can start to send SMS's."))
+                Exit Sub
+            End If
+            If messages.Count = 0 Then Exit Sub
+
+            ReDim _contactTable(messages.Count - 1, 13)
+            For index As Integer = 0 To messages.Count - 1
+                For column As Integer = 0 To 13
+                    _contactTable(index, column) = messages(index)(column)
+                Next
+            Next
+            ReDim _groupTable(modems.Count - 1, 10)
+            For index As Integer = 0 To modems.Count - 1
+                For column As Integer = 0 To 10
+                    _groupTable(index, column) = modems(index)(column)
+                Next
+            Next
+            _columnCount = messages.Count
+            _groupTableTicks = -1
+            _sentCount = 0
+            _completedCount = 0
+            _errorCount = modems.Count
+            _isBusy = True
+
+            InitializeListColumns()
+            SetStatusStripVisible(True, True)
+            SetProgressRange(0, _columnCount)
+            SetControlsEnabled(True)
+            For index As Integer = 1 To modems.Count
+                Dim worker As Thread = New Thread(AddressOf SendQueuedMessages)
+                worker.IsBackground = True
+                worker.CurrentUICulture = New CultureInfo(AppHelper.DefaultCulture)
+                worker.Start()
+            Next
+        Catch ex As Exception
+            Dim errorText As String = StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace
+            AppHelper.ReportError(errorText)
         End Try
     End Sub
 
@@ -439,7 +561,7 @@ Partial Public Class frmMain
                 Exit Sub
             End If
 
-            boldFont = New Font(GetFirstListView().Font, FontStyle.Bold)
+            boldFont = New Font(inboxListView.Font, FontStyle.Bold)
             messageData = repository.ccj()
 
             If modem.cgw() > 0 Then
@@ -523,9 +645,9 @@ Partial Public Class frmMain
             SetSecondaryStatusText(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411210473)))
 
             If messageCount > 0 Then
-                ' Invoke runs SetSortColumnIndex on the UI thread with the index read from et() at
+                ' Invoke runs LoadSmsList on the UI thread with the index read from et() at
                 ' the start.
-                Me.Invoke(New Action(Of Integer)(AddressOf SetSortColumnIndex), _currentIndex)
+                Me.Invoke(New Action(Of Integer, String)(AddressOf LoadSmsList), _currentIndex, String.Empty)
             End If
 
             SetSecondaryStatusText(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411210495)))

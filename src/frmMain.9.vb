@@ -165,7 +165,7 @@ Partial Public Class frmMain
                 Exit Sub
             End If
 
-            Dim fntOld As New Font(GetFirstListView.Font, FontStyle.Bold)
+            Dim fntOld As New Font(inboxListView.Font, FontStyle.Bold)
             ' The data set is read before the new MissedCalls rows are added to it. ProcessDataSet
             ' below then handles the existing and new rows together.
             Dim gsmData As DataSet = gsmStorage.ReadAll()
@@ -223,9 +223,9 @@ Partial Public Class frmMain
 
             If intMissCall > 0 Then
 
-                ' Invoke runs SelectFolderByIndex on the UI thread and waits for it. The index
+                ' Invoke runs LoadContacts on the UI thread and waits for it. The index
                 ' comes from the row count read at the start.
-                Me.Invoke(New Action(Of Integer)(AddressOf SelectFolderByIndex), _progressValue)
+                Me.Invoke(New Action(Of Integer, String)(AddressOf LoadContacts), _progressValue, String.Empty)
 
             End If
 
@@ -270,21 +270,21 @@ Partial Public Class frmMain
 
                 ' Selected indices are walked from last to first, so RemoveAt does not shift the
                 ' positions still to be handled.
-                For i As Integer = InboxView.SelectedIndices.Count - 1 To 0 Step -1
+                For i As Integer = contactListView.SelectedIndices.Count - 1 To 0 Step -1
 
-                    ' MessageList feeds number completion for PhoneNumberBox, so removing the
+                    ' contactListBox feeds number completion for toContactTextBox, so removing the
                     ' entry stops it being offered.
-                    MessageList.Items.Remove(InboxView.Items(InboxView.SelectedIndices(i)).SubItems(0).Text)
-                    ListBox1.Items.Remove(InboxView.Items(InboxView.SelectedIndices(i)).SubItems(0).Text)
-                    ListBox2.Items.Remove(InboxView.Items(InboxView.SelectedIndices(i)).SubItems(0).Text)
+                    contactListBox.Items.Remove(contactListView.Items(contactListView.SelectedIndices(i)).SubItems(0).Text)
+                    groupContactsListBox.Items.Remove(contactListView.Items(contactListView.SelectedIndices(i)).SubItems(0).Text)
+                    fullContactsListBox.Items.Remove(contactListView.Items(contactListView.SelectedIndices(i)).SubItems(0).Text)
 
                     ' Tag holds the database id. The database row is deleted before the in-memory
                     ' item, so an exception stops the loop with later items untouched.
-                    deleteBlocklist.SetId(Convert.ToInt32(InboxView.Items(InboxView.SelectedIndices(i)).Tag))
+                    deleteBlocklist.SetId(Convert.ToInt32(contactListView.Items(contactListView.SelectedIndices(i)).Tag))
                     delBlocklist.DeleteRow(deleteBlocklist)
-                    OutboxItems.RemoveAt(InboxView.SelectedIndices(i))
+                    OutboxItems.RemoveAt(contactListView.SelectedIndices(i))
                     ' The virtual list must always report the same count as its backing list.
-                    InboxView.VirtualListSize = OutboxItems.Count
+                    contactListView.VirtualListSize = OutboxItems.Count
                 Next
 
             End If
@@ -300,14 +300,14 @@ Partial Public Class frmMain
                 Dim callSigdelete As New ErrorInfo
                 Dim delSignature As New SessionHolder
 
-                For i As Integer = ScheduleView.SelectedIndices.Count - 1 To 0 Step -1
+                For i As Integer = groupListView.SelectedIndices.Count - 1 To 0 Step -1
 
-                    ' ContactList feeds number completion for MessageInput.
-                    ContactList.Items.Remove(ScheduleView.Items(ScheduleView.SelectedIndices(i)).SubItems(0).Text)
-                    callSigdelete.SetId(Convert.ToInt32(ScheduleView.Items(ScheduleView.SelectedIndices(i)).Tag))
+                    ' groupListBox feeds number completion for toGroupTextBox.
+                    groupListBox.Items.Remove(groupListView.Items(groupListView.SelectedIndices(i)).SubItems(0).Text)
+                    callSigdelete.SetId(Convert.ToInt32(groupListView.Items(groupListView.SelectedIndices(i)).Tag))
                     delSignature.DeleteEntry(callSigdelete)
-                    ReportItems.RemoveAt(ScheduleView.SelectedIndices(i))
-                    ScheduleView.VirtualListSize = ReportItems.Count
+                    ReportItems.RemoveAt(groupListView.SelectedIndices(i))
+                    groupListView.VirtualListSize = ReportItems.Count
                 Next
 
             End If
@@ -323,12 +323,12 @@ Partial Public Class frmMain
                 Dim convErase As New Message2
                 Dim delConversation As New MessageRepositoryHolder
 
-                For i As Integer = GetFirstListView.SelectedIndices.Count - 1 To 0 Step -1
+                For i As Integer = inboxListView.SelectedIndices.Count - 1 To 0 Step -1
 
-                    convErase.SetId(Convert.ToInt32(GetFirstListView.Items(GetFirstListView.SelectedIndices(i)).Tag))
+                    convErase.SetId(Convert.ToInt32(inboxListView.Items(inboxListView.SelectedIndices(i)).Tag))
                     delConversation.DeleteMessage(convErase)
-                    MessageItems.RemoveAt(GetFirstListView.SelectedIndices(i))
-                    GetFirstListView.VirtualListSize = MessageItems.Count
+                    MessageItems.RemoveAt(inboxListView.SelectedIndices(i))
+                    inboxListView.VirtualListSize = MessageItems.Count
                 Next
 
             End If
@@ -344,12 +344,12 @@ Partial Public Class frmMain
                 Dim deleteHistory As New LogEntry
                 Dim delSentSms As New DatabaseGateway
 
-                For i As Integer = ListView3.SelectedIndices.Count - 1 To 0 Step -1
+                For i As Integer = missCallListView.SelectedIndices.Count - 1 To 0 Step -1
 
-                    deleteHistory.SetId(Convert.ToInt32(ListView3.Items(ListView3.SelectedIndices(i)).Tag))
+                    deleteHistory.SetId(Convert.ToInt32(missCallListView.Items(missCallListView.SelectedIndices(i)).Tag))
                     delSentSms.SaveEntry(deleteHistory)
-                    _contacts.RemoveAt(ListView3.SelectedIndices(i))
-                    ListView3.VirtualListSize = _contacts.Count
+                    _contacts.RemoveAt(missCallListView.SelectedIndices(i))
+                    missCallListView.VirtualListSize = _contacts.Count
                 Next
 
             End If
@@ -365,12 +365,12 @@ Partial Public Class frmMain
                 Dim deleteHistory As New UserProfile
                 Dim delSentSms As New UserProfileService
 
-                For i As Integer = ListView1.SelectedIndices.Count - 1 To 0 Step -1
+                For i As Integer = autoreplyListView.SelectedIndices.Count - 1 To 0 Step -1
 
-                    deleteHistory.SetId(Convert.ToInt32(ListView1.Items(ListView1.SelectedIndices(i)).Tag))
+                    deleteHistory.SetId(Convert.ToInt32(autoreplyListView.Items(autoreplyListView.SelectedIndices(i)).Tag))
                     delSentSms.DeleteProfile(deleteHistory)
-                    QueueItems.RemoveAt(ListView1.SelectedIndices(i))
-                    ListView1.VirtualListSize = QueueItems.Count
+                    QueueItems.RemoveAt(autoreplyListView.SelectedIndices(i))
+                    autoreplyListView.VirtualListSize = QueueItems.Count
                 Next
 
             End If
@@ -390,30 +390,30 @@ Partial Public Class frmMain
                 ' nothing.
                 Select Case e
                     Case ListCommand.Inbox
-                        For i As Integer = GetThirdListView.SelectedIndices.Count - 1 To 0 Step -1
+                        For i As Integer = unsentListView.SelectedIndices.Count - 1 To 0 Step -1
 
-                            deleteHistory.SetId(Convert.ToInt32(GetThirdListView.Items(GetThirdListView.SelectedIndices(i)).Tag))
+                            deleteHistory.SetId(Convert.ToInt32(unsentListView.Items(unsentListView.SelectedIndices(i)).Tag))
                             delSms.DeleteItem(deleteHistory)
-                            InboxItems.RemoveAt(GetThirdListView.SelectedIndices(i))
-                            GetThirdListView.VirtualListSize = InboxItems.Count
+                            InboxItems.RemoveAt(unsentListView.SelectedIndices(i))
+                            unsentListView.VirtualListSize = InboxItems.Count
 
                         Next
                     Case ListCommand.Drafts
-                        For i As Integer = GetFourthListView.SelectedIndices.Count - 1 To 0 Step -1
+                        For i As Integer = sentListView.SelectedIndices.Count - 1 To 0 Step -1
 
-                            deleteHistory.SetId(Convert.ToInt32(GetFourthListView.Items(GetFourthListView.SelectedIndices(i)).Tag))
+                            deleteHistory.SetId(Convert.ToInt32(sentListView.Items(sentListView.SelectedIndices(i)).Tag))
                             delSms.DeleteItem(deleteHistory)
-                            DraftItems.RemoveAt(GetFourthListView.SelectedIndices(i))
-                            GetFourthListView.VirtualListSize = DraftItems.Count
+                            DraftItems.RemoveAt(sentListView.SelectedIndices(i))
+                            sentListView.VirtualListSize = DraftItems.Count
 
                         Next
                     Case ListCommand.Archive
-                        For i As Integer = GetFifthListView.SelectedIndices.Count - 1 To 0 Step -1
+                        For i As Integer = failedListView.SelectedIndices.Count - 1 To 0 Step -1
 
-                            deleteHistory.SetId(Convert.ToInt32(GetFifthListView.Items(GetFifthListView.SelectedIndices(i)).Tag))
+                            deleteHistory.SetId(Convert.ToInt32(failedListView.Items(failedListView.SelectedIndices(i)).Tag))
                             delSms.DeleteItem(deleteHistory)
-                            ArchiveItems.RemoveAt(GetFifthListView.SelectedIndices(i))
-                            GetFifthListView.VirtualListSize = ArchiveItems.Count
+                            ArchiveItems.RemoveAt(failedListView.SelectedIndices(i))
+                            failedListView.VirtualListSize = ArchiveItems.Count
 
                         Next
                 End Select
@@ -431,12 +431,12 @@ Partial Public Class frmMain
                 Dim deleteInbox As New Article
                 Dim delRefuseList As New ArticleService
 
-                For i As Integer = ArchiveView.SelectedIndices.Count - 1 To 0 Step -1
+                For i As Integer = outboxListView.SelectedIndices.Count - 1 To 0 Step -1
 
-                    deleteInbox.SetId(Convert.ToInt32(ArchiveView.Items(ArchiveView.SelectedIndices(i)).Tag))
+                    deleteInbox.SetId(Convert.ToInt32(outboxListView.Items(outboxListView.SelectedIndices(i)).Tag))
                     delRefuseList.DeleteArticle(deleteInbox)
-                    SentItems.RemoveAt(ArchiveView.SelectedIndices(i))
-                    ArchiveView.VirtualListSize = SentItems.Count
+                    SentItems.RemoveAt(outboxListView.SelectedIndices(i))
+                    outboxListView.VirtualListSize = SentItems.Count
 
                 Next
 
@@ -453,12 +453,12 @@ Partial Public Class frmMain
                 Dim deleteTemplate As New EntryRecord
                 Dim delTemplateList As New ModalStore
 
-                For i As Integer = GetSecondListView.SelectedIndices.Count - 1 To 0 Step -1
+                For i As Integer = schedulerListView.SelectedIndices.Count - 1 To 0 Step -1
 
-                    deleteTemplate.SetEntryId(Convert.ToInt32(GetSecondListView.Items(GetSecondListView.SelectedIndices(i)).Tag))
+                    deleteTemplate.SetEntryId(Convert.ToInt32(schedulerListView.Items(schedulerListView.SelectedIndices(i)).Tag))
                     delTemplateList.DeleteEntry(deleteTemplate)
-                    TemplateItems.RemoveAt(GetSecondListView.SelectedIndices(i))
-                    GetSecondListView.VirtualListSize = TemplateItems.Count
+                    TemplateItems.RemoveAt(schedulerListView.SelectedIndices(i))
+                    schedulerListView.VirtualListSize = TemplateItems.Count
                 Next
 
             End If
@@ -476,7 +476,7 @@ Partial Public Class frmMain
         Dim encoder As UnicodeEncoding
 
         Try
-            Dim opnFileDialog As OpenFileDialog = AttachmentDialog
+            Dim opnFileDialog As OpenFileDialog = openFileDialog1
             ' Replace changes every occurrence of "bin" in the path, not only the last folder.
             opnFileDialog.InitialDirectory = Replace(My.Application.Info.DirectoryPath, "bin", StringResolver.ResolveString(1411210958)) + StringResolver.ResolveString(1411210988)
             opnFileDialog.DefaultExt = "txt"
@@ -486,9 +486,9 @@ Partial Public Class frmMain
             If opnFileDialog.ShowDialog() = Windows.Forms.DialogResult.Cancel Then Exit Sub
             opnFileDialog = Nothing
             strUniCode = String.Empty
-            ' AttachmentDialog is the same dialog object as opnFileDialog, so the chosen name is
+            ' openFileDialog1 is the same dialog object as opnFileDialog, so the chosen name is
             ' still there after the local is cleared.
-            strFileName = AttachmentDialog.FileName
+            strFileName = openFileDialog1.FileName
             sw = New IO.BinaryReader(IO.File.OpenRead(strFileName))
             ' The whole file is read at once. CInt limits the length to Int32.
             readBytes = sw.ReadBytes(CInt(sw.BaseStream.Length))
@@ -512,7 +512,7 @@ Partial Public Class frmMain
                 strUniCode = String.Empty
             End If
 
-            NumberFilterBox.Text = strUniCode
+            messageTextBox.Text = strUniCode
 
         Catch ex As Exception
 
@@ -523,27 +523,27 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub PasteSnippetOne(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        NumberFilterBox.Paste(StringResolver.ResolveString(1411211838))
+        messageTextBox.Paste(StringResolver.ResolveString(1411211838))
     End Sub
 
     Private Sub PasteSnippetTwo(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        NumberFilterBox.Paste(StringResolver.ResolveString(1411211843))
+        messageTextBox.Paste(StringResolver.ResolveString(1411211843))
     End Sub
 
     Private Sub PasteSnippetThree(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        NumberFilterBox.Paste(StringResolver.ResolveString(1411211853))
+        messageTextBox.Paste(StringResolver.ResolveString(1411211853))
     End Sub
 
     Private Sub PasteSnippetFour(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        NumberFilterBox.Paste(StringResolver.ResolveString(1411211856))
+        messageTextBox.Paste(StringResolver.ResolveString(1411211856))
     End Sub
 
     Private Sub ToggleExtraPanel(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' The quick-send button is shown only for the third port selector entry.
-        If PortSelector.SelectedIndex = 2 Then
-            QuickSendButton.Visible = True
+        If characterToolStripComboBox.SelectedIndex = 2 Then
+            unicodeButton.Visible = True
         Else
-            QuickSendButton.Visible = False
+            unicodeButton.Visible = False
         End If
     End Sub
 
@@ -604,7 +604,7 @@ Partial Public Class frmMain
             Exit Sub
         End If
 
-        Call CompleteFromList(PhoneNumberBox, MessageList)
+        Call CompleteFromList(toContactTextBox, contactListBox)
 
     End Sub
 
@@ -623,7 +623,7 @@ Partial Public Class frmMain
             Exit Sub
         End If
 
-        Call CompleteFromList(MessageInput, ContactList)
+        Call CompleteFromList(toGroupTextBox, groupListBox)
 
     End Sub
 
