@@ -359,9 +359,8 @@ Partial Public Class frmMain
 #Region "List views and Failed, Template and Schedule Lists"
 
     ''' <summary>
-    ''' Creates the backing lists the loaders fill, and sets up the list views that show them. Each
-    ''' of these views is virtual: it asks for the row at an index of its list, so its
-    ''' VirtualListSize must follow that list's Count.
+    ''' Creates the backing lists the loaders fill. Each list view that shows one is virtual: it asks
+    ''' for the row at an index of its list, so its VirtualListSize must follow that list's Count.
     ''' </summary>
     Private Sub InitializeListViews()
         _contacts = New List(Of ContactRecord2)
@@ -374,14 +373,6 @@ Partial Public Class frmMain
         ReportItems = New List(Of CallLogEntry)
         TemplateItems = New List(Of DraftEntry)
         QueueItems = New List(Of AddressRow)
-
-        For Each lv As ListView In New ListView() {inboxListView, outboxListView, unsentListView, sentListView, failedListView, contactListView, groupListView, schedulerListView, autoreplyListView, missCallListView}
-            lv.View = View.Details
-            lv.FullRowSelect = True
-            lv.HideSelection = False
-            lv.VirtualMode = True
-        Next
-        progressListView.View = View.Details
     End Sub
 
     ''' <summary>
@@ -392,10 +383,6 @@ Partial Public Class frmMain
         Try
             Dim strText, strStatus As String
 
-            failedListView.Clear()
-            For Each column As Integer In New Integer() {1411213282, 1411198605, 1411198621, 1411212415, 1411198659, 1411196996, 1411197060, 1411211311, 1411198688, 1411198721}
-                failedListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(column)), 100, HorizontalAlignment.Left)
-            Next
             failedListView.VirtualListSize = 0
             ArchiveItems.Clear()
 
@@ -429,10 +416,6 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub LoadTemplates()
         Try
-            autoreplyListView.Clear()
-            autoreplyListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411199237)), 150, HorizontalAlignment.Left)
-            autoreplyListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411199270)), 300, HorizontalAlignment.Left)
-            autoreplyListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411199297)), 200, HorizontalAlignment.Left)
             autoreplyListView.VirtualListSize = 0
             QueueItems.Clear()
 
