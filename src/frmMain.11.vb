@@ -395,7 +395,7 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub OnOpenSettingsClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim settingsForm As New frmSettings
-        settingsForm.GetSettingsTabControl.SelectTab(4)
+        settingsForm.TabControl1.SelectTab(4)
         settingsForm.ShowDialog()
         LoadSettingsFromDb()
         LoadConfigFromDb()

@@ -464,7 +464,7 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub OnSettingsClick4(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim settingsForm As New frmSettings
-        settingsForm.GetSettingsTabControl.SelectTab(2)
+        settingsForm.TabControl1.SelectTab(2)
         settingsForm.ShowDialog()
         LoadSettingsFromDb()
         LoadConfigFromDb()

@@ -356,7 +356,7 @@ Partial Public Class frmMain
     End Sub
 #End Region
 
-#Region "List views and Failed, Template and Schedule Lists"
+#Region "Backing lists; Failed, Keyword and Schedule lists"
 
     ''' <summary>
     ''' Creates the backing lists the loaders fill. Each list view that shows one is virtual: it asks

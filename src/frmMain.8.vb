@@ -503,7 +503,7 @@ Partial Public Class frmMain
                     MessageBox.Show(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411210319)), AppHelper.Resources2.GetString(StringResolver.ResolveString(1411210307)), MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, AppHelper.MessageOptions)
                     Dim settingsForm As frmSettings = New frmSettings
 
-                    settingsForm.GetSettingsTabControl().SelectTab(2)
+                    settingsForm.TabControl1.SelectTab(2)
                     settingsForm.ShowDialog()
                     Exit Sub
                 End If

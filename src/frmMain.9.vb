@@ -97,7 +97,7 @@ Partial Public Class frmMain
                     gsmReader.Close()
                     MessageBox.Show(AppHelper.Resources2.GetString("Please setup your device before you can start to send SMS's."), AppHelper.Resources2.GetString("Device not found."), MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, AppHelper.MessageOptions)
                     Dim setSettings As New frmSettings
-                    setSettings.GetSettingsTabControl.SelectTab(2)
+                    setSettings.TabControl1.SelectTab(2)
                     setSettings.ShowDialog()
 
                     callback = _completionCallback3
