@@ -36,12 +36,20 @@ Friend Module AppHelper
     End Function
 
     ''' <summary>
-    ''' Made on first use; released by Dispose before the file is replaced and on exit.
+    ''' Made on first use; released by Dispose before the file is replaced and on exit. A file that
+    ''' does not exist yet is made with the tables of the schema the program carries (Schema.sql).
     ''' </summary>
     Public ReadOnly Property Database() As OleDbDataAccess
         Get
             If m_pDatabase Is Nothing Then
-                m_pDatabase = New OleDbDataAccess(DataFolder() & StringResolver.ResolveString(1411189673), False)
+                Dim path As String = DataFolder() & StringResolver.ResolveString(1411189673)
+                Dim isNew As Boolean = Not File.Exists(path)
+                m_pDatabase = New OleDbDataAccess(path, False)
+                If isNew Then
+                    Using schema As New StreamReader(GetType(AppHelper).Assembly.GetManifestResourceStream("LannoRel.Schema.sql"))
+                        m_pDatabase.ExecuteNonQuery(schema.ReadToEnd(), New OleDb.OleDbParameter() {})
+                    End Using
+                End If
             End If
             Return m_pDatabase
         End Get
