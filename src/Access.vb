@@ -102,6 +102,19 @@ Friend NotInheritable Class MessageRepository
         End Try
     End Function
 
+    ''' <summary>
+    ''' The names of the groups the contact is in, in column 0.
+    ''' </summary>
+    Public Function GetGroupsForID(ByVal p_id As Integer) As OleDb.OleDbDataReader
+        Try
+            Dim parameters(0) As OleDb.OleDbParameter
+            parameters(0) = New OleDb.OleDbParameter("ContactID", p_id)
+            Return AppHelper.Database.ExecuteReader("SELECT ContactGroups.GroupName FROM ContactGroups INNER JOIN GroupMembers ON ContactGroups.ID = GroupMembers.GroupID WHERE GroupMembers.ContactID = ? ORDER BY ContactGroups.GroupName", parameters)
+        Catch ex As Exception
+            Throw
+        End Try
+    End Function
+
 End Class
 
 #End Region
@@ -244,6 +257,266 @@ Friend NotInheritable Class UserProfileRepository
     Public Function ListProfiles() As OleDb.OleDbDataReader
         Try
             Return AppHelper.Database.ExecuteReader(StringResolver.ResolveString(1411199757), New OleDb.OleDbParameter() {})
+        Catch ex As Exception
+            Throw
+        End Try
+    End Function
+
+End Class
+
+#End Region
+
+#Region "Registration Access"
+
+''' <summary>
+''' The registrations. The rules frmSettings saves carry the id it gives them (RuleID 0 or 1); the
+''' rows SaveRegistration adds carry none.
+''' </summary>
+Friend NotInheritable Class ProfileCommands
+
+    Public Sub InsertProfile(ByRef p_sender As Registration)
+        Try
+            Dim parameters(6) As OleDb.OleDbParameter
+            parameters(0) = New OleDb.OleDbParameter("site_name", p_sender.GetName())
+            parameters(1) = New OleDb.OleDbParameter("IsActive", p_sender.GetIsActive())
+            parameters(2) = New OleDb.OleDbParameter("IsVerified", p_sender.GetIsVerified())
+            parameters(3) = New OleDb.OleDbParameter("IsSubscribed", p_sender.GetIsSubscribed())
+            parameters(4) = New OleDb.OleDbParameter("Notes", p_sender.GetNotes())
+            parameters(5) = New OleDb.OleDbParameter("Priority", p_sender.GetPriority())
+            parameters(6) = New OleDb.OleDbParameter("cnfName", p_sender.GetReference())
+            If AppHelper.Database.ExecuteNonQuery("INSERT INTO Registrations (site_name, IsActive, IsVerified, IsSubscribed, Notes, Priority, cnfName) VALUES (?, ?, ?, ?, ?, ?, ?)", parameters) = 1 Then
+                p_sender.SetId(AppHelper.Database.ExecuteScalar(Of Integer)("SELECT last_insert_rowid()", New OleDb.OleDbParameter() {}))
+            End If
+        Catch ex As Exception
+            Throw
+        End Try
+    End Sub
+
+    Public Sub InsertProfileExtended(ByRef p_sender As Registration)
+        Try
+            Dim parameters(16) As OleDb.OleDbParameter
+            parameters(0) = New OleDb.OleDbParameter("site_name", p_sender.GetName())
+            parameters(1) = New OleDb.OleDbParameter("Score", p_sender.GetScore())
+            parameters(2) = New OleDb.OleDbParameter("Level", p_sender.GetLevel())
+            parameters(3) = New OleDb.OleDbParameter("City", p_sender.GetCity())
+            parameters(4) = New OleDb.OleDbParameter("Street", p_sender.GetStreet())
+            parameters(5) = New OleDb.OleDbParameter("HouseNumber", p_sender.GetHouseNumber())
+            parameters(6) = New OleDb.OleDbParameter("Phone", p_sender.GetPhone())
+            parameters(7) = New OleDb.OleDbParameter("Email", p_sender.GetEmail())
+            parameters(8) = New OleDb.OleDbParameter("BirthYear", p_sender.GetBirthYear())
+            parameters(9) = New OleDb.OleDbParameter("IsActive", p_sender.GetIsActive())
+            parameters(10) = New OleDb.OleDbParameter("IsVerified", p_sender.GetIsVerified())
+            parameters(11) = New OleDb.OleDbParameter("IsSubscribed", p_sender.GetIsSubscribed())
+            parameters(12) = New OleDb.OleDbParameter("Notes", p_sender.GetNotes())
+            parameters(13) = New OleDb.OleDbParameter("Priority", p_sender.GetPriority())
+            parameters(14) = New OleDb.OleDbParameter("cnfName", p_sender.GetReference())
+            parameters(15) = New OleDb.OleDbParameter("IsDeleted", p_sender.GetIsDeleted())
+            parameters(16) = New OleDb.OleDbParameter("IsLocked", p_sender.GetIsLocked())
+            If AppHelper.Database.ExecuteNonQuery("INSERT INTO Registrations (site_name, Score, Level, City, Street, HouseNumber, Phone, Email, BirthYear, IsActive, IsVerified, IsSubscribed, Notes, Priority, cnfName, IsDeleted, IsLocked) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)", parameters) = 1 Then
+                p_sender.SetId(AppHelper.Database.ExecuteScalar(Of Integer)("SELECT last_insert_rowid()", New OleDb.OleDbParameter() {}))
+            End If
+        Catch ex As Exception
+            Throw
+        End Try
+    End Sub
+
+    Public Sub DeleteProfileById(ByRef p_id As Integer)
+        Try
+            Dim parameters(0) As OleDb.OleDbParameter
+            parameters(0) = New OleDb.OleDbParameter("ID", p_id)
+            AppHelper.Database.ExecuteNonQuery("DELETE FROM Registrations WHERE ID = ?", parameters)
+        Catch ex As Exception
+            Throw
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Removes the rules; the rows saved without a rule id stay.
+    ''' </summary>
+    Public Sub DeleteAllProfiles()
+        Try
+            AppHelper.Database.ExecuteNonQuery("DELETE FROM Registrations WHERE RuleID IS NOT NULL", New OleDb.OleDbParameter() {})
+        Catch ex As Exception
+            Throw
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Writes the rule with that id, added if it is not there.
+    ''' </summary>
+    Public Sub UpdateProfileDetails(ByRef p_sender As Registration, ByRef p_id As Integer)
+        Try
+            Dim parameters(6) As OleDb.OleDbParameter
+            parameters(0) = New OleDb.OleDbParameter("IsActive", p_sender.GetIsActive())
+            parameters(1) = New OleDb.OleDbParameter("IsVerified", p_sender.GetIsVerified())
+            parameters(2) = New OleDb.OleDbParameter("IsSubscribed", p_sender.GetIsSubscribed())
+            parameters(3) = New OleDb.OleDbParameter("Notes", p_sender.GetNotes())
+            parameters(4) = New OleDb.OleDbParameter("Priority", p_sender.GetPriority())
+            parameters(5) = New OleDb.OleDbParameter("cnfName", p_sender.GetReference())
+            parameters(6) = New OleDb.OleDbParameter("RuleID", p_id)
+            If AppHelper.Database.ExecuteNonQuery("UPDATE Registrations SET IsActive = ?, IsVerified = ?, IsSubscribed = ?, Notes = ?, Priority = ?, cnfName = ? WHERE RuleID = ?", parameters) = 0 Then
+                AppHelper.Database.ExecuteNonQuery("INSERT INTO Registrations (IsActive, IsVerified, IsSubscribed, Notes, Priority, cnfName, RuleID) VALUES (?, ?, ?, ?, ?, ?, ?)", parameters)
+            End If
+        Catch ex As Exception
+            Throw
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The list is joined with the separator frmMain joins it with.
+    ''' </summary>
+    Public Sub DeleteProfilesByList(ByRef p_list As String)
+        Try
+            Dim keys() As String = Split(p_list, StringResolver.ResolveString(1411201458))
+            Dim parameters(keys.GetUpperBound(0)) As OleDb.OleDbParameter
+            Dim marks(keys.GetUpperBound(0)) As String
+            For i As Integer = 0 To keys.GetUpperBound(0)
+                parameters(i) = New OleDb.OleDbParameter("cnfName", keys(i))
+                marks(i) = "?"
+            Next
+            AppHelper.Database.ExecuteNonQuery("DELETE FROM Registrations WHERE cnfName IN (" & String.Join(", ", marks) & ")", parameters)
+        Catch ex As Exception
+            Throw
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The active (or inactive) rule 0, or with p_second the rule 1.
+    ''' </summary>
+    Public Function ReadProfilesByFlags(ByRef p_active As Boolean, ByRef p_second As Boolean) As OleDb.OleDbDataReader
+        Try
+            Dim parameters(1) As OleDb.OleDbParameter
+            parameters(0) = New OleDb.OleDbParameter("IsActive", p_active)
+            parameters(1) = New OleDb.OleDbParameter("RuleID", If(p_second, 1, 0))
+            Return AppHelper.Database.ExecuteReader("SELECT * FROM Registrations WHERE IsActive = ? AND RuleID = ?", parameters)
+        Catch ex As Exception
+            Throw
+        End Try
+    End Function
+
+    Public Function ReadProfileByName(ByRef p_name As String) As OleDb.OleDbDataReader
+        Try
+            Dim parameters(0) As OleDb.OleDbParameter
+            parameters(0) = New OleDb.OleDbParameter("site_name", p_name)
+            Return AppHelper.Database.ExecuteReader("SELECT * FROM Registrations WHERE site_name = ?", parameters)
+        Catch ex As Exception
+            Throw
+        End Try
+    End Function
+
+    Public Function ReadProfilesByFlag(ByRef p_active As Boolean) As OleDb.OleDbDataReader
+        Try
+            Dim parameters(0) As OleDb.OleDbParameter
+            parameters(0) = New OleDb.OleDbParameter("IsActive", p_active)
+            Return AppHelper.Database.ExecuteReader("SELECT * FROM Registrations WHERE IsActive = ? ORDER BY ID", parameters)
+        Catch ex As Exception
+            Throw
+        End Try
+    End Function
+
+    Public Function ReadAllProfiles() As OleDb.OleDbDataReader
+        Try
+            Return AppHelper.Database.ExecuteReader("SELECT * FROM Registrations ORDER BY ID", New OleDb.OleDbParameter() {})
+        Catch ex As Exception
+            Throw
+        End Try
+    End Function
+
+    Public Function CountProfiles() As Integer
+        Try
+            Return AppHelper.Database.ExecuteScalar(Of Integer)("SELECT COUNT(*) FROM Registrations", New OleDb.OleDbParameter() {})
+        Catch ex As Exception
+            Throw
+        End Try
+    End Function
+
+End Class
+
+#End Region
+
+#Region "Schedule Access"
+
+''' <summary>
+''' The schedules. frmScheduler reads the mode text as column 1 and the weekday list as column 12,
+''' so the readers give those places; the NULLs between hold no field.
+''' </summary>
+Friend NotInheritable Class ScheduleRepository
+
+    Private Const SelectEntries As String = "SELECT ID, ScheduleMode, ScheduleType, dtDate, TimeOfSchedule, SchedulerMonthDay, QueryLeft, Status, NULL, NULL, NULL, NULL, WeekDays FROM Scheduler"
+
+    ''' <summary>
+    ''' The description is stored as QueryLeft; one that is not empty keeps frmScheduler out of its
+    ''' full mode.
+    ''' </summary>
+    Public Sub InsertEntry(ByRef p_sender As EntryRecord)
+        Try
+            Dim parameters(7) As OleDb.OleDbParameter
+            parameters(0) = New OleDb.OleDbParameter("ScheduleMode", p_sender.GetEntryName())
+            parameters(1) = New OleDb.OleDbParameter("ScheduleType", p_sender.GetEntrySize())
+            parameters(2) = New OleDb.OleDbParameter("dtDate", p_sender.GetEntryCount())
+            parameters(3) = New OleDb.OleDbParameter("TimeOfSchedule", p_sender.GetEntryDate())
+            parameters(4) = New OleDb.OleDbParameter("SchedulerMonthDay", p_sender.GetEntryRank())
+            parameters(5) = New OleDb.OleDbParameter("QueryLeft", p_sender.GetEntryDescription())
+            parameters(6) = New OleDb.OleDbParameter("Status", p_sender.GetEntryStatus())
+            parameters(7) = New OleDb.OleDbParameter("WeekDays", p_sender.GetEntryCategory())
+            If AppHelper.Database.ExecuteNonQuery("INSERT INTO Scheduler (ScheduleMode, ScheduleType, dtDate, TimeOfSchedule, SchedulerMonthDay, QueryLeft, Status, WeekDays) VALUES (?, ?, ?, ?, ?, ?, ?, ?)", parameters) = 1 Then
+                p_sender.SetEntryId(AppHelper.Database.ExecuteScalar(Of Integer)("SELECT last_insert_rowid()", New OleDb.OleDbParameter() {}))
+            End If
+        Catch ex As Exception
+            Throw
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Writes what frmScheduler edits; the description and status stay.
+    ''' </summary>
+    Public Sub UpdateEntry(ByRef p_sender As EntryRecord)
+        Try
+            Dim parameters(6) As OleDb.OleDbParameter
+            parameters(0) = New OleDb.OleDbParameter("ScheduleMode", p_sender.GetEntryName())
+            parameters(1) = New OleDb.OleDbParameter("ScheduleType", p_sender.GetEntrySize())
+            parameters(2) = New OleDb.OleDbParameter("dtDate", p_sender.GetEntryCount())
+            parameters(3) = New OleDb.OleDbParameter("TimeOfSchedule", p_sender.GetEntryDate())
+            parameters(4) = New OleDb.OleDbParameter("SchedulerMonthDay", p_sender.GetEntryRank())
+            parameters(5) = New OleDb.OleDbParameter("WeekDays", p_sender.GetEntryCategory())
+            parameters(6) = New OleDb.OleDbParameter("ID", p_sender.GetEntryId())
+            AppHelper.Database.ExecuteNonQuery("UPDATE Scheduler SET ScheduleMode = ?, ScheduleType = ?, dtDate = ?, TimeOfSchedule = ?, SchedulerMonthDay = ?, WeekDays = ? WHERE ID = ?", parameters)
+        Catch ex As Exception
+            Throw
+        End Try
+    End Sub
+
+    Public Sub DeleteEntry(ByRef p_sender As EntryRecord)
+        Try
+            Dim parameters(0) As OleDb.OleDbParameter
+            parameters(0) = New OleDb.OleDbParameter("ID", p_sender.GetEntryId())
+            AppHelper.Database.ExecuteNonQuery("DELETE FROM Scheduler WHERE ID = ?", parameters)
+        Catch ex As Exception
+            Throw
+        End Try
+    End Sub
+
+    Public Function ReadEntryById(ByRef p_id As Integer) As OleDb.OleDbDataReader
+        Try
+            Dim parameters(0) As OleDb.OleDbParameter
+            parameters(0) = New OleDb.OleDbParameter("ID", p_id)
+            Return AppHelper.Database.ExecuteReader(SelectEntries & " WHERE ID = ?", parameters)
+        Catch ex As Exception
+            Throw
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' The entries due today (on this date, daily, on this weekday or on this day of the month), by
+    ''' time of day.
+    ''' </summary>
+    Public Function ReadDailySummary() As OleDb.OleDbDataReader
+        Try
+            Dim parameters(2) As OleDb.OleDbParameter
+            parameters(0) = New OleDb.OleDbParameter("dtDate", DateDiff(DateInterval.Day, New DateTime(1970, 1, 1), Today))
+            parameters(1) = New OleDb.OleDbParameter("WeekDays", "%," & Weekday(Today, FirstDayOfWeek.Monday) & ",%")
+            parameters(2) = New OleDb.OleDbParameter("SchedulerMonthDay", Today.Day)
+            Return AppHelper.Database.ExecuteReader(SelectEntries & " WHERE (ScheduleType = 0 AND dtDate = ?) OR ScheduleType = 1 OR (ScheduleType = 2 AND ',' || WeekDays || ',' LIKE ?) OR (ScheduleType = 3 AND SchedulerMonthDay = ?) ORDER BY time(TimeOfSchedule)", parameters)
         Catch ex As Exception
             Throw
         End Try

@@ -559,4 +559,111 @@ Friend NotInheritable Class ProfileStore
 
 End Class
 
+''' <summary>
+''' The auto-reply settings. WriteRecord and WriteFlag write nothing until SetEnabledFlag is given a
+''' non-zero value.
+''' </summary>
+Friend NotInheritable Class FlaggedWriter
+
+#Region " Private Member Variable..."
+
+    Private _store As SettingsStore
+    Private _enabled As Integer
+
+#End Region    ' Member Variable
+
+    Public Sub New()
+        _store = New SettingsStore()
+    End Sub
+
+#Region " Public Method and Properties..."
+
+    Public Sub SetEnabledFlag(ByVal enabled As Integer)
+        _enabled = enabled
+    End Sub
+
+    Public Sub WriteRecord(ByRef record As SettingsRecord)
+        Try
+            If _enabled = 0 Then
+                Return
+            End If
+            _store.WriteRecord(record)
+        Catch ex As Exception
+            Throw
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Turns the auto-reply on or off.
+    ''' </summary>
+    Public Sub WriteFlag(ByRef value As Boolean)
+        Try
+            If _enabled = 0 Then
+                Return
+            End If
+            _store.WriteFlag(value)
+        Catch ex As Exception
+            Throw
+        End Try
+    End Sub
+
+    Public Function ReadRecords() As OleDbDataReader
+        Try
+            Return _store.ReadRecords()
+        Catch ex As Exception
+            Throw
+        End Try
+    End Function
+
+#End Region    ' Public Methods and Properties
+
+End Class
+
+''' <summary>
+''' The one row of auto-reply settings.
+''' </summary>
+Friend NotInheritable Class SettingsStore
+
+#Region " Public Method and Properties..."
+
+    Public Sub WriteRecord(ByRef record As SettingsRecord)
+        Try
+            Dim parameters(8) As OleDbParameter
+            parameters(0) = New OleDbParameter("IsActive", record.GetIsActive())
+            parameters(1) = New OleDbParameter("IsVisible", record.GetIsVisible())
+            parameters(2) = New OleDbParameter("IsLocked", record.GetIsLocked())
+            parameters(3) = New OleDbParameter("Title", record.GetTitle())
+            parameters(4) = New OleDbParameter("IsPinned", record.GetIsPinned())
+            parameters(5) = New OleDbParameter("IsArchived", record.GetIsArchived())
+            parameters(6) = New OleDbParameter("Notes", record.GetNotes())
+            parameters(7) = New OleDbParameter("IsDefault", record.GetIsDefault())
+            parameters(8) = New OleDbParameter("Code", record.GetCode())
+            AppHelper.Database.ExecuteNonQuery("UPDATE AutoReply SET IsActive = ?, IsVisible = ?, IsLocked = ?, Title = ?, IsPinned = ?, IsArchived = ?, Notes = ?, IsDefault = ?, Code = ?", parameters)
+        Catch ex As Exception
+            Throw
+        End Try
+    End Sub
+
+    Public Sub WriteFlag(ByRef value As Boolean)
+        Try
+            Dim parameters(0) As OleDbParameter
+            parameters(0) = New OleDbParameter("IsActive", value)
+            AppHelper.Database.ExecuteNonQuery("UPDATE AutoReply SET IsActive = ?", parameters)
+        Catch ex As Exception
+            Throw
+        End Try
+    End Sub
+
+    Public Function ReadRecords() As OleDbDataReader
+        Try
+            Return AppHelper.Database.ExecuteReader("SELECT * FROM AutoReply", New OleDbParameter() {})
+        Catch ex As Exception
+            Throw
+        End Try
+    End Function
+
+#End Region    ' Public Methods and Properties
+
+End Class
+
 #End Region ' End Dataset Class

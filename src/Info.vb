@@ -7,6 +7,94 @@ Friend NotInheritable Class ImportRow
     Private m_sName As String
     Private m_sValue As String
     Private m_sNote As String
+    Private m_sEmail As String
+    Private m_sFirstName As String
+
+    ''' <summary>
+    ''' The contact's id, which adding the contact sets. GroupID is the same id: a contact row's
+    ''' key goes by that name (frmMain.ContactRow).
+    ''' </summary>
+    Public ReadOnly Property Id() As Integer
+        Get
+            Return Me.m_iId
+        End Get
+    End Property
+
+    Public ReadOnly Property GroupID() As Integer
+        Get
+            Return Me.m_iId
+        End Get
+    End Property
+
+    Public Sub SetId(ByVal Value As Integer)
+        Me.m_iId = Value
+    End Sub
+
+    Public Property Name() As String
+        Get
+            Return Me.m_sName
+        End Get
+        Set(ByVal Value As String)
+            Me.m_sName = Value
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' Number and Mobile are the one mobile number.
+    ''' </summary>
+    Public Property Number() As String
+        Get
+            Return Me.m_sValue
+        End Get
+        Set(ByVal Value As String)
+            Me.m_sValue = Value
+        End Set
+    End Property
+
+    Public Property Mobile() As String
+        Get
+            Return Me.m_sValue
+        End Get
+        Set(ByVal Value As String)
+            Me.m_sValue = Value
+        End Set
+    End Property
+
+    Public Property Email() As String
+        Get
+            Return Me.m_sEmail
+        End Get
+        Set(ByVal Value As String)
+            Me.m_sEmail = Value
+        End Set
+    End Property
+
+    Public Property Extra() As String
+        Get
+            Return Me.m_sNote
+        End Get
+        Set(ByVal Value As String)
+            Me.m_sNote = Value
+        End Set
+    End Property
+
+    Public Property Group() As String
+        Get
+            Return Me.m_sCode
+        End Get
+        Set(ByVal Value As String)
+            Me.m_sCode = Value
+        End Set
+    End Property
+
+    Public Property FirstName() As String
+        Get
+            Return Me.m_sFirstName
+        End Get
+        Set(ByVal Value As String)
+            Me.m_sFirstName = Value
+        End Set
+    End Property
 
 End Class
 
@@ -14,7 +102,119 @@ End Class
 
 #Region "Cache Tag"
 
+''' <summary>
+''' The contacts of the address book.
+''' </summary>
 Friend NotInheritable Class CacheTag
+
+    Public Sub InsertContact(ByRef p_sender As ImportRow)
+        Try
+            Dim parameters(5) As OleDb.OleDbParameter
+            parameters(0) = New OleDb.OleDbParameter("Mobile", p_sender.Mobile)
+            parameters(1) = New OleDb.OleDbParameter("Name", p_sender.Name)
+            parameters(2) = New OleDb.OleDbParameter("FirstName", p_sender.FirstName)
+            parameters(3) = New OleDb.OleDbParameter("Email", p_sender.Email)
+            parameters(4) = New OleDb.OleDbParameter("Extra", p_sender.Extra)
+            parameters(5) = New OleDb.OleDbParameter("GroupName", p_sender.Group)
+            If AppHelper.Database.ExecuteNonQuery("INSERT INTO Contacts (Mobile, Name, FirstName, Email, Extra, GroupName) VALUES (?, ?, ?, ?, ?, ?)", parameters) = 1 Then
+                p_sender.SetId(AppHelper.Database.ExecuteScalar(Of Integer)("SELECT last_insert_rowid()", New OleDb.OleDbParameter() {}))
+            End If
+        Catch ex As Exception
+            Throw
+        End Try
+    End Sub
+
+    Public Sub UpdateContact(ByRef p_sender As ImportRow)
+        Try
+            Dim parameters(6) As OleDb.OleDbParameter
+            parameters(0) = New OleDb.OleDbParameter("Mobile", p_sender.Mobile)
+            parameters(1) = New OleDb.OleDbParameter("Name", p_sender.Name)
+            parameters(2) = New OleDb.OleDbParameter("FirstName", p_sender.FirstName)
+            parameters(3) = New OleDb.OleDbParameter("Email", p_sender.Email)
+            parameters(4) = New OleDb.OleDbParameter("Extra", p_sender.Extra)
+            parameters(5) = New OleDb.OleDbParameter("GroupName", p_sender.Group)
+            parameters(6) = New OleDb.OleDbParameter("ID", p_sender.Id)
+            AppHelper.Database.ExecuteNonQuery("UPDATE Contacts SET Mobile = ?, Name = ?, FirstName = ?, Email = ?, Extra = ?, GroupName = ? WHERE ID = ?", parameters)
+        Catch ex As Exception
+            Throw
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' A mobile number that another contact has is refused with the text of "mobile_exists",
+    ''' which the address-book import counts as ignored.
+    ''' </summary>
+    Public Sub EnsureContactUnique(ByRef p_sender As ImportRow, ByVal p_isUpdate As Boolean)
+        Try
+            Dim parameters(1) As OleDb.OleDbParameter
+            parameters(0) = New OleDb.OleDbParameter("Mobile", p_sender.Mobile)
+            parameters(1) = New OleDb.OleDbParameter("ID", IIf(p_isUpdate, p_sender.Id, 0))
+            If AppHelper.Database.ExecuteScalar(Of Integer)("SELECT COUNT(*) FROM Contacts WHERE Mobile = ? AND ID <> ?", parameters) > 0 Then
+                Throw New DataAccessException(AppHelper.Resources2.GetString("mobile_exists"))
+            End If
+        Catch ex As Exception
+            Throw
+        End Try
+    End Sub
+
+    Public Function CountContact(ByRef p_sender As ImportRow) As Integer
+        Try
+            Dim parameters(1) As OleDb.OleDbParameter
+            parameters(0) = New OleDb.OleDbParameter("Name", p_sender.Name)
+            parameters(1) = New OleDb.OleDbParameter("Mobile", p_sender.Number)
+            Return AppHelper.Database.ExecuteScalar(Of Integer)("SELECT COUNT(*) FROM Contacts WHERE Name = ? AND Mobile = ?", parameters)
+        Catch ex As Exception
+            Throw
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' The contact leaves its groups too.
+    ''' </summary>
+    Public Sub DeleteContact(ByRef p_sender As ImportRow)
+        Try
+            Dim parameters(0) As OleDb.OleDbParameter
+            parameters(0) = New OleDb.OleDbParameter("ID", p_sender.Id)
+            AppHelper.Database.ExecuteNonQuery("DELETE FROM GroupMembers WHERE ContactID = ?", parameters)
+            AppHelper.Database.ExecuteNonQuery("DELETE FROM Contacts WHERE ID = ?", parameters)
+        Catch ex As Exception
+            Throw
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Counts one more message sent to the number, now.
+    ''' </summary>
+    Public Sub AddSent(ByRef p_number As String)
+        Try
+            Dim parameters(1) As OleDb.OleDbParameter
+            parameters(0) = New OleDb.OleDbParameter("LastSent", Now)
+            parameters(1) = New OleDb.OleDbParameter("Mobile", p_number)
+            AppHelper.Database.ExecuteNonQuery("UPDATE Contacts SET SentCount = SentCount + 1, LastSent = ? WHERE Mobile = ?", parameters)
+        Catch ex As Exception
+            Throw
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Columns: id, mobile, name, e-mail, extra, messages sent, last sent. Mode 0 reads every
+    ''' contact; otherwise those whose name or mobile holds the filter, in which / escapes the LIKE
+    ''' marks (frmSearch).
+    ''' </summary>
+    Public Function ReadContacts(ByRef p_filter As String, ByVal p_mode As Integer) As OleDb.OleDbDataReader
+        Try
+            Dim sql As String = "SELECT ID, Mobile, Name, Email, Extra, SentCount, LastSent FROM Contacts"
+            If p_mode = 0 Then
+                Return AppHelper.Database.ExecuteReader(sql & " ORDER BY ID", New OleDb.OleDbParameter() {})
+            End If
+            Dim parameters(1) As OleDb.OleDbParameter
+            parameters(0) = New OleDb.OleDbParameter("Name", "%" & p_filter & "%")
+            parameters(1) = New OleDb.OleDbParameter("Mobile", "%" & p_filter & "%")
+            Return AppHelper.Database.ExecuteReader(sql & " WHERE Name LIKE ? ESCAPE '/' OR Mobile LIKE ? ESCAPE '/' ORDER BY ID", parameters)
+        Catch ex As Exception
+            Throw
+        End Try
+    End Function
 
 End Class
 
@@ -27,13 +227,88 @@ Friend NotInheritable Class ErrorInfo
     Private m_iCode As Integer
     Private m_sMessage As String
 
+    ''' <summary>
+    ''' The id of the group to delete.
+    ''' </summary>
+    Public Function GetId() As Integer
+        Return Me.m_iCode
+    End Function
+
+    Public Sub SetId(ByVal Value As Integer)
+        Me.m_iCode = Value
+    End Sub
+
 End Class
 
 #End Region
 
 #Region "Session"
 
+''' <summary>
+''' The groups of the address book and their members.
+''' </summary>
 Friend NotInheritable Class Session
+
+    ''' <summary>
+    ''' Puts the contact in the group of that name, made if there is none.
+    ''' </summary>
+    Public Sub InsertMember(ByRef p_group As String, ByRef p_contactId As Integer)
+        Try
+            Dim names(0) As OleDb.OleDbParameter
+            names(0) = New OleDb.OleDbParameter("GroupName", p_group)
+            Dim groupId As Integer = AppHelper.Database.ExecuteScalar(Of Integer)("SELECT ID FROM ContactGroups WHERE GroupName = ?", names)
+            If groupId = 0 Then
+                AppHelper.Database.ExecuteNonQuery("INSERT INTO ContactGroups (GroupName) VALUES (?)", names)
+                groupId = AppHelper.Database.ExecuteScalar(Of Integer)("SELECT last_insert_rowid()", New OleDb.OleDbParameter() {})
+            End If
+            Dim parameters(1) As OleDb.OleDbParameter
+            parameters(0) = New OleDb.OleDbParameter("GroupID", groupId)
+            parameters(1) = New OleDb.OleDbParameter("ContactID", p_contactId)
+            AppHelper.Database.ExecuteNonQuery("INSERT INTO GroupMembers (GroupID, ContactID) VALUES (?, ?)", parameters)
+        Catch ex As Exception
+            Throw
+        End Try
+    End Sub
+
+    Public Sub DeleteGroup(ByRef p_sender As ErrorInfo)
+        Try
+            Dim parameters(0) As OleDb.OleDbParameter
+            parameters(0) = New OleDb.OleDbParameter("ID", p_sender.GetId())
+            AppHelper.Database.ExecuteNonQuery("DELETE FROM GroupMembers WHERE GroupID = ?", parameters)
+            AppHelper.Database.ExecuteNonQuery("DELETE FROM ContactGroups WHERE ID = ?", parameters)
+        Catch ex As Exception
+            Throw
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Columns: id, name.
+    ''' </summary>
+    Public Function ReadGroups() As OleDb.OleDbDataReader
+        Try
+            Return AppHelper.Database.ExecuteReader("SELECT ID, GroupName FROM ContactGroups ORDER BY ID", New OleDb.OleDbParameter() {})
+        Catch ex As Exception
+            Throw
+        End Try
+    End Function
+
+    Public Function CountMembers(ByRef p_groupId As Integer) As Integer
+        Try
+            Dim parameters(0) As OleDb.OleDbParameter
+            parameters(0) = New OleDb.OleDbParameter("GroupID", p_groupId)
+            Return AppHelper.Database.ExecuteScalar(Of Integer)("SELECT COUNT(*) FROM GroupMembers WHERE GroupID = ?", parameters)
+        Catch ex As Exception
+            Throw
+        End Try
+    End Function
+
+    Public Function CountGroups() As Integer
+        Try
+            Return AppHelper.Database.ExecuteScalar(Of Integer)("SELECT COUNT(*) FROM ContactGroups", New OleDb.OleDbParameter() {})
+        Catch ex As Exception
+            Throw
+        End Try
+    End Function
 
 End Class
 
@@ -417,6 +692,193 @@ Friend NotInheritable Class UserProfile
 
     Public Sub SetBio(ByVal Value As String)
         Me.m_sBio = Value
+    End Sub
+
+End Class
+
+#End Region
+
+#Region "Entry Record"
+
+''' <summary>
+''' A schedule: name the mode text, size the type code, date the time, count the day number, category
+''' the weekday list, rank the month day (frmScheduler.SaveSchedule).
+''' </summary>
+Friend NotInheritable Class EntryRecord
+
+    Private m_iEntryId As Integer
+    Private m_sEntryName As String
+    Private m_iEntrySize As Integer
+    Private m_dEntryDate As System.DateTime
+    Private m_iEntryCount As Integer
+    Private m_sEntryCategory As String
+    Private m_iEntryRank As Integer
+    Private m_sEntryDescription As String
+    Private m_iEntryStatus As Integer
+
+    Public Function GetEntryId() As Integer
+        Return Me.m_iEntryId
+    End Function
+
+    Public Sub SetEntryId(ByVal Value As Integer)
+        Me.m_iEntryId = Value
+    End Sub
+
+    Public Function GetEntryName() As String
+        Return Me.m_sEntryName
+    End Function
+
+    Public Sub SetEntryName(ByVal Value As String)
+        Me.m_sEntryName = Value
+    End Sub
+
+    Public Function GetEntrySize() As Integer
+        Return Me.m_iEntrySize
+    End Function
+
+    Public Sub SetEntrySize(ByVal Value As Integer)
+        Me.m_iEntrySize = Value
+    End Sub
+
+    Public Function GetEntryDate() As DateTime
+        Return Me.m_dEntryDate
+    End Function
+
+    Public Sub SetEntryDate(ByVal Value As System.DateTime)
+        Me.m_dEntryDate = Value
+    End Sub
+
+    Public Function GetEntryCount() As Integer
+        Return Me.m_iEntryCount
+    End Function
+
+    Public Sub SetEntryCount(ByVal Value As Integer)
+        Me.m_iEntryCount = Value
+    End Sub
+
+    Public Function GetEntryCategory() As String
+        Return Me.m_sEntryCategory
+    End Function
+
+    Public Sub SetEntryCategory(ByVal Value As String)
+        Me.m_sEntryCategory = Value
+    End Sub
+
+    Public Function GetEntryRank() As Integer
+        Return Me.m_iEntryRank
+    End Function
+
+    Public Sub SetEntryRank(ByVal Value As Integer)
+        Me.m_iEntryRank = Value
+    End Sub
+
+    Public Function GetEntryDescription() As String
+        Return Me.m_sEntryDescription
+    End Function
+
+    Public Sub SetEntryDescription(ByVal Value As String)
+        Me.m_sEntryDescription = Value
+    End Sub
+
+    Public Function GetEntryStatus() As Integer
+        Return Me.m_iEntryStatus
+    End Function
+
+    Public Sub SetEntryStatus(ByVal Value As Integer)
+        Me.m_iEntryStatus = Value
+    End Sub
+
+End Class
+
+#End Region
+
+#Region "Settings Record"
+
+''' <summary>
+''' The auto-reply settings.
+''' </summary>
+Friend NotInheritable Class SettingsRecord
+
+    Private m_bIsActive As Boolean
+    Private m_bIsVisible As Boolean
+    Private m_bIsLocked As Boolean
+    Private m_sTitle As String
+    Private m_bIsPinned As Boolean
+    Private m_bIsArchived As Boolean
+    Private m_sNotes As String
+    Private m_bIsDefault As Boolean
+    Private m_sCode As String
+
+    Public Function GetIsActive() As Boolean
+        Return Me.m_bIsActive
+    End Function
+
+    Public Sub SetIsActive(ByVal Value As Boolean)
+        Me.m_bIsActive = Value
+    End Sub
+
+    Public Function GetIsVisible() As Boolean
+        Return Me.m_bIsVisible
+    End Function
+
+    Public Sub SetIsVisible(ByVal Value As Boolean)
+        Me.m_bIsVisible = Value
+    End Sub
+
+    Public Function GetIsLocked() As Boolean
+        Return Me.m_bIsLocked
+    End Function
+
+    Public Sub SetIsLocked(ByVal Value As Boolean)
+        Me.m_bIsLocked = Value
+    End Sub
+
+    Public Function GetTitle() As String
+        Return Me.m_sTitle
+    End Function
+
+    Public Sub SetTitle(ByVal Value As String)
+        Me.m_sTitle = Value
+    End Sub
+
+    Public Function GetIsPinned() As Boolean
+        Return Me.m_bIsPinned
+    End Function
+
+    Public Sub SetIsPinned(ByVal Value As Boolean)
+        Me.m_bIsPinned = Value
+    End Sub
+
+    Public Function GetIsArchived() As Boolean
+        Return Me.m_bIsArchived
+    End Function
+
+    Public Sub SetIsArchived(ByVal Value As Boolean)
+        Me.m_bIsArchived = Value
+    End Sub
+
+    Public Function GetNotes() As String
+        Return Me.m_sNotes
+    End Function
+
+    Public Sub SetNotes(ByVal Value As String)
+        Me.m_sNotes = Value
+    End Sub
+
+    Public Function GetIsDefault() As Boolean
+        Return Me.m_bIsDefault
+    End Function
+
+    Public Sub SetIsDefault(ByVal Value As Boolean)
+        Me.m_bIsDefault = Value
+    End Sub
+
+    Public Function GetCode() As String
+        Return Me.m_sCode
+    End Function
+
+    Public Sub SetCode(ByVal Value As String)
+        Me.m_sCode = Value
     End Sub
 
 End Class

@@ -1,5 +1,9 @@
 #Region "Holders"
 
+''' <summary>
+''' The contacts of the address book. Mode 0 adds a contact, any other mode writes it over the one
+''' with its id.
+''' </summary>
 Friend NotInheritable Class CacheHolder
 
     Private m_pTag As CacheTag
@@ -9,8 +13,72 @@ Friend NotInheritable Class CacheHolder
         Me.m_pTag = New CacheTag
     End Sub
 
+    Public Property Active() As Integer
+        Get
+            Return Me.m_iMode
+        End Get
+        Set(ByVal Value As Integer)
+            Me.m_iMode = Value
+        End Set
+    End Property
+
+    Public Sub SetMode(ByVal Value As Integer)
+        Me.m_iMode = Value
+    End Sub
+
+    Public Sub AddContact(ByRef p_sender As ImportRow)
+        Try
+            If Me.m_iMode = 0 Then
+                Me.m_pTag.EnsureContactUnique(p_sender, False)
+                Me.m_pTag.InsertContact(p_sender)
+            Else
+                Me.m_pTag.EnsureContactUnique(p_sender, True)
+                Me.m_pTag.UpdateContact(p_sender)
+            End If
+        Catch ex As Exception
+            Throw
+        End Try
+    End Sub
+
+    Public Sub Add(ByRef p_sender As ImportRow)
+        Me.AddContact(p_sender)
+    End Sub
+
+    ''' <summary>
+    ''' True when a contact has both this name and this number.
+    ''' </summary>
+    Public Function ContainsContact(ByRef p_sender As ImportRow) As Boolean
+        Try
+            Return Me.m_pTag.CountContact(p_sender) > 0
+        Catch ex As Exception
+            Throw
+        End Try
+    End Function
+
+    Public Sub DeleteRow(ByRef p_sender As ImportRow)
+        Try
+            Me.m_pTag.DeleteContact(p_sender)
+        Catch ex As Exception
+            Throw
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Counts a message sent to the number.
+    ''' </summary>
+    Public Sub dq(ByVal p_number As String)
+        Try
+            Me.m_pTag.AddSent(p_number)
+        Catch ex As Exception
+            Throw
+        End Try
+    End Sub
+
 End Class
 
+''' <summary>
+''' The groups of the address book.
+''' </summary>
 Friend NotInheritable Class SessionHolder
 
     Private m_pSession As Session
@@ -20,8 +88,57 @@ Friend NotInheritable Class SessionHolder
         Me.m_pSession = New Session
     End Sub
 
+    ''' <summary>
+    ''' Puts the contact in the named group; a contact with no group name joins none.
+    ''' </summary>
+    Public Sub AddMember(ByVal p_group As String, ByVal p_contactId As Integer)
+        Try
+            If p_group.Length = 0 Then
+                Exit Sub
+            End If
+            Me.m_pSession.InsertMember(p_group, p_contactId)
+        Catch ex As Exception
+            Throw
+        End Try
+    End Sub
+
+    Public Sub AddSuffix(ByVal p_group As String, ByVal p_contactId As Integer)
+        Me.AddMember(p_group, p_contactId)
+    End Sub
+
+    Public Sub DeleteEntry(ByRef p_sender As ErrorInfo)
+        Try
+            Me.m_pSession.DeleteGroup(p_sender)
+        Catch ex As Exception
+            Throw
+        End Try
+    End Sub
+
+    Public Function GetTemplateDetailList() As OleDb.OleDbDataReader
+        Try
+            Return Me.m_pSession.ReadGroups()
+        Catch ex As Exception
+            Throw
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' The number of contacts in the group.
+    ''' </summary>
+    Public Function PBCContactDetailCount(ByVal p_groupId As Integer) As Integer
+        Try
+            Return Me.m_pSession.CountMembers(p_groupId)
+        Catch ex As Exception
+            Throw
+        End Try
+    End Function
+
 End Class
 
+''' <summary>
+''' The received messages. es(DataSet) writes the rows back only once es(Integer) has set a mode
+''' other than 0.
+''' </summary>
 Friend NotInheritable Class MessageRepositoryHolder
 
     Private m_pAccess As MessageRepository
@@ -29,6 +146,83 @@ Friend NotInheritable Class MessageRepositoryHolder
 
     Sub New()
         Me.m_pAccess = New MessageRepository
+    End Sub
+
+    Public Sub DeleteMessage(ByRef p_sender As Message2)
+        Try
+            Me.m_pAccess.DeleteMessage(p_sender)
+        Catch ex As Exception
+            Throw
+        End Try
+    End Sub
+
+    Public Function GetPhoneBookContactList(ByRef p_text As String) As OleDb.OleDbDataReader
+        Try
+            Return Me.m_pAccess.SearchMessages(p_text)
+        Catch ex As Exception
+            Throw
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Id 0 reads every message.
+    ''' </summary>
+    Public Function GetPhoneBookContactList(ByRef p_id As Integer) As OleDb.OleDbDataReader
+        Try
+            Return Me.m_pAccess.FindMessage(p_id)
+        Catch ex As Exception
+            Throw
+        End Try
+    End Function
+
+    Public Function ReadMessages(ByRef p_pattern As String, ByVal p_flag As Boolean) As OleDb.OleDbDataReader
+        Try
+            Return Me.m_pAccess.SearchMessagesByPattern(p_pattern, p_flag)
+        Catch ex As Exception
+            Throw
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' The unread messages.
+    ''' </summary>
+    Public Function GetCount() As Integer
+        Try
+            Return Me.m_pAccess.CountPendingMessages()
+        Catch ex As Exception
+            Throw
+        End Try
+    End Function
+
+    Public Function et() As Integer
+        Try
+            Return Me.m_pAccess.CountMessages()
+        Catch ex As Exception
+            Throw
+        End Try
+    End Function
+
+    Public Function ccj() As DataSet
+        Try
+            Return Me.m_pAccess.LoadMessageSet()
+        Catch ex As Exception
+            Throw
+        End Try
+    End Function
+
+    Public Sub es(ByVal Value As Integer)
+        Me.m_iMode = Value
+    End Sub
+
+    Public Sub es(ByRef p_data As DataSet)
+        Try
+            If Me.m_iMode = 0 Then
+                Exit Sub
+            End If
+            Me.m_pAccess.FillMessages(p_data)
+        Catch ex As Exception
+            Throw
+        End Try
     End Sub
 
 End Class
@@ -249,6 +443,170 @@ Friend NotInheritable Class RegistrationService
     End Function
 
 #End Region
+
+End Class
+
+#End Region
+
+#Region "Item Bll"
+
+''' <summary>
+''' The sent and failed items. Mode 0 saves a new item, mode 1 its send result.
+''' </summary>
+Friend NotInheritable Class ItemManager
+
+    Private m_pAccess As PageRepository
+    Private m_iMode As Integer
+
+    Sub New()
+        Me.m_pAccess = New PageRepository
+    End Sub
+
+    Public Sub SetMode(ByVal Value As Integer)
+        Me.m_iMode = Value
+    End Sub
+
+    Public Sub SaveItem(ByRef p_sender As PageRecord)
+        Try
+            If Me.m_iMode = 0 Then
+                Me.m_pAccess.InsertPage(p_sender)
+            Else
+                Me.m_pAccess.UpdatePage(p_sender)
+            End If
+        Catch ex As Exception
+            Throw
+        End Try
+    End Sub
+
+    Public Sub DeleteItem(ByRef p_sender As PageRecord)
+        Try
+            Me.m_pAccess.DeletePage(p_sender)
+        Catch ex As Exception
+            Throw
+        End Try
+    End Sub
+
+    Public Function LoadItemById(ByVal p_id As Integer) As OleDb.OleDbDataReader
+        Try
+            Return Me.m_pAccess.ReadPageById(p_id)
+        Catch ex As Exception
+            Throw
+        End Try
+    End Function
+
+End Class
+
+#End Region
+
+#Region "Schedule Bll"
+
+''' <summary>
+''' The schedules. Mode 0 saves a new entry, any other mode an edited one.
+''' </summary>
+Friend NotInheritable Class ModalStore
+
+    Private m_pAccess As ScheduleRepository
+    Private m_iMode As Integer
+
+    Sub New()
+        Me.m_pAccess = New ScheduleRepository
+    End Sub
+
+    Public Sub SetMode(ByVal Value As Integer)
+        Me.m_iMode = Value
+    End Sub
+
+    Public Sub SaveEntry(ByRef p_sender As EntryRecord)
+        Try
+            If Me.m_iMode = 0 Then
+                Me.m_pAccess.InsertEntry(p_sender)
+            Else
+                Me.m_pAccess.UpdateEntry(p_sender)
+            End If
+        Catch ex As Exception
+            Throw
+        End Try
+    End Sub
+
+    Public Sub DeleteEntry(ByRef p_sender As EntryRecord)
+        Try
+            Me.m_pAccess.DeleteEntry(p_sender)
+        Catch ex As Exception
+            Throw
+        End Try
+    End Sub
+
+    Public Function LoadEntryById(ByVal p_id As Integer) As OleDb.OleDbDataReader
+        Try
+            Return Me.m_pAccess.ReadEntryById(p_id)
+        Catch ex As Exception
+            Throw
+        End Try
+    End Function
+
+    Public Function LoadDailySummary() As OleDb.OleDbDataReader
+        Try
+            Return Me.m_pAccess.ReadDailySummary()
+        Catch ex As Exception
+            Throw
+        End Try
+    End Function
+
+End Class
+
+#End Region
+
+#Region "Address Book Queries"
+
+Friend NotInheritable Class Database
+
+    Private m_pAccess As CacheTag
+
+    Sub New()
+        Me.m_pAccess = New CacheTag
+    End Sub
+
+    ''' <summary>
+    ''' Mode 0 reads every contact, mode 1 those matching the filter.
+    ''' </summary>
+    Public Function GetContacts(ByVal p_filter As String, ByVal p_mode As Integer) As OleDb.OleDbDataReader
+        Try
+            Return Me.m_pAccess.ReadContacts(p_filter, p_mode)
+        Catch ex As Exception
+            Throw
+        End Try
+    End Function
+
+End Class
+
+''' <summary>
+''' The inbox for the export, and the number of groups for the address-book overview.
+''' </summary>
+Friend NotInheritable Class InboxQuery
+
+    Private m_pAccess As MessageRepository
+    Private m_pGroups As Session
+
+    Sub New()
+        Me.m_pAccess = New MessageRepository
+        Me.m_pGroups = New Session
+    End Sub
+
+    Public Function ReadSMSFolder() As OleDb.OleDbDataReader
+        Try
+            Return Me.m_pAccess.ReadAllMessages()
+        Catch ex As Exception
+            Throw
+        End Try
+    End Function
+
+    Public Function GetGroupCount() As Integer
+        Try
+            Return Me.m_pGroups.CountGroups()
+        Catch ex As Exception
+            Throw
+        End Try
+    End Function
 
 End Class
 
