@@ -144,7 +144,7 @@ Public Class frmExportSMS
             Else
 
                 swFile.WriteLine("Status" & vbTab & "Date" & vbTab & "SMS Center" & vbTab & "Sender" & vbTab & "Destination" & vbTab & "Message" & vbTab & "Group")
-                Dim DbSMSOut As New OutboxQuery
+                Dim DbSMSOut As New ArticleService
                 Dim readerSMSOut As OleDb.OleDbDataReader = DbSMSOut.ListArticles
 
                 If readerSMSOut.HasRows = True Then
