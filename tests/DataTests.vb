@@ -1,0 +1,237 @@
+Imports System.Resources
+Imports LannoRel
+
+''' <summary>
+''' The data jobs through the program's own classes, each test on a new database that the program
+''' makes from its schema.
+''' </summary>
+<TestFixture>
+Public Class DataTests
+
+    ''' <summary>
+    ''' Gives each key's text as "text of" and the key, where the program reads frmMain's resources.
+    ''' </summary>
+    Private NotInheritable Class KeyText
+        Inherits ResourceManager
+
+        Public Overrides Function GetString(ByVal name As String) As String
+            Return "text of " & name
+        End Function
+    End Class
+
+    <SetUp>
+    Public Sub NewDatabase()
+        DataFolderSetUp.ResetDatabase()
+    End Sub
+
+    ' As frmScheduler fills it: mode text, type code, time, day number, weekday list, month day.
+    Private Shared Function Schedule(ByVal mode As String, ByVal type As Integer, ByVal time As Date, ByVal day As Integer, ByVal weekDays As String, ByVal monthDay As Integer) As EntryRecord
+        Dim entry As New EntryRecord
+        entry.SetEntryName(mode)
+        entry.SetEntrySize(type)
+        entry.SetEntryDate(time)
+        entry.SetEntryCount(day)
+        entry.SetEntryCategory(weekDays)
+        entry.SetEntryRank(monthDay)
+        Return entry
+    End Function
+
+    ' As frmMain.EditSchedule saves a new entry.
+    Private Shared Sub SaveNew(ByVal entry As EntryRecord)
+        Dim store As New ModalStore
+        entry.SetEntryDescription(String.Empty)
+        entry.SetEntryStatus(0)
+        store.SetMode(0)
+        store.SaveEntry(entry)
+    End Sub
+
+    Private Shared Function AddContact(ByVal name As String, ByVal mobile As String, ByVal group As String) As ImportRow
+        Dim row As New ImportRow
+        row.Name = name
+        row.Mobile = mobile
+        row.Email = name & "@example.org"
+        row.Extra = String.Empty
+        Dim book As New CacheHolder
+        book.Active = 0
+        book.Add(row)
+        Dim groups As New SessionHolder
+        groups.AddMember(group, row.GroupID)
+        Return row
+    End Function
+
+    <Test>
+    Public Sub ScheduleIsReadBackAsSavedEditedAndDeleted()
+        Dim entry As EntryRecord = Schedule("Receive", 2, #10:30:00 AM#, 0, "1,3,7", 0)
+        SaveNew(entry)
+        Dim store As New ModalStore
+        Using dr = store.LoadEntryById(entry.GetEntryId())
+            Assert.That(dr.Read(), [Is].True)
+            Assert.That(dr(1), [Is].EqualTo("Receive"))
+            Assert.That(dr("ScheduleType"), [Is].EqualTo(2))
+            Assert.That(dr("TimeOfSchedule"), [Is].EqualTo(#10:30:00 AM#))
+            Assert.That(dr(12), [Is].EqualTo("1,3,7"))
+            Assert.That(dr("QueryLeft"), [Is].EqualTo(String.Empty))
+        End Using
+
+        ' frmScheduler's edit carries the id; frmMain saves it with mode 1.
+        Dim edited As EntryRecord = Schedule("Send", 0, #8:15:00 PM#, 20000, String.Empty, 0)
+        edited.SetEntryId(entry.GetEntryId())
+        store.SetMode(1)
+        store.SaveEntry(edited)
+        Using dr = store.LoadEntryById(entry.GetEntryId())
+            Assert.That(dr.Read(), [Is].True)
+            Assert.That(dr(1), [Is].EqualTo("Send"))
+            Assert.That(dr("ScheduleType"), [Is].EqualTo(0))
+            Assert.That(dr("dtDate"), [Is].EqualTo(20000))
+            Assert.That(dr("TimeOfSchedule"), [Is].EqualTo(#8:15:00 PM#))
+            Assert.That(dr("QueryLeft"), [Is].EqualTo(String.Empty))
+        End Using
+
+        store.DeleteEntry(edited)
+        Using dr = store.LoadEntryById(entry.GetEntryId())
+            Assert.That(dr.HasRows, [Is].False)
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub DailySummaryListsTodaysSchedulesByTime()
+        Dim dayNumber As Integer = CInt(DateDiff(DateInterval.Day, New DateTime(1970, 1, 1), Today))
+        Dim thisWeekDay As Integer = Weekday(Today, FirstDayOfWeek.Monday)
+        Dim otherWeekDay As Integer = thisWeekDay Mod 7 + 1
+        Dim otherMonthDay As Integer = Today.Day Mod 28 + 1
+        SaveNew(Schedule("on this date", 0, #11:00:00 AM#, dayNumber, String.Empty, 0))
+        SaveNew(Schedule("on another date", 0, #6:00:00 AM#, dayNumber + 1, String.Empty, 0))
+        SaveNew(Schedule("daily", 1, #9:00:00 AM#, 0, String.Empty, 0))
+        SaveNew(Schedule("on this weekday", 2, #10:30:00 AM#, 0, otherWeekDay & "," & thisWeekDay, 0))
+        SaveNew(Schedule("on another weekday", 2, #6:00:00 AM#, 0, CStr(otherWeekDay), 0))
+        SaveNew(Schedule("on this month day", 3, #7:00:00 AM#, 0, String.Empty, Today.Day))
+        SaveNew(Schedule("on another month day", 3, #6:00:00 AM#, 0, String.Empty, otherMonthDay))
+
+        Dim listed As New List(Of String)
+        Using dr = New ModalStore().LoadDailySummary()
+            While dr.Read()
+                listed.Add(CStr(dr(1)))
+            End While
+        End Using
+        Assert.That(listed, [Is].EqualTo({"on this month day", "daily", "on this weekday", "on this date"}))
+    End Sub
+
+    <Test>
+    Public Sub ImportedContactIsListedAndItsMobileRefusedTwice()
+        Dim resources As ResourceManager = AppHelper.Resources2
+        AppHelper.Resources2 = New KeyText()
+        Try
+            Dim ann As ImportRow = AddContact("Ann", "+4912345", String.Empty)
+            Dim bob As New ImportRow
+            bob.Name = "Bob"
+            bob.Mobile = "+4912345"
+            Dim book As New CacheHolder
+            book.Active = 0
+            Dim refused = Assert.Throws(Of DataAccessException)(Sub() book.Add(bob))
+            Assert.That(refused.Message, [Is].EqualTo(AppHelper.Resources2.GetString("mobile_exists")))
+
+            ' frmMain counts each message sent to the number (dq) in the list's columns 5 and 6.
+            book.dq("+4912345")
+            Using dr = New Database().GetContacts(String.Empty, 0)
+                Assert.That(dr.Read(), [Is].True)
+                Assert.That({dr(0), dr(1), dr(2), dr(3), dr(5)}, [Is].EqualTo({ann.Id, "+4912345", "Ann", "Ann@example.org", 1}))
+                Assert.That(dr(6), [Is].InstanceOf(Of Date))
+                Assert.That(dr.Read(), [Is].False)
+            End Using
+        Finally
+            AppHelper.Resources2 = resources
+        End Try
+    End Sub
+
+    <Test>
+    Public Sub ContactSearchTakesFrmSearchsEscapedText()
+        AddContact("Ann 50%", "+4912345", String.Empty)
+        AddContact("Bob 500", "+4954321", String.Empty)
+        Dim found As New List(Of String)
+        ' frmSearch.spLikeSolution gives "50/%" for "50%".
+        Using dr = New Database().GetContacts("50/%", 1)
+            While dr.Read()
+                found.Add(CStr(dr(2)))
+            End While
+        End Using
+        Assert.That(found, [Is].EqualTo({"Ann 50%"}))
+    End Sub
+
+    <Test>
+    Public Sub GroupMembersAreCountedUntilTheyLeave()
+        Dim ann As ImportRow = AddContact("Ann", "+491", "Friends")
+        AddContact("Bob", "+492", "Friends")
+        AddContact("Cid", "+493", String.Empty)
+
+        Dim groups As New SessionHolder
+        Dim groupId As Integer
+        Using dr = groups.GetTemplateDetailList()
+            Assert.That(dr.Read(), [Is].True)
+            Assert.That(dr(1), [Is].EqualTo("Friends"))
+            groupId = CInt(dr(0))
+            Assert.That(dr.Read(), [Is].False)
+        End Using
+        Assert.That(groups.PBCContactDetailCount(groupId), [Is].EqualTo(2))
+        Assert.That(New InboxQuery().GetGroupCount(), [Is].EqualTo(1))
+        Using dr = New MessageRepository().GetGroupsForID(ann.Id)
+            Assert.That(dr.Read(), [Is].True)
+            Assert.That(dr(0), [Is].EqualTo("Friends"))
+        End Using
+
+        Dim book As New CacheHolder
+        book.DeleteRow(ann)
+        Assert.That(groups.PBCContactDetailCount(groupId), [Is].EqualTo(1))
+        Dim group As New ErrorInfo
+        group.SetId(groupId)
+        groups.DeleteEntry(group)
+        Assert.That(New InboxQuery().GetGroupCount(), [Is].EqualTo(0))
+    End Sub
+
+    ' As frmSettings.SaveSettings writes the two rules, then as frmMain.8 and frmMain.9 read them.
+    <Test>
+    Public Sub RegistrationRulesSavedBySettingsAreReadByTheModemFilters()
+        Dim service As New RegistrationService
+        Dim registration As New Registration
+        registration.SetIsActive(True)
+        registration.SetIsSubscribed(True)
+        registration.SetIsVerified(False)
+        registration.SetNotes("SM")
+        registration.SetPriority(1)
+        registration.SetReference("Read modem")
+        service.SetSaveMode(1)
+        service.PurgeRegistrations()
+        service.SaveRegistrationWithId(registration, 0)
+        registration.SetReference("Missed-call modem")
+        service.SaveRegistrationWithId(registration, 1)
+
+        Using dr = New RegistrationService().ListRegistrationsFiltered(True, False)
+            Assert.That(dr.Read(), [Is].True)
+            Assert.That(dr("cnfName"), [Is].EqualTo("Read modem"))
+            Assert.That(dr.Read(), [Is].False)
+        End Using
+        Using dr = New RegistrationService().ListRegistrationsFiltered(True, True)
+            Assert.That(dr.Read(), [Is].True)
+            Assert.That(CStr(dr.Item("cnfName")), [Is].EqualTo("Missed-call modem"))
+        End Using
+
+        ' Saved again with the second rule unticked: the purge leaves none.
+        service.SetSaveMode(1)
+        service.PurgeRegistrations()
+        service.SaveRegistrationWithId(registration, 0)
+        Using dr = New RegistrationService().ListRegistrationsFiltered(True, True)
+            Assert.That(dr.HasRows, [Is].False)
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub HiddenSqlFailsOnTheDatabaseAndTheProgramGoesOn()
+        Dim profiles As New ProfileGateway
+        Assert.That(Sub() profiles.LoadAll(), Throws.Exception.With.Message.Contains(StringResolver.ResolveString(1411192414)))
+        ' A count whose statement fails reads as 0.
+        Assert.That(New MessageRepositoryHolder().GetCount(), [Is].EqualTo(0))
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
+        Assert.That(New InboxQuery().GetGroupCount(), [Is].EqualTo(0))
+    End Sub
+
+End Class
