@@ -102,9 +102,6 @@ Friend NotInheritable Class MessageRepository
         End Try
     End Function
 
-    ''' <summary>
-    ''' The names of the groups the contact is in, in column 0.
-    ''' </summary>
     Public Function GetGroupsForID(ByVal p_id As Integer) As OleDb.OleDbDataReader
         Try
             Dim parameters(0) As OleDb.OleDbParameter
@@ -268,10 +265,6 @@ End Class
 
 #Region "Registration Access"
 
-''' <summary>
-''' The registrations. The rules frmSettings saves carry the id it gives them (RuleID 0 or 1); the
-''' rows SaveRegistration adds carry none.
-''' </summary>
 Friend NotInheritable Class ProfileCommands
 
     Public Sub InsertProfile(ByRef p_sender As Registration)
@@ -330,9 +323,7 @@ Friend NotInheritable Class ProfileCommands
         End Try
     End Sub
 
-    ''' <summary>
-    ''' Removes the rules; the rows saved without a rule id stay.
-    ''' </summary>
+    ' The rules frmSettings saves carry its id (RuleID 0 or 1) and go; rows saved without one stay.
     Public Sub DeleteAllProfiles()
         Try
             AppHelper.Database.ExecuteNonQuery("DELETE FROM Registrations WHERE RuleID IS NOT NULL", New OleDb.OleDbParameter() {})
@@ -341,9 +332,7 @@ Friend NotInheritable Class ProfileCommands
         End Try
     End Sub
 
-    ''' <summary>
-    ''' Writes the rule with that id, added if it is not there.
-    ''' </summary>
+    ' The rule is added if it is not there.
     Public Sub UpdateProfileDetails(ByRef p_sender As Registration, ByRef p_id As Integer)
         Try
             Dim parameters(6) As OleDb.OleDbParameter
@@ -362,11 +351,9 @@ Friend NotInheritable Class ProfileCommands
         End Try
     End Sub
 
-    ''' <summary>
-    ''' The list is joined with the separator frmMain joins it with.
-    ''' </summary>
     Public Sub DeleteProfilesByList(ByRef p_list As String)
         Try
+            ' frmMain joins the list with this separator.
             Dim keys() As String = Split(p_list, StringResolver.ResolveString(1411201458))
             Dim parameters(keys.GetUpperBound(0)) As OleDb.OleDbParameter
             Dim marks(keys.GetUpperBound(0)) As String
@@ -380,9 +367,7 @@ Friend NotInheritable Class ProfileCommands
         End Try
     End Sub
 
-    ''' <summary>
-    ''' The active (or inactive) rule 0, or with p_second the rule 1.
-    ''' </summary>
+    ' p_second picks rule 1 rather than rule 0.
     Public Function ReadProfilesByFlags(ByRef p_active As Boolean, ByRef p_second As Boolean) As OleDb.OleDbDataReader
         Try
             Dim parameters(1) As OleDb.OleDbParameter
@@ -436,18 +421,13 @@ End Class
 
 #Region "Schedule Access"
 
-''' <summary>
-''' The schedules. frmScheduler reads the mode text as column 1 and the weekday list as column 12,
-''' so the readers give those places; the NULLs between hold no field.
-''' </summary>
 Friend NotInheritable Class ScheduleRepository
 
+    ' frmScheduler reads the mode text as column 1 and the weekday list as column 12; the NULLs
+    ' hold no field.
     Private Const SelectEntries As String = "SELECT ID, ScheduleMode, ScheduleType, dtDate, TimeOfSchedule, SchedulerMonthDay, QueryLeft, Status, NULL, NULL, NULL, NULL, WeekDays FROM Scheduler"
 
-    ''' <summary>
-    ''' The description is stored as QueryLeft; one that is not empty keeps frmScheduler out of its
-    ''' full mode.
-    ''' </summary>
+    ' The description is stored as QueryLeft.
     Public Sub InsertEntry(ByRef p_sender As EntryRecord)
         Try
             Dim parameters(7) As OleDb.OleDbParameter
@@ -467,9 +447,7 @@ Friend NotInheritable Class ScheduleRepository
         End Try
     End Sub
 
-    ''' <summary>
-    ''' Writes what frmScheduler edits; the description and status stay.
-    ''' </summary>
+    ' frmScheduler's edit holds no description or status: they stay.
     Public Sub UpdateEntry(ByRef p_sender As EntryRecord)
         Try
             Dim parameters(6) As OleDb.OleDbParameter
@@ -506,10 +484,7 @@ Friend NotInheritable Class ScheduleRepository
         End Try
     End Function
 
-    ''' <summary>
-    ''' The entries due today (on this date, daily, on this weekday or on this day of the month), by
-    ''' time of day.
-    ''' </summary>
+    ' Due today: on this date, daily, on this weekday or on this day of the month; by time of day.
     Public Function ReadDailySummary() As OleDb.OleDbDataReader
         Try
             Dim parameters(2) As OleDb.OleDbParameter

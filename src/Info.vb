@@ -10,16 +10,13 @@ Friend NotInheritable Class ImportRow
     Private m_sEmail As String
     Private m_sFirstName As String
 
-    ''' <summary>
-    ''' The contact's id, which adding the contact sets. GroupID is the same id: a contact row's
-    ''' key goes by that name (frmMain.ContactRow).
-    ''' </summary>
     Public ReadOnly Property Id() As Integer
         Get
             Return Me.m_iId
         End Get
     End Property
 
+    ' GroupID is the contact's id too: a contact row's key goes by that name (frmMain.ContactRow).
     Public ReadOnly Property GroupID() As Integer
         Get
             Return Me.m_iId
@@ -39,9 +36,7 @@ Friend NotInheritable Class ImportRow
         End Set
     End Property
 
-    ''' <summary>
-    ''' Number and Mobile are the one mobile number.
-    ''' </summary>
+    ' Number and Mobile are the one mobile number.
     Public Property Number() As String
         Get
             Return Me.m_sValue
@@ -102,9 +97,6 @@ End Class
 
 #Region "Cache Tag"
 
-''' <summary>
-''' The contacts of the address book.
-''' </summary>
 Friend NotInheritable Class CacheTag
 
     Public Sub InsertContact(ByRef p_sender As ImportRow)
@@ -140,10 +132,7 @@ Friend NotInheritable Class CacheTag
         End Try
     End Sub
 
-    ''' <summary>
-    ''' A mobile number that another contact has is refused with the text of "mobile_exists",
-    ''' which the address-book import counts as ignored.
-    ''' </summary>
+    ' The import counts a contact refused with the text of "mobile_exists" as ignored.
     Public Sub EnsureContactUnique(ByRef p_sender As ImportRow, ByVal p_isUpdate As Boolean)
         Try
             Dim parameters(1) As OleDb.OleDbParameter
@@ -168,9 +157,6 @@ Friend NotInheritable Class CacheTag
         End Try
     End Function
 
-    ''' <summary>
-    ''' The contact leaves its groups too.
-    ''' </summary>
     Public Sub DeleteContact(ByRef p_sender As ImportRow)
         Try
             Dim parameters(0) As OleDb.OleDbParameter
@@ -182,9 +168,6 @@ Friend NotInheritable Class CacheTag
         End Try
     End Sub
 
-    ''' <summary>
-    ''' Counts one more message sent to the number, now.
-    ''' </summary>
     Public Sub AddSent(ByRef p_number As String)
         Try
             Dim parameters(1) As OleDb.OleDbParameter
@@ -196,11 +179,8 @@ Friend NotInheritable Class CacheTag
         End Try
     End Sub
 
-    ''' <summary>
-    ''' Columns: id, mobile, name, e-mail, extra, messages sent, last sent. Mode 0 reads every
-    ''' contact; otherwise those whose name or mobile holds the filter, in which / escapes the LIKE
-    ''' marks (frmSearch).
-    ''' </summary>
+    ' Columns: id, mobile, name, e-mail, extra, messages sent, last sent. In the filter, / escapes
+    ' the LIKE marks (frmSearch).
     Public Function ReadContacts(ByRef p_filter As String, ByVal p_mode As Integer) As OleDb.OleDbDataReader
         Try
             Dim sql As String = "SELECT ID, Mobile, Name, Email, Extra, SentCount, LastSent FROM Contacts"
@@ -227,9 +207,6 @@ Friend NotInheritable Class ErrorInfo
     Private m_iCode As Integer
     Private m_sMessage As String
 
-    ''' <summary>
-    ''' The id of the group to delete.
-    ''' </summary>
     Public Function GetId() As Integer
         Return Me.m_iCode
     End Function
@@ -244,14 +221,9 @@ End Class
 
 #Region "Session"
 
-''' <summary>
-''' The groups of the address book and their members.
-''' </summary>
 Friend NotInheritable Class Session
 
-    ''' <summary>
-    ''' Puts the contact in the group of that name, made if there is none.
-    ''' </summary>
+    ' The group is made if there is none of that name.
     Public Sub InsertMember(ByRef p_group As String, ByRef p_contactId As Integer)
         Try
             Dim names(0) As OleDb.OleDbParameter
@@ -281,9 +253,6 @@ Friend NotInheritable Class Session
         End Try
     End Sub
 
-    ''' <summary>
-    ''' Columns: id, name.
-    ''' </summary>
     Public Function ReadGroups() As OleDb.OleDbDataReader
         Try
             Return AppHelper.Database.ExecuteReader("SELECT ID, GroupName FROM ContactGroups ORDER BY ID", New OleDb.OleDbParameter() {})
@@ -700,10 +669,6 @@ End Class
 
 #Region "Entry Record"
 
-''' <summary>
-''' A schedule: name the mode text, size the type code, date the time, count the day number, category
-''' the weekday list, rank the month day (frmScheduler.SaveSchedule).
-''' </summary>
 Friend NotInheritable Class EntryRecord
 
     Private m_iEntryId As Integer
@@ -794,9 +759,6 @@ End Class
 
 #Region "Settings Record"
 
-''' <summary>
-''' The auto-reply settings.
-''' </summary>
 Friend NotInheritable Class SettingsRecord
 
     Private m_bIsActive As Boolean

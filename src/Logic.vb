@@ -1,9 +1,5 @@
 #Region "Holders"
 
-''' <summary>
-''' The contacts of the address book. Mode 0 adds a contact, any other mode writes it over the one
-''' with its id.
-''' </summary>
 Friend NotInheritable Class CacheHolder
 
     Private m_pTag As CacheTag
@@ -44,9 +40,6 @@ Friend NotInheritable Class CacheHolder
         Me.AddContact(p_sender)
     End Sub
 
-    ''' <summary>
-    ''' True when a contact has both this name and this number.
-    ''' </summary>
     Public Function ContainsContact(ByRef p_sender As ImportRow) As Boolean
         Try
             Return Me.m_pTag.CountContact(p_sender) > 0
@@ -63,9 +56,6 @@ Friend NotInheritable Class CacheHolder
         End Try
     End Sub
 
-    ''' <summary>
-    ''' Counts a message sent to the number.
-    ''' </summary>
     Public Sub dq(ByVal p_number As String)
         Try
             Me.m_pTag.AddSent(p_number)
@@ -76,9 +66,6 @@ Friend NotInheritable Class CacheHolder
 
 End Class
 
-''' <summary>
-''' The groups of the address book.
-''' </summary>
 Friend NotInheritable Class SessionHolder
 
     Private m_pSession As Session
@@ -88,11 +75,9 @@ Friend NotInheritable Class SessionHolder
         Me.m_pSession = New Session
     End Sub
 
-    ''' <summary>
-    ''' Puts the contact in the named group; a contact with no group name joins none.
-    ''' </summary>
     Public Sub AddMember(ByVal p_group As String, ByVal p_contactId As Integer)
         Try
+            ' A contact with no group name joins none.
             If p_group.Length = 0 Then
                 Exit Sub
             End If
@@ -122,9 +107,6 @@ Friend NotInheritable Class SessionHolder
         End Try
     End Function
 
-    ''' <summary>
-    ''' The number of contacts in the group.
-    ''' </summary>
     Public Function PBCContactDetailCount(ByVal p_groupId As Integer) As Integer
         Try
             Return Me.m_pSession.CountMembers(p_groupId)
@@ -135,10 +117,6 @@ Friend NotInheritable Class SessionHolder
 
 End Class
 
-''' <summary>
-''' The received messages. es(DataSet) writes the rows back only once es(Integer) has set a mode
-''' other than 0.
-''' </summary>
 Friend NotInheritable Class MessageRepositoryHolder
 
     Private m_pAccess As MessageRepository
@@ -164,9 +142,6 @@ Friend NotInheritable Class MessageRepositoryHolder
         End Try
     End Function
 
-    ''' <summary>
-    ''' Id 0 reads every message.
-    ''' </summary>
     Public Function GetPhoneBookContactList(ByRef p_id As Integer) As OleDb.OleDbDataReader
         Try
             Return Me.m_pAccess.FindMessage(p_id)
@@ -183,9 +158,7 @@ Friend NotInheritable Class MessageRepositoryHolder
         End Try
     End Function
 
-    ''' <summary>
-    ''' The unread messages.
-    ''' </summary>
+    ' The unread messages.
     Public Function GetCount() As Integer
         Try
             Return Me.m_pAccess.CountPendingMessages()
@@ -450,9 +423,6 @@ End Class
 
 #Region "Item Bll"
 
-''' <summary>
-''' The sent and failed items. Mode 0 saves a new item, mode 1 its send result.
-''' </summary>
 Friend NotInheritable Class ItemManager
 
     Private m_pAccess As PageRepository
@@ -500,9 +470,6 @@ End Class
 
 #Region "Schedule Bll"
 
-''' <summary>
-''' The schedules. Mode 0 saves a new entry, any other mode an edited one.
-''' </summary>
 Friend NotInheritable Class ModalStore
 
     Private m_pAccess As ScheduleRepository
@@ -566,9 +533,6 @@ Friend NotInheritable Class Database
         Me.m_pAccess = New CacheTag
     End Sub
 
-    ''' <summary>
-    ''' Mode 0 reads every contact, mode 1 those matching the filter.
-    ''' </summary>
     Public Function GetContacts(ByVal p_filter As String, ByVal p_mode As Integer) As OleDb.OleDbDataReader
         Try
             Return Me.m_pAccess.ReadContacts(p_filter, p_mode)
@@ -579,9 +543,6 @@ Friend NotInheritable Class Database
 
 End Class
 
-''' <summary>
-''' The inbox for the export, and the number of groups for the address-book overview.
-''' </summary>
 Friend NotInheritable Class InboxQuery
 
     Private m_pAccess As MessageRepository
