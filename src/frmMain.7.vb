@@ -430,5 +430,28 @@ Partial Public Class frmMain
             AppHelper.AppendLog(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
         End Try
     End Sub
+
+    ''' <summary>
+    ''' Every schedule, kept in TemplateItems as DraftEntry: its id, its action, when it falls (the
+    ''' date of a one-time schedule, else how often) and its time. ModalStore reads one entry or
+    ''' those due today, so the list is read from its table here.
+    ''' </summary>
+    Private Sub LoadSchedules()
+        Try
+            schedulerListView.VirtualListSize = 0
+            TemplateItems.Clear()
+
+            Using reader As OleDbDataReader = AppHelper.Database.ExecuteReader("SELECT ID, ScheduleMode, ScheduleType, dtDate, TimeOfSchedule FROM Scheduler ORDER BY ID", New OleDbParameter() {})
+                While reader.Read
+                    TemplateItems.Add(New DraftEntry(reader(0).ToString, reader(1).ToString, _
+                    If(CInt(reader(2)) = 0, DateAdd(DateInterval.Day, CDbl(reader(3)), New DateTime(1970, 1, 1)).ToShortDateString, AppHelper.Resources2.GetString({"msg4", "msg19", "msg136"}(CInt(reader(2)) - 1))), _
+                    CDate(reader(4)).ToShortTimeString))
+                End While
+            End Using
+            schedulerListView.VirtualListSize = TemplateItems.Count
+        Catch ex As Exception
+            AppHelper.AppendLog(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
+        End Try
+    End Sub
 #End Region
 End Class

@@ -331,16 +331,13 @@ Partial Public Class frmMain
                 End While
             End Using
 
-            ' The modem rows hold the port settings in the order the worker reads them.
+            ' A modem's row: its id, its port settings in the order the worker hands them to the
+            ' modem, and its name.
             Dim modems As New List(Of String())
             Dim registrations As New RegistrationService
             Using reader As OleDbDataReader = registrations.ListRegistrationsByFlag(False)
                 While reader.Read
-                    Dim row(10) As String
-                    For column As Integer = 0 To 10
-                        row(column) = reader(column).ToString
-                    Next
-                    modems.Add(row)
+                    modems.Add(Array.ConvertAll({"ID", "site_name", "Score", "Level", "City", "Street", "HouseNumber", "Phone", "Email", "BirthYear", "cnfName"}, Function(column) reader(column).ToString))
                 End While
             End Using
             If modems.Count = 0 Then
