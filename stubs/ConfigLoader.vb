@@ -1,0 +1,424 @@
+' Stand-in for ConfigLoader, the GSM modem component the program drives, and for the modem itself;
+' neither is in the files. The modem sits on the serial port that the ModemPort setting of the
+' program's own config file names; on every other port no modem answers. What the program sets is
+' kept on each instance. The modem's store is one for the whole process: the messages and missed
+' calls it holds (put there only by Deliver and Ring, the network's side) and what the program sends.
+' The short and readable names called by the code are both here; where both plainly mean one
+' operation, the short one hands on to the readable one.
+Imports System.Configuration
+Imports System.Globalization
+Imports System.IO
+Imports System.IO.Ports
+
+Friend NotInheritable Class ConfigLoader
+    Implements IDisposable
+
+#Region "Modem"
+
+    Private NotInheritable Class StoredMessage
+        Public ReadOnly Number, Text, Stamp As String
+        ' 0 received unread, 1 received read: the status a message list asks for.
+        Public Status As Integer
+
+        Public Sub New(ByVal number As String, ByVal text As String)
+            Me.Number = number
+            Me.Text = text
+            Me.Stamp = Now.ToString("dd/MM/yy,HH:mm:ss", CultureInfo.InvariantCulture)
+        End Sub
+    End Class
+
+    Private Const ModelName As String = "GSM modem (stand-in)"
+    Private Shared ReadOnly m_pLock As New Object
+    Private Shared ReadOnly m_pInbox As New List(Of StoredMessage)
+    Private Shared ReadOnly m_pMissedCalls As New List(Of String)
+    Private Shared ReadOnly m_pSent As New List(Of String())
+
+    ''' <summary>
+    ''' The network delivers a message to the modem.
+    ''' </summary>
+    Friend Shared Sub Deliver(ByVal number As String, ByVal text As String)
+        SyncLock m_pLock
+            m_pInbox.Add(New StoredMessage(number, text))
+        End SyncLock
+    End Sub
+
+    ''' <summary>
+    ''' A call to the modem that nobody answers; the newest is listed first.
+    ''' </summary>
+    Friend Shared Sub Ring(ByVal number As String)
+        SyncLock m_pLock
+            m_pMissedCalls.Insert(0, number)
+        End SyncLock
+    End Sub
+
+    ''' <summary>
+    ''' What the program has sent, oldest first: number, text (and the suffix where one was given).
+    ''' </summary>
+    Friend Shared Function SentMessages() As List(Of String())
+        SyncLock m_pLock
+            Return New List(Of String())(m_pSent)
+        End SyncLock
+    End Function
+
+    Private Shared Function ModemPort() As String
+        Dim setting As KeyValueConfigurationElement = ConfigurationManager.OpenExeConfiguration(GetType(ConfigLoader).Assembly.Location).AppSettings.Settings("ModemPort")
+        If setting Is Nothing Then Return String.Empty
+        Return setting.Value
+    End Function
+
+    Private Shared Function IsModemPort(ByVal port As String) As Boolean
+        Dim modem As String = ModemPort()
+        Return modem.Length > 0 AndAlso String.Equals(modem, port, StringComparison.OrdinalIgnoreCase)
+    End Function
+
+#End Region
+
+#Region "Instance"
+
+    Private ReadOnly m_pSettings As New Dictionary(Of String, Object)
+    Private m_sDevice As String = String.Empty
+    Private m_sLogFile As String = String.Empty
+    Private m_bLogging As Boolean
+    Private m_iResult As Integer
+    Private m_sLastError As String = String.Empty
+    Private m_pRead As New List(Of StoredMessage)
+    Private m_pCalls As New List(Of String)
+    Private m_pPending As String()
+
+    ''' <summary>
+    ''' Talks to the set device: true when the modem answers there, else the result tells why not.
+    ''' </summary>
+    Private Function Reach(ByVal request As String) As Boolean
+        Log(m_sDevice & " < " & request)
+        If IsModemPort(m_sDevice) Then
+            m_iResult = 0
+            m_sLastError = String.Empty
+            Return True
+        End If
+        m_iResult = 1
+        m_sLastError = "No modem answers on port '" & m_sDevice & "'."
+        Log(m_sLastError)
+        Return False
+    End Function
+
+    Private Sub Log(ByVal line As String)
+        If m_bLogging AndAlso m_sLogFile.Length > 0 Then
+            File.AppendAllText(m_sLogFile, Now.ToString(CultureInfo.InvariantCulture) & " " & line & Environment.NewLine)
+        End If
+    End Sub
+
+    Private Sub Send(ByVal ParamArray message As String())
+        If Reach("send " & message(0)) Then
+            SyncLock m_pLock
+                m_pSent.Add(message)
+            End SyncLock
+        End If
+    End Sub
+
+    Private Sub Keep(ByVal name As String, ByVal value As Object)
+        m_pSettings(name) = value
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        m_pRead.Clear()
+        m_pCalls.Clear()
+        m_pPending = Nothing
+    End Sub
+
+#End Region
+
+#Region "Settings"
+
+    Public Sub SetDeviceName(ByVal value As String)
+        m_sDevice = value
+    End Sub
+
+    Public Sub ou(ByVal value As String)
+        SetDeviceName(value)
+    End Sub
+
+    Public Sub SetParity(ByVal value As String)
+        Keep("SetParity", value)
+    End Sub
+
+    Public Sub os(ByVal value As String)
+        SetParity(value)
+    End Sub
+
+    Public Sub SetStopBits(ByVal value As String)
+        Keep("SetStopBits", value)
+    End Sub
+
+    Public Sub ot(ByVal value As String)
+        SetStopBits(value)
+    End Sub
+
+    Public Sub SetTimeout(ByVal value As Integer)
+        Keep("SetTimeout", value)
+    End Sub
+
+    Public Sub ow(ByVal value As Integer)
+        SetTimeout(value)
+    End Sub
+
+    Public Sub SetLogging(ByVal value As Boolean)
+        m_bLogging = value
+    End Sub
+
+    Public Sub ov(ByVal value As Boolean)
+        SetLogging(value)
+    End Sub
+
+    Public Sub SetLogFile(ByVal value As String)
+        m_sLogFile = value
+    End Sub
+
+    Public Sub pa(ByVal value As String)
+        SetLogFile(value)
+    End Sub
+
+    Public Sub SendInit(ByVal first As String, ByVal second As String, ByVal third As String)
+        Keep("SendInit", New String() {first, second, third})
+    End Sub
+
+    Public Sub os(ByVal first As String, ByVal second As String, ByVal third As String)
+        SendInit(first, second, third)
+    End Sub
+
+    Public Sub SetPortNumber(ByVal value As Integer)
+        Keep("SetPortNumber", value)
+    End Sub
+
+    Public Sub SetBaudRate(ByVal value As Integer)
+        Keep("SetBaudRate", value)
+    End Sub
+
+    Public Sub SetDataBits(ByVal value As Integer)
+        Keep("SetDataBits", value)
+    End Sub
+
+    Public Sub os(ByVal value As Integer)
+        Keep("os(Integer)", value)
+    End Sub
+
+    Public Sub os(ByVal value As Boolean)
+        Keep("os(Boolean)", value)
+    End Sub
+
+    Public Sub ot(ByVal value As Integer)
+        Keep("ot(Integer)", value)
+    End Sub
+
+    Public Sub ot(ByVal value As Boolean)
+        Keep("ot(Boolean)", value)
+    End Sub
+
+    Public Sub ou(ByVal value As Integer)
+        Keep("ou(Integer)", value)
+    End Sub
+
+    Public Sub ou(ByVal value As Boolean)
+        Keep("ou(Boolean)", value)
+    End Sub
+
+    Public Sub ov(ByVal value As Integer)
+        Keep("ov(Integer)", value)
+    End Sub
+
+    Public Sub ov(ByVal value As String)
+        Keep("ov(String)", value)
+    End Sub
+
+    Public Sub ow(ByVal value As String)
+        Keep("ow(String)", value)
+    End Sub
+
+    Public Sub ox(ByVal value As Integer)
+        Keep("ox(Integer)", value)
+    End Sub
+
+    Public Sub oy(ByVal value As Integer)
+        Keep("oy(Integer)", value)
+    End Sub
+
+    Public Sub oz(ByVal value As String)
+        Keep("oz(String)", value)
+    End Sub
+
+#End Region
+
+#Region "Commands"
+
+    ''' <summary>
+    ''' The system's serial ports and the modem's, from index 1; index 0 is left empty.
+    ''' </summary>
+    Public Function cfh() As String()
+        Dim ports As New List(Of String)
+        ports.Add(Nothing)
+        ports.AddRange(SerialPort.GetPortNames())
+        Dim modem As String = ModemPort()
+        If modem.Length > 0 AndAlso Not ports.Exists(Function(p) IsModemPort(p)) Then ports.Add(modem)
+        Return ports.ToArray()
+    End Function
+
+    ''' <summary>
+    ''' Asks the port for a modem: its port and name when one answers, else an empty string.
+    ''' </summary>
+    Public Function os(ByVal port As String, ByVal timeout As Integer) As String
+        Dim device As String = m_sDevice
+        m_sDevice = port
+        Dim found As Boolean = Reach("ATI")
+        m_sDevice = device
+        If found Then Return port & " " & ModelName
+        Return String.Empty
+    End Function
+
+    Public Sub Connect(ByVal value As String)
+        If Reach(value) Then Keep("Connect", value)
+    End Sub
+
+    Public Sub ox(ByVal value As String)
+        Connect(value)
+    End Sub
+
+    Public Function AutoConnect() As Boolean
+        Return Reach("AT")
+    End Function
+
+    Public Function cgm() As Boolean
+        Return AutoConnect()
+    End Function
+
+    Public Function GetResults() As Integer
+        Return m_iResult
+    End Function
+
+    Public Function oz() As Integer
+        Return GetResults()
+    End Function
+
+    Public Function GetLastError() As String
+        Return m_sLastError
+    End Function
+
+    Public Function cgi() As String
+        Return GetLastError()
+    End Function
+
+    ''' <summary>
+    ''' A terminal command, ended by a carriage return or Ctrl+Z: the modem's acknowledgement.
+    ''' </summary>
+    Public Function cfz(ByVal command As String) As String
+        Dim text As String = command.TrimEnd(ControlChars.Cr, ControlChars.Lf, ChrW(26)).Trim()
+        If Not Reach(text) Then Return String.Empty
+        Dim reply As String = "ERROR"
+        If text.Equals("ATI", StringComparison.OrdinalIgnoreCase) Then
+            reply = ModelName & ControlChars.CrLf & "OK"
+        ElseIf text.StartsWith("AT", StringComparison.OrdinalIgnoreCase) Then
+            reply = "OK"
+        End If
+        Log(m_sDevice & " > " & reply)
+        Return reply
+    End Function
+
+    ''' <summary>
+    ''' Chooses the message memory the modem reads.
+    ''' </summary>
+    Public Sub oy(ByVal value As String)
+        If Reach("memory " & value) Then Keep("oy(String)", value)
+    End Sub
+
+    Public Sub ImportSettings(ByVal file As String)
+        If Reach("settings " & file) Then Keep("ImportSettings", file)
+    End Sub
+
+    ''' <summary>
+    ''' Lists the messages held with the status asked (0 unread, 1 read, 4 all); unread ones listed
+    ''' become read.
+    ''' </summary>
+    Public Sub cfj(ByVal mode As Integer)
+        m_pRead.Clear()
+        If Not Reach("list " & mode) Then Exit Sub
+        SyncLock m_pLock
+            For Each message As StoredMessage In m_pInbox
+                If mode = 4 OrElse message.Status = mode Then m_pRead.Add(message)
+            Next
+            For Each message As StoredMessage In m_pRead
+                message.Status = 1
+            Next
+        End SyncLock
+    End Sub
+
+    Public Function cgw() As Integer
+        Return m_pRead.Count
+    End Function
+
+    Public Function cgh(ByVal index As Integer) As String
+        Return m_pRead(index - 1).Stamp
+    End Function
+
+    Public Function cfv(ByVal index As Integer) As String
+        Return m_pRead(index - 1).Number
+    End Function
+
+    Public Function cfi(ByVal index As Integer) As String
+        Return m_pRead(index - 1).Text
+    End Function
+
+    ''' <summary>
+    ''' Deletes from the modem the messages the last list gave.
+    ''' </summary>
+    Public Sub cgs()
+        If Not Reach("delete") Then Exit Sub
+        SyncLock m_pLock
+            For Each message As StoredMessage In m_pRead
+                m_pInbox.Remove(message)
+            Next
+        End SyncLock
+    End Sub
+
+    ''' <summary>
+    ''' Reads the modem's list of missed calls.
+    ''' </summary>
+    Public Sub FlushStorage()
+        m_pCalls.Clear()
+        If Not Reach("missed calls") Then Exit Sub
+        SyncLock m_pLock
+            m_pCalls.AddRange(m_pMissedCalls)
+        End SyncLock
+    End Sub
+
+    Public Function CheckMissCall() As Integer
+        Return m_pCalls.Count
+    End Function
+
+    Public Function GetNumber(ByVal index As Integer) As String
+        Return m_pCalls(index - 1)
+    End Function
+
+    Public Sub os(ByVal text As String, ByVal number As String, ByVal flag As Boolean, ByVal report As Boolean)
+        Keep("os(String, String, Boolean, Boolean)", New Object() {flag, report})
+        Send(number, text)
+    End Sub
+
+    ''' <summary>
+    ''' Makes ready a message that pj sends.
+    ''' </summary>
+    Public Sub os(ByVal number As String, ByVal text As String, ByVal suffix As String, ByVal flag As Boolean)
+        Keep("os(String, String, String, Boolean)", flag)
+        m_pPending = New String() {number, text, suffix}
+    End Sub
+
+    Public Sub pj()
+        If m_pPending Is Nothing Then
+            m_iResult = 2
+            m_sLastError = "No message to send."
+            Exit Sub
+        End If
+        Send(m_pPending)
+        m_pPending = Nothing
+    End Sub
+
+#End Region
+
+End Class
