@@ -14,16 +14,16 @@ Partial Public Class frmSettings
         Dim oReader As OleDbDataReader = Nothing
         Try
             ''Remove the second tab page
-            GetSettingsTabControl().TabPages.Remove(GetSecondTabPage())
+            TabControl1.TabPages.Remove(tabMissCalls)
             Dim oGateway As New ProfileGateway
             ''General tab
             oReader = oGateway.LoadAll()
             If oReader.HasRows Then
                 oReader.Read()
                 ''Options           
-                GetStatusCheckBox().Checked = CBool(oReader(StringResolver.ResolveString(1411198721)))
-                GetConfirmCheckBox().Checked = CBool(oReader(StringResolver.ResolveString(1411193419)))
-                GetReportCheckBox().Checked = CBool(oReader(StringResolver.ResolveString(1411193443)))
+                chkConcatenate.Checked = CBool(oReader(StringResolver.ResolveString(1411198721)))
+                chkAlert.Checked = CBool(oReader(StringResolver.ResolveString(1411193419)))
+                chkDeliveryReport.Checked = CBool(oReader(StringResolver.ResolveString(1411193443)))
 
                 ''Character Set
                 Me.cboCharacter.Items.Clear()
@@ -72,7 +72,7 @@ Partial Public Class frmSettings
                 Me.txtSMSDelay.Text = CStr(oReader(StringResolver.ResolveString(1411193359)))
                 Me.txtSMSRetry.Text = CStr(oReader(StringResolver.ResolveString(1411193385)))
 
-                GetSecondCheckBox().Checked = CBool(oReader(StringResolver.ResolveString(1411193734)))
+                chkWPExpiresOn.Checked = CBool(oReader(StringResolver.ResolveString(1411193734)))
 
                 ''Waiting Period of an Incomplete Message
                 Me.cboWPExpiry.Items.Clear()
@@ -86,7 +86,7 @@ Partial Public Class frmSettings
                 ' ToString turns DBNull into an empty string, so reading the value itself never
                 ' throws.
                 Dim strWPExpiryPeriod As String = oReader(StringResolver.ResolveString(1411193766)).ToString
-                If GetSecondCheckBox().Checked = True Then
+                If chkWPExpiresOn.Checked = True Then
                     Me.txtWPExpiry.Text = strWPExpiryPeriod.Substring(0, strWPExpiryPeriod.Length - 1)
                     Select Case strWPExpiryPeriod.Substring(strWPExpiryPeriod.Length - 1)
                         Case StringResolver.ResolveString(1411205915)
@@ -100,23 +100,23 @@ Partial Public Class frmSettings
                     End Select
                 End If
 
-                GetFourthCheckBox().Checked = CBool(oReader(StringResolver.ResolveString(1411193703)))
+                chkWPCreated.Checked = CBool(oReader(StringResolver.ResolveString(1411193703)))
 
-                GetSixthCheckBox().Checked = CBool(oReader(StringResolver.ResolveString(1411193559)))
+                chkPoll.Checked = CBool(oReader(StringResolver.ResolveString(1411193559)))
 
-                GetSeventhTextBox().Text = CStr(oReader(StringResolver.ResolveString(1411193586)))
+                txtPoll.Text = CStr(oReader(StringResolver.ResolveString(1411193586)))
 
-                GetFirstCheckBox().Checked = System.Convert.ToBoolean(oReader(StringResolver.ResolveString(1411193646)))
-                GetThirdTextBox().Text = System.Convert.ToString(oReader(StringResolver.ResolveString(1411193675)))
+                chkModemLog.Checked = System.Convert.ToBoolean(oReader(StringResolver.ResolveString(1411193646)))
+                txtModemLog.Text = System.Convert.ToString(oReader(StringResolver.ResolveString(1411193675)))
             End If
             oReader.Close()
 
-            With GetBaudComboBox()
+            With cboMessageMemory
                 .Items.Add(StringResolver.ResolveString(1411205943))
                 .Items.Add(StringResolver.ResolveString(1411205958))
             End With
 
-            With GetPortComboBox()
+            With cboReadType
                 .Items.Add(StringResolver.ResolveString(1411205971))
                 .Items.Add(StringResolver.ResolveString(1411205989))
                 .Items.Add(StringResolver.ResolveString(1411210369))
@@ -126,9 +126,9 @@ Partial Public Class frmSettings
             oReader = oService.ListRegistrationsFiltered(True, False)
             If oReader.HasRows Then
                 oReader.Read()
-                GetRuleEnabledCheckBox().Checked = True
+                chkReadSMS.Checked = True
                 PopulateSettingsList()
-                With GetBaudComboBox()
+                With cboMessageMemory
                     ' Index 0 is chosen only for this exact string. Any other stored value falls
                     ' to index 1, and SaveSettings writes index 1 back as a different string.
                     If oReader(StringResolver.ResolveString(1411195445)) = StringResolver.ResolveString(1411206008) Then
@@ -137,7 +137,7 @@ Partial Public Class frmSettings
                         .SelectedIndex = 1
                     End If
                 End With
-                With GetPortComboBox()
+                With cboReadType
                     ' The inverse of the mapping in SaveSettings: 0 goes to index 1, 1 to index 2,
                     ' and anything else to index 0, which is saved back as 4.
                     If oReader(StringResolver.ResolveString(1411195474)) = 0 Then
@@ -148,15 +148,15 @@ Partial Public Class frmSettings
                         .SelectedIndex = 0
                     End If
                 End With
-                GetDeliveryCheckBox().Checked = CBool(oReader(StringResolver.ResolveString(1411195395)))
-                GetRetryCheckBox().Checked = CBool(oReader(StringResolver.ResolveString(1411195369)))
+                chkInboxConcatenate.Checked = CBool(oReader(StringResolver.ResolveString(1411195395)))
+                chkDeleteInboxMsg.Checked = CBool(oReader(StringResolver.ResolveString(1411195369)))
             End If
             oReader.Close()
 
             oReader = oService.ListRegistrationsFiltered(True, True)
             If oReader.HasRows Then
                 oReader.Read()
-                GetFifthCheckBox().Checked = True
+                chkReadMissCalls.Checked = True
             End If
             oReader.Close()
 
@@ -166,29 +166,29 @@ Partial Public Class frmSettings
             ' refers to it.
             If oReader.HasRows = True Then
                 oReader.Read()
-                GetToggleCheckBox().Checked = CBool(oReader(StringResolver.ResolveString(1411199908)))
-                GetAutoStartCheckBox().Checked = CBool(oReader(StringResolver.ResolveString(1411199936)))
-                GetPathCheckBox().Checked = CBool(oReader(StringResolver.ResolveString(1411199996)))
-                GetPathTextBox().Text = oReader(StringResolver.ResolveString(1411197977)).ToString
-                GetLoggingCheckBox().Checked = CBool(oReader(StringResolver.ResolveString(1411198003)))
-                GetOptionCheckBox().Checked = CBool(oReader(StringResolver.ResolveString(1411198059)))
-                GetValueTextBox().Text = oReader(StringResolver.ResolveString(1411198082)).ToString
-                GetNameCheckBox().Checked = CBool(oReader(StringResolver.ResolveString(1411198129)))
-                GetNameTextBox().Text = oReader(StringResolver.ResolveString(1411198185)).ToString
+                chkAutoReply.Checked = CBool(oReader(StringResolver.ResolveString(1411199908)))
+                chkAutoreplyKeywordStart.Checked = CBool(oReader(StringResolver.ResolveString(1411199936)))
+                chkAutoreplyLog.Checked = CBool(oReader(StringResolver.ResolveString(1411199996)))
+                txtAutoreplyLogFile.Text = oReader(StringResolver.ResolveString(1411197977)).ToString
+                chkAutoreplyAddressBook.Checked = CBool(oReader(StringResolver.ResolveString(1411198003)))
+                chkAutoreplyBlacklist.Checked = CBool(oReader(StringResolver.ResolveString(1411198059)))
+                txtAutoreplyBlacklistFile.Text = oReader(StringResolver.ResolveString(1411198082)).ToString
+                chkAutoreplyNational.Checked = CBool(oReader(StringResolver.ResolveString(1411198129)))
+                txtAutoreplyNatonalCode.Text = oReader(StringResolver.ResolveString(1411198185)).ToString
             End If
 
             ' Both combos start with an extra leading item, so the three character-set entries sit
             ' one index later than in cboCharacter.
-            GetThirdComboBox().Items.Clear()
-            With GetThirdComboBox()
+            cboUSSDInputEncode.Items.Clear()
+            With cboUSSDInputEncode
                 .Items.Add(StringResolver.ResolveString(1411211337))
                 .Items.Add(StringResolver.ResolveString(1411205802))
                 .Items.Add(StringResolver.ResolveString(1411205837))
                 .Items.Add(StringResolver.ResolveString(1411205852))
                 .SelectedIndex = 0
             End With
-            GetSecondComboBox().Items.Clear()
-            With GetSecondComboBox()
+            cboUSSDOutputEncode.Items.Clear()
+            With cboUSSDOutputEncode
                 .Items.Add(StringResolver.ResolveString(1411211337))
                 .Items.Add(StringResolver.ResolveString(1411205802))
                 .Items.Add(StringResolver.ResolveString(1411205837))
@@ -218,7 +218,7 @@ Partial Public Class frmSettings
     ''' <param name="pSender">Object</param>
     ''' <param name="pE">EventArgs</param>
     ''' <remarks>None</remarks>
-    Private Sub OnCancelClick(ByVal pSender As System.Object, ByVal pE As System.EventArgs)
+    Private Sub OnCancelClick(ByVal pSender As System.Object, ByVal pE As System.EventArgs) Handles btnCancel.Click
         Me.Close()
     End Sub
 
@@ -228,7 +228,7 @@ Partial Public Class frmSettings
     ''' <param name="pSender">Object</param>
     ''' <param name="pE">EventArgs</param>
     ''' <remarks>None</remarks>
-    Private Sub SaveSettings(ByVal pSender As Object, ByVal pE As System.EventArgs)
+    Private Sub SaveSettings(ByVal pSender As Object, ByVal pE As System.EventArgs) Handles btnApplySettings.Click
         Dim lngActionType As Long
         Dim strState, strMessage As String
 
@@ -241,73 +241,73 @@ Partial Public Class frmSettings
             ''Check if the SMS Delay is blank
             If Me.txtSMSDelay.Text.Trim.Length = 0 Then
                 MessageBox.Show(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411206003)), Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, AppHelper.MessageOptions)
-                GetSettingsTabControl().SelectedIndex = 2
+                TabControl1.SelectedTab = tabSend
                 Me.txtSMSDelay.Focus()
                 Exit Sub
             End If
             ''Check if the SMS Delay is valid
             If CLng(Me.txtSMSDelay.Text) < 0 Or CLng(Me.txtSMSDelay.Text) > 60 Then
                 MessageBox.Show(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411206003)), Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, AppHelper.MessageOptions)
-                GetSettingsTabControl().SelectedIndex = 2
+                TabControl1.SelectedTab = tabSend
                 Me.txtSMSDelay.Focus()
                 Exit Sub
             End If
             ''Check if the SMS Retry is blank
             If Me.txtSMSRetry.Text.Trim.Length = 0 Then
                 MessageBox.Show(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411206022)), Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, AppHelper.MessageOptions)
-                GetSettingsTabControl().SelectedIndex = 2
+                TabControl1.SelectedTab = tabSend
                 Me.txtSMSRetry.Focus()
                 Exit Sub
             End If
             If CLng(Me.txtSMSRetry.Text) < 0 Then
                 MessageBox.Show(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411206037)), Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, AppHelper.MessageOptions)
-                GetSettingsTabControl().SelectedIndex = 2
+                TabControl1.SelectedTab = tabSend
                 Me.txtSMSRetry.Focus()
                 Exit Sub
             End If
             ''Check if text is blank for the validity period
             If Me.txtValidityPeriod.Text.Trim.Length = 0 Then
                 MessageBox.Show(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411206056)), Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, AppHelper.MessageOptions)
-                GetSettingsTabControl().SelectedIndex = 2
+                TabControl1.SelectedTab = tabSend
                 Me.txtValidityPeriod.Focus()
                 Exit Sub
             End If
             ' Zero is rejected as well, so the stored period is at least 1 plus its unit letter.
             If CLng(Me.txtValidityPeriod.Text) <= 0 Then
                 MessageBox.Show(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411206079)), Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, AppHelper.MessageOptions)
-                GetSettingsTabControl().SelectedIndex = 2
+                TabControl1.SelectedTab = tabSend
                 Me.txtValidityPeriod.Focus()
                 Exit Sub
             End If
 
             ''Check if the file path is not blank
-            If GetPathCheckBox().Checked = True And GetPathTextBox().Text.Trim.Length = 0 Then
+            If chkAutoreplyLog.Checked = True And txtAutoreplyLogFile.Text.Trim.Length = 0 Then
                 MessageBox.Show(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411206066)), Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, AppHelper.MessageOptions)
-                GetSettingsTabControl().SelectedIndex = 6
-                GetBrowseButton().Focus()
+                TabControl1.SelectedTab = tabAutoReply
+                btnBrowseAutoreplyLog.Focus()
                 Exit Sub
             End If
 
             ''Check if the value is not blank
-            If GetOptionCheckBox().Checked = True And GetValueTextBox().Text.Trim.Length = 0 Then
+            If chkAutoreplyBlacklist.Checked = True And txtAutoreplyBlacklistFile.Text.Trim.Length = 0 Then
                 MessageBox.Show(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411206081)), Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, AppHelper.MessageOptions)
-                GetSettingsTabControl().SelectedIndex = 6
-                GetResetButton().Focus()
+                TabControl1.SelectedTab = tabAutoReply
+                btnBrowseAutoreplyBlacklist.Focus()
                 Exit Sub
             End If
 
             ''Check if the name is not blank
-            If GetNameCheckBox().Checked And GetNameTextBox().Text.Trim.Length = 0 Then
+            If chkAutoreplyNational.Checked And txtAutoreplyNatonalCode.Text.Trim.Length = 0 Then
                 MessageBox.Show(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411206100)), Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, AppHelper.MessageOptions)
-                GetSettingsTabControl().SelectedIndex = 6
-                GetNameTextBox().Focus()
+                TabControl1.SelectedTab = tabAutoReply
+                txtAutoreplyNatonalCode.Focus()
                 Exit Sub
             End If
 
             ' Combo index to stored value: 0 is written as 4, 1 as 0, and 2 as 1. LoadSettings
             ' reverses this, sending every stored value other than 0 and 1 to index 0. With no
             ' selection, lngActionType keeps its default of 0.
-            Select Case GetPortComboBox().SelectedIndex
+            Select Case cboReadType.SelectedIndex
                 Case 0
                     lngActionType = 4
                 Case 1
@@ -316,7 +316,7 @@ Partial Public Class frmSettings
                     lngActionType = 1
             End Select
 
-            If GetBaudComboBox().SelectedIndex = 0 Then
+            If cboMessageMemory.SelectedIndex = 0 Then
                 strState = StringResolver.ResolveString(1411206008)
             Else
                 strState = StringResolver.ResolveString(1411206123)
@@ -326,9 +326,9 @@ Partial Public Class frmSettings
             With oProfile
                 .SetKey(System.Convert.ToInt32(Me.txtSMSDelay.Text.Trim))
                 .SetLevel(System.Convert.ToInt32(Me.txtSMSRetry.Text.Trim))
-                .SetFlagOne(GetConfirmCheckBox().Checked)
-                .SetFlagTwo(GetReportCheckBox().Checked)
-                .SetFlagThree(GetStatusCheckBox().Checked)
+                .SetFlagOne(chkAlert.Checked)
+                .SetFlagTwo(chkDeliveryReport.Checked)
+                .SetFlagThree(chkConcatenate.Checked)
                 ''Character Set
                 Select Case Me.cboCharacter.SelectedIndex
                     Case 0
@@ -344,20 +344,20 @@ Partial Public Class frmSettings
                 ' items must match the cases tested there. Substring throws if the combo text is
                 ' empty.
                 .SetCode(Me.txtValidityPeriod.Text.Trim & Me.cboValidity.Text.Trim.Substring(0, 1))
-                .SetActive(GetSixthCheckBox().Checked)
+                .SetActive(chkPoll.Checked)
                 ' Val reads only the leading numeric part: "12abc" gives 12 and an empty box gives
                 ' 0. This cannot throw the way CLng does.
-                .SetRank(CInt(Val(GetSeventhTextBox().Text)))
-                .SetEnabled(GetFirstCheckBox().Checked)
-                .SetDescription(GetThirdTextBox().Text)
-                .SetLocked(GetFourthCheckBox().Checked)
-                .SetVisible(GetSecondCheckBox().Checked)
+                .SetRank(CInt(Val(txtPoll.Text)))
+                .SetEnabled(chkModemLog.Checked)
+                .SetDescription(txtModemLog.Text)
+                .SetLocked(chkWPCreated.Checked)
+                .SetVisible(chkWPExpiresOn.Checked)
                 ' Same number-plus-first-letter format as the validity code. cboWPExpiry lists its
                 ' units in a different order from cboValidity, so its index mapping in
                 ' LoadSettings is different too.
                 .SetOwner(Me.txtWPExpiry.Text.Trim & Me.cboWPExpiry.Text.Trim.Substring(0, 1))
-                .SetArchived(GetThirdCheckBox().Checked)
-                .SetVersion(CInt(Val(GetFourthTextBox().Text)))
+                .SetArchived(chkPollMissCalls.Checked)
+                .SetVersion(CInt(Val(txtPollMissCalls.Text)))
             End With
             oGateway.SetMode(1)
             ' Each store is written on its own. An exception after this line leaves the profile
@@ -371,15 +371,15 @@ Partial Public Class frmSettings
             oService.SetSaveMode(1)
             oService.PurgeRegistrations()
             Dim oRegistration As New Registration
-            If GetRuleEnabledCheckBox().Checked Then
+            If chkReadSMS.Checked Then
                 oService.SetSaveMode(1)
                 With oRegistration
                     .SetIsActive(True)
-                    .SetIsSubscribed(GetDeliveryCheckBox().Checked)
-                    .SetIsVerified(GetRetryCheckBox().Checked)
+                    .SetIsSubscribed(chkInboxConcatenate.Checked)
+                    .SetIsVerified(chkDeleteInboxMsg.Checked)
                     .SetNotes(strState)
                     .SetPriority(CInt(lngActionType))
-                    .SetReference(CStr(GetFifthComboBox().SelectedItem))
+                    .SetReference(CStr(cboReadModem.SelectedItem))
                 End With
                 oService.SaveRegistrationWithId(oRegistration, 0)
             End If
@@ -388,24 +388,24 @@ Partial Public Class frmSettings
             ' reference. The row saved with id 1 therefore carries the first rule's flags, notes
             ' and priority when that rule is enabled, and default values otherwise.
             ' SelectedItem.ToString throws if nothing is selected.
-            If GetFifthCheckBox().Checked = True Then
+            If chkReadMissCalls.Checked = True Then
                 oService.SetSaveMode(1)
-                oRegistration.SetReference(GetFirstComboBox().SelectedItem.ToString)
+                oRegistration.SetReference(cboMissCallsModem.SelectedItem.ToString)
                 oService.SaveRegistrationWithId(oRegistration, 1)
             End If
 
             Dim oWriter As New FlaggedWriter
             Dim oRecord As New SettingsRecord
             With oRecord
-                .SetIsActive(GetToggleCheckBox().Checked)
-                .SetIsVisible(GetAutoStartCheckBox().Checked)
-                .SetIsLocked(GetPathCheckBox().Checked)
-                .SetTitle(GetPathTextBox().Text)
-                .SetIsPinned(GetLoggingCheckBox().Checked)
-                .SetIsArchived(GetOptionCheckBox().Checked)
-                .SetNotes(GetValueTextBox().Text)
-                .SetIsDefault(GetNameCheckBox().Checked)
-                .SetCode(GetNameTextBox().Text)
+                .SetIsActive(chkAutoReply.Checked)
+                .SetIsVisible(chkAutoreplyKeywordStart.Checked)
+                .SetIsLocked(chkAutoreplyLog.Checked)
+                .SetTitle(txtAutoreplyLogFile.Text)
+                .SetIsPinned(chkAutoreplyAddressBook.Checked)
+                .SetIsArchived(chkAutoreplyBlacklist.Checked)
+                .SetNotes(txtAutoreplyBlacklistFile.Text)
+                .SetIsDefault(chkAutoreplyNational.Checked)
+                .SetCode(txtAutoreplyNatonalCode.Text)
             End With
             oWriter.SetEnabledFlag(1)
             oWriter.WriteRecord(oRecord)
@@ -510,13 +510,13 @@ Partial Public Class frmSettings
             strPartialCommand = arrCommand(UBound(arrCommand))
             ' The terminating key, either carriage return or Ctrl+Z, is sent with the command.
             strFullCommand = _modem.cfz(strPartialCommand & pE.KeyChar)
-            If _modem.oz() = 0 Then
+            If _modem.GetResults() = 0 Then
                 ' Len is used as a Boolean here, so an empty response appends nothing.
                 If Len(strFullCommand) Then
                     Me.txtTerminal.Text = Me.txtTerminal.Text & StringResolver.ResolveString(1411211461) & strFullCommand
                 End If
             Else
-                MessageBox.Show(_modem.cgi(), Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, AppHelper.MessageOptions)
+                MessageBox.Show(_modem.GetLastError(), Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, AppHelper.MessageOptions)
             End If
         End If
         Me.txtTerminal.Enabled = True
@@ -532,12 +532,12 @@ Partial Public Class frmSettings
     ''' <param name="pSender">System.Object</param>
     ''' <param name="pE">System.EventArgs</param>
     ''' <remarks>None</remarks>
-    Private Sub UpdateDelayEnabled(ByVal pSender As System.Object, ByVal pE As System.EventArgs)
+    Private Sub UpdateDelayEnabled(ByVal pSender As System.Object, ByVal pE As System.EventArgs) Handles chkPoll.CheckedChanged
 
-        If GetSixthCheckBox().Checked = True Then
-            GetSeventhTextBox().Enabled = True
+        If chkPoll.Checked = True Then
+            txtPoll.Enabled = True
         Else
-            GetSeventhTextBox().Enabled = False
+            txtPoll.Enabled = False
         End If
 
     End Sub
@@ -549,7 +549,7 @@ Partial Public Class frmSettings
     ''' <param name="pSender">System.Object</param>
     ''' <param name="pE">System.Windows.Forms.KeyPressEventArgs</param>
     ''' <remarks>None</remarks>
-    Private Sub OnPortKeyPress(ByVal pSender As System.Object, ByVal pE As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub OnPortKeyPress(ByVal pSender As System.Object, ByVal pE As System.Windows.Forms.KeyPressEventArgs) Handles txtWPExpiry.KeyPress, txtPoll.KeyPress, txtPollMissCalls.KeyPress, txtPin.KeyPress
         pE.KeyChar = Chr(FilterKeyCode(Asc(pE.KeyChar)))
     End Sub
 
@@ -559,9 +559,9 @@ Partial Public Class frmSettings
     ''' <param name="pSender">System.Object</param>
     ''' <param name="pE">System.EventArgs</param>
     ''' <remarks>None</remarks>
-    Private Sub ResetDefaultText(ByVal pSender As System.Object, ByVal pE As System.EventArgs)
-        If Trim(GetSeventhTextBox().Text) = StringResolver.ResolveString(1411193272) Then
-            GetSeventhTextBox().Text = StringResolver.ResolveString(1411206114)
+    Private Sub ResetDefaultText(ByVal pSender As System.Object, ByVal pE As System.EventArgs) Handles txtPoll.Leave
+        If Trim(txtPoll.Text) = StringResolver.ResolveString(1411193272) Then
+            txtPoll.Text = StringResolver.ResolveString(1411206114)
         End If
     End Sub
 
@@ -569,7 +569,7 @@ Partial Public Class frmSettings
     ''' Scans the ports for connected devices
     ''' </summary>
     ''' <remarks>None</remarks>
-    Private Sub ScanDevices()
+    Private Sub ScanDevices() Handles btnAutoDetectModem.Click
 
         Dim blnPortFound As Boolean
         Dim oPort As New ConfigLoader
@@ -581,14 +581,14 @@ Partial Public Class frmSettings
             strPortDetected = String.Empty
 
             ''Temporary set visible to true
-            GetValidityPanel().Visible = True
+            pnlModemDetect.Visible = True
 
             ''Set the settings in PORT detection
-            oPort.os(CInt(GetEncodingComboBox().SelectedItem.ToString))
-            oPort.ou(CInt(GetProtocolComboBox().SelectedItem.ToString))
-            oPort.os(GetProfileComboBox().SelectedItem.ToString.Substring(0, 1))
-            oPort.ot(GetSpeedComboBox().SelectedItem.ToString)
-            Dim strFlowControl As String = GetModeComboBox().SelectedItem.ToString
+            oPort.os(CInt(cboBaudRate.SelectedItem.ToString))
+            oPort.ou(CInt(cboDataBits.SelectedItem.ToString))
+            oPort.SetParity(cboParity.SelectedItem.ToString.Substring(0, 1))
+            oPort.SetStopBits(cboStopBits.SelectedItem.ToString)
+            Dim strFlowControl As String = cboFlowControl.SelectedItem.ToString
             Select Case strFlowControl
                 Case StringResolver.ResolveString(1411206133)
                     oPort.oy(0)
@@ -602,7 +602,7 @@ Partial Public Class frmSettings
             arrPorts = oPort.cfh()
 
             ''Set lower bound, upper bound and current value
-            With GetProgressIndicator()
+            With pgModemDetect
                 .Minimum = 0
                 .Maximum = arrPorts.GetUpperBound(0)
                 .Value = 0
@@ -615,7 +615,7 @@ Partial Public Class frmSettings
             ' Maximum.
             For intCount = 1 To arrPorts.GetUpperBound(0)
                 ''Display the current port number checked
-                GetPortStatusLabel().Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411204142)).Replace(StringResolver.ResolveString(1411190879), arrPorts(intCount))
+                lblDetectModem.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411204142)).Replace(StringResolver.ResolveString(1411190879), arrPorts(intCount))
                 ' This lets the status label repaint while each port is probed in turn on the UI
                 ' thread.
                 Application.DoEvents()
@@ -623,23 +623,23 @@ Partial Public Class frmSettings
                 If strPortDetected <> String.Empty Then
                     blnPortFound = True
 
-                    Dim matchItem As ListViewItem = GetRuleListView().FindItemWithText(arrPorts(intCount), True, 0, False)
+                    Dim matchItem As ListViewItem = lvPorts.FindItemWithText(arrPorts(intCount), True, 0, False)
 
                     ''Only items that are not checked yet, so that the ports do not repeat when checked again.
                     If Not matchItem Is Nothing AndAlso Not matchItem.Checked Then
                         matchItem.Checked = True
                         ' The detection text has the port name removed and is trimmed before
                         ' SaveItem reads it from the text box.
-                        GetFirstTextBox().Text = Replace(strPortDetected, arrPorts(intCount), String.Empty).Trim
+                        txtModemName.Text = Replace(strPortDetected, arrPorts(intCount), String.Empty).Trim
                         Call SaveItem()
                     End If
                 End If
 
                 ''Update the progress bar
-                GetProgressIndicator().Value = GetProgressIndicator().Value + 1
+                pgModemDetect.Value = pgModemDetect.Value + 1
             Next intCount
             ' The panel is hidden only on the success path. After an exception it stays visible.
-            GetValidityPanel().Visible = False
+            pnlModemDetect.Visible = False
         Catch ex As Exception
             Dim strMessage As String = StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace
             AppHelper.ReportError(strMessage)
@@ -677,9 +677,9 @@ Partial Public Class frmSettings
     ''' <param name="pSender">System.Object</param>
     ''' <param name="pE">System.EventArgs</param>
     ''' <remarks>None</remarks>
-    Private Sub BrowseSaveFile(ByVal pSender As System.Object, ByVal pE As System.EventArgs)
+    Private Sub BrowseSaveFile(ByVal pSender As System.Object, ByVal pE As System.EventArgs) Handles btnBrowseAutoreplyLog.Click
 
-        With GetExportDialog()
+        With SaveFileDialog1
             .DefaultExt = StringResolver.ResolveString(1411212134)
             .AddExtension = True
             .Filter = StringResolver.ResolveString(1411210995)
@@ -692,7 +692,7 @@ Partial Public Class frmSettings
             ''Browse
             If .ShowDialog = DialogResult.Cancel Then Exit Sub
         End With
-        GetPathTextBox().Text = GetExportDialog().FileName
+        txtAutoreplyLogFile.Text = SaveFileDialog1.FileName
     End Sub
 
     ''' <summary>
@@ -701,13 +701,13 @@ Partial Public Class frmSettings
     ''' <param name="pSender">Object</param>
     ''' <param name="pE">EventArgs</param>
     ''' <remarks>None</remarks>
-    Private Sub ToggleAutoFields(ByVal pSender As Object, ByVal pE As System.EventArgs)
-        If GetToggleCheckBox().Checked Then
-            GetSecondaryControl().Enabled = True
-            GetGeneralControl().Enabled = True
+    Private Sub ToggleAutoFields(ByVal pSender As Object, ByVal pE As System.EventArgs) Handles chkAutoReply.CheckedChanged
+        If chkAutoReply.Checked Then
+            grpAutoreplySettings.Enabled = True
+            grpAutoreplyRestrictions.Enabled = True
         Else
-            GetSecondaryControl().Enabled = False
-            GetGeneralControl().Enabled = False
+            grpAutoreplySettings.Enabled = False
+            grpAutoreplyRestrictions.Enabled = False
         End If
     End Sub
 
@@ -717,9 +717,9 @@ Partial Public Class frmSettings
     ''' <param name="pSender">Object</param>
     ''' <param name="pE">EventArgs</param>
     ''' <remarks>None</remarks>
-    Private Sub BrowseOpenFile(ByVal pSender As Object, ByVal pE As System.EventArgs)
+    Private Sub BrowseOpenFile(ByVal pSender As Object, ByVal pE As System.EventArgs) Handles btnBrowseAutoreplyBlacklist.Click
 
-        With GetImportDialog()
+        With OpenFileDialog1
             .DefaultExt = StringResolver.ResolveString(1411212134)
             .Filter = StringResolver.ResolveString(1411210995)
             .FilterIndex = 1
@@ -731,7 +731,7 @@ Partial Public Class frmSettings
             If .ShowDialog = DialogResult.Cancel Then Exit Sub
         End With
 
-        GetValueTextBox().Text = GetImportDialog().FileName
+        txtAutoreplyBlacklistFile.Text = OpenFileDialog1.FileName
 
     End Sub
 

@@ -5,19 +5,19 @@ Partial Public Class frmSettings
     Private Sub PopulateSettingsList()
         Try
             ' Cleared first so calling this again does not duplicate entries.
-            GetFifthComboBox.Items.Clear()
+            cboReadModem.Items.Clear()
             Dim db As New RegistrationService
             Using dt As OleDbDataReader = db.ListRegistrationsByFlag(False)
                 If dt.HasRows() Then
                     While dt.Read
-                        GetFifthComboBox.Items.Add(dt("site_name").ToString())
+                        cboReadModem.Items.Add(dt("site_name").ToString())
                         ' If several rows are marked default, the last one read stays selected.
-                        If CBool(dt("is_default")) Then GetFifthComboBox.SelectedItem = dt("site_name").ToString()
+                        If CBool(dt("is_default")) Then cboReadModem.SelectedItem = dt("site_name").ToString()
                     End While
                 End If
             End Using
         Catch e As Exception
-            DisplayThis("Error Initializing Sites: " + e.Message + System.Environment.NewLine + System.Environment.NewLine + e.StackTrace)
+            AppHelper.ReportError("Error Initializing Sites: " + e.Message + System.Environment.NewLine + System.Environment.NewLine + e.StackTrace)
         End Try
     End Sub
 

@@ -8,419 +8,419 @@ Partial Class frmSettings
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmSettings))
-        Me.ConfirmButton = New System.Windows.Forms.Button()
-        Me.CancelDialogButton = New System.Windows.Forms.Button()
-        Me.SettingsToolTip = New System.Windows.Forms.ToolTip(Me.components)
-        Me.ToggleCheckBox = New System.Windows.Forms.CheckBox()
-        Me.LoggingCheckBox = New System.Windows.Forms.CheckBox()
-        Me.TestButton = New System.Windows.Forms.Button()
-        Me.GeneralTab = New System.Windows.Forms.TabPage()
-        Me.ModemTab = New System.Windows.Forms.TabPage()
-        Me.AdvancedTab = New System.Windows.Forms.TabPage()
-        Me.CharsetTab = New System.Windows.Forms.TabPage()
-        Me.ValidityTab = New System.Windows.Forms.TabPage()
-        Me.ValidityPanel = New System.Windows.Forms.Panel()
-        Me.ValidityLabel = New System.Windows.Forms.Label()
-        Me.ProgressIndicator = New System.Windows.Forms.ProgressBar()
-        Me.ThirdLabel = New System.Windows.Forms.Label()
-        Me.FirstLabel = New System.Windows.Forms.Label()
-        Me.RuleListView = New System.Windows.Forms.ListView()
-        Me.RuleNameColumn = New System.Windows.Forms.ColumnHeader()
-        Me.RuleValueColumn = New System.Windows.Forms.ColumnHeader()
-        Me.RuleStatusColumn = New System.Windows.Forms.ColumnHeader()
-        Me.RuleTimeColumn = New System.Windows.Forms.ColumnHeader()
-        Me.RuleNoteColumn = New System.Windows.Forms.ColumnHeader()
-        Me.FirstColumnHeader = New System.Windows.Forms.ColumnHeader()
-        Me.SecondColumnHeader = New System.Windows.Forms.ColumnHeader()
-        Me.SettingsTabControl = New System.Windows.Forms.TabControl()
-        Me.SettingsTabPage = New System.Windows.Forms.TabPage()
-        Me.SecondTabPage = New System.Windows.Forms.TabPage()
-        Me.FourthLabel = New System.Windows.Forms.Label()
-        Me.FourthTextBox = New System.Windows.Forms.TextBox()
-        Me.ThirdCheckBox = New System.Windows.Forms.CheckBox()
-        Me.FifthCheckBox = New System.Windows.Forms.CheckBox()
-        Me.FirstComboBox = New System.Windows.Forms.ComboBox()
-        Me.ImportDialog = New System.Windows.Forms.OpenFileDialog()
-        Me.ExportDialog = New System.Windows.Forms.SaveFileDialog()
-        Me.ProgressControl = New LannoRel.RightToLeftGroupBox()
-        Me.ServiceLinkLabel = New System.Windows.Forms.LinkLabel()
-        Me.FirstButton = New System.Windows.Forms.Button()
-        Me.SecondLabel = New System.Windows.Forms.Label()
-        Me.FirstTextBox = New System.Windows.Forms.TextBox()
+        Me.btnApplySettings = New System.Windows.Forms.Button()
+        Me.btnCancel = New System.Windows.Forms.Button()
+        Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
+        Me.chkAutoReply = New System.Windows.Forms.CheckBox()
+        Me.chkAutoreplyAddressBook = New System.Windows.Forms.CheckBox()
+        Me.btnAutoDetectModem = New System.Windows.Forms.Button()
+        Me.tabAutoReply = New System.Windows.Forms.TabPage()
+        Me.tabTerm = New System.Windows.Forms.TabPage()
+        Me.tabRead = New System.Windows.Forms.TabPage()
+        Me.tabSend = New System.Windows.Forms.TabPage()
+        Me.tabPort = New System.Windows.Forms.TabPage()
+        Me.pnlModemDetect = New System.Windows.Forms.Panel()
+        Me.lblDetectModem = New System.Windows.Forms.Label()
+        Me.pgModemDetect = New System.Windows.Forms.ProgressBar()
+        Me.Label15 = New System.Windows.Forms.Label()
+        Me.Label12 = New System.Windows.Forms.Label()
+        Me.lvPorts = New System.Windows.Forms.ListView()
+        Me.clPort = New System.Windows.Forms.ColumnHeader()
+        Me.clBaudRate = New System.Windows.Forms.ColumnHeader()
+        Me.clDataBits = New System.Windows.Forms.ColumnHeader()
+        Me.clParity = New System.Windows.Forms.ColumnHeader()
+        Me.clStopBits = New System.Windows.Forms.ColumnHeader()
+        Me.clFlowControl = New System.Windows.Forms.ColumnHeader()
+        Me.clModemName = New System.Windows.Forms.ColumnHeader()
+        Me.TabControl1 = New System.Windows.Forms.TabControl()
+        Me.tabMisc = New System.Windows.Forms.TabPage()
+        Me.tabMissCalls = New System.Windows.Forms.TabPage()
+        Me.Label19 = New System.Windows.Forms.Label()
+        Me.txtPollMissCalls = New System.Windows.Forms.TextBox()
+        Me.chkPollMissCalls = New System.Windows.Forms.CheckBox()
+        Me.chkReadMissCalls = New System.Windows.Forms.CheckBox()
+        Me.cboMissCallsModem = New System.Windows.Forms.ComboBox()
+        Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
+        Me.SaveFileDialog1 = New System.Windows.Forms.SaveFileDialog()
+        Me.grpPortModem = New LannoRel.RightToLeftGroupBox()
+        Me.lnkGetModemName = New System.Windows.Forms.LinkLabel()
+        Me.btnSavePort = New System.Windows.Forms.Button()
+        Me.Label14 = New System.Windows.Forms.Label()
+        Me.txtModemName = New System.Windows.Forms.TextBox()
         Me.Label1 = New System.Windows.Forms.Label()
-        Me.SecondTextBox = New System.Windows.Forms.TextBox()
+        Me.txtPin = New System.Windows.Forms.TextBox()
         Me.txtTimeout = New System.Windows.Forms.TextBox()
         Me.txtSMSC = New System.Windows.Forms.TextBox()
         Me.lblTimeoutRange = New System.Windows.Forms.Label()
         Me.lblTimeout = New System.Windows.Forms.Label()
         Me.lblSMSC = New System.Windows.Forms.Label()
         Me.lblPIN = New System.Windows.Forms.Label()
-        Me.StatusLabel = New System.Windows.Forms.Label()
-        Me.InfoLabel = New System.Windows.Forms.Label()
-        Me.ModeComboBox = New System.Windows.Forms.ComboBox()
-        Me.SpeedComboBox = New System.Windows.Forms.ComboBox()
-        Me.SpeedLabel = New System.Windows.Forms.Label()
-        Me.ModeLabel = New System.Windows.Forms.Label()
-        Me.DetailLabel = New System.Windows.Forms.Label()
-        Me.ProfileComboBox = New System.Windows.Forms.ComboBox()
-        Me.ProtocolComboBox = New System.Windows.Forms.ComboBox()
-        Me.EncodingComboBox = New System.Windows.Forms.ComboBox()
-        Me.FirstExpiryOption = New LannoRel.RightToLeftGroupBox()
-        Me.SecondCheckBox = New System.Windows.Forms.CheckBox()
+        Me.lblFlowControl = New System.Windows.Forms.Label()
+        Me.lblStopBits = New System.Windows.Forms.Label()
+        Me.cboFlowControl = New System.Windows.Forms.ComboBox()
+        Me.cboStopBits = New System.Windows.Forms.ComboBox()
+        Me.lblParity = New System.Windows.Forms.Label()
+        Me.lblDatabits = New System.Windows.Forms.Label()
+        Me.lblBaudRate = New System.Windows.Forms.Label()
+        Me.cboParity = New System.Windows.Forms.ComboBox()
+        Me.cboDataBits = New System.Windows.Forms.ComboBox()
+        Me.cboBaudRate = New System.Windows.Forms.ComboBox()
+        Me.grpWPSettings = New LannoRel.RightToLeftGroupBox()
+        Me.chkWPExpiresOn = New System.Windows.Forms.CheckBox()
         Me.cboWPExpiry = New System.Windows.Forms.ComboBox()
         Me.txtWPExpiry = New System.Windows.Forms.TextBox()
-        Me.FourthCheckBox = New System.Windows.Forms.CheckBox()
-        Me.CharsetControl = New LannoRel.RightToLeftGroupBox()
+        Me.chkWPCreated = New System.Windows.Forms.CheckBox()
+        Me.grpMsgSending = New LannoRel.RightToLeftGroupBox()
         Me.txtSMSRetry = New System.Windows.Forms.TextBox()
         Me.txtSMSDelay = New System.Windows.Forms.TextBox()
         Me.lblIntervalRange = New System.Windows.Forms.Label()
         Me.lblSMSRetry = New System.Windows.Forms.Label()
         Me.lblSMSInterval = New System.Windows.Forms.Label()
-        Me.TimeoutControl = New LannoRel.RightToLeftGroupBox()
+        Me.gbMessageSettings = New LannoRel.RightToLeftGroupBox()
         Me.cboValidity = New System.Windows.Forms.ComboBox()
         Me.txtValidityPeriod = New System.Windows.Forms.TextBox()
         Me.lblEncoding = New System.Windows.Forms.Label()
         Me.cboCharacter = New System.Windows.Forms.ComboBox()
         Me.lblValidity = New System.Windows.Forms.Label()
-        Me.StatusCheckBox = New System.Windows.Forms.CheckBox()
-        Me.ReportCheckBox = New System.Windows.Forms.CheckBox()
-        Me.ConfirmCheckBox = New System.Windows.Forms.CheckBox()
-        Me.SecondServiceOption = New LannoRel.RightToLeftLayoutPanel()
-        Me.FifteenthLabel = New System.Windows.Forms.Label()
-        Me.SeventhTextBox = New System.Windows.Forms.TextBox()
-        Me.SixthCheckBox = New System.Windows.Forms.CheckBox()
-        Me.SixteenthLabel = New System.Windows.Forms.Label()
-        Me.SeventhCheckBox = New System.Windows.Forms.CheckBox()
-        Me.FifthComboBox = New System.Windows.Forms.ComboBox()
-        Me.AdvancedControl = New LannoRel.RightToLeftGroupBox()
-        Me.RetryCheckBox = New System.Windows.Forms.CheckBox()
-        Me.DeliveryCheckBox = New System.Windows.Forms.CheckBox()
+        Me.chkConcatenate = New System.Windows.Forms.CheckBox()
+        Me.chkDeliveryReport = New System.Windows.Forms.CheckBox()
+        Me.chkAlert = New System.Windows.Forms.CheckBox()
+        Me.pnlRead = New LannoRel.RightToLeftLayoutPanel()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.txtPoll = New System.Windows.Forms.TextBox()
+        Me.chkPoll = New System.Windows.Forms.CheckBox()
+        Me.Label13 = New System.Windows.Forms.Label()
+        Me.chkReadSMS = New System.Windows.Forms.CheckBox()
+        Me.cboReadModem = New System.Windows.Forms.ComboBox()
+        Me.grpReadSMSSettings = New LannoRel.RightToLeftGroupBox()
+        Me.chkDeleteInboxMsg = New System.Windows.Forms.CheckBox()
+        Me.chkInboxConcatenate = New System.Windows.Forms.CheckBox()
         Me.Label3 = New System.Windows.Forms.Label()
-        Me.PortComboBox = New System.Windows.Forms.ComboBox()
+        Me.cboReadType = New System.Windows.Forms.ComboBox()
         Me.Label2 = New System.Windows.Forms.Label()
-        Me.BaudComboBox = New System.Windows.Forms.ComboBox()
-        Me.FirstServiceOption = New LannoRel.RightToLeftLayoutPanel()
-        Me.FifthLabel = New System.Windows.Forms.Label()
-        Me.SixthLabel = New System.Windows.Forms.Label()
-        Me.SeventhLabel = New System.Windows.Forms.Label()
-        Me.SecondComboBox = New System.Windows.Forms.ComboBox()
-        Me.ThirdComboBox = New System.Windows.Forms.ComboBox()
-        Me.EighthLabel = New System.Windows.Forms.Label()
-        Me.FourthComboBox = New System.Windows.Forms.ComboBox()
-        Me.NinthLabel = New System.Windows.Forms.Label()
-        Me.TenthLabel = New System.Windows.Forms.Label()
-        Me.EleventhLabel = New System.Windows.Forms.Label()
-        Me.TwelfthLabel = New System.Windows.Forms.Label()
-        Me.FifthTextBox = New System.Windows.Forms.TextBox()
-        Me.SixthTextBox = New System.Windows.Forms.TextBox()
+        Me.cboMessageMemory = New System.Windows.Forms.ComboBox()
+        Me.pnlTerminalUSSD = New LannoRel.RightToLeftLayoutPanel()
+        Me.Label18 = New System.Windows.Forms.Label()
+        Me.Label17 = New System.Windows.Forms.Label()
+        Me.Label16 = New System.Windows.Forms.Label()
+        Me.cboUSSDOutputEncode = New System.Windows.Forms.ComboBox()
+        Me.cboUSSDInputEncode = New System.Windows.Forms.ComboBox()
+        Me.Label11 = New System.Windows.Forms.Label()
+        Me.cboTerminalModem = New System.Windows.Forms.ComboBox()
+        Me.Label10 = New System.Windows.Forms.Label()
+        Me.Label9 = New System.Windows.Forms.Label()
+        Me.Label8 = New System.Windows.Forms.Label()
+        Me.Label7 = New System.Windows.Forms.Label()
+        Me.txtUSSDResponse = New System.Windows.Forms.TextBox()
+        Me.txtUSSD = New System.Windows.Forms.TextBox()
         Me.txtTerminal = New System.Windows.Forms.TextBox()
-        Me.ThirdButton = New System.Windows.Forms.Button()
-        Me.ThirteenthLabel = New System.Windows.Forms.Label()
-        Me.FourteenthLabel = New System.Windows.Forms.Label()
-        Me.GeneralControl = New LannoRel.RightToLeftGroupBox()
-        Me.NameTextBox = New System.Windows.Forms.TextBox()
-        Me.EnableCheckBox = New System.Windows.Forms.CheckBox()
-        Me.ResetButton = New System.Windows.Forms.Button()
-        Me.ValueTextBox = New System.Windows.Forms.TextBox()
-        Me.OptionCheckBox = New System.Windows.Forms.CheckBox()
-        Me.SecondaryControl = New LannoRel.RightToLeftGroupBox()
-        Me.BrowseButton = New System.Windows.Forms.Button()
-        Me.PathTextBox = New System.Windows.Forms.TextBox()
-        Me.PathCheckBox = New System.Windows.Forms.CheckBox()
-        Me.AutoStartCheckBox = New System.Windows.Forms.CheckBox()
-        Me.SecondExpiryOption = New LannoRel.RightToLeftGroupBox()
-        Me.SecondButton = New System.Windows.Forms.Button()
-        Me.ThirdTextBox = New System.Windows.Forms.TextBox()
-        Me.FirstCheckBox = New System.Windows.Forms.CheckBox()
-        Me.GeneralTab.SuspendLayout()
-        Me.ModemTab.SuspendLayout()
-        Me.AdvancedTab.SuspendLayout()
-        Me.CharsetTab.SuspendLayout()
-        Me.ValidityTab.SuspendLayout()
-        Me.ValidityPanel.SuspendLayout()
-        Me.SettingsTabControl.SuspendLayout()
-        Me.SettingsTabPage.SuspendLayout()
-        Me.SecondTabPage.SuspendLayout()
-        Me.ProgressControl.SuspendLayout()
-        Me.FirstExpiryOption.SuspendLayout()
-        Me.CharsetControl.SuspendLayout()
-        Me.TimeoutControl.SuspendLayout()
-        Me.SecondServiceOption.SuspendLayout()
-        Me.AdvancedControl.SuspendLayout()
-        Me.FirstServiceOption.SuspendLayout()
-        Me.GeneralControl.SuspendLayout()
-        Me.SecondaryControl.SuspendLayout()
-        Me.SecondExpiryOption.SuspendLayout()
+        Me.btnUSSD = New System.Windows.Forms.Button()
+        Me.Label6 = New System.Windows.Forms.Label()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.grpAutoreplyRestrictions = New LannoRel.RightToLeftGroupBox()
+        Me.txtAutoreplyNatonalCode = New System.Windows.Forms.TextBox()
+        Me.chkAutoreplyNational = New System.Windows.Forms.CheckBox()
+        Me.btnBrowseAutoreplyBlacklist = New System.Windows.Forms.Button()
+        Me.txtAutoreplyBlacklistFile = New System.Windows.Forms.TextBox()
+        Me.chkAutoreplyBlacklist = New System.Windows.Forms.CheckBox()
+        Me.grpAutoreplySettings = New LannoRel.RightToLeftGroupBox()
+        Me.btnBrowseAutoreplyLog = New System.Windows.Forms.Button()
+        Me.txtAutoreplyLogFile = New System.Windows.Forms.TextBox()
+        Me.chkAutoreplyLog = New System.Windows.Forms.CheckBox()
+        Me.chkAutoreplyKeywordStart = New System.Windows.Forms.CheckBox()
+        Me.grpModemLog = New LannoRel.RightToLeftGroupBox()
+        Me.btnModemLog = New System.Windows.Forms.Button()
+        Me.txtModemLog = New System.Windows.Forms.TextBox()
+        Me.chkModemLog = New System.Windows.Forms.CheckBox()
+        Me.tabAutoReply.SuspendLayout()
+        Me.tabTerm.SuspendLayout()
+        Me.tabRead.SuspendLayout()
+        Me.tabSend.SuspendLayout()
+        Me.tabPort.SuspendLayout()
+        Me.pnlModemDetect.SuspendLayout()
+        Me.TabControl1.SuspendLayout()
+        Me.tabMisc.SuspendLayout()
+        Me.tabMissCalls.SuspendLayout()
+        Me.grpPortModem.SuspendLayout()
+        Me.grpWPSettings.SuspendLayout()
+        Me.grpMsgSending.SuspendLayout()
+        Me.gbMessageSettings.SuspendLayout()
+        Me.pnlRead.SuspendLayout()
+        Me.grpReadSMSSettings.SuspendLayout()
+        Me.pnlTerminalUSSD.SuspendLayout()
+        Me.grpAutoreplyRestrictions.SuspendLayout()
+        Me.grpAutoreplySettings.SuspendLayout()
+        Me.grpModemLog.SuspendLayout()
         Me.SuspendLayout()
         '
-        'ConfirmButton
+        'btnApplySettings
         '
-        resources.ApplyResources(Me.ConfirmButton, StringResolver.ResolveString(1411209065))
-        Me.ConfirmButton.Name = StringResolver.ResolveString(1411209065)
-        Me.ConfirmButton.UseVisualStyleBackColor = True
+        resources.ApplyResources(Me.btnApplySettings, StringResolver.ResolveString(1411209065))
+        Me.btnApplySettings.Name = StringResolver.ResolveString(1411209065)
+        Me.btnApplySettings.UseVisualStyleBackColor = True
         '
-        'CancelDialogButton
+        'btnCancel
         '
-        Me.CancelDialogButton.DialogResult = System.Windows.Forms.DialogResult.Cancel
-        resources.ApplyResources(Me.CancelDialogButton, StringResolver.ResolveString(1411187836))
-        Me.CancelDialogButton.Name = StringResolver.ResolveString(1411187836)
-        Me.CancelDialogButton.UseVisualStyleBackColor = True
+        Me.btnCancel.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        resources.ApplyResources(Me.btnCancel, StringResolver.ResolveString(1411187836))
+        Me.btnCancel.Name = StringResolver.ResolveString(1411187836)
+        Me.btnCancel.UseVisualStyleBackColor = True
         '
-        'SettingsToolTip
+        'ToolTip1
         '
-        Me.SettingsToolTip.ShowAlways = True
+        Me.ToolTip1.ShowAlways = True
         '
-        'ToggleCheckBox
+        'chkAutoReply
         '
-        resources.ApplyResources(Me.ToggleCheckBox, StringResolver.ResolveString(1411209078))
-        Me.ToggleCheckBox.Name = StringResolver.ResolveString(1411209078)
-        Me.SettingsToolTip.SetToolTip(Me.ToggleCheckBox, resources.GetString(StringResolver.ResolveString(1411209091)))
-        Me.ToggleCheckBox.UseVisualStyleBackColor = True
+        resources.ApplyResources(Me.chkAutoReply, StringResolver.ResolveString(1411209078))
+        Me.chkAutoReply.Name = StringResolver.ResolveString(1411209078)
+        Me.ToolTip1.SetToolTip(Me.chkAutoReply, resources.GetString(StringResolver.ResolveString(1411209091)))
+        Me.chkAutoReply.UseVisualStyleBackColor = True
         '
-        'LoggingCheckBox
+        'chkAutoreplyAddressBook
         '
-        resources.ApplyResources(Me.LoggingCheckBox, StringResolver.ResolveString(1411209124))
-        Me.LoggingCheckBox.Name = StringResolver.ResolveString(1411209124)
-        Me.LoggingCheckBox.UseVisualStyleBackColor = True
+        resources.ApplyResources(Me.chkAutoreplyAddressBook, StringResolver.ResolveString(1411209124))
+        Me.chkAutoreplyAddressBook.Name = StringResolver.ResolveString(1411209124)
+        Me.chkAutoreplyAddressBook.UseVisualStyleBackColor = True
         '
-        'TestButton
+        'btnAutoDetectModem
         '
-        resources.ApplyResources(Me.TestButton, StringResolver.ResolveString(1411209162))
-        Me.TestButton.Name = StringResolver.ResolveString(1411209162)
-        Me.TestButton.UseVisualStyleBackColor = True
+        resources.ApplyResources(Me.btnAutoDetectModem, StringResolver.ResolveString(1411209162))
+        Me.btnAutoDetectModem.Name = StringResolver.ResolveString(1411209162)
+        Me.btnAutoDetectModem.UseVisualStyleBackColor = True
         '
-        'GeneralTab
+        'tabAutoReply
         '
-        Me.GeneralTab.Controls.Add(Me.GeneralControl)
-        Me.GeneralTab.Controls.Add(Me.SecondaryControl)
-        Me.GeneralTab.Controls.Add(Me.ToggleCheckBox)
-        Me.GeneralTab.Controls.Add(Me.LoggingCheckBox)
-        resources.ApplyResources(Me.GeneralTab, StringResolver.ResolveString(1411209197))
-        Me.GeneralTab.Name = StringResolver.ResolveString(1411209197)
-        Me.GeneralTab.UseVisualStyleBackColor = True
+        Me.tabAutoReply.Controls.Add(Me.grpAutoreplyRestrictions)
+        Me.tabAutoReply.Controls.Add(Me.grpAutoreplySettings)
+        Me.tabAutoReply.Controls.Add(Me.chkAutoReply)
+        Me.tabAutoReply.Controls.Add(Me.chkAutoreplyAddressBook)
+        resources.ApplyResources(Me.tabAutoReply, StringResolver.ResolveString(1411209197))
+        Me.tabAutoReply.Name = StringResolver.ResolveString(1411209197)
+        Me.tabAutoReply.UseVisualStyleBackColor = True
         '
-        'ModemTab
+        'tabTerm
         '
-        Me.ModemTab.Controls.Add(Me.FirstServiceOption)
-        resources.ApplyResources(Me.ModemTab, StringResolver.ResolveString(1411209214))
-        Me.ModemTab.Name = StringResolver.ResolveString(1411209214)
-        Me.ModemTab.UseVisualStyleBackColor = True
+        Me.tabTerm.Controls.Add(Me.pnlTerminalUSSD)
+        resources.ApplyResources(Me.tabTerm, StringResolver.ResolveString(1411209214))
+        Me.tabTerm.Name = StringResolver.ResolveString(1411209214)
+        Me.tabTerm.UseVisualStyleBackColor = True
         '
-        'AdvancedTab
+        'tabRead
         '
-        Me.AdvancedTab.Controls.Add(Me.SecondServiceOption)
-        Me.AdvancedTab.Controls.Add(Me.AdvancedControl)
-        resources.ApplyResources(Me.AdvancedTab, StringResolver.ResolveString(1411207180))
-        Me.AdvancedTab.Name = StringResolver.ResolveString(1411207180)
-        Me.AdvancedTab.UseVisualStyleBackColor = True
+        Me.tabRead.Controls.Add(Me.pnlRead)
+        Me.tabRead.Controls.Add(Me.grpReadSMSSettings)
+        resources.ApplyResources(Me.tabRead, StringResolver.ResolveString(1411207180))
+        Me.tabRead.Name = StringResolver.ResolveString(1411207180)
+        Me.tabRead.UseVisualStyleBackColor = True
         '
-        'CharsetTab
+        'tabSend
         '
-        Me.CharsetTab.Controls.Add(Me.FirstExpiryOption)
-        Me.CharsetTab.Controls.Add(Me.CharsetControl)
-        Me.CharsetTab.Controls.Add(Me.TimeoutControl)
-        resources.ApplyResources(Me.CharsetTab, StringResolver.ResolveString(1411207170))
-        Me.CharsetTab.Name = StringResolver.ResolveString(1411207170)
-        Me.CharsetTab.UseVisualStyleBackColor = True
+        Me.tabSend.Controls.Add(Me.grpWPSettings)
+        Me.tabSend.Controls.Add(Me.grpMsgSending)
+        Me.tabSend.Controls.Add(Me.gbMessageSettings)
+        resources.ApplyResources(Me.tabSend, StringResolver.ResolveString(1411207170))
+        Me.tabSend.Name = StringResolver.ResolveString(1411207170)
+        Me.tabSend.UseVisualStyleBackColor = True
         '
-        'ValidityTab
+        'tabPort
         '
-        Me.ValidityTab.Controls.Add(Me.ValidityPanel)
-        Me.ValidityTab.Controls.Add(Me.ThirdLabel)
-        Me.ValidityTab.Controls.Add(Me.FirstLabel)
-        Me.ValidityTab.Controls.Add(Me.ProgressControl)
-        Me.ValidityTab.Controls.Add(Me.TestButton)
-        Me.ValidityTab.Controls.Add(Me.RuleListView)
-        resources.ApplyResources(Me.ValidityTab, StringResolver.ResolveString(1411207184))
-        Me.ValidityTab.Name = StringResolver.ResolveString(1411207184)
-        Me.ValidityTab.UseVisualStyleBackColor = True
+        Me.tabPort.Controls.Add(Me.pnlModemDetect)
+        Me.tabPort.Controls.Add(Me.Label15)
+        Me.tabPort.Controls.Add(Me.Label12)
+        Me.tabPort.Controls.Add(Me.grpPortModem)
+        Me.tabPort.Controls.Add(Me.btnAutoDetectModem)
+        Me.tabPort.Controls.Add(Me.lvPorts)
+        resources.ApplyResources(Me.tabPort, StringResolver.ResolveString(1411207184))
+        Me.tabPort.Name = StringResolver.ResolveString(1411207184)
+        Me.tabPort.UseVisualStyleBackColor = True
         '
-        'ValidityPanel
+        'pnlModemDetect
         '
-        Me.ValidityPanel.BackColor = System.Drawing.Color.Transparent
-        Me.ValidityPanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.ValidityPanel.Controls.Add(Me.ValidityLabel)
-        Me.ValidityPanel.Controls.Add(Me.ProgressIndicator)
-        resources.ApplyResources(Me.ValidityPanel, StringResolver.ResolveString(1411207206))
-        Me.ValidityPanel.Name = StringResolver.ResolveString(1411207206)
+        Me.pnlModemDetect.BackColor = System.Drawing.Color.Transparent
+        Me.pnlModemDetect.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.pnlModemDetect.Controls.Add(Me.lblDetectModem)
+        Me.pnlModemDetect.Controls.Add(Me.pgModemDetect)
+        resources.ApplyResources(Me.pnlModemDetect, StringResolver.ResolveString(1411207206))
+        Me.pnlModemDetect.Name = StringResolver.ResolveString(1411207206)
         '
-        'ValidityLabel
+        'lblDetectModem
         '
-        Me.ValidityLabel.AutoEllipsis = True
-        Me.ValidityLabel.ForeColor = System.Drawing.Color.Blue
-        resources.ApplyResources(Me.ValidityLabel, StringResolver.ResolveString(1411207245))
-        Me.ValidityLabel.Name = StringResolver.ResolveString(1411207245)
+        Me.lblDetectModem.AutoEllipsis = True
+        Me.lblDetectModem.ForeColor = System.Drawing.Color.Blue
+        resources.ApplyResources(Me.lblDetectModem, StringResolver.ResolveString(1411207245))
+        Me.lblDetectModem.Name = StringResolver.ResolveString(1411207245)
         '
-        'ProgressIndicator
+        'pgModemDetect
         '
-        resources.ApplyResources(Me.ProgressIndicator, StringResolver.ResolveString(1411207256))
-        Me.ProgressIndicator.Name = StringResolver.ResolveString(1411207256)
+        resources.ApplyResources(Me.pgModemDetect, StringResolver.ResolveString(1411207256))
+        Me.pgModemDetect.Name = StringResolver.ResolveString(1411207256)
         '
-        'ThirdLabel
+        'Label15
         '
-        Me.ThirdLabel.AutoEllipsis = True
-        Me.ThirdLabel.ForeColor = System.Drawing.Color.Blue
-        resources.ApplyResources(Me.ThirdLabel, StringResolver.ResolveString(1411207268))
-        Me.ThirdLabel.Name = StringResolver.ResolveString(1411207268)
+        Me.Label15.AutoEllipsis = True
+        Me.Label15.ForeColor = System.Drawing.Color.Blue
+        resources.ApplyResources(Me.Label15, StringResolver.ResolveString(1411207268))
+        Me.Label15.Name = StringResolver.ResolveString(1411207268)
         '
-        'FirstLabel
+        'Label12
         '
-        resources.ApplyResources(Me.FirstLabel, StringResolver.ResolveString(1411218016))
-        Me.FirstLabel.Name = StringResolver.ResolveString(1411218016)
+        resources.ApplyResources(Me.Label12, StringResolver.ResolveString(1411218016))
+        Me.Label12.Name = StringResolver.ResolveString(1411218016)
         '
-        'RuleListView
+        'lvPorts
         '
-        Me.RuleListView.CheckBoxes = True
-        Me.RuleListView.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.RuleNameColumn, Me.RuleValueColumn, Me.RuleStatusColumn, Me.RuleTimeColumn, Me.RuleNoteColumn, Me.FirstColumnHeader, Me.SecondColumnHeader})
-        Me.RuleListView.FullRowSelect = True
-        resources.ApplyResources(Me.RuleListView, StringResolver.ResolveString(1411207290))
-        Me.RuleListView.MultiSelect = False
-        Me.RuleListView.Name = StringResolver.ResolveString(1411207290)
-        Me.RuleListView.UseCompatibleStateImageBehavior = False
-        Me.RuleListView.View = System.Windows.Forms.View.Details
+        Me.lvPorts.CheckBoxes = True
+        Me.lvPorts.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.clPort, Me.clBaudRate, Me.clDataBits, Me.clParity, Me.clStopBits, Me.clFlowControl, Me.clModemName})
+        Me.lvPorts.FullRowSelect = True
+        resources.ApplyResources(Me.lvPorts, StringResolver.ResolveString(1411207290))
+        Me.lvPorts.MultiSelect = False
+        Me.lvPorts.Name = StringResolver.ResolveString(1411207290)
+        Me.lvPorts.UseCompatibleStateImageBehavior = False
+        Me.lvPorts.View = System.Windows.Forms.View.Details
         '
-        'RuleNameColumn
+        'clPort
         '
-        resources.ApplyResources(Me.RuleNameColumn, StringResolver.ResolveString(1411207304))
+        resources.ApplyResources(Me.clPort, StringResolver.ResolveString(1411207304))
         '
-        'RuleValueColumn
+        'clBaudRate
         '
-        resources.ApplyResources(Me.RuleValueColumn, StringResolver.ResolveString(1411207327))
+        resources.ApplyResources(Me.clBaudRate, StringResolver.ResolveString(1411207327))
         '
-        'RuleStatusColumn
+        'clDataBits
         '
-        resources.ApplyResources(Me.RuleStatusColumn, StringResolver.ResolveString(1411207342))
+        resources.ApplyResources(Me.clDataBits, StringResolver.ResolveString(1411207342))
         '
-        'RuleTimeColumn
+        'clParity
         '
-        resources.ApplyResources(Me.RuleTimeColumn, StringResolver.ResolveString(1411207353))
+        resources.ApplyResources(Me.clParity, StringResolver.ResolveString(1411207353))
         '
-        'RuleNoteColumn
+        'clStopBits
         '
-        resources.ApplyResources(Me.RuleNoteColumn, StringResolver.ResolveString(1411207374))
+        resources.ApplyResources(Me.clStopBits, StringResolver.ResolveString(1411207374))
         '
-        'FirstColumnHeader
+        'clFlowControl
         '
-        resources.ApplyResources(Me.FirstColumnHeader, StringResolver.ResolveString(1411207385))
+        resources.ApplyResources(Me.clFlowControl, StringResolver.ResolveString(1411207385))
         '
-        'SecondColumnHeader
+        'clModemName
         '
-        resources.ApplyResources(Me.SecondColumnHeader, StringResolver.ResolveString(1411207397))
+        resources.ApplyResources(Me.clModemName, StringResolver.ResolveString(1411207397))
         '
-        'SettingsTabControl
+        'TabControl1
         '
-        Me.SettingsTabControl.Controls.Add(Me.ValidityTab)
-        Me.SettingsTabControl.Controls.Add(Me.CharsetTab)
-        Me.SettingsTabControl.Controls.Add(Me.AdvancedTab)
-        Me.SettingsTabControl.Controls.Add(Me.ModemTab)
-        Me.SettingsTabControl.Controls.Add(Me.GeneralTab)
-        Me.SettingsTabControl.Controls.Add(Me.SettingsTabPage)
-        Me.SettingsTabControl.Controls.Add(Me.SecondTabPage)
-        resources.ApplyResources(Me.SettingsTabControl, StringResolver.ResolveString(1411207415))
-        Me.SettingsTabControl.Name = StringResolver.ResolveString(1411207415)
-        Me.SettingsTabControl.SelectedIndex = 0
+        Me.TabControl1.Controls.Add(Me.tabPort)
+        Me.TabControl1.Controls.Add(Me.tabSend)
+        Me.TabControl1.Controls.Add(Me.tabRead)
+        Me.TabControl1.Controls.Add(Me.tabTerm)
+        Me.TabControl1.Controls.Add(Me.tabAutoReply)
+        Me.TabControl1.Controls.Add(Me.tabMisc)
+        Me.TabControl1.Controls.Add(Me.tabMissCalls)
+        resources.ApplyResources(Me.TabControl1, StringResolver.ResolveString(1411207415))
+        Me.TabControl1.Name = StringResolver.ResolveString(1411207415)
+        Me.TabControl1.SelectedIndex = 0
         '
-        'SettingsTabPage
+        'tabMisc
         '
-        Me.SettingsTabPage.Controls.Add(Me.SecondExpiryOption)
-        resources.ApplyResources(Me.SettingsTabPage, StringResolver.ResolveString(1411207425))
-        Me.SettingsTabPage.Name = StringResolver.ResolveString(1411207425)
-        Me.SettingsTabPage.UseVisualStyleBackColor = True
+        Me.tabMisc.Controls.Add(Me.grpModemLog)
+        resources.ApplyResources(Me.tabMisc, StringResolver.ResolveString(1411207425))
+        Me.tabMisc.Name = StringResolver.ResolveString(1411207425)
+        Me.tabMisc.UseVisualStyleBackColor = True
         '
-        'SecondTabPage
+        'tabMissCalls
         '
-        Me.SecondTabPage.Controls.Add(Me.FourthLabel)
-        Me.SecondTabPage.Controls.Add(Me.FourthTextBox)
-        Me.SecondTabPage.Controls.Add(Me.ThirdCheckBox)
-        Me.SecondTabPage.Controls.Add(Me.FifthCheckBox)
-        Me.SecondTabPage.Controls.Add(Me.FirstComboBox)
-        resources.ApplyResources(Me.SecondTabPage, StringResolver.ResolveString(1411207447))
-        Me.SecondTabPage.Name = StringResolver.ResolveString(1411207447)
-        Me.SecondTabPage.UseVisualStyleBackColor = True
+        Me.tabMissCalls.Controls.Add(Me.Label19)
+        Me.tabMissCalls.Controls.Add(Me.txtPollMissCalls)
+        Me.tabMissCalls.Controls.Add(Me.chkPollMissCalls)
+        Me.tabMissCalls.Controls.Add(Me.chkReadMissCalls)
+        Me.tabMissCalls.Controls.Add(Me.cboMissCallsModem)
+        resources.ApplyResources(Me.tabMissCalls, StringResolver.ResolveString(1411207447))
+        Me.tabMissCalls.Name = StringResolver.ResolveString(1411207447)
+        Me.tabMissCalls.UseVisualStyleBackColor = True
         '
-        'FourthLabel
+        'Label19
         '
-        resources.ApplyResources(Me.FourthLabel, StringResolver.ResolveString(1411217998))
-        Me.FourthLabel.Name = StringResolver.ResolveString(1411217998)
+        resources.ApplyResources(Me.Label19, StringResolver.ResolveString(1411217998))
+        Me.Label19.Name = StringResolver.ResolveString(1411217998)
         '
-        'FourthTextBox
+        'txtPollMissCalls
         '
-        resources.ApplyResources(Me.FourthTextBox, StringResolver.ResolveString(1411207456))
-        Me.FourthTextBox.Name = StringResolver.ResolveString(1411207456)
+        resources.ApplyResources(Me.txtPollMissCalls, StringResolver.ResolveString(1411207456))
+        Me.txtPollMissCalls.Name = StringResolver.ResolveString(1411207456)
         '
-        'ThirdCheckBox
+        'chkPollMissCalls
         '
-        resources.ApplyResources(Me.ThirdCheckBox, StringResolver.ResolveString(1411207497))
-        Me.ThirdCheckBox.Name = StringResolver.ResolveString(1411207497)
-        Me.ThirdCheckBox.UseVisualStyleBackColor = True
+        resources.ApplyResources(Me.chkPollMissCalls, StringResolver.ResolveString(1411207497))
+        Me.chkPollMissCalls.Name = StringResolver.ResolveString(1411207497)
+        Me.chkPollMissCalls.UseVisualStyleBackColor = True
         '
-        'FifthCheckBox
+        'chkReadMissCalls
         '
-        resources.ApplyResources(Me.FifthCheckBox, StringResolver.ResolveString(1411207510))
-        Me.FifthCheckBox.Name = StringResolver.ResolveString(1411207510)
-        Me.FifthCheckBox.UseVisualStyleBackColor = True
+        resources.ApplyResources(Me.chkReadMissCalls, StringResolver.ResolveString(1411207510))
+        Me.chkReadMissCalls.Name = StringResolver.ResolveString(1411207510)
+        Me.chkReadMissCalls.UseVisualStyleBackColor = True
         '
-        'FirstComboBox
+        'cboMissCallsModem
         '
-        Me.FirstComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        resources.ApplyResources(Me.FirstComboBox, StringResolver.ResolveString(1411207551))
-        Me.FirstComboBox.FormattingEnabled = True
-        Me.FirstComboBox.Name = StringResolver.ResolveString(1411207551)
+        Me.cboMissCallsModem.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        resources.ApplyResources(Me.cboMissCallsModem, StringResolver.ResolveString(1411207551))
+        Me.cboMissCallsModem.FormattingEnabled = True
+        Me.cboMissCallsModem.Name = StringResolver.ResolveString(1411207551)
         '
-        'ImportDialog
+        'OpenFileDialog1
         '
-        Me.ImportDialog.FileName = StringResolver.ResolveString(1411191141)
+        Me.OpenFileDialog1.FileName = StringResolver.ResolveString(1411191141)
         '
-        'ProgressControl
+        'grpPortModem
         '
-        Me.ProgressControl.Controls.Add(Me.ServiceLinkLabel)
-        Me.ProgressControl.Controls.Add(Me.FirstButton)
-        Me.ProgressControl.Controls.Add(Me.SecondLabel)
-        Me.ProgressControl.Controls.Add(Me.FirstTextBox)
-        Me.ProgressControl.Controls.Add(Me.Label1)
-        Me.ProgressControl.Controls.Add(Me.SecondTextBox)
-        Me.ProgressControl.Controls.Add(Me.txtTimeout)
-        Me.ProgressControl.Controls.Add(Me.txtSMSC)
-        Me.ProgressControl.Controls.Add(Me.lblTimeoutRange)
-        Me.ProgressControl.Controls.Add(Me.lblTimeout)
-        Me.ProgressControl.Controls.Add(Me.lblSMSC)
-        Me.ProgressControl.Controls.Add(Me.lblPIN)
-        Me.ProgressControl.Controls.Add(Me.StatusLabel)
-        Me.ProgressControl.Controls.Add(Me.InfoLabel)
-        Me.ProgressControl.Controls.Add(Me.ModeComboBox)
-        Me.ProgressControl.Controls.Add(Me.SpeedComboBox)
-        Me.ProgressControl.Controls.Add(Me.SpeedLabel)
-        Me.ProgressControl.Controls.Add(Me.ModeLabel)
-        Me.ProgressControl.Controls.Add(Me.DetailLabel)
-        Me.ProgressControl.Controls.Add(Me.ProfileComboBox)
-        Me.ProgressControl.Controls.Add(Me.ProtocolComboBox)
-        Me.ProgressControl.Controls.Add(Me.EncodingComboBox)
-        resources.ApplyResources(Me.ProgressControl, StringResolver.ResolveString(1411207559))
-        Me.ProgressControl.SetRightToLeftLayout(False)
-        Me.ProgressControl.Name = StringResolver.ResolveString(1411207559)
-        Me.ProgressControl.TabStop = False
+        Me.grpPortModem.Controls.Add(Me.lnkGetModemName)
+        Me.grpPortModem.Controls.Add(Me.btnSavePort)
+        Me.grpPortModem.Controls.Add(Me.Label14)
+        Me.grpPortModem.Controls.Add(Me.txtModemName)
+        Me.grpPortModem.Controls.Add(Me.Label1)
+        Me.grpPortModem.Controls.Add(Me.txtPin)
+        Me.grpPortModem.Controls.Add(Me.txtTimeout)
+        Me.grpPortModem.Controls.Add(Me.txtSMSC)
+        Me.grpPortModem.Controls.Add(Me.lblTimeoutRange)
+        Me.grpPortModem.Controls.Add(Me.lblTimeout)
+        Me.grpPortModem.Controls.Add(Me.lblSMSC)
+        Me.grpPortModem.Controls.Add(Me.lblPIN)
+        Me.grpPortModem.Controls.Add(Me.lblFlowControl)
+        Me.grpPortModem.Controls.Add(Me.lblStopBits)
+        Me.grpPortModem.Controls.Add(Me.cboFlowControl)
+        Me.grpPortModem.Controls.Add(Me.cboStopBits)
+        Me.grpPortModem.Controls.Add(Me.lblParity)
+        Me.grpPortModem.Controls.Add(Me.lblDatabits)
+        Me.grpPortModem.Controls.Add(Me.lblBaudRate)
+        Me.grpPortModem.Controls.Add(Me.cboParity)
+        Me.grpPortModem.Controls.Add(Me.cboDataBits)
+        Me.grpPortModem.Controls.Add(Me.cboBaudRate)
+        resources.ApplyResources(Me.grpPortModem, StringResolver.ResolveString(1411207559))
+        Me.grpPortModem.SetRightToLeftLayout(False)
+        Me.grpPortModem.Name = StringResolver.ResolveString(1411207559)
+        Me.grpPortModem.TabStop = False
         '
-        'ServiceLinkLabel
+        'lnkGetModemName
         '
-        resources.ApplyResources(Me.ServiceLinkLabel, StringResolver.ResolveString(1411207568))
-        Me.ServiceLinkLabel.Name = StringResolver.ResolveString(1411207568)
-        Me.ServiceLinkLabel.TabStop = True
+        resources.ApplyResources(Me.lnkGetModemName, StringResolver.ResolveString(1411207568))
+        Me.lnkGetModemName.Name = StringResolver.ResolveString(1411207568)
+        Me.lnkGetModemName.TabStop = True
         '
-        'FirstButton
+        'btnSavePort
         '
-        resources.ApplyResources(Me.FirstButton, StringResolver.ResolveString(1411207614))
-        Me.FirstButton.Name = StringResolver.ResolveString(1411207614)
-        Me.FirstButton.UseVisualStyleBackColor = True
+        resources.ApplyResources(Me.btnSavePort, StringResolver.ResolveString(1411207614))
+        Me.btnSavePort.Name = StringResolver.ResolveString(1411207614)
+        Me.btnSavePort.UseVisualStyleBackColor = True
         '
-        'SecondLabel
+        'Label14
         '
-        resources.ApplyResources(Me.SecondLabel, StringResolver.ResolveString(1411218038))
-        Me.SecondLabel.Name = StringResolver.ResolveString(1411218038)
+        resources.ApplyResources(Me.Label14, StringResolver.ResolveString(1411218038))
+        Me.Label14.Name = StringResolver.ResolveString(1411218038)
         '
-        'FirstTextBox
+        'txtModemName
         '
-        resources.ApplyResources(Me.FirstTextBox, StringResolver.ResolveString(1411207624))
-        Me.FirstTextBox.Name = StringResolver.ResolveString(1411207624)
+        resources.ApplyResources(Me.txtModemName, StringResolver.ResolveString(1411207624))
+        Me.txtModemName.Name = StringResolver.ResolveString(1411207624)
         '
         'Label1
         '
@@ -430,11 +430,11 @@ Partial Class frmSettings
         Me.Label1.ForeColor = System.Drawing.SystemColors.ControlText
         Me.Label1.Name = StringResolver.ResolveString(1411191155)
         '
-        'SecondTextBox
+        'txtPin
         '
-        resources.ApplyResources(Me.SecondTextBox, StringResolver.ResolveString(1411207637))
-        Me.SecondTextBox.Name = StringResolver.ResolveString(1411207637)
-        Me.SettingsToolTip.SetToolTip(Me.SecondTextBox, resources.GetString(StringResolver.ResolveString(1411207656)))
+        resources.ApplyResources(Me.txtPin, StringResolver.ResolveString(1411207637))
+        Me.txtPin.Name = StringResolver.ResolveString(1411207637)
+        Me.ToolTip1.SetToolTip(Me.txtPin, resources.GetString(StringResolver.ResolveString(1411207656)))
         '
         'txtTimeout
         '
@@ -444,7 +444,7 @@ Partial Class frmSettings
         resources.ApplyResources(Me.txtTimeout, StringResolver.ResolveString(1411207671))
         Me.txtTimeout.ForeColor = System.Drawing.SystemColors.WindowText
         Me.txtTimeout.Name = StringResolver.ResolveString(1411207671)
-        Me.SettingsToolTip.SetToolTip(Me.txtTimeout, resources.GetString(StringResolver.ResolveString(1411207686)))
+        Me.ToolTip1.SetToolTip(Me.txtTimeout, resources.GetString(StringResolver.ResolveString(1411207686)))
         '
         'txtSMSC
         '
@@ -454,7 +454,7 @@ Partial Class frmSettings
         resources.ApplyResources(Me.txtSMSC, StringResolver.ResolveString(1411207721))
         Me.txtSMSC.ForeColor = System.Drawing.SystemColors.WindowText
         Me.txtSMSC.Name = StringResolver.ResolveString(1411207721)
-        Me.SettingsToolTip.SetToolTip(Me.txtSMSC, resources.GetString(StringResolver.ResolveString(1411207743)))
+        Me.ToolTip1.SetToolTip(Me.txtSMSC, resources.GetString(StringResolver.ResolveString(1411207743)))
         '
         'lblTimeoutRange
         '
@@ -488,83 +488,83 @@ Partial Class frmSettings
         Me.lblPIN.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lblPIN.Name = StringResolver.ResolveString(1411207792)
         '
-        'StatusLabel
+        'lblFlowControl
         '
-        resources.ApplyResources(Me.StatusLabel, StringResolver.ResolveString(1411207815))
-        Me.StatusLabel.Name = StringResolver.ResolveString(1411207815)
+        resources.ApplyResources(Me.lblFlowControl, StringResolver.ResolveString(1411207815))
+        Me.lblFlowControl.Name = StringResolver.ResolveString(1411207815)
         '
-        'InfoLabel
+        'lblStopBits
         '
-        resources.ApplyResources(Me.InfoLabel, StringResolver.ResolveString(1411207826))
-        Me.InfoLabel.Name = StringResolver.ResolveString(1411207826)
+        resources.ApplyResources(Me.lblStopBits, StringResolver.ResolveString(1411207826))
+        Me.lblStopBits.Name = StringResolver.ResolveString(1411207826)
         '
-        'ModeComboBox
+        'cboFlowControl
         '
-        Me.ModeComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        resources.ApplyResources(Me.ModeComboBox, StringResolver.ResolveString(1411207868))
-        Me.ModeComboBox.FormattingEnabled = True
-        Me.ModeComboBox.Name = StringResolver.ResolveString(1411207868)
+        Me.cboFlowControl.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        resources.ApplyResources(Me.cboFlowControl, StringResolver.ResolveString(1411207868))
+        Me.cboFlowControl.FormattingEnabled = True
+        Me.cboFlowControl.Name = StringResolver.ResolveString(1411207868)
         '
-        'SpeedComboBox
+        'cboStopBits
         '
-        Me.SpeedComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        resources.ApplyResources(Me.SpeedComboBox, StringResolver.ResolveString(1411207883))
-        Me.SpeedComboBox.FormattingEnabled = True
-        Me.SpeedComboBox.Name = StringResolver.ResolveString(1411207883)
+        Me.cboStopBits.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        resources.ApplyResources(Me.cboStopBits, StringResolver.ResolveString(1411207883))
+        Me.cboStopBits.FormattingEnabled = True
+        Me.cboStopBits.Name = StringResolver.ResolveString(1411207883)
         '
-        'SpeedLabel
+        'lblParity
         '
-        resources.ApplyResources(Me.SpeedLabel, StringResolver.ResolveString(1411207893))
-        Me.SpeedLabel.Name = StringResolver.ResolveString(1411207893)
+        resources.ApplyResources(Me.lblParity, StringResolver.ResolveString(1411207893))
+        Me.lblParity.Name = StringResolver.ResolveString(1411207893)
         '
-        'ModeLabel
+        'lblDatabits
         '
-        resources.ApplyResources(Me.ModeLabel, StringResolver.ResolveString(1411207909))
-        Me.ModeLabel.Name = StringResolver.ResolveString(1411207909)
+        resources.ApplyResources(Me.lblDatabits, StringResolver.ResolveString(1411207909))
+        Me.lblDatabits.Name = StringResolver.ResolveString(1411207909)
         '
-        'DetailLabel
+        'lblBaudRate
         '
-        resources.ApplyResources(Me.DetailLabel, StringResolver.ResolveString(1411207927))
-        Me.DetailLabel.Name = StringResolver.ResolveString(1411207927)
+        resources.ApplyResources(Me.lblBaudRate, StringResolver.ResolveString(1411207927))
+        Me.lblBaudRate.Name = StringResolver.ResolveString(1411207927)
         '
-        'ProfileComboBox
+        'cboParity
         '
-        Me.ProfileComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        resources.ApplyResources(Me.ProfileComboBox, StringResolver.ResolveString(1411207937))
-        Me.ProfileComboBox.FormattingEnabled = True
-        Me.ProfileComboBox.Name = StringResolver.ResolveString(1411207937)
+        Me.cboParity.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        resources.ApplyResources(Me.cboParity, StringResolver.ResolveString(1411207937))
+        Me.cboParity.FormattingEnabled = True
+        Me.cboParity.Name = StringResolver.ResolveString(1411207937)
         '
-        'ProtocolComboBox
+        'cboDataBits
         '
-        Me.ProtocolComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        resources.ApplyResources(Me.ProtocolComboBox, StringResolver.ResolveString(1411207953))
-        Me.ProtocolComboBox.FormattingEnabled = True
-        Me.ProtocolComboBox.Name = StringResolver.ResolveString(1411207953)
+        Me.cboDataBits.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        resources.ApplyResources(Me.cboDataBits, StringResolver.ResolveString(1411207953))
+        Me.cboDataBits.FormattingEnabled = True
+        Me.cboDataBits.Name = StringResolver.ResolveString(1411207953)
         '
-        'EncodingComboBox
+        'cboBaudRate
         '
-        Me.EncodingComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        resources.ApplyResources(Me.EncodingComboBox, StringResolver.ResolveString(1411207971))
-        Me.EncodingComboBox.FormattingEnabled = True
-        Me.EncodingComboBox.Name = StringResolver.ResolveString(1411207971)
+        Me.cboBaudRate.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        resources.ApplyResources(Me.cboBaudRate, StringResolver.ResolveString(1411207971))
+        Me.cboBaudRate.FormattingEnabled = True
+        Me.cboBaudRate.Name = StringResolver.ResolveString(1411207971)
         '
-        'FirstExpiryOption
+        'grpWPSettings
         '
-        Me.FirstExpiryOption.Controls.Add(Me.SecondCheckBox)
-        Me.FirstExpiryOption.Controls.Add(Me.cboWPExpiry)
-        Me.FirstExpiryOption.Controls.Add(Me.txtWPExpiry)
-        Me.FirstExpiryOption.Controls.Add(Me.FourthCheckBox)
-        resources.ApplyResources(Me.FirstExpiryOption, StringResolver.ResolveString(1411208013))
-        Me.FirstExpiryOption.SetRightToLeftLayout(False)
-        Me.FirstExpiryOption.Name = StringResolver.ResolveString(1411208013)
-        Me.FirstExpiryOption.TabStop = False
+        Me.grpWPSettings.Controls.Add(Me.chkWPExpiresOn)
+        Me.grpWPSettings.Controls.Add(Me.cboWPExpiry)
+        Me.grpWPSettings.Controls.Add(Me.txtWPExpiry)
+        Me.grpWPSettings.Controls.Add(Me.chkWPCreated)
+        resources.ApplyResources(Me.grpWPSettings, StringResolver.ResolveString(1411208013))
+        Me.grpWPSettings.SetRightToLeftLayout(False)
+        Me.grpWPSettings.Name = StringResolver.ResolveString(1411208013)
+        Me.grpWPSettings.TabStop = False
         '
-        'SecondCheckBox
+        'chkWPExpiresOn
         '
-        resources.ApplyResources(Me.SecondCheckBox, StringResolver.ResolveString(1411208025))
-        Me.SecondCheckBox.Name = StringResolver.ResolveString(1411208025)
-        Me.SettingsToolTip.SetToolTip(Me.SecondCheckBox, resources.GetString(StringResolver.ResolveString(1411208036)))
-        Me.SecondCheckBox.UseVisualStyleBackColor = True
+        resources.ApplyResources(Me.chkWPExpiresOn, StringResolver.ResolveString(1411208025))
+        Me.chkWPExpiresOn.Name = StringResolver.ResolveString(1411208025)
+        Me.ToolTip1.SetToolTip(Me.chkWPExpiresOn, resources.GetString(StringResolver.ResolveString(1411208036)))
+        Me.chkWPExpiresOn.UseVisualStyleBackColor = True
         '
         'cboWPExpiry
         '
@@ -584,24 +584,24 @@ Partial Class frmSettings
         Me.txtWPExpiry.ForeColor = System.Drawing.SystemColors.WindowText
         Me.txtWPExpiry.Name = StringResolver.ResolveString(1411208085)
         '
-        'FourthCheckBox
+        'chkWPCreated
         '
-        resources.ApplyResources(Me.FourthCheckBox, StringResolver.ResolveString(1411208103))
-        Me.FourthCheckBox.Name = StringResolver.ResolveString(1411208103)
-        Me.SettingsToolTip.SetToolTip(Me.FourthCheckBox, resources.GetString(StringResolver.ResolveString(1411208112)))
-        Me.FourthCheckBox.UseVisualStyleBackColor = True
+        resources.ApplyResources(Me.chkWPCreated, StringResolver.ResolveString(1411208103))
+        Me.chkWPCreated.Name = StringResolver.ResolveString(1411208103)
+        Me.ToolTip1.SetToolTip(Me.chkWPCreated, resources.GetString(StringResolver.ResolveString(1411208112)))
+        Me.chkWPCreated.UseVisualStyleBackColor = True
         '
-        'CharsetControl
+        'grpMsgSending
         '
-        Me.CharsetControl.Controls.Add(Me.txtSMSRetry)
-        Me.CharsetControl.Controls.Add(Me.txtSMSDelay)
-        Me.CharsetControl.Controls.Add(Me.lblIntervalRange)
-        Me.CharsetControl.Controls.Add(Me.lblSMSRetry)
-        Me.CharsetControl.Controls.Add(Me.lblSMSInterval)
-        resources.ApplyResources(Me.CharsetControl, StringResolver.ResolveString(1411208149))
-        Me.CharsetControl.SetRightToLeftLayout(False)
-        Me.CharsetControl.Name = StringResolver.ResolveString(1411208149)
-        Me.CharsetControl.TabStop = False
+        Me.grpMsgSending.Controls.Add(Me.txtSMSRetry)
+        Me.grpMsgSending.Controls.Add(Me.txtSMSDelay)
+        Me.grpMsgSending.Controls.Add(Me.lblIntervalRange)
+        Me.grpMsgSending.Controls.Add(Me.lblSMSRetry)
+        Me.grpMsgSending.Controls.Add(Me.lblSMSInterval)
+        resources.ApplyResources(Me.grpMsgSending, StringResolver.ResolveString(1411208149))
+        Me.grpMsgSending.SetRightToLeftLayout(False)
+        Me.grpMsgSending.Name = StringResolver.ResolveString(1411208149)
+        Me.grpMsgSending.TabStop = False
         '
         'txtSMSRetry
         '
@@ -611,7 +611,7 @@ Partial Class frmSettings
         resources.ApplyResources(Me.txtSMSRetry, StringResolver.ResolveString(1411208161))
         Me.txtSMSRetry.ForeColor = System.Drawing.SystemColors.WindowText
         Me.txtSMSRetry.Name = StringResolver.ResolveString(1411208161)
-        Me.SettingsToolTip.SetToolTip(Me.txtSMSRetry, resources.GetString(StringResolver.ResolveString(1411208179)))
+        Me.ToolTip1.SetToolTip(Me.txtSMSRetry, resources.GetString(StringResolver.ResolveString(1411208179)))
         '
         'txtSMSDelay
         '
@@ -621,7 +621,7 @@ Partial Class frmSettings
         resources.ApplyResources(Me.txtSMSDelay, StringResolver.ResolveString(1411206165))
         Me.txtSMSDelay.ForeColor = System.Drawing.SystemColors.WindowText
         Me.txtSMSDelay.Name = StringResolver.ResolveString(1411206165)
-        Me.SettingsToolTip.SetToolTip(Me.txtSMSDelay, resources.GetString(StringResolver.ResolveString(1411206183)))
+        Me.ToolTip1.SetToolTip(Me.txtSMSDelay, resources.GetString(StringResolver.ResolveString(1411206183)))
         '
         'lblIntervalRange
         '
@@ -647,20 +647,20 @@ Partial Class frmSettings
         Me.lblSMSInterval.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lblSMSInterval.Name = StringResolver.ResolveString(1411206240)
         '
-        'TimeoutControl
+        'gbMessageSettings
         '
-        Me.TimeoutControl.Controls.Add(Me.cboValidity)
-        Me.TimeoutControl.Controls.Add(Me.txtValidityPeriod)
-        Me.TimeoutControl.Controls.Add(Me.lblEncoding)
-        Me.TimeoutControl.Controls.Add(Me.cboCharacter)
-        Me.TimeoutControl.Controls.Add(Me.lblValidity)
-        Me.TimeoutControl.Controls.Add(Me.StatusCheckBox)
-        Me.TimeoutControl.Controls.Add(Me.ReportCheckBox)
-        Me.TimeoutControl.Controls.Add(Me.ConfirmCheckBox)
-        resources.ApplyResources(Me.TimeoutControl, StringResolver.ResolveString(1411206287))
-        Me.TimeoutControl.SetRightToLeftLayout(False)
-        Me.TimeoutControl.Name = StringResolver.ResolveString(1411206287)
-        Me.TimeoutControl.TabStop = False
+        Me.gbMessageSettings.Controls.Add(Me.cboValidity)
+        Me.gbMessageSettings.Controls.Add(Me.txtValidityPeriod)
+        Me.gbMessageSettings.Controls.Add(Me.lblEncoding)
+        Me.gbMessageSettings.Controls.Add(Me.cboCharacter)
+        Me.gbMessageSettings.Controls.Add(Me.lblValidity)
+        Me.gbMessageSettings.Controls.Add(Me.chkConcatenate)
+        Me.gbMessageSettings.Controls.Add(Me.chkDeliveryReport)
+        Me.gbMessageSettings.Controls.Add(Me.chkAlert)
+        resources.ApplyResources(Me.gbMessageSettings, StringResolver.ResolveString(1411206287))
+        Me.gbMessageSettings.SetRightToLeftLayout(False)
+        Me.gbMessageSettings.Name = StringResolver.ResolveString(1411206287)
+        Me.gbMessageSettings.TabStop = False
         '
         'cboValidity
         '
@@ -679,7 +679,7 @@ Partial Class frmSettings
         resources.ApplyResources(Me.txtValidityPeriod, StringResolver.ResolveString(1411206305))
         Me.txtValidityPeriod.ForeColor = System.Drawing.SystemColors.WindowText
         Me.txtValidityPeriod.Name = StringResolver.ResolveString(1411206305)
-        Me.SettingsToolTip.SetToolTip(Me.txtValidityPeriod, resources.GetString(StringResolver.ResolveString(1411206345)))
+        Me.ToolTip1.SetToolTip(Me.txtValidityPeriod, resources.GetString(StringResolver.ResolveString(1411206345)))
         '
         'lblEncoding
         '
@@ -697,7 +697,7 @@ Partial Class frmSettings
         resources.ApplyResources(Me.cboCharacter, StringResolver.ResolveString(1411216563))
         Me.cboCharacter.ForeColor = System.Drawing.SystemColors.WindowText
         Me.cboCharacter.Name = StringResolver.ResolveString(1411216563)
-        Me.SettingsToolTip.SetToolTip(Me.cboCharacter, resources.GetString(StringResolver.ResolveString(1411206377)))
+        Me.ToolTip1.SetToolTip(Me.cboCharacter, resources.GetString(StringResolver.ResolveString(1411206377)))
         '
         'lblValidity
         '
@@ -707,100 +707,100 @@ Partial Class frmSettings
         Me.lblValidity.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lblValidity.Name = StringResolver.ResolveString(1411206386)
         '
-        'StatusCheckBox
+        'chkConcatenate
         '
-        resources.ApplyResources(Me.StatusCheckBox, StringResolver.ResolveString(1411206428))
-        Me.StatusCheckBox.Name = StringResolver.ResolveString(1411206428)
-        Me.SettingsToolTip.SetToolTip(Me.StatusCheckBox, resources.GetString(StringResolver.ResolveString(1411206443)))
-        Me.StatusCheckBox.UseVisualStyleBackColor = True
+        resources.ApplyResources(Me.chkConcatenate, StringResolver.ResolveString(1411206428))
+        Me.chkConcatenate.Name = StringResolver.ResolveString(1411206428)
+        Me.ToolTip1.SetToolTip(Me.chkConcatenate, resources.GetString(StringResolver.ResolveString(1411206443)))
+        Me.chkConcatenate.UseVisualStyleBackColor = True
         '
-        'ReportCheckBox
+        'chkDeliveryReport
         '
-        resources.ApplyResources(Me.ReportCheckBox, StringResolver.ResolveString(1411206478))
-        Me.ReportCheckBox.Name = StringResolver.ResolveString(1411206478)
-        Me.SettingsToolTip.SetToolTip(Me.ReportCheckBox, resources.GetString(StringResolver.ResolveString(1411206486)))
-        Me.ReportCheckBox.UseVisualStyleBackColor = True
+        resources.ApplyResources(Me.chkDeliveryReport, StringResolver.ResolveString(1411206478))
+        Me.chkDeliveryReport.Name = StringResolver.ResolveString(1411206478)
+        Me.ToolTip1.SetToolTip(Me.chkDeliveryReport, resources.GetString(StringResolver.ResolveString(1411206486)))
+        Me.chkDeliveryReport.UseVisualStyleBackColor = True
         '
-        'ConfirmCheckBox
+        'chkAlert
         '
-        resources.ApplyResources(Me.ConfirmCheckBox, StringResolver.ResolveString(1411206518))
-        Me.ConfirmCheckBox.Name = StringResolver.ResolveString(1411206518)
-        Me.SettingsToolTip.SetToolTip(Me.ConfirmCheckBox, resources.GetString(StringResolver.ResolveString(1411206535)))
-        Me.ConfirmCheckBox.UseVisualStyleBackColor = True
+        resources.ApplyResources(Me.chkAlert, StringResolver.ResolveString(1411206518))
+        Me.chkAlert.Name = StringResolver.ResolveString(1411206518)
+        Me.ToolTip1.SetToolTip(Me.chkAlert, resources.GetString(StringResolver.ResolveString(1411206535)))
+        Me.chkAlert.UseVisualStyleBackColor = True
         '
-        'SecondServiceOption
+        'pnlRead
         '
-        Me.SecondServiceOption.Controls.Add(Me.FifteenthLabel)
-        Me.SecondServiceOption.Controls.Add(Me.SeventhTextBox)
-        Me.SecondServiceOption.Controls.Add(Me.SixthCheckBox)
-        Me.SecondServiceOption.Controls.Add(Me.SixteenthLabel)
-        Me.SecondServiceOption.Controls.Add(Me.SeventhCheckBox)
-        Me.SecondServiceOption.Controls.Add(Me.FifthComboBox)
-        resources.ApplyResources(Me.SecondServiceOption, StringResolver.ResolveString(1411206572))
-        Me.SecondServiceOption.SetRightToLeftLayout(False)
-        Me.SecondServiceOption.Name = StringResolver.ResolveString(1411206572)
+        Me.pnlRead.Controls.Add(Me.Label5)
+        Me.pnlRead.Controls.Add(Me.txtPoll)
+        Me.pnlRead.Controls.Add(Me.chkPoll)
+        Me.pnlRead.Controls.Add(Me.Label13)
+        Me.pnlRead.Controls.Add(Me.chkReadSMS)
+        Me.pnlRead.Controls.Add(Me.cboReadModem)
+        resources.ApplyResources(Me.pnlRead, StringResolver.ResolveString(1411206572))
+        Me.pnlRead.SetRightToLeftLayout(False)
+        Me.pnlRead.Name = StringResolver.ResolveString(1411206572)
         '
-        'FifteenthLabel
+        'Label5
         '
-        resources.ApplyResources(Me.FifteenthLabel, StringResolver.ResolveString(1411191079))
-        Me.FifteenthLabel.Name = StringResolver.ResolveString(1411191079)
+        resources.ApplyResources(Me.Label5, StringResolver.ResolveString(1411191079))
+        Me.Label5.Name = StringResolver.ResolveString(1411191079)
         '
-        'SeventhTextBox
+        'txtPoll
         '
-        resources.ApplyResources(Me.SeventhTextBox, StringResolver.ResolveString(1411206562))
-        Me.SeventhTextBox.Name = StringResolver.ResolveString(1411206562)
+        resources.ApplyResources(Me.txtPoll, StringResolver.ResolveString(1411206562))
+        Me.txtPoll.Name = StringResolver.ResolveString(1411206562)
         '
-        'SixthCheckBox
+        'chkPoll
         '
-        resources.ApplyResources(Me.SixthCheckBox, StringResolver.ResolveString(1411206576))
-        Me.SixthCheckBox.Name = StringResolver.ResolveString(1411206576)
-        Me.SixthCheckBox.UseVisualStyleBackColor = True
+        resources.ApplyResources(Me.chkPoll, StringResolver.ResolveString(1411206576))
+        Me.chkPoll.Name = StringResolver.ResolveString(1411206576)
+        Me.chkPoll.UseVisualStyleBackColor = True
         '
-        'SixteenthLabel
+        'Label13
         '
-        resources.ApplyResources(Me.SixteenthLabel, StringResolver.ResolveString(1411206598))
-        Me.SixteenthLabel.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.SixteenthLabel.Name = StringResolver.ResolveString(1411206598)
+        resources.ApplyResources(Me.Label13, StringResolver.ResolveString(1411206598))
+        Me.Label13.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.Label13.Name = StringResolver.ResolveString(1411206598)
         '
-        'SeventhCheckBox
+        'chkReadSMS
         '
-        resources.ApplyResources(Me.SeventhCheckBox, StringResolver.ResolveString(1411206612))
-        Me.SeventhCheckBox.Name = StringResolver.ResolveString(1411206612)
-        Me.SeventhCheckBox.UseVisualStyleBackColor = True
+        resources.ApplyResources(Me.chkReadSMS, StringResolver.ResolveString(1411206612))
+        Me.chkReadSMS.Name = StringResolver.ResolveString(1411206612)
+        Me.chkReadSMS.UseVisualStyleBackColor = True
         '
-        'FifthComboBox
+        'cboReadModem
         '
-        Me.FifthComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        resources.ApplyResources(Me.FifthComboBox, StringResolver.ResolveString(1411206631))
-        Me.FifthComboBox.FormattingEnabled = True
-        Me.FifthComboBox.Name = StringResolver.ResolveString(1411206631)
+        Me.cboReadModem.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        resources.ApplyResources(Me.cboReadModem, StringResolver.ResolveString(1411206631))
+        Me.cboReadModem.FormattingEnabled = True
+        Me.cboReadModem.Name = StringResolver.ResolveString(1411206631)
         '
-        'AdvancedControl
+        'grpReadSMSSettings
         '
-        Me.AdvancedControl.Controls.Add(Me.RetryCheckBox)
-        Me.AdvancedControl.Controls.Add(Me.DeliveryCheckBox)
-        Me.AdvancedControl.Controls.Add(Me.Label3)
-        Me.AdvancedControl.Controls.Add(Me.PortComboBox)
-        Me.AdvancedControl.Controls.Add(Me.Label2)
-        Me.AdvancedControl.Controls.Add(Me.BaudComboBox)
-        resources.ApplyResources(Me.AdvancedControl, StringResolver.ResolveString(1411206640))
-        Me.AdvancedControl.SetRightToLeftLayout(False)
-        Me.AdvancedControl.Name = StringResolver.ResolveString(1411206640)
-        Me.AdvancedControl.TabStop = False
+        Me.grpReadSMSSettings.Controls.Add(Me.chkDeleteInboxMsg)
+        Me.grpReadSMSSettings.Controls.Add(Me.chkInboxConcatenate)
+        Me.grpReadSMSSettings.Controls.Add(Me.Label3)
+        Me.grpReadSMSSettings.Controls.Add(Me.cboReadType)
+        Me.grpReadSMSSettings.Controls.Add(Me.Label2)
+        Me.grpReadSMSSettings.Controls.Add(Me.cboMessageMemory)
+        resources.ApplyResources(Me.grpReadSMSSettings, StringResolver.ResolveString(1411206640))
+        Me.grpReadSMSSettings.SetRightToLeftLayout(False)
+        Me.grpReadSMSSettings.Name = StringResolver.ResolveString(1411206640)
+        Me.grpReadSMSSettings.TabStop = False
         '
-        'RetryCheckBox
+        'chkDeleteInboxMsg
         '
-        resources.ApplyResources(Me.RetryCheckBox, StringResolver.ResolveString(1411206683))
-        Me.RetryCheckBox.Name = StringResolver.ResolveString(1411206683)
-        Me.SettingsToolTip.SetToolTip(Me.RetryCheckBox, resources.GetString(StringResolver.ResolveString(1411206691)))
-        Me.RetryCheckBox.UseVisualStyleBackColor = True
+        resources.ApplyResources(Me.chkDeleteInboxMsg, StringResolver.ResolveString(1411206683))
+        Me.chkDeleteInboxMsg.Name = StringResolver.ResolveString(1411206683)
+        Me.ToolTip1.SetToolTip(Me.chkDeleteInboxMsg, resources.GetString(StringResolver.ResolveString(1411206691)))
+        Me.chkDeleteInboxMsg.UseVisualStyleBackColor = True
         '
-        'DeliveryCheckBox
+        'chkInboxConcatenate
         '
-        resources.ApplyResources(Me.DeliveryCheckBox, StringResolver.ResolveString(1411206723))
-        Me.DeliveryCheckBox.Name = StringResolver.ResolveString(1411206723)
-        Me.SettingsToolTip.SetToolTip(Me.DeliveryCheckBox, resources.GetString(StringResolver.ResolveString(1411206757)))
-        Me.DeliveryCheckBox.UseVisualStyleBackColor = True
+        resources.ApplyResources(Me.chkInboxConcatenate, StringResolver.ResolveString(1411206723))
+        Me.chkInboxConcatenate.Name = StringResolver.ResolveString(1411206723)
+        Me.ToolTip1.SetToolTip(Me.chkInboxConcatenate, resources.GetString(StringResolver.ResolveString(1411206757)))
+        Me.chkInboxConcatenate.UseVisualStyleBackColor = True
         '
         'Label3
         '
@@ -810,13 +810,13 @@ Partial Class frmSettings
         Me.Label3.ForeColor = System.Drawing.SystemColors.ControlText
         Me.Label3.Name = StringResolver.ResolveString(1411187873)
         '
-        'PortComboBox
+        'cboReadType
         '
-        Me.PortComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.PortComboBox.FormattingEnabled = True
-        resources.ApplyResources(Me.PortComboBox, StringResolver.ResolveString(1411206791))
-        Me.PortComboBox.Name = StringResolver.ResolveString(1411206791)
-        Me.SettingsToolTip.SetToolTip(Me.PortComboBox, resources.GetString(StringResolver.ResolveString(1411206801)))
+        Me.cboReadType.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cboReadType.FormattingEnabled = True
+        resources.ApplyResources(Me.cboReadType, StringResolver.ResolveString(1411206791))
+        Me.cboReadType.Name = StringResolver.ResolveString(1411206791)
+        Me.ToolTip1.SetToolTip(Me.cboReadType, resources.GetString(StringResolver.ResolveString(1411206801)))
         '
         'Label2
         '
@@ -826,109 +826,109 @@ Partial Class frmSettings
         Me.Label2.ForeColor = System.Drawing.SystemColors.ControlText
         Me.Label2.Name = StringResolver.ResolveString(1411187744)
         '
-        'BaudComboBox
+        'cboMessageMemory
         '
-        Me.BaudComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.BaudComboBox.FormattingEnabled = True
-        resources.ApplyResources(Me.BaudComboBox, StringResolver.ResolveString(1411206843))
-        Me.BaudComboBox.Name = StringResolver.ResolveString(1411206843)
-        Me.SettingsToolTip.SetToolTip(Me.BaudComboBox, resources.GetString(StringResolver.ResolveString(1411206848)))
+        Me.cboMessageMemory.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cboMessageMemory.FormattingEnabled = True
+        resources.ApplyResources(Me.cboMessageMemory, StringResolver.ResolveString(1411206843))
+        Me.cboMessageMemory.Name = StringResolver.ResolveString(1411206843)
+        Me.ToolTip1.SetToolTip(Me.cboMessageMemory, resources.GetString(StringResolver.ResolveString(1411206848)))
         '
-        'FirstServiceOption
+        'pnlTerminalUSSD
         '
-        Me.FirstServiceOption.Controls.Add(Me.FifthLabel)
-        Me.FirstServiceOption.Controls.Add(Me.SixthLabel)
-        Me.FirstServiceOption.Controls.Add(Me.SeventhLabel)
-        Me.FirstServiceOption.Controls.Add(Me.SecondComboBox)
-        Me.FirstServiceOption.Controls.Add(Me.ThirdComboBox)
-        Me.FirstServiceOption.Controls.Add(Me.EighthLabel)
-        Me.FirstServiceOption.Controls.Add(Me.FourthComboBox)
-        Me.FirstServiceOption.Controls.Add(Me.NinthLabel)
-        Me.FirstServiceOption.Controls.Add(Me.TenthLabel)
-        Me.FirstServiceOption.Controls.Add(Me.EleventhLabel)
-        Me.FirstServiceOption.Controls.Add(Me.TwelfthLabel)
-        Me.FirstServiceOption.Controls.Add(Me.FifthTextBox)
-        Me.FirstServiceOption.Controls.Add(Me.SixthTextBox)
-        Me.FirstServiceOption.Controls.Add(Me.txtTerminal)
-        Me.FirstServiceOption.Controls.Add(Me.ThirdButton)
-        Me.FirstServiceOption.Controls.Add(Me.ThirteenthLabel)
-        Me.FirstServiceOption.Controls.Add(Me.FourteenthLabel)
-        resources.ApplyResources(Me.FirstServiceOption, StringResolver.ResolveString(1411206881))
-        Me.FirstServiceOption.SetRightToLeftLayout(False)
-        Me.FirstServiceOption.Name = StringResolver.ResolveString(1411206881)
+        Me.pnlTerminalUSSD.Controls.Add(Me.Label18)
+        Me.pnlTerminalUSSD.Controls.Add(Me.Label17)
+        Me.pnlTerminalUSSD.Controls.Add(Me.Label16)
+        Me.pnlTerminalUSSD.Controls.Add(Me.cboUSSDOutputEncode)
+        Me.pnlTerminalUSSD.Controls.Add(Me.cboUSSDInputEncode)
+        Me.pnlTerminalUSSD.Controls.Add(Me.Label11)
+        Me.pnlTerminalUSSD.Controls.Add(Me.cboTerminalModem)
+        Me.pnlTerminalUSSD.Controls.Add(Me.Label10)
+        Me.pnlTerminalUSSD.Controls.Add(Me.Label9)
+        Me.pnlTerminalUSSD.Controls.Add(Me.Label8)
+        Me.pnlTerminalUSSD.Controls.Add(Me.Label7)
+        Me.pnlTerminalUSSD.Controls.Add(Me.txtUSSDResponse)
+        Me.pnlTerminalUSSD.Controls.Add(Me.txtUSSD)
+        Me.pnlTerminalUSSD.Controls.Add(Me.txtTerminal)
+        Me.pnlTerminalUSSD.Controls.Add(Me.btnUSSD)
+        Me.pnlTerminalUSSD.Controls.Add(Me.Label6)
+        Me.pnlTerminalUSSD.Controls.Add(Me.Label4)
+        resources.ApplyResources(Me.pnlTerminalUSSD, StringResolver.ResolveString(1411206881))
+        Me.pnlTerminalUSSD.SetRightToLeftLayout(False)
+        Me.pnlTerminalUSSD.Name = StringResolver.ResolveString(1411206881)
         '
-        'FifthLabel
+        'Label18
         '
-        resources.ApplyResources(Me.FifthLabel, StringResolver.ResolveString(1411217976))
-        Me.FifthLabel.Name = StringResolver.ResolveString(1411217976)
+        resources.ApplyResources(Me.Label18, StringResolver.ResolveString(1411217976))
+        Me.Label18.Name = StringResolver.ResolveString(1411217976)
         '
-        'SixthLabel
+        'Label17
         '
-        resources.ApplyResources(Me.SixthLabel, StringResolver.ResolveString(1411218002))
-        Me.SixthLabel.Name = StringResolver.ResolveString(1411218002)
+        resources.ApplyResources(Me.Label17, StringResolver.ResolveString(1411218002))
+        Me.Label17.Name = StringResolver.ResolveString(1411218002)
         '
-        'SeventhLabel
+        'Label16
         '
-        resources.ApplyResources(Me.SeventhLabel, StringResolver.ResolveString(1411218012))
-        Me.SeventhLabel.Name = StringResolver.ResolveString(1411218012)
+        resources.ApplyResources(Me.Label16, StringResolver.ResolveString(1411218012))
+        Me.Label16.Name = StringResolver.ResolveString(1411218012)
         '
-        'SecondComboBox
+        'cboUSSDOutputEncode
         '
-        Me.SecondComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.SecondComboBox.FormattingEnabled = True
-        resources.ApplyResources(Me.SecondComboBox, StringResolver.ResolveString(1411206927))
-        Me.SecondComboBox.Name = StringResolver.ResolveString(1411206927)
+        Me.cboUSSDOutputEncode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cboUSSDOutputEncode.FormattingEnabled = True
+        resources.ApplyResources(Me.cboUSSDOutputEncode, StringResolver.ResolveString(1411206927))
+        Me.cboUSSDOutputEncode.Name = StringResolver.ResolveString(1411206927)
         '
-        'ThirdComboBox
+        'cboUSSDInputEncode
         '
-        Me.ThirdComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.ThirdComboBox.FormattingEnabled = True
-        resources.ApplyResources(Me.ThirdComboBox, StringResolver.ResolveString(1411206929))
-        Me.ThirdComboBox.Name = StringResolver.ResolveString(1411206929)
+        Me.cboUSSDInputEncode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cboUSSDInputEncode.FormattingEnabled = True
+        resources.ApplyResources(Me.cboUSSDInputEncode, StringResolver.ResolveString(1411206929))
+        Me.cboUSSDInputEncode.Name = StringResolver.ResolveString(1411206929)
         '
-        'EighthLabel
+        'Label11
         '
-        resources.ApplyResources(Me.EighthLabel, StringResolver.ResolveString(1411188544))
-        Me.EighthLabel.Name = StringResolver.ResolveString(1411188544)
+        resources.ApplyResources(Me.Label11, StringResolver.ResolveString(1411188544))
+        Me.Label11.Name = StringResolver.ResolveString(1411188544)
         '
-        'FourthComboBox
+        'cboTerminalModem
         '
-        Me.FourthComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        resources.ApplyResources(Me.FourthComboBox, StringResolver.ResolveString(1411187258))
-        Me.FourthComboBox.FormattingEnabled = True
-        Me.FourthComboBox.Name = StringResolver.ResolveString(1411187258)
+        Me.cboTerminalModem.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        resources.ApplyResources(Me.cboTerminalModem, StringResolver.ResolveString(1411187258))
+        Me.cboTerminalModem.FormattingEnabled = True
+        Me.cboTerminalModem.Name = StringResolver.ResolveString(1411187258)
         '
-        'NinthLabel
+        'Label10
         '
-        resources.ApplyResources(Me.NinthLabel, StringResolver.ResolveString(1411188583))
-        Me.NinthLabel.Name = StringResolver.ResolveString(1411188583)
+        resources.ApplyResources(Me.Label10, StringResolver.ResolveString(1411188583))
+        Me.Label10.Name = StringResolver.ResolveString(1411188583)
         '
-        'TenthLabel
+        'Label9
         '
-        resources.ApplyResources(Me.TenthLabel, StringResolver.ResolveString(1411188618))
-        Me.TenthLabel.Name = StringResolver.ResolveString(1411188618)
+        resources.ApplyResources(Me.Label9, StringResolver.ResolveString(1411188618))
+        Me.Label9.Name = StringResolver.ResolveString(1411188618)
         '
-        'EleventhLabel
+        'Label8
         '
-        resources.ApplyResources(Me.EleventhLabel, StringResolver.ResolveString(1411188649))
-        Me.EleventhLabel.Name = StringResolver.ResolveString(1411188649)
+        resources.ApplyResources(Me.Label8, StringResolver.ResolveString(1411188649))
+        Me.Label8.Name = StringResolver.ResolveString(1411188649)
         '
-        'TwelfthLabel
+        'Label7
         '
-        Me.TwelfthLabel.AutoEllipsis = True
-        Me.TwelfthLabel.ForeColor = System.Drawing.Color.Blue
-        resources.ApplyResources(Me.TwelfthLabel, StringResolver.ResolveString(1411187976))
-        Me.TwelfthLabel.Name = StringResolver.ResolveString(1411187976)
+        Me.Label7.AutoEllipsis = True
+        Me.Label7.ForeColor = System.Drawing.Color.Blue
+        resources.ApplyResources(Me.Label7, StringResolver.ResolveString(1411187976))
+        Me.Label7.Name = StringResolver.ResolveString(1411187976)
         '
-        'FifthTextBox
+        'txtUSSDResponse
         '
-        resources.ApplyResources(Me.FifthTextBox, StringResolver.ResolveString(1411206968))
-        Me.FifthTextBox.Name = StringResolver.ResolveString(1411206968)
+        resources.ApplyResources(Me.txtUSSDResponse, StringResolver.ResolveString(1411206968))
+        Me.txtUSSDResponse.Name = StringResolver.ResolveString(1411206968)
         '
-        'SixthTextBox
+        'txtUSSD
         '
-        resources.ApplyResources(Me.SixthTextBox, StringResolver.ResolveString(1411206982))
-        Me.SixthTextBox.Name = StringResolver.ResolveString(1411206982)
+        resources.ApplyResources(Me.txtUSSD, StringResolver.ResolveString(1411206982))
+        Me.txtUSSD.Name = StringResolver.ResolveString(1411206982)
         '
         'txtTerminal
         '
@@ -939,179 +939,179 @@ Partial Class frmSettings
         Me.txtTerminal.ForeColor = System.Drawing.SystemColors.WindowText
         Me.txtTerminal.Name = StringResolver.ResolveString(1411206996)
         '
-        'ThirdButton
+        'btnUSSD
         '
-        resources.ApplyResources(Me.ThirdButton, StringResolver.ResolveString(1411207014))
-        Me.ThirdButton.Name = StringResolver.ResolveString(1411207014)
-        Me.ThirdButton.UseVisualStyleBackColor = True
+        resources.ApplyResources(Me.btnUSSD, StringResolver.ResolveString(1411207014))
+        Me.btnUSSD.Name = StringResolver.ResolveString(1411207014)
+        Me.btnUSSD.UseVisualStyleBackColor = True
         '
-        'ThirteenthLabel
+        'Label6
         '
-        resources.ApplyResources(Me.ThirteenthLabel, StringResolver.ResolveString(1411188002))
-        Me.ThirteenthLabel.Name = StringResolver.ResolveString(1411188002)
+        resources.ApplyResources(Me.Label6, StringResolver.ResolveString(1411188002))
+        Me.Label6.Name = StringResolver.ResolveString(1411188002)
         '
-        'FourteenthLabel
+        'Label4
         '
-        resources.ApplyResources(Me.FourteenthLabel, StringResolver.ResolveString(1411192816))
-        Me.FourteenthLabel.Name = StringResolver.ResolveString(1411192816)
+        resources.ApplyResources(Me.Label4, StringResolver.ResolveString(1411192816))
+        Me.Label4.Name = StringResolver.ResolveString(1411192816)
         '
-        'GeneralControl
+        'grpAutoreplyRestrictions
         '
-        Me.GeneralControl.Controls.Add(Me.NameTextBox)
-        Me.GeneralControl.Controls.Add(Me.EnableCheckBox)
-        Me.GeneralControl.Controls.Add(Me.ResetButton)
-        Me.GeneralControl.Controls.Add(Me.ValueTextBox)
-        Me.GeneralControl.Controls.Add(Me.OptionCheckBox)
-        resources.ApplyResources(Me.GeneralControl, StringResolver.ResolveString(1411207028))
-        Me.GeneralControl.SetRightToLeftLayout(False)
-        Me.GeneralControl.Name = StringResolver.ResolveString(1411207028)
-        Me.GeneralControl.TabStop = False
+        Me.grpAutoreplyRestrictions.Controls.Add(Me.txtAutoreplyNatonalCode)
+        Me.grpAutoreplyRestrictions.Controls.Add(Me.chkAutoreplyNational)
+        Me.grpAutoreplyRestrictions.Controls.Add(Me.btnBrowseAutoreplyBlacklist)
+        Me.grpAutoreplyRestrictions.Controls.Add(Me.txtAutoreplyBlacklistFile)
+        Me.grpAutoreplyRestrictions.Controls.Add(Me.chkAutoreplyBlacklist)
+        resources.ApplyResources(Me.grpAutoreplyRestrictions, StringResolver.ResolveString(1411207028))
+        Me.grpAutoreplyRestrictions.SetRightToLeftLayout(False)
+        Me.grpAutoreplyRestrictions.Name = StringResolver.ResolveString(1411207028)
+        Me.grpAutoreplyRestrictions.TabStop = False
         '
-        'NameTextBox
+        'txtAutoreplyNatonalCode
         '
-        resources.ApplyResources(Me.NameTextBox, StringResolver.ResolveString(1411207061))
-        Me.NameTextBox.Name = StringResolver.ResolveString(1411207061)
-        Me.SettingsToolTip.SetToolTip(Me.NameTextBox, resources.GetString(StringResolver.ResolveString(1411207099)))
+        resources.ApplyResources(Me.txtAutoreplyNatonalCode, StringResolver.ResolveString(1411207061))
+        Me.txtAutoreplyNatonalCode.Name = StringResolver.ResolveString(1411207061)
+        Me.ToolTip1.SetToolTip(Me.txtAutoreplyNatonalCode, resources.GetString(StringResolver.ResolveString(1411207099)))
         '
-        'EnableCheckBox
+        'chkAutoreplyNational
         '
-        resources.ApplyResources(Me.EnableCheckBox, StringResolver.ResolveString(1411207121))
-        Me.EnableCheckBox.Name = StringResolver.ResolveString(1411207121)
-        Me.SettingsToolTip.SetToolTip(Me.EnableCheckBox, resources.GetString(StringResolver.ResolveString(1411207162)))
-        Me.EnableCheckBox.UseVisualStyleBackColor = True
+        resources.ApplyResources(Me.chkAutoreplyNational, StringResolver.ResolveString(1411207121))
+        Me.chkAutoreplyNational.Name = StringResolver.ResolveString(1411207121)
+        Me.ToolTip1.SetToolTip(Me.chkAutoreplyNational, resources.GetString(StringResolver.ResolveString(1411207162)))
+        Me.chkAutoreplyNational.UseVisualStyleBackColor = True
         '
-        'ResetButton
+        'btnBrowseAutoreplyBlacklist
         '
-        resources.ApplyResources(Me.ResetButton, StringResolver.ResolveString(1411205143))
-        Me.ResetButton.Name = StringResolver.ResolveString(1411205143)
-        Me.SettingsToolTip.SetToolTip(Me.ResetButton, resources.GetString(StringResolver.ResolveString(1411205169)))
-        Me.ResetButton.UseVisualStyleBackColor = True
+        resources.ApplyResources(Me.btnBrowseAutoreplyBlacklist, StringResolver.ResolveString(1411205143))
+        Me.btnBrowseAutoreplyBlacklist.Name = StringResolver.ResolveString(1411205143)
+        Me.ToolTip1.SetToolTip(Me.btnBrowseAutoreplyBlacklist, resources.GetString(StringResolver.ResolveString(1411205169)))
+        Me.btnBrowseAutoreplyBlacklist.UseVisualStyleBackColor = True
         '
-        'ValueTextBox
+        'txtAutoreplyBlacklistFile
         '
-        resources.ApplyResources(Me.ValueTextBox, StringResolver.ResolveString(1411205227))
-        Me.ValueTextBox.Name = StringResolver.ResolveString(1411205227)
-        Me.SettingsToolTip.SetToolTip(Me.ValueTextBox, resources.GetString(StringResolver.ResolveString(1411205259)))
+        resources.ApplyResources(Me.txtAutoreplyBlacklistFile, StringResolver.ResolveString(1411205227))
+        Me.txtAutoreplyBlacklistFile.Name = StringResolver.ResolveString(1411205227)
+        Me.ToolTip1.SetToolTip(Me.txtAutoreplyBlacklistFile, resources.GetString(StringResolver.ResolveString(1411205259)))
         '
-        'OptionCheckBox
+        'chkAutoreplyBlacklist
         '
-        resources.ApplyResources(Me.OptionCheckBox, StringResolver.ResolveString(1411205283))
-        Me.OptionCheckBox.Name = StringResolver.ResolveString(1411205283)
-        Me.SettingsToolTip.SetToolTip(Me.OptionCheckBox, resources.GetString(StringResolver.ResolveString(1411205319)))
-        Me.OptionCheckBox.UseVisualStyleBackColor = True
+        resources.ApplyResources(Me.chkAutoreplyBlacklist, StringResolver.ResolveString(1411205283))
+        Me.chkAutoreplyBlacklist.Name = StringResolver.ResolveString(1411205283)
+        Me.ToolTip1.SetToolTip(Me.chkAutoreplyBlacklist, resources.GetString(StringResolver.ResolveString(1411205319)))
+        Me.chkAutoreplyBlacklist.UseVisualStyleBackColor = True
         '
-        'SecondaryControl
+        'grpAutoreplySettings
         '
-        Me.SecondaryControl.Controls.Add(Me.BrowseButton)
-        Me.SecondaryControl.Controls.Add(Me.PathTextBox)
-        Me.SecondaryControl.Controls.Add(Me.PathCheckBox)
-        Me.SecondaryControl.Controls.Add(Me.AutoStartCheckBox)
-        resources.ApplyResources(Me.SecondaryControl, StringResolver.ResolveString(1411205347))
-        Me.SecondaryControl.SetRightToLeftLayout(False)
-        Me.SecondaryControl.Name = StringResolver.ResolveString(1411205347)
-        Me.SecondaryControl.TabStop = False
+        Me.grpAutoreplySettings.Controls.Add(Me.btnBrowseAutoreplyLog)
+        Me.grpAutoreplySettings.Controls.Add(Me.txtAutoreplyLogFile)
+        Me.grpAutoreplySettings.Controls.Add(Me.chkAutoreplyLog)
+        Me.grpAutoreplySettings.Controls.Add(Me.chkAutoreplyKeywordStart)
+        resources.ApplyResources(Me.grpAutoreplySettings, StringResolver.ResolveString(1411205347))
+        Me.grpAutoreplySettings.SetRightToLeftLayout(False)
+        Me.grpAutoreplySettings.Name = StringResolver.ResolveString(1411205347)
+        Me.grpAutoreplySettings.TabStop = False
         '
-        'BrowseButton
+        'btnBrowseAutoreplyLog
         '
-        resources.ApplyResources(Me.BrowseButton, StringResolver.ResolveString(1411205380))
-        Me.BrowseButton.Name = StringResolver.ResolveString(1411205380)
-        Me.SettingsToolTip.SetToolTip(Me.BrowseButton, resources.GetString(StringResolver.ResolveString(1411205416)))
-        Me.BrowseButton.UseVisualStyleBackColor = True
+        resources.ApplyResources(Me.btnBrowseAutoreplyLog, StringResolver.ResolveString(1411205380))
+        Me.btnBrowseAutoreplyLog.Name = StringResolver.ResolveString(1411205380)
+        Me.ToolTip1.SetToolTip(Me.btnBrowseAutoreplyLog, resources.GetString(StringResolver.ResolveString(1411205416)))
+        Me.btnBrowseAutoreplyLog.UseVisualStyleBackColor = True
         '
-        'PathTextBox
+        'txtAutoreplyLogFile
         '
-        resources.ApplyResources(Me.PathTextBox, StringResolver.ResolveString(1411205444))
-        Me.PathTextBox.Name = StringResolver.ResolveString(1411205444)
-        Me.SettingsToolTip.SetToolTip(Me.PathTextBox, resources.GetString(StringResolver.ResolveString(1411205486)))
+        resources.ApplyResources(Me.txtAutoreplyLogFile, StringResolver.ResolveString(1411205444))
+        Me.txtAutoreplyLogFile.Name = StringResolver.ResolveString(1411205444)
+        Me.ToolTip1.SetToolTip(Me.txtAutoreplyLogFile, resources.GetString(StringResolver.ResolveString(1411205486)))
         '
-        'PathCheckBox
+        'chkAutoreplyLog
         '
-        resources.ApplyResources(Me.PathCheckBox, StringResolver.ResolveString(1411205512))
-        Me.PathCheckBox.Name = StringResolver.ResolveString(1411205512)
-        Me.SettingsToolTip.SetToolTip(Me.PathCheckBox, resources.GetString(StringResolver.ResolveString(1411205526)))
-        Me.PathCheckBox.UseVisualStyleBackColor = True
+        resources.ApplyResources(Me.chkAutoreplyLog, StringResolver.ResolveString(1411205512))
+        Me.chkAutoreplyLog.Name = StringResolver.ResolveString(1411205512)
+        Me.ToolTip1.SetToolTip(Me.chkAutoreplyLog, resources.GetString(StringResolver.ResolveString(1411205526)))
+        Me.chkAutoreplyLog.UseVisualStyleBackColor = True
         '
-        'AutoStartCheckBox
+        'chkAutoreplyKeywordStart
         '
-        resources.ApplyResources(Me.AutoStartCheckBox, StringResolver.ResolveString(1411205556))
-        Me.AutoStartCheckBox.Name = StringResolver.ResolveString(1411205556)
-        Me.SettingsToolTip.SetToolTip(Me.AutoStartCheckBox, resources.GetString(StringResolver.ResolveString(1411205589)))
-        Me.AutoStartCheckBox.UseVisualStyleBackColor = True
+        resources.ApplyResources(Me.chkAutoreplyKeywordStart, StringResolver.ResolveString(1411205556))
+        Me.chkAutoreplyKeywordStart.Name = StringResolver.ResolveString(1411205556)
+        Me.ToolTip1.SetToolTip(Me.chkAutoreplyKeywordStart, resources.GetString(StringResolver.ResolveString(1411205589)))
+        Me.chkAutoreplyKeywordStart.UseVisualStyleBackColor = True
         '
-        'SecondExpiryOption
+        'grpModemLog
         '
-        Me.SecondExpiryOption.Controls.Add(Me.SecondButton)
-        Me.SecondExpiryOption.Controls.Add(Me.ThirdTextBox)
-        Me.SecondExpiryOption.Controls.Add(Me.FirstCheckBox)
-        resources.ApplyResources(Me.SecondExpiryOption, StringResolver.ResolveString(1411205618))
-        Me.SecondExpiryOption.SetRightToLeftLayout(False)
-        Me.SecondExpiryOption.Name = StringResolver.ResolveString(1411205618)
-        Me.SecondExpiryOption.TabStop = False
+        Me.grpModemLog.Controls.Add(Me.btnModemLog)
+        Me.grpModemLog.Controls.Add(Me.txtModemLog)
+        Me.grpModemLog.Controls.Add(Me.chkModemLog)
+        resources.ApplyResources(Me.grpModemLog, StringResolver.ResolveString(1411205618))
+        Me.grpModemLog.SetRightToLeftLayout(False)
+        Me.grpModemLog.Name = StringResolver.ResolveString(1411205618)
+        Me.grpModemLog.TabStop = False
         '
-        'SecondButton
+        'btnModemLog
         '
-        resources.ApplyResources(Me.SecondButton, StringResolver.ResolveString(1411205660))
-        Me.SecondButton.Name = StringResolver.ResolveString(1411205660)
-        Me.SettingsToolTip.SetToolTip(Me.SecondButton, resources.GetString(StringResolver.ResolveString(1411205678)))
-        Me.SecondButton.UseVisualStyleBackColor = True
+        resources.ApplyResources(Me.btnModemLog, StringResolver.ResolveString(1411205660))
+        Me.btnModemLog.Name = StringResolver.ResolveString(1411205660)
+        Me.ToolTip1.SetToolTip(Me.btnModemLog, resources.GetString(StringResolver.ResolveString(1411205678)))
+        Me.btnModemLog.UseVisualStyleBackColor = True
         '
-        'ThirdTextBox
+        'txtModemLog
         '
-        resources.ApplyResources(Me.ThirdTextBox, StringResolver.ResolveString(1411205680))
-        Me.ThirdTextBox.Name = StringResolver.ResolveString(1411205680)
-        Me.SettingsToolTip.SetToolTip(Me.ThirdTextBox, resources.GetString(StringResolver.ResolveString(1411205698)))
+        resources.ApplyResources(Me.txtModemLog, StringResolver.ResolveString(1411205680))
+        Me.txtModemLog.Name = StringResolver.ResolveString(1411205680)
+        Me.ToolTip1.SetToolTip(Me.txtModemLog, resources.GetString(StringResolver.ResolveString(1411205698)))
         '
-        'FirstCheckBox
+        'chkModemLog
         '
-        resources.ApplyResources(Me.FirstCheckBox, StringResolver.ResolveString(1411205732))
-        Me.FirstCheckBox.Name = StringResolver.ResolveString(1411205732)
-        Me.SettingsToolTip.SetToolTip(Me.FirstCheckBox, resources.GetString(StringResolver.ResolveString(1411205750)))
-        Me.FirstCheckBox.UseVisualStyleBackColor = True
+        resources.ApplyResources(Me.chkModemLog, StringResolver.ResolveString(1411205732))
+        Me.chkModemLog.Name = StringResolver.ResolveString(1411205732)
+        Me.ToolTip1.SetToolTip(Me.chkModemLog, resources.GetString(StringResolver.ResolveString(1411205750)))
+        Me.chkModemLog.UseVisualStyleBackColor = True
         '
         'frmSettings
         '
         resources.ApplyResources(Me, StringResolver.ResolveString(1411190791))
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.CancelButton = Me.CancelDialogButton
-        Me.Controls.Add(Me.CancelDialogButton)
-        Me.Controls.Add(Me.ConfirmButton)
-        Me.Controls.Add(Me.SettingsTabControl)
+        Me.CancelButton = Me.btnCancel
+        Me.Controls.Add(Me.btnCancel)
+        Me.Controls.Add(Me.btnApplySettings)
+        Me.Controls.Add(Me.TabControl1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.MaximizeBox = False
         Me.MinimizeBox = False
         Me.Name = StringResolver.ResolveString(1411205784)
-        Me.GeneralTab.ResumeLayout(False)
-        Me.GeneralTab.PerformLayout()
-        Me.ModemTab.ResumeLayout(False)
-        Me.AdvancedTab.ResumeLayout(False)
-        Me.CharsetTab.ResumeLayout(False)
-        Me.ValidityTab.ResumeLayout(False)
-        Me.ValidityTab.PerformLayout()
-        Me.ValidityPanel.ResumeLayout(False)
-        Me.SettingsTabControl.ResumeLayout(False)
-        Me.SettingsTabPage.ResumeLayout(False)
-        Me.SecondTabPage.ResumeLayout(False)
-        Me.SecondTabPage.PerformLayout()
-        Me.ProgressControl.ResumeLayout(False)
-        Me.ProgressControl.PerformLayout()
-        Me.FirstExpiryOption.ResumeLayout(False)
-        Me.FirstExpiryOption.PerformLayout()
-        Me.CharsetControl.ResumeLayout(False)
-        Me.CharsetControl.PerformLayout()
-        Me.TimeoutControl.ResumeLayout(False)
-        Me.TimeoutControl.PerformLayout()
-        Me.SecondServiceOption.ResumeLayout(False)
-        Me.SecondServiceOption.PerformLayout()
-        Me.AdvancedControl.ResumeLayout(False)
-        Me.AdvancedControl.PerformLayout()
-        Me.FirstServiceOption.ResumeLayout(False)
-        Me.FirstServiceOption.PerformLayout()
-        Me.GeneralControl.ResumeLayout(False)
-        Me.GeneralControl.PerformLayout()
-        Me.SecondaryControl.ResumeLayout(False)
-        Me.SecondaryControl.PerformLayout()
-        Me.SecondExpiryOption.ResumeLayout(False)
-        Me.SecondExpiryOption.PerformLayout()
+        Me.tabAutoReply.ResumeLayout(False)
+        Me.tabAutoReply.PerformLayout()
+        Me.tabTerm.ResumeLayout(False)
+        Me.tabRead.ResumeLayout(False)
+        Me.tabSend.ResumeLayout(False)
+        Me.tabPort.ResumeLayout(False)
+        Me.tabPort.PerformLayout()
+        Me.pnlModemDetect.ResumeLayout(False)
+        Me.TabControl1.ResumeLayout(False)
+        Me.tabMisc.ResumeLayout(False)
+        Me.tabMissCalls.ResumeLayout(False)
+        Me.tabMissCalls.PerformLayout()
+        Me.grpPortModem.ResumeLayout(False)
+        Me.grpPortModem.PerformLayout()
+        Me.grpWPSettings.ResumeLayout(False)
+        Me.grpWPSettings.PerformLayout()
+        Me.grpMsgSending.ResumeLayout(False)
+        Me.grpMsgSending.PerformLayout()
+        Me.gbMessageSettings.ResumeLayout(False)
+        Me.gbMessageSettings.PerformLayout()
+        Me.pnlRead.ResumeLayout(False)
+        Me.pnlRead.PerformLayout()
+        Me.grpReadSMSSettings.ResumeLayout(False)
+        Me.grpReadSMSSettings.PerformLayout()
+        Me.pnlTerminalUSSD.ResumeLayout(False)
+        Me.pnlTerminalUSSD.PerformLayout()
+        Me.grpAutoreplyRestrictions.ResumeLayout(False)
+        Me.grpAutoreplyRestrictions.PerformLayout()
+        Me.grpAutoreplySettings.ResumeLayout(False)
+        Me.grpAutoreplySettings.PerformLayout()
+        Me.grpModemLog.ResumeLayout(False)
+        Me.grpModemLog.PerformLayout()
         Me.ResumeLayout(False)
 
     End Sub

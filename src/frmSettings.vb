@@ -33,15 +33,15 @@ Partial Public Class frmSettings
             ' RightToLeft on the form reverses reading order but does not mirror where child
             ' controls sit, so each container below is switched to mirrored layout on its own. A
             ' container left out of this list keeps its left-to-right placement.
-            GetGeneralControl().SetRightToLeftLayout(True)
-            GetSecondaryControl().SetRightToLeftLayout(True)
-            GetProgressControl().SetRightToLeftLayout(True)
-            GetAdvancedControl().SetRightToLeftLayout(True)
-            GetFirstExpiryOption().SetRightToLeftLayout(True)
-            GetExpiryControl().SetRightToLeftLayout(True)
-            GetSecondExpiryOption().SetRightToLeftLayout(True)
-            GetFirstServiceOption().SetRightToLeftLayout(True)
-            GetSecondServiceOption().SetRightToLeftLayout(True)
+            grpAutoreplyRestrictions.SetRightToLeftLayout(True)
+            grpAutoreplySettings.SetRightToLeftLayout(True)
+            grpPortModem.SetRightToLeftLayout(True)
+            grpReadSMSSettings.SetRightToLeftLayout(True)
+            grpWPSettings.SetRightToLeftLayout(True)
+            gbMessageSettings.SetRightToLeftLayout(True)
+            grpModemLog.SetRightToLeftLayout(True)
+            pnlTerminalUSSD.SetRightToLeftLayout(True)
+            pnlRead.SetRightToLeftLayout(True)
         Else
             ' Reset explicitly because the shared value may still hold right-to-left options from
             ' an earlier form built under another culture. Zero adds no message box options.
