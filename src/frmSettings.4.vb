@@ -21,4 +21,84 @@ Partial Public Class frmSettings
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Fills the choices of the port settings and lists the ports the modem component finds.
+    ''' </summary>
+    Private Sub PopulateLists()
+        Dim oPort As New ConfigLoader
+        Try
+            cboBaudRate.Items.AddRange(New Object() {"110", "300", "1200", "2400", "4800", "9600", "19200", "38400", "57600", "115200"})
+            cboDataBits.Items.AddRange(New Object() {"5", "6", "7", "8"})
+            cboParity.Items.AddRange([Enum].GetNames(GetType(System.IO.Ports.Parity)))
+            cboStopBits.Items.AddRange(New Object() {"1", "1.5", "2"})
+            ' The names ScanDevices turns into the flow-control code 0, 1 or 2.
+            cboFlowControl.Items.AddRange(New Object() {StringResolver.ResolveString(1411206133), StringResolver.ResolveString(1411204110), StringResolver.ResolveString(1411204127)})
+            cboBaudRate.SelectedItem = "9600"
+            cboDataBits.SelectedItem = "8"
+            cboParity.SelectedIndex = 0
+            cboStopBits.SelectedIndex = 0
+            cboFlowControl.SelectedIndex = 0
+
+            ' Element 0 of the port list is not a port.
+            Dim arrPorts() As String = oPort.cfh()
+            For intCount As Integer = 1 To arrPorts.GetUpperBound(0)
+                lvPorts.Items.Add(New ListViewItem(New String() {arrPorts(intCount), String.Empty, String.Empty, String.Empty, String.Empty, String.Empty, String.Empty}))
+            Next
+        Catch ex As Exception
+            AppHelper.ReportError(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
+        Finally
+            oPort.Dispose()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Saves the settings of the selected port with the modem name, and shows them in its row.
+    ''' </summary>
+    Private Sub SaveItem() Handles btnSavePort.Click
+        If lvPorts.SelectedItems.Count = 0 Then Exit Sub
+        With lvPorts.SelectedItems(0)
+            .SubItems(1).Text = CStr(cboBaudRate.SelectedItem)
+            .SubItems(2).Text = CStr(cboDataBits.SelectedItem)
+            .SubItems(3).Text = CStr(cboParity.SelectedItem)
+            .SubItems(4).Text = CStr(cboStopBits.SelectedItem)
+            .SubItems(5).Text = CStr(cboFlowControl.SelectedItem)
+            .SubItems(6).Text = txtModemName.Text.Trim
+            .Checked = True
+        End With
+    End Sub
+
+    ''' <summary>
+    ''' A port checked in the list is the one the port settings show and SaveItem saves.
+    ''' </summary>
+    Private Sub OnPortChecked(ByVal pSender As Object, ByVal pE As ItemCheckedEventArgs) Handles lvPorts.ItemChecked
+        If pE.Item.Checked Then pE.Item.Selected = True
+    End Sub
+
+    Private Sub OnPortSelected(ByVal pSender As Object, ByVal pE As EventArgs) Handles lvPorts.SelectedIndexChanged
+        If lvPorts.SelectedItems.Count = 0 Then Exit Sub
+        With lvPorts.SelectedItems(0)
+            ' A port never saved keeps the settings shown.
+            If .SubItems(1).Text.Length > 0 Then
+                cboBaudRate.SelectedItem = .SubItems(1).Text
+                cboDataBits.SelectedItem = .SubItems(2).Text
+                cboParity.SelectedItem = .SubItems(3).Text
+                cboStopBits.SelectedItem = .SubItems(4).Text
+                cboFlowControl.SelectedItem = .SubItems(5).Text
+            End If
+            txtModemName.Text = .SubItems(6).Text
+        End With
+    End Sub
+
+    ''' <summary>
+    ''' The terminal talks to the modem chosen here, on the port the list shows for it.
+    ''' </summary>
+    Private Sub OnTerminalModemChanged(ByVal pSender As Object, ByVal pE As EventArgs) Handles cboTerminalModem.SelectedIndexChanged
+        For Each oItem As ListViewItem In lvPorts.Items
+            If oItem.SubItems(6).Text = CStr(cboTerminalModem.SelectedItem) Then
+                _modem.SetDeviceName(oItem.Text)
+                _modem.AutoConnect()
+            End If
+        Next
+    End Sub
+
 End Class
