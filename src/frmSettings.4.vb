@@ -22,7 +22,8 @@ Partial Public Class frmSettings
     End Sub
 
     ''' <summary>
-    ''' Fills the choices of the port settings and lists the ports the modem component finds.
+    ''' Fills the choices of the port settings, lists the ports the modem component finds with the
+    ''' settings saved for them, and offers the saved modems.
     ''' </summary>
     Private Sub PopulateLists()
         Dim oPort As New ConfigLoader
@@ -44,6 +45,29 @@ Partial Public Class frmSettings
             For intCount As Integer = 1 To arrPorts.GetUpperBound(0)
                 lvPorts.Items.Add(New ListViewItem(New String() {arrPorts(intCount), String.Empty, String.Empty, String.Empty, String.Empty, String.Empty, String.Empty}))
             Next
+
+            PopulateSettingsList()
+            Dim oService As New RegistrationService
+            Using oReader As OleDbDataReader = oService.ListRegistrationsByFlag(False)
+                While oReader.Read
+                    ' Rows without a port are the rules SaveSettings writes, not modems.
+                    If Not IsDBNull(oReader("City")) Then
+                        cboMissCallsModem.Items.Add(oReader("site_name").ToString)
+                        cboTerminalModem.Items.Add(oReader("site_name").ToString)
+                        Dim oItem As ListViewItem = lvPorts.FindItemWithText(oReader("City").ToString, False, 0, False)
+                        If oItem IsNot Nothing Then
+                            oItem.Tag = oReader("ID")
+                            oItem.SubItems(1).Text = oReader("Score").ToString
+                            oItem.SubItems(2).Text = oReader("Level").ToString
+                            oItem.SubItems(3).Text = oReader("Street").ToString
+                            oItem.SubItems(4).Text = oReader("Phone").ToString
+                            oItem.SubItems(5).Text = CStr(cboFlowControl.Items(CInt(oReader("HouseNumber"))))
+                            oItem.SubItems(6).Text = oReader("site_name").ToString
+                            oItem.Checked = True
+                        End If
+                    End If
+                End While
+            End Using
         Catch ex As Exception
             AppHelper.ReportError(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
         Finally
@@ -52,19 +76,44 @@ Partial Public Class frmSettings
     End Sub
 
     ''' <summary>
-    ''' Saves the settings of the selected port with the modem name, and shows them in its row.
+    ''' Saves the settings of the selected port with the modem name in place of those saved for it
+    ''' before, and shows them in its row.
     ''' </summary>
     Private Sub SaveItem() Handles btnSavePort.Click
         If lvPorts.SelectedItems.Count = 0 Then Exit Sub
-        With lvPorts.SelectedItems(0)
-            .SubItems(1).Text = CStr(cboBaudRate.SelectedItem)
-            .SubItems(2).Text = CStr(cboDataBits.SelectedItem)
-            .SubItems(3).Text = CStr(cboParity.SelectedItem)
-            .SubItems(4).Text = CStr(cboStopBits.SelectedItem)
-            .SubItems(5).Text = CStr(cboFlowControl.SelectedItem)
-            .SubItems(6).Text = txtModemName.Text.Trim
-            .Checked = True
-        End With
+        Try
+            Dim oService As New RegistrationService
+            Dim oModem As New Registration
+            With oModem
+                .SetName(txtModemName.Text.Trim)
+                .SetCity(lvPorts.SelectedItems(0).Text)
+                .SetScore(CInt(cboBaudRate.SelectedItem))
+                .SetLevel(CInt(cboDataBits.SelectedItem))
+                .SetStreet(CStr(cboParity.SelectedItem))
+                .SetPhone(CStr(cboStopBits.SelectedItem))
+                .SetHouseNumber(cboFlowControl.SelectedIndex)
+            End With
+            oService.SetSaveMode(1)
+            With lvPorts.SelectedItems(0)
+                If .Tag IsNot Nothing Then oService.DeleteRegistration(CInt(.Tag))
+                oService.SaveRegistration(oModem)
+                .Tag = oModem.GetId()
+                .SubItems(1).Text = CStr(cboBaudRate.SelectedItem)
+                .SubItems(2).Text = CStr(cboDataBits.SelectedItem)
+                .SubItems(3).Text = CStr(cboParity.SelectedItem)
+                .SubItems(4).Text = CStr(cboStopBits.SelectedItem)
+                .SubItems(5).Text = CStr(cboFlowControl.SelectedItem)
+                .SubItems(6).Text = oModem.GetName()
+                .Checked = True
+            End With
+            If Not cboTerminalModem.Items.Contains(oModem.GetName()) Then
+                cboReadModem.Items.Add(oModem.GetName())
+                cboMissCallsModem.Items.Add(oModem.GetName())
+                cboTerminalModem.Items.Add(oModem.GetName())
+            End If
+        Catch ex As Exception
+            AppHelper.ReportError(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
+        End Try
     End Sub
 
     ''' <summary>

@@ -1,0 +1,148 @@
+Imports System.Reflection
+Imports LannoRel
+
+''' <summary>
+''' The settings dialog, shown under Xvfb on a new database. Its load stops at the first hidden SQL
+''' statement, so the lists are filled by calling PopulateLists as LoadSettings would at its end.
+''' </summary>
+<TestFixture, Apartment(Threading.ApartmentState.STA)>
+Public Class SettingsTests
+
+    ' The program's message set holds no text under hidden keys; a blank one lets a job that calls
+    ' .Replace on a message go on.
+    Private NotInheritable Class BlankMessages
+        Inherits Resources.ResourceManager
+        Public Overrides Function GetString(ByVal name As String, ByVal culture As Globalization.CultureInfo) As String
+            Return String.Empty
+        End Function
+    End Class
+
+    Private m_pOldMessages As Resources.ResourceManager
+    Private m_pForm As frmSettings
+
+    <SetUp>
+    Public Sub ShowDialog()
+        DataFolderSetUp.ResetDatabase()
+        m_pOldMessages = AppHelper.Resources2
+        AppHelper.Resources2 = New BlankMessages()
+        m_pForm = New frmSettings()
+        m_pForm.Show()
+        Settle()
+        CloseOthers()
+    End Sub
+
+    <TearDown>
+    Public Sub CloseDialog()
+        CloseOthers()
+        m_pForm.Close()
+        m_pForm.Dispose()
+        AppHelper.Resources2 = m_pOldMessages
+    End Sub
+
+    Private Shared Sub Settle()
+        For i As Integer = 1 To 5
+            Application.DoEvents()
+        Next
+    End Sub
+
+    ' The error reports the failed load opened.
+    Private Sub CloseOthers()
+        For Each open As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If open IsNot m_pForm Then open.Close()
+        Next
+    End Sub
+
+    Private Sub Populate()
+        GetType(frmSettings).GetMethod("PopulateLists", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(m_pForm, Nothing)
+    End Sub
+
+    ' Runs the action while a timer closes the message box it shows.
+    Private Shared Function ClosingMessages(ByVal action As Action) As Integer
+        Dim closed As Integer = 0
+        Using timer As New Timer With {.Interval = 100}
+            AddHandler timer.Tick, Sub()
+                                       For Each open As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                           If open.Modal Then
+                                               open.Close()
+                                               closed += 1
+                                           End If
+                                       Next
+                                   End Sub
+            timer.Start()
+            action()
+        End Using
+        Return closed
+    End Function
+
+    Private Shared Function Typed(ByVal box As TextBox, ByVal key As Char) As Char
+        Dim e As New KeyPressEventArgs(key)
+        GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, New Object() {e})
+        Return e.KeyChar
+    End Function
+
+    <Test>
+    Public Sub SaveStopsAtTheFieldToMendOnItsTab()
+        m_pForm.txtSMSDelay.Text = "61"
+        Assert.That(ClosingMessages(AddressOf m_pForm.btnApplySettings.PerformClick), [Is].EqualTo(1))
+        Assert.That(m_pForm.TabControl1.SelectedTab, [Is].SameAs(m_pForm.tabSend))
+        Assert.That(m_pForm.ActiveControl, [Is].SameAs(m_pForm.txtSMSDelay))
+
+        m_pForm.txtSMSDelay.Text = "5"
+        m_pForm.txtSMSRetry.Text = "1"
+        m_pForm.txtValidityPeriod.Text = "2"
+        m_pForm.chkAutoReply.Checked = True
+        m_pForm.chkAutoreplyNational.Checked = True
+        m_pForm.TabControl1.SelectedTab = m_pForm.tabPort
+        Assert.That(ClosingMessages(AddressOf m_pForm.btnApplySettings.PerformClick), [Is].EqualTo(1))
+        Assert.That(m_pForm.TabControl1.SelectedTab, [Is].SameAs(m_pForm.tabAutoReply))
+        Assert.That(m_pForm.ActiveControl, [Is].SameAs(m_pForm.txtAutoreplyNatonalCode))
+        Assert.That(m_pForm.Visible, [Is].True)
+    End Sub
+
+    <Test>
+    Public Sub NumericBoxesTakeDigitsAndPlusOnly()
+        Assert.That(Typed(m_pForm.txtSMSDelay, "7"c), [Is].EqualTo("7"c))
+        Assert.That(Typed(m_pForm.txtSMSC, "+"c), [Is].EqualTo("+"c))
+        Assert.That(Typed(m_pForm.txtSMSRetry, "x"c), [Is].EqualTo(ChrW(0)))
+        Assert.That(Typed(m_pForm.txtPoll, "-"c), [Is].EqualTo(ChrW(0)))
+    End Sub
+
+    <Test>
+    Public Sub PortScanFindsTheModemOnItsPortAndNamesIt()
+        Populate()
+        m_pForm.TabControl1.SelectedTab = m_pForm.tabPort
+        Settle()
+        Assert.That(ClosingMessages(AddressOf m_pForm.btnAutoDetectModem.PerformClick), [Is].EqualTo(0))
+        Dim found = m_pForm.lvPorts.Items.Cast(Of ListViewItem)().Where(Function(i) i.Checked).ToList()
+        Assert.That(found.Select(Function(i) i.Text), [Is].EqualTo({"COM3"}))
+        Assert.That(m_pForm.txtModemName.Text, [Is].Not.Empty.And.Not.Contains("COM3"))
+        Assert.That(found(0).SubItems(6).Text, [Is].EqualTo(m_pForm.txtModemName.Text))
+        Assert.That(m_pForm.pnlModemDetect.Visible, [Is].False)
+    End Sub
+
+    <Test>
+    Public Sub TerminalSendsACommandAndShowsTheReply()
+        Populate()
+        Dim port = m_pForm.lvPorts.FindItemWithText("COM3")
+        port.Checked = True
+        m_pForm.txtModemName.Text = "modem"
+        m_pForm.btnSavePort.PerformClick()
+        m_pForm.cboTerminalModem.SelectedItem = "modem"
+        m_pForm.txtTerminal.Text = "AT"
+        Assert.That(ClosingMessages(Sub() Typed(m_pForm.txtTerminal, ControlChars.Cr)), [Is].EqualTo(0))
+        Assert.That(m_pForm.txtTerminal.Text, [Is].EqualTo("AT" & StringResolver.ResolveString(1411211461) & "OK"))
+    End Sub
+
+    <Test>
+    Public Sub AutoReplyAndPollCheckBoxesEnableTheirFields()
+        m_pForm.chkAutoReply.Checked = True
+        Assert.That(m_pForm.grpAutoreplySettings.Enabled And m_pForm.grpAutoreplyRestrictions.Enabled, [Is].True)
+        m_pForm.chkAutoReply.Checked = False
+        Assert.That(m_pForm.grpAutoreplySettings.Enabled Or m_pForm.grpAutoreplyRestrictions.Enabled, [Is].False)
+        m_pForm.chkPoll.Checked = True
+        Assert.That(m_pForm.txtPoll.Enabled, [Is].True)
+        m_pForm.chkPoll.Checked = False
+        Assert.That(m_pForm.txtPoll.Enabled, [Is].False)
+    End Sub
+
+End Class
