@@ -331,13 +331,17 @@ Partial Public Class frmMain
                 End While
             End Using
 
-            ' A modem's row: its id, its port settings in the order the worker hands them to the
-            ' modem, and its name.
+            ' The modems as frmSettings saves them (the rows with a port), each row in the order the
+            ' worker hands it to the modem: id, port, baud rate, data bits, parity, stop bits, flow
+            ' control, no init command, the two values saved empty, and the modem's name.
             Dim modems As New List(Of String())
             Dim registrations As New RegistrationService
             Using reader As OleDbDataReader = registrations.ListRegistrationsByFlag(False)
                 While reader.Read
-                    modems.Add(Array.ConvertAll({"ID", "site_name", "Score", "Level", "City", "Street", "HouseNumber", "Phone", "Email", "BirthYear", "cnfName"}, Function(column) reader(column).ToString))
+                    If Not IsDBNull(reader("City")) Then
+                        modems.Add(New String() {reader("ID").ToString, reader("City").ToString, reader("Score").ToString, reader("Level").ToString, reader("Street").ToString, reader("Phone").ToString, _
+                        reader("HouseNumber").ToString, String.Empty, reader("Email").ToString, reader("BirthYear").ToString, reader("site_name").ToString})
+                    End If
                 End While
             End Using
             If modems.Count = 0 Then
