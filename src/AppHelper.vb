@@ -74,4 +74,13 @@ Friend Module AppHelper
         Return vbNullChar
     End Function
 
+    ''' <summary>
+    ''' The token in the registration message that the product name replaces.
+    ''' </summary>
+    Public Const ProductCode As String = "%product%"
+    ''' <summary>
+    ''' The prefix of an error the search form writes to the log.
+    ''' </summary>
+    Public Const ADMIN_LOG_DESCRIPTION As String = "Search: "
+
 End Module
