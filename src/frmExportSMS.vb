@@ -69,7 +69,7 @@ Public Class frmExportSMS
         page = page + 1
 
         If (page = 4) Then
-            ExportLabel.Text = "CP_AreYouWantExportTo" + FileNameBox.Text + "?"
+            ExportLabel.Text = AppHelper.Resources2.GetString("CP_AreYouWantExportTo") + FileNameBox.Text + "?"
         End If
 
         HidePages()
@@ -178,9 +178,9 @@ Public Class frmExportSMS
             .Filter = "Text Files (*.txt)|*.txt|All Files (*.*)|*.*"
             .FilterIndex = 1
             If InboxRadio.Checked = True Then
-                .FileName = "InboxMessages" + Format(Now(), "dd-mm-yy")
+                .FileName = "InboxMessages" + Format(Now(), "dd-MM-yy")
             Else
-                .FileName = "OutboxMessages" + Format(Now(), "dd-mm-yy")
+                .FileName = "OutboxMessages" + Format(Now(), "dd-MM-yy")
             End If
             .Title = "Export Messages to a file"
             ' The overwrite prompt appears only here; Export then replaces the file without asking

@@ -122,11 +122,11 @@ Public Class frmImportAddressBook
             GroupCombo.Items.Clear()
             EmailCombo.Items.Clear()
             ExtraCombo.Items.Clear()
-            NameCombo.Items.Add("ajf_m_nuse")
-            MobileCombo.Items.Add("ajf_m_nuse")
-            GroupCombo.Items.Add("ajf_m_nuse")
-            EmailCombo.Items.Add("ajf_m_nuse")
-            ExtraCombo.Items.Add("ajf_m_nuse")
+            NameCombo.Items.Add(AppHelper.Resources2.GetString("ajf_m_nuse"))
+            MobileCombo.Items.Add(AppHelper.Resources2.GetString("ajf_m_nuse"))
+            GroupCombo.Items.Add(AppHelper.Resources2.GetString("ajf_m_nuse"))
+            EmailCombo.Items.Add(AppHelper.Resources2.GetString("ajf_m_nuse"))
+            ExtraCombo.Items.Add(AppHelper.Resources2.GetString("ajf_m_nuse"))
             Using MyReader As New TextFieldParser(strFileName)
 
                 Dim currentRow As String()
@@ -154,7 +154,7 @@ Public Class frmImportAddressBook
 
 
         Catch ex As Exception
-            AppHelper.ReportError("tx_file_err" & ex.Message & System.Environment.NewLine & System.Environment.NewLine & ex.StackTrace)
+            AppHelper.ReportError(AppHelper.Resources2.GetString("tx_file_err") & ex.Message & System.Environment.NewLine & System.Environment.NewLine & ex.StackTrace)
         End Try
     End Sub
 
@@ -259,7 +259,7 @@ skipadd:
             Me.DialogResult = Windows.Forms.DialogResult.OK 'Force return to sender
             Me.Close()
         Catch ex As Exception
-            AppHelper.ReportError("tx_file_err" & ex.Message & System.Environment.NewLine & System.Environment.NewLine & ex.StackTrace)
+            AppHelper.ReportError(AppHelper.Resources2.GetString("tx_file_err") & ex.Message & System.Environment.NewLine & System.Environment.NewLine & ex.StackTrace)
         End Try
 
     End Sub
@@ -281,7 +281,7 @@ skipadd:
     Private Sub btnBrowse_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BrowseButton.Click
         Dim objOpenFile As OpenFileDialog = Me.FileDialog
         objOpenFile.DefaultExt = "csv"
-        objOpenFile.Filter = "supd_f_excel"
+        objOpenFile.Filter = AppHelper.Resources2.GetString("supd_f_excel")
         objOpenFile.FilterIndex = 1
         objOpenFile.FileName = String.Empty
         ' Cancelling keeps any file chosen earlier.

@@ -52,9 +52,9 @@ Public Class frmScheduler
                     ' The date is stored as a day count from 1 January 1970, so 11 January 1970
                     ' gives 10. Loading reverses this with DateAdd, so both must use the same
                     ' base.
-                    SaveSchedule(strMode, 0, CDate(Format(TimePicker.Value, "Short")), DateDiff(DateInterval.Day, New DateTime(1970, 1, 1), DatePicker.Value), String.Empty, 0)
+                    SaveSchedule(strMode, 0, CDate(Format(TimePicker.Value, "Short Time")), DateDiff(DateInterval.Day, New DateTime(1970, 1, 1), DatePicker.Value), String.Empty, 0)
                 Else
-                    SaveScheduleNew(strMode, 0, CDate(Format(TimePicker.Value, "Short")), DateDiff(DateInterval.Day, New DateTime(1970, 1, 1), DatePicker.Value), String.Empty, 0)
+                    SaveScheduleNew(strMode, 0, CDate(Format(TimePicker.Value, "Short Time")), DateDiff(DateInterval.Day, New DateTime(1970, 1, 1), DatePicker.Value), String.Empty, 0)
                 End If
 
                 ' set the schedule date
@@ -63,9 +63,9 @@ Public Class frmScheduler
             Case 1
                 ' Day
                 If mintID = 0 Then
-                    SaveSchedule(strMode, 1, CDate(Format(TimePicker.Value, "Short")), 0, String.Empty, 0)
+                    SaveSchedule(strMode, 1, CDate(Format(TimePicker.Value, "Short Time")), 0, String.Empty, 0)
                 Else
-                    SaveScheduleNew(strMode, 1, CDate(Format(TimePicker.Value, "Short")), 0, String.Empty, 0)
+                    SaveScheduleNew(strMode, 1, CDate(Format(TimePicker.Value, "Short Time")), 0, String.Empty, 0)
                 End If
             Case 2
                 ' Weekday
@@ -131,9 +131,9 @@ Public Class frmScheduler
                 End If
 
                 If mintID = 0 Then
-                    SaveSchedule(strMode, 2, CDate(Format(TimePicker.Value, "Short")), 0, strDay, 0)
+                    SaveSchedule(strMode, 2, CDate(Format(TimePicker.Value, "Short Time")), 0, strDay, 0)
                 Else
-                    SaveScheduleNew(strMode, 2, CDate(Format(TimePicker.Value, "Short")), 0, strDay, 0)
+                    SaveScheduleNew(strMode, 2, CDate(Format(TimePicker.Value, "Short Time")), 0, strDay, 0)
                 End If
 
             Case 3
@@ -141,9 +141,9 @@ Public Class frmScheduler
                 If mintID = 0 Then
                     ' The combo holds days 1 to 31 at indexes 0 to 30, hence the +1. Loading
                     ' subtracts 1.
-                    SaveSchedule(strMode, 3, CDate(Format(TimePicker.Value, "Short")), 0, String.Empty, MonthDayCombo.SelectedIndex + 1)
+                    SaveSchedule(strMode, 3, CDate(Format(TimePicker.Value, "Short Time")), 0, String.Empty, MonthDayCombo.SelectedIndex + 1)
                 Else
-                    SaveScheduleNew(strMode, 3, CDate(Format(TimePicker.Value, "Short")), 0, String.Empty, MonthDayCombo.SelectedIndex + 1)
+                    SaveScheduleNew(strMode, 3, CDate(Format(TimePicker.Value, "Short Time")), 0, String.Empty, MonthDayCombo.SelectedIndex + 1)
                 End If
         End Select
 
@@ -188,9 +188,9 @@ Public Class frmScheduler
                     Select Case dr("ScheduleType")
                         Case 0
                             DatePicker.Value = DateAdd(DateInterval.Day, dr("dtDate"), New DateTime(1970, 1, 1))
-                            TimePicker.Text = Format(dr("TimeOfSchedule"), "Short")
+                            TimePicker.Text = Format(dr("TimeOfSchedule"), "Short Time")
                         Case 1
-                            TimePicker.Text = Format(dr("TimeOfSchedule"), "Short")
+                            TimePicker.Text = Format(dr("TimeOfSchedule"), "Short Time")
                         Case 2
                             ' Column 12 is read by position, so the query's column order must stay
                             ' fixed.
@@ -214,11 +214,11 @@ Public Class frmScheduler
                                         SundayCheck.Checked = True
                                 End Select
                             Next
-                            TimePicker.Text = Format(dr("TimeOfSchedule"), "Short")
+                            TimePicker.Text = Format(dr("TimeOfSchedule"), "Short Time")
                         Case 3
                             MonthDayCombo.SelectedIndex = dr("SchedulerMonthDay") - 1
 
-                            TimePicker.Text = Format(dr("TimeOfSchedule"), "Short")
+                            TimePicker.Text = Format(dr("TimeOfSchedule"), "Short Time")
                     End Select
                     strMode = dr("QueryLeft")
                 End While
@@ -227,11 +227,11 @@ Public Class frmScheduler
             ' A non-empty QueryLeft on the loaded record turns full mode off. Only the date type
             ' is listed then, and Receive and Send Receive are disabled.
             If strMode.Length <> 0 Then mblnFullMode = False
-            TypeCombo.Items.Add("msg120")
+            TypeCombo.Items.Add(AppHelper.Resources2.GetString("msg120"))
             If mblnFullMode = True Then
-                TypeCombo.Items.Add("msg4")
-                TypeCombo.Items.Add("msg19")
-                TypeCombo.Items.Add("msg136")
+                TypeCombo.Items.Add(AppHelper.Resources2.GetString("msg4"))
+                TypeCombo.Items.Add(AppHelper.Resources2.GetString("msg19"))
+                TypeCombo.Items.Add(AppHelper.Resources2.GetString("msg136"))
             End If
             ' Setting the index raises SelectedIndexChanged, which shows the panel for that type.
             TypeCombo.SelectedIndex = intType
@@ -239,7 +239,7 @@ Public Class frmScheduler
             SendReceiveRadio.Enabled = mblnFullMode
         Catch ex As Exception
             ' Any load error is reported and the form stays open with whatever was filled so far.
-            AppHelper.ReportError("msg1" & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
+            AppHelper.ReportError(AppHelper.Resources2.GetString("msg1") & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
         End Try
     End Sub
 
@@ -311,7 +311,7 @@ Public Class frmScheduler
             SetPendingEntry(obc)
             c = Nothing
         Catch ex As Exception
-            AppHelper.ReportError("msg1" & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
+            AppHelper.ReportError(AppHelper.Resources2.GetString("msg1") & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
         End Try
     End Sub
 
