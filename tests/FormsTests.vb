@@ -35,7 +35,18 @@ Public Class FormsTests
     End Sub
 
     <Test>
+    Public Sub AboutShowsTheProductAndItsVersion()
+        Using about As New LannoRel.frmAbout
+            about.Show()
+            Assert.That(about.ProductNameLabel.Text, [Is].EqualTo(LCGSMSUI.cInfo.cProduct))
+            Assert.That(about.VersionLabel.Text, [Is].EqualTo(AppHelper.Resources2.GetString("frmAbout_lblVersion").Replace("%1", about.ProductVersion)))
+        End Using
+    End Sub
+
+    <Test>
     Public Sub UnlockRefusesAnEmptyNameAnEmptyKeyAndAWrongKey()
+        Dim log = AppHelper.DataFolder() & "LannoRel.log"
+        Dim logged = If(File.Exists(log), New FileInfo(log).Length, 0)
         Using unlock As New LannoRel.frmUnlock
             unlock.Show()
             Assert.That(unlock.LicTypeCombo.Items.Count, [Is].EqualTo(6))
@@ -51,6 +62,8 @@ Public Class FormsTests
             Assert.That(unlock.DialogResult, [Is].EqualTo(DialogResult.None))
             Assert.That(unlock.Visible, [Is].True)
         End Using
+        ' A refused key goes no further: nothing is stored, so no failure is logged either.
+        Assert.That(If(File.Exists(log), New FileInfo(log).Length, 0), [Is].EqualTo(logged))
     End Sub
 
     <Test>

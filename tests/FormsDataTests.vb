@@ -1,0 +1,147 @@
+Imports System.IO
+
+''' <summary>
+''' The forms whose jobs go through the data classes: the scheduler, the address book import and the
+''' message export, each on a fresh database.
+''' </summary>
+<TestFixture>
+Public Class FormsDataTests
+
+    Private m_sFolder As String
+
+    <OneTimeSetUp>
+    Public Sub UseResources()
+        FormsSupport.UseMainResources()
+    End Sub
+
+    <SetUp>
+    Public Sub FreshDatabase()
+        DataFolderSetUp.ResetDatabase()
+        m_sFolder = Path.Combine(Path.GetTempPath(), "LannoRel.Forms." & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(m_sFolder)
+    End Sub
+
+    <TearDown>
+    Public Sub RemoveFiles()
+        Directory.Delete(m_sFolder, True)
+    End Sub
+
+    ''' <summary>
+    ''' Opens the scheduler in full mode, chooses the type, lets the test fill in the rest and clicks
+    ''' OK; returns the entry the form hands its caller, Nothing if it refused.
+    ''' </summary>
+    Private Shared Function Schedule(ByVal type As Integer, ByVal fill As Action(Of LannoRel.frmScheduler), ByRef shown As List(Of String), ByRef stayedOpen As Boolean) As LannoRel.EntryRecord
+        Using scheduler As New LannoRel.frmScheduler
+            scheduler.FullMode = True
+            scheduler.Show()
+            scheduler.TypeCombo.SelectedIndex = type
+            scheduler.TimePicker.Value = New Date(2024, 5, 6, 14, 30, 0)
+            fill(scheduler)
+            shown = FormsSupport.ClosingMessageBoxes(Sub() scheduler.OkBtn.PerformClick())
+            stayedOpen = scheduler.Visible
+            Return scheduler.GetPendingEntry()
+        End Using
+    End Function
+
+    <Test>
+    Public Sub SchedulerOkBuildsTheEntryOfEachScheduleType()
+        Dim shown As List(Of String) = Nothing
+        Dim stayedOpen As Boolean
+        Dim once = Schedule(0, Sub(s) s.DatePicker.Value = New Date(1970, 1, 11), shown, stayedOpen)
+        Dim daily = Schedule(1, Sub(s) s.ReceiveRadio.Checked = True, shown, stayedOpen)
+        Dim weekly = Schedule(2, Sub(s)
+                                     s.SundayCheck.Checked = True
+                                     s.MondayCheck.Checked = True
+                                     s.WednesdayCheck.Checked = True
+                                 End Sub, shown, stayedOpen)
+        Dim monthly = Schedule(3, Sub(s) s.MonthDayCombo.SelectedIndex = 14, shown, stayedOpen)
+
+        Assert.That(once.GetEntryName(), [Is].EqualTo("Send"))
+        Assert.That(once.GetEntrySize(), [Is].EqualTo(0))
+        Assert.That(once.GetEntryCount(), [Is].EqualTo(10))
+        Assert.That(once.GetEntryDate().TimeOfDay, [Is].EqualTo(New TimeSpan(14, 30, 0)))
+        Assert.That(daily.GetEntryName(), [Is].EqualTo("Receive"))
+        Assert.That(daily.GetEntrySize(), [Is].EqualTo(1))
+        Assert.That(weekly.GetEntrySize(), [Is].EqualTo(2))
+        Assert.That(weekly.GetEntryCategory(), [Is].EqualTo("1,3,7"))
+        Assert.That(monthly.GetEntrySize(), [Is].EqualTo(3))
+        Assert.That(monthly.GetEntryRank(), [Is].EqualTo(15))
+        Assert.That(monthly.GetEntryDate().TimeOfDay, [Is].EqualTo(New TimeSpan(14, 30, 0)))
+    End Sub
+
+    <Test>
+    Public Sub SchedulerRefusesAWeeklyScheduleWithNoDay()
+        Dim shown As List(Of String) = Nothing
+        Dim stayedOpen As Boolean
+        Dim weekly = Schedule(2, Sub(s)
+                                 End Sub, shown, stayedOpen)
+        Assert.That(weekly, [Is].Null)
+        Assert.That(shown, [Is].EqualTo({AppHelper.Resources2.GetString("msg137")}))
+        Assert.That(stayedOpen, [Is].True)
+    End Sub
+
+    <Test>
+    Public Sub ImportReadsTheColumnsAndImportsTheRowsSkippingADuplicateMobile()
+        Dim csv = Path.Combine(m_sFolder, "contacts.csv")
+        File.WriteAllText(csv, "Name;Mobile;Group;Email" & vbCrLf & "Ann;0711;Friends;ann@example.org" & vbCrLf & "Bob;0722;;bob@example.org" & vbCrLf & "Ann again;0711;Friends;" & vbCrLf)
+        Dim notUsed = AppHelper.Resources2.GetString("ajf_m_nuse")
+        Using import As New LannoRel.frmImportAddressBook
+            import.Show()
+            Dim refused = FormsSupport.ClosingMessageBoxes(Sub() import.NextButton.PerformClick())
+            Assert.That(refused, [Is].EqualTo({AppHelper.Resources2.GetString("tx_vldt_imprt_ab")}))
+
+            import.FileNameTextBox.Text = csv
+            import.NextButton.PerformClick()
+            import.SemiColonRadio.Checked = True
+            Assert.That(import.NameCombo.Items.Cast(Of String)(), [Is].EqualTo({notUsed, "Name", "Mobile", "Group", "Email"}))
+            refused = FormsSupport.ClosingMessageBoxes(Sub() import.NextButton.PerformClick())
+            Assert.That(refused, [Is].EqualTo({AppHelper.Resources2.GetString("ajf_sl_nc")}))
+
+            import.NameCombo.SelectedIndex = 1
+            import.MobileCombo.SelectedIndex = 2
+            import.GroupCombo.SelectedIndex = 3
+            import.EmailCombo.SelectedIndex = 4
+            import.NextButton.PerformClick()
+            Assert.That(import.ImportButton.Visible, [Is].True)
+            import.LineNoTextBox.Text = "2"
+            Dim summary = FormsSupport.ClosingMessageBoxes(Sub() import.ImportButton.PerformClick())
+            Assert.That(summary, [Is].EqualTo({AppHelper.Resources2.GetString("imported_n_contacts").Replace("%1", "2").Replace("%2", "1")}))
+            Assert.That(import.DialogResult, [Is].EqualTo(DialogResult.OK))
+        End Using
+
+        Dim contacts As New List(Of String)
+        Dim reader = New LannoRel.Database().GetContacts(String.Empty, 0)
+        While reader.Read()
+            contacts.Add(reader("Name").ToString() & " " & reader("Mobile").ToString() & " " & reader("Email").ToString())
+        End While
+        reader.Close()
+        Assert.That(contacts, [Is].EqualTo({"Ann 0711 ann@example.org", "Bob 0722 bob@example.org"}))
+        Dim groups = New LannoRel.SessionHolder().GetTemplateDetailList()
+        Assert.That(groups.Read(), [Is].True)
+        Assert.That(groups("GroupName"), [Is].EqualTo("Friends"))
+        Assert.That(New LannoRel.SessionHolder().PBCContactDetailCount(CInt(groups("ID"))), [Is].EqualTo(1))
+        groups.Close()
+    End Sub
+
+    <Test>
+    Public Sub ExportAsksForAFileThenCreatesTheChosenFile()
+        Dim target = Path.Combine(m_sFolder, "inbox.txt")
+        Using export As New LannoRel.frmExportSMS
+            export.Show()
+            export.NextButton.PerformClick()
+            export.NextButton.PerformClick()
+            Dim refused = FormsSupport.ClosingMessageBoxes(Sub() export.NextButton.PerformClick())
+            Assert.That(refused, [Is].EqualTo({AppHelper.Resources2.GetString("CP_SelectFileName")}))
+
+            export.FileNameBox.Text = target
+            export.NextButton.PerformClick()
+            Assert.That(export.ExportLabel.Text, [Is].EqualTo(AppHelper.Resources2.GetString("CP_AreYouWantExportTo") & target & "?"))
+            Assert.That(export.ExportButton.Visible, [Is].True)
+            FormsSupport.ClosingMessageBoxes(Sub() export.ExportButton.PerformClick())
+            Assert.That(File.Exists(target), [Is].True)
+            ' The inbox query is hidden (Access.vb:75), so the export stops there and the form stays open.
+            Assert.That(export.Visible, [Is].True)
+        End Using
+    End Sub
+
+End Class
