@@ -1,0 +1,77 @@
+Imports LannoRel
+
+''' <summary>
+''' The main window as the start makes it: the application's splash screen first (it sets the
+''' resources every form reads), then its main form, shown.
+''' </summary>
+<TestFixture, Apartment(Threading.ApartmentState.STA)>
+Public Class MainWindowTests
+
+    ''' <summary>
+    ''' Calls the two factories the application framework calls at start.
+    ''' </summary>
+    Private Class Start
+        Inherits LannoRel.My.MyApplication
+
+        Public Function CreateForms() As frmMain
+            OnCreateSplashScreen()
+            OnCreateMainForm()
+            Return CType(MainForm, frmMain)
+        End Function
+    End Class
+
+    Private _main As frmMain
+
+    <OneTimeSetUp>
+    Public Sub ShowMainWindow()
+        _main = New Start().CreateForms()
+        ' The runner's own argument reaches the window's command-line handling, which answers a
+        ' word it does not know with a message box.
+        ClosingMessageBoxes(Sub() _main.Show())
+        Application.DoEvents()
+    End Sub
+
+    <OneTimeTearDown>
+    Public Sub CloseWindows()
+        For Each form As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            form.Dispose()
+        Next
+    End Sub
+
+    <Test>
+    Public Sub TheStartShowsTheMainWindowAndReleasesTheSplash()
+        Assert.That(_main.Visible, [Is].True)
+        Assert.That(AppHelper.StatusMessage, [Is].EqualTo("READY"))
+        Assert.That(_main.treeViewMain.Nodes.Count, [Is].GreaterThan(0))
+    End Sub
+
+    <Test>
+    Public Sub EachFolderShowsItsPanelAndOnlyItsList()
+        Dim lists = {_main.inboxListView, _main.outboxListView, _main.unsentListView, _main.sentListView, _main.failedListView,
+                     _main.contactListView, _main.groupListView, _main.schedulerListView, _main.autoreplyListView, _main.missCallListView}
+        Dim folders As New Dictionary(Of Integer, Control()) From {
+            {1411187144, {_main.smsPanel}},
+            {1411212886, {_main.bottomMessagesPanel, _main.inboxListView}},
+            {1411212906, {_main.messagePanel}},
+            {1411212920, {_main.bottomMessagesPanel, _main.outboxListView}},
+            {1411187138, {_main.bottomMessagesPanel, _main.unsentListView}},
+            {1411212461, {_main.bottomMessagesPanel, _main.sentListView}},
+            {1411187153, {_main.bottomMessagesPanel, _main.failedListView}},
+            {1411212943, {_main.addressBookPanel}},
+            {1411212970, {_main.bottomContactPanel, _main.contactListView}},
+            {1411212987, {_main.bottomGroupPanel, _main.groupListView}},
+            {1411213006, {_main.schedulerListView}},
+            {1411213022, {_main.autoreplyPanel, _main.autoreplyListView}}}
+        Dim nodes = _main.treeViewMain.Nodes.Cast(Of TreeNode)().SelectMany(Function(n) {n}.Concat(n.Nodes.Cast(Of TreeNode)())).ToList()
+        Assert.That(nodes.Select(Function(n) n.Name), [Is].EquivalentTo(folders.Keys.Select(Function(k) StringResolver.ResolveString(k))))
+
+        For Each folder In folders
+            _main.treeViewMain.SelectedNode = nodes.First(Function(n) n.Name = StringResolver.ResolveString(folder.Key))
+            For Each shown In folder.Value
+                Assert.That(shown.Visible, [Is].True, folder.Key & " " & shown.Name)
+            Next
+            Assert.That(lists.Where(Function(l) l.Visible), [Is].EquivalentTo(folder.Value.OfType(Of ListView)()), folder.Key.ToString)
+        Next
+    End Sub
+
+End Class
