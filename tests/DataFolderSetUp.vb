@@ -5,6 +5,7 @@ Imports System.Reflection
 ''' Before any test runs, points the program's data folder at a fresh temporary folder: Mono builds
 ''' Application.UserAppDataPath under XDG_CONFIG_HOME (and local data under XDG_DATA_HOME). So no
 ''' test touches a user's data, and the program creates its database from its schema on first use.
+''' The program's message set is the one the splash screen sets up.
 ''' </summary>
 <SetUpFixture>
 Public Class DataFolderSetUp
@@ -17,6 +18,7 @@ Public Class DataFolderSetUp
         Directory.CreateDirectory(s_folder)
         Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", s_folder)
         Environment.SetEnvironmentVariable("XDG_DATA_HOME", s_folder)
+        LannoRel.AppHelper.Resources2 = New Resources.ResourceManager("LannoRel.frmMain", GetType(LannoRel.AppHelper).Assembly)
     End Sub
 
     <OneTimeTearDown>

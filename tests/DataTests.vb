@@ -11,14 +11,6 @@ Public Class DataTests
     ''' <summary>
     ''' Gives each key's text as "text of" and the key, where the program reads frmMain's resources.
     ''' </summary>
-    Private NotInheritable Class KeyText
-        Inherits ResourceManager
-
-        Public Overrides Function GetString(ByVal name As String) As String
-            Return "text of " & name
-        End Function
-    End Class
-
     <SetUp>
     Public Sub NewDatabase()
         DataFolderSetUp.ResetDatabase()
@@ -118,29 +110,23 @@ Public Class DataTests
 
     <Test>
     Public Sub ImportedContactIsListedAndItsMobileRefusedTwice()
-        Dim resources As ResourceManager = AppHelper.Resources2
-        AppHelper.Resources2 = New KeyText()
-        Try
-            Dim ann As ImportRow = AddContact("Ann", "+4912345", String.Empty)
-            Dim bob As New ImportRow
-            bob.Name = "Bob"
-            bob.Mobile = "+4912345"
-            Dim book As New CacheHolder
-            book.Active = 0
-            Dim refused = Assert.Throws(Of DataAccessException)(Sub() book.Add(bob))
-            Assert.That(refused.Message, [Is].EqualTo(AppHelper.Resources2.GetString("mobile_exists")))
+        Dim ann As ImportRow = AddContact("Ann", "+4912345", String.Empty)
+        Dim bob As New ImportRow
+        bob.Name = "Bob"
+        bob.Mobile = "+4912345"
+        Dim book As New CacheHolder
+        book.Active = 0
+        Dim refused = Assert.Throws(Of DataAccessException)(Sub() book.Add(bob))
+        Assert.That(refused.Message, [Is].EqualTo(AppHelper.Resources2.GetString("mobile_exists")))
 
-            ' frmMain counts each message sent to the number (dq) in the list's columns 5 and 6.
-            book.dq("+4912345")
-            Using dr = New Database().GetContacts(String.Empty, 0)
-                Assert.That(dr.Read(), [Is].True)
-                Assert.That({dr(0), dr(1), dr(2), dr(3), dr(5)}, [Is].EqualTo({ann.Id, "+4912345", "Ann", "Ann@example.org", 1}))
-                Assert.That(dr(6), [Is].InstanceOf(Of Date))
-                Assert.That(dr.Read(), [Is].False)
-            End Using
-        Finally
-            AppHelper.Resources2 = resources
-        End Try
+        ' frmMain counts each message sent to the number (dq) in the list's columns 5 and 6.
+        book.dq("+4912345")
+        Using dr = New Database().GetContacts(String.Empty, 0)
+            Assert.That(dr.Read(), [Is].True)
+            Assert.That({dr(0), dr(1), dr(2), dr(3), dr(5)}, [Is].EqualTo({ann.Id, "+4912345", "Ann", "Ann@example.org", 1}))
+            Assert.That(dr(6), [Is].InstanceOf(Of Date))
+            Assert.That(dr.Read(), [Is].False)
+        End Using
     End Sub
 
     <Test>

@@ -9,11 +9,6 @@ Public Class FormsDataTests
 
     Private m_sFolder As String
 
-    <OneTimeSetUp>
-    Public Sub UseResources()
-        FormsSupport.UseMainResources()
-    End Sub
-
     <SetUp>
     Public Sub FreshDatabase()
         DataFolderSetUp.ResetDatabase()

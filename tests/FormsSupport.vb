@@ -2,14 +2,9 @@ Imports System.Reflection
 Imports System.Resources
 
 ''' <summary>
-''' What the form tests share: the resource set the splash screen sets up, and message boxes closed
-''' from a timer so that no modal dialog stays open.
+''' What the form tests share: message boxes closed from a timer so that no modal dialog stays open.
 ''' </summary>
 Friend Module FormsSupport
-
-    Public Sub UseMainResources()
-        AppHelper.Resources2 = New ResourceManager("LannoRel.frmMain", GetType(LannoRel.frmAbout).Assembly)
-    End Sub
 
     ''' <summary>
     ''' Runs the action, closes every message box it shows and returns their texts.

@@ -6,11 +6,6 @@ Imports System.IO
 <TestFixture>
 Public Class FormsTests
 
-    <OneTimeSetUp>
-    Public Sub UseResources()
-        FormsSupport.UseMainResources()
-    End Sub
-
     <Test>
     Public Sub SearchHandsItsListenerTheEscapedTextAndEmptyOnClear()
         Dim heard As New List(Of String)

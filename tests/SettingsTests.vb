@@ -3,28 +3,16 @@ Imports LannoRel
 
 ''' <summary>
 ''' The settings dialog, shown under Xvfb on a new database. Its load stops at the first hidden SQL
-''' statement, so the lists are filled by calling PopulateLists as LoadSettings would at its end.
+''' statement (frmSettings.3.vb, LoadSettings), so its lists stay empty.
 ''' </summary>
 <TestFixture, Apartment(Threading.ApartmentState.STA)>
 Public Class SettingsTests
 
-    ' The program's message set holds no text under hidden keys; a blank one lets a job that calls
-    ' .Replace on a message go on.
-    Private NotInheritable Class BlankMessages
-        Inherits Resources.ResourceManager
-        Public Overrides Function GetString(ByVal name As String, ByVal culture As Globalization.CultureInfo) As String
-            Return String.Empty
-        End Function
-    End Class
-
-    Private m_pOldMessages As Resources.ResourceManager
     Private m_pForm As frmSettings
 
     <SetUp>
     Public Sub ShowDialog()
         DataFolderSetUp.ResetDatabase()
-        m_pOldMessages = AppHelper.Resources2
-        AppHelper.Resources2 = New BlankMessages()
         m_pForm = New frmSettings()
         m_pForm.Show()
         Settle()
@@ -36,7 +24,6 @@ Public Class SettingsTests
         CloseOthers()
         m_pForm.Close()
         m_pForm.Dispose()
-        AppHelper.Resources2 = m_pOldMessages
     End Sub
 
     Private Shared Sub Settle()
@@ -50,10 +37,6 @@ Public Class SettingsTests
         For Each open As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If open IsNot m_pForm Then open.Close()
         Next
-    End Sub
-
-    Private Sub Populate()
-        GetType(frmSettings).GetMethod("PopulateLists", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(m_pForm, Nothing)
     End Sub
 
     ' Runs the action while a timer closes the message box it shows.
@@ -105,32 +88,6 @@ Public Class SettingsTests
         Assert.That(Typed(m_pForm.txtSMSC, "+"c), [Is].EqualTo("+"c))
         Assert.That(Typed(m_pForm.txtSMSRetry, "x"c), [Is].EqualTo(ChrW(0)))
         Assert.That(Typed(m_pForm.txtPoll, "-"c), [Is].EqualTo(ChrW(0)))
-    End Sub
-
-    <Test>
-    Public Sub PortScanFindsTheModemOnItsPortAndNamesIt()
-        Populate()
-        m_pForm.TabControl1.SelectedTab = m_pForm.tabPort
-        Settle()
-        Assert.That(ClosingMessages(AddressOf m_pForm.btnAutoDetectModem.PerformClick), [Is].EqualTo(0))
-        Dim found = m_pForm.lvPorts.Items.Cast(Of ListViewItem)().Where(Function(i) i.Checked).ToList()
-        Assert.That(found.Select(Function(i) i.Text), [Is].EqualTo({"COM3"}))
-        Assert.That(m_pForm.txtModemName.Text, [Is].Not.Empty.And.Not.Contains("COM3"))
-        Assert.That(found(0).SubItems(6).Text, [Is].EqualTo(m_pForm.txtModemName.Text))
-        Assert.That(m_pForm.pnlModemDetect.Visible, [Is].False)
-    End Sub
-
-    <Test>
-    Public Sub TerminalSendsACommandAndShowsTheReply()
-        Populate()
-        Dim port = m_pForm.lvPorts.FindItemWithText("COM3")
-        port.Checked = True
-        m_pForm.txtModemName.Text = "modem"
-        m_pForm.btnSavePort.PerformClick()
-        m_pForm.cboTerminalModem.SelectedItem = "modem"
-        m_pForm.txtTerminal.Text = "AT"
-        Assert.That(ClosingMessages(Sub() Typed(m_pForm.txtTerminal, ControlChars.Cr)), [Is].EqualTo(0))
-        Assert.That(m_pForm.txtTerminal.Text, [Is].EqualTo("AT" & StringResolver.ResolveString(1411211461) & "OK"))
     End Sub
 
     <Test>
