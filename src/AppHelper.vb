@@ -69,6 +69,18 @@ Friend Module AppHelper
     ''' </summary>
     Public Sub ReportError(ByVal message As String)
         AppendLog(message)
+        ShowReport(message)
+    End Sub
+
+    ''' <summary>
+    ''' Shows the report on the thread of the open windows: a worker thread has no message loop to
+    ''' run a window on.
+    ''' </summary>
+    Private Sub ShowReport(ByVal message As String)
+        If Application.OpenForms.Count > 0 AndAlso Application.OpenForms(0).InvokeRequired Then
+            Application.OpenForms(0).BeginInvoke(New Action(Of String)(AddressOf ShowReport), message)
+            Return
+        End If
         Dim report As New frmErrorReport
         report.ErrorText = message
         report.Show()

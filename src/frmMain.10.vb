@@ -584,6 +584,8 @@ Partial Public Class frmMain
         If _autoRefreshTicks = inboxTimer.Tag Then
 
             StartSendThread()
+            ' A read now running (this one, or one already going) ends in ReadPollSMSComplete.
+            _callbackPending = _activeJobs > 0
 
             ' While a callback is pending the counter is kept. It then climbs past Tag, and no
             ' further send starts from here until the counter is reset elsewhere.

@@ -491,6 +491,34 @@ Partial Public Class frmMain
             AppHelper.ReportError(StringResolver.ResolveString(1411188288) + ex.Message + Environment.NewLine + Environment.NewLine + ex.StackTrace)
         End Try
     End Sub
+    ''' <summary>
+    ''' Runs on ReadPollSMSComplete, when the read that inboxTimer started has ended (and its
+    ''' auto-reply with it): the timer counts its interval again from zero.
+    ''' </summary>
+    Private Sub OnPollReadFinished() Handles Me.ReadPollSMSComplete
+        _autoRefreshTicks = 0
+    End Sub
+    ''' <summary>
+    ''' Runs on ReadMissCallComplete. As with the SMS read, only the end that brings _pendingCount
+    ''' to zero counts (a worker that stops early reports twice): another read may then start, the
+    ''' missed-call timer counts from zero, and with missed-call auto-reply on, the calls read after
+    ''' _progressValue are answered on the form's thread.
+    ''' </summary>
+    Private Sub OnMissCallReadFinished() Handles Me.ReadMissCallComplete
+        Try
+            _pendingCount -= 1
+
+            If _pendingCount = 0 Then
+                _pendingTicks = 0
+                If missCallAutoreplyCheckBox.Checked = True Then
+                    _isBusy = True
+                    Invoke(New Action(Of Long)(AddressOf LoadDetailRecords), CLng(_progressValue))
+                End If
+            End If
+        Catch ex As Exception
+            AppHelper.ReportError(StringResolver.ResolveString(1411188288) + ex.Message + Environment.NewLine + Environment.NewLine + ex.StackTrace)
+        End Try
+    End Sub
     Private Sub OnClearStatusClick(ByVal sender As Object, ByVal e As System.EventArgs)
         RequestRefresh(String.Empty)
     End Sub

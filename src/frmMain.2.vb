@@ -52,6 +52,12 @@ Partial Public Class frmMain
          ' reads localized resources using the current UI culture.
          Thread.CurrentThread.CurrentUICulture = New CultureInfo(AppHelper.DefaultCulture)
          Me.InitializeComponent()
+         ' Each worker ends by calling its delegate; each delegate raises the event whose handler
+         ' finishes that job.
+         _failureCallback = Sub() RaiseEvent SendSMSComplete()
+         _receiveFinished = Sub() RaiseEvent ReadSMSComplete()
+         _completionCallback3 = Sub() RaiseEvent ReadMissCallComplete()
+         _completionCallback2 = Sub() RaiseEvent ReadPollSMSComplete()
 
          ' This check runs after InitializeComponent because the panels it switches to
          ' right-to-left must already exist.

@@ -264,6 +264,31 @@ Partial Public Class frmMain
 
     End Sub
 
+    ''' <summary>
+    ''' The File menu's Exit closes the window; OnFormClosed then ends the program.
+    ''' </summary>
+    Private Sub OnExitClick(ByVal sender As Object, ByVal e As EventArgs)
+        Close()
+    End Sub
+
+    Private Sub OnAboutClick(ByVal sender As Object, ByVal e As EventArgs)
+        Using about As New frmAbout
+            about.ShowDialog(Me)
+        End Using
+    End Sub
+
+    Private Sub OnEnterKeyClick(ByVal sender As Object, ByVal e As EventArgs)
+        Using unlock As New frmUnlock
+            unlock.ShowDialog(Me)
+        End Using
+    End Sub
+
+    Private Sub OnConvertDatabaseClick(ByVal sender As Object, ByVal e As EventArgs)
+        Using convert As New frmConvert
+            convert.ShowDialog(Me)
+        End Using
+    End Sub
+
 
     ''' <summary>
     ''' Runs on key release despite its name: F3 requests a refresh and F4 starts the send thread.

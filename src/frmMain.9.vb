@@ -557,10 +557,10 @@ Partial Public Class frmMain
         Select Case CursorStart
             Case Is > 0
                 Dim TypedString As String = Mid(txtNum.Text, CInt(CursorStart + 1))
-                ' &H18F is LB_FINDSTRING. With wParam -1 it searches the whole list for the first
+                ' FindString is LB_FINDSTRING, which Mono lacks: it searches the whole list for the first
                 ' item starting with the text, ignoring case. It returns -1 on no match, which
-                ' clears the selection. The string is passed as ANSI.
-                lstName.SelectedIndex = SendMessageA(lstName.Handle, &H18F, -1, TypedString)
+                ' clears the selection.
+                lstName.SelectedIndex = lstName.FindString(TypedString)
 
                 If (lstName.SelectedIndex <> -1) Then
                     Dim CursorPosition As Long = txtNum.TextLength
@@ -572,7 +572,7 @@ Partial Public Class frmMain
                 End If
             Case Else
                 Dim TypedString As String = txtNum.Text
-                lstName.SelectedIndex = SendMessageA(lstName.Handle, &H18F, -1, TypedString)
+                lstName.SelectedIndex = lstName.FindString(TypedString)
                 If (lstName.SelectedIndex <> -1) Then
                     Dim CursorPosition As Long = txtNum.TextLength
                     ' Example: typed "Jo" matching "John" gives "John", with SelectionStart 2 and

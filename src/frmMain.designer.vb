@@ -610,6 +610,8 @@ Partial Class frmMain
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.toContactTextBox.Location = New System.Drawing.Point(100, 8)
         Me.toContactTextBox.Name = "toContactTextBox"
+        AddHandler Me.toContactTextBox.KeyDown, AddressOf Me.OnMessageKeyDown
+        AddHandler Me.toContactTextBox.TextChanged, AddressOf Me.OnMessageTextChanged
         Me.toContactTextBox.Size = New System.Drawing.Size(668, 20)
         Me.toContactTextBox.TabIndex = 4
         '
@@ -619,6 +621,8 @@ Partial Class frmMain
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.toGroupTextBox.Location = New System.Drawing.Point(100, 34)
         Me.toGroupTextBox.Name = "toGroupTextBox"
+        AddHandler Me.toGroupTextBox.KeyDown, AddressOf Me.OnPhoneKeyDown
+        AddHandler Me.toGroupTextBox.TextChanged, AddressOf Me.OnPhoneTextChanged
         Me.toGroupTextBox.Size = New System.Drawing.Size(668, 20)
         Me.toGroupTextBox.TabIndex = 6
         '
@@ -668,12 +672,14 @@ Partial Class frmMain
         'sendToolStripMenuItem
         '
         Me.sendToolStripMenuItem.Name = "sendToolStripMenuItem"
+        AddHandler Me.sendToolStripMenuItem.Click, AddressOf Me.OnClearStatusClick
         Me.sendToolStripMenuItem.ShortcutKeyDisplayString = "F3"
         Me.sendToolStripMenuItem.Text = "Send"
         '
         'exitToolStripMenuItem
         '
         Me.exitToolStripMenuItem.Name = "exitToolStripMenuItem"
+        AddHandler Me.exitToolStripMenuItem.Click, AddressOf Me.OnExitClick
         Me.exitToolStripMenuItem.Text = "Exit"
         '
         'toolsToolStripMenuItem
@@ -685,6 +691,7 @@ Partial Class frmMain
         'settingsToolStripMenuItem
         '
         Me.settingsToolStripMenuItem.Name = "settingsToolStripMenuItem"
+        AddHandler Me.settingsToolStripMenuItem.Click, AddressOf Me.OnOpenSettingsClick
         Me.settingsToolStripMenuItem.Text = "Settings..."
         '
         'helpToolStripMenuItem
@@ -701,11 +708,13 @@ Partial Class frmMain
         'aboutToolStripMenuItem
         '
         Me.aboutToolStripMenuItem.Name = "aboutToolStripMenuItem"
+        AddHandler Me.aboutToolStripMenuItem.Click, AddressOf Me.OnAboutClick
         Me.aboutToolStripMenuItem.Text = "About"
         '
         'importAddressBookToolStripMenuItem
         '
         Me.importAddressBookToolStripMenuItem.Name = "importAddressBookToolStripMenuItem"
+        AddHandler Me.importAddressBookToolStripMenuItem.Click, AddressOf Me.OnAddContactsClick
         Me.importAddressBookToolStripMenuItem.Text = "Import address book..."
         '
         'composeMiddleToolStrip
@@ -735,6 +744,7 @@ Partial Class frmMain
         Me.characterToolStripComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.characterToolStripComboBox.Items.AddRange(New Object() {"7-bit", "8-bit", "Unicode"})
         Me.characterToolStripComboBox.Name = "characterToolStripComboBox"
+        AddHandler Me.characterToolStripComboBox.SelectedIndexChanged, AddressOf Me.ToggleExtraPanel
         Me.characterToolStripComboBox.Size = New System.Drawing.Size(90, 25)
         '
         'toolStripDropDownButton1
@@ -746,26 +756,31 @@ Partial Class frmMain
         'nameMenuItem
         '
         Me.nameMenuItem.Name = "nameMenuItem"
+        AddHandler Me.nameMenuItem.Click, AddressOf Me.PasteSnippetOne
         Me.nameMenuItem.Text = "Name"
         '
         'mobileMenuItem
         '
         Me.mobileMenuItem.Name = "mobileMenuItem"
+        AddHandler Me.mobileMenuItem.Click, AddressOf Me.PasteSnippetTwo
         Me.mobileMenuItem.Text = "Mobile"
         '
         'emailMenuItem
         '
         Me.emailMenuItem.Name = "emailMenuItem"
+        AddHandler Me.emailMenuItem.Click, AddressOf Me.PasteSnippetThree
         Me.emailMenuItem.Text = "Email"
         '
         'extraInfoMenuItem
         '
         Me.extraInfoMenuItem.Name = "extraInfoMenuItem"
+        AddHandler Me.extraInfoMenuItem.Click, AddressOf Me.PasteSnippetFour
         Me.extraInfoMenuItem.Text = "Extra info"
         '
         'unicodeButton
         '
         Me.unicodeButton.Name = "unicodeButton"
+        AddHandler Me.unicodeButton.Click, AddressOf Me.OpenTextFile
         Me.unicodeButton.Text = "Open text file..."
         Me.unicodeButton.Visible = False
         '
@@ -954,6 +969,9 @@ Partial Class frmMain
         Me.contactListView.HideSelection = False
         Me.contactListView.Location = New System.Drawing.Point(0, 61)
         Me.contactListView.Name = "contactListView"
+        AddHandler Me.contactListView.KeyDown, AddressOf Me.HandleSentDelete
+        AddHandler Me.contactListView.RetrieveVirtualItem, AddressOf Me.DraftRetrieveItem
+        AddHandler Me.contactListView.SearchForVirtualItem, AddressOf Me.DraftSearchItem
         Me.contactListView.Size = New System.Drawing.Size(776, 593)
         Me.contactListView.TabIndex = 5
         Me.contactListView.View = System.Windows.Forms.View.Details
@@ -969,6 +987,9 @@ Partial Class frmMain
         Me.groupListView.HideSelection = False
         Me.groupListView.Location = New System.Drawing.Point(0, 61)
         Me.groupListView.Name = "groupListView"
+        AddHandler Me.groupListView.KeyDown, AddressOf Me.HandleDraftDelete
+        AddHandler Me.groupListView.RetrieveVirtualItem, AddressOf Me.TemplateRetrieveItem
+        AddHandler Me.groupListView.SearchForVirtualItem, AddressOf Me.TemplateSearchItem
         Me.groupListView.Size = New System.Drawing.Size(776, 593)
         Me.groupListView.TabIndex = 6
         Me.groupListView.View = System.Windows.Forms.View.Details
@@ -984,6 +1005,9 @@ Partial Class frmMain
         Me.outboxListView.HideSelection = False
         Me.outboxListView.Location = New System.Drawing.Point(0, 61)
         Me.outboxListView.Name = "outboxListView"
+        AddHandler Me.outboxListView.KeyDown, AddressOf Me.OnDetailDeleteKeyDown
+        AddHandler Me.outboxListView.RetrieveVirtualItem, AddressOf Me.RetrieveDetailItem
+        AddHandler Me.outboxListView.SearchForVirtualItem, AddressOf Me.SearchDetailItem
         Me.outboxListView.Size = New System.Drawing.Size(776, 593)
         Me.outboxListView.TabIndex = 1
         Me.outboxListView.View = System.Windows.Forms.View.Details
@@ -999,6 +1023,9 @@ Partial Class frmMain
         Me.failedListView.HideSelection = False
         Me.failedListView.Location = New System.Drawing.Point(0, 61)
         Me.failedListView.Name = "failedListView"
+        AddHandler Me.failedListView.KeyDown, AddressOf Me.HandleOutboxDelete
+        AddHandler Me.failedListView.RetrieveVirtualItem, AddressOf Me.SentRetrieveItem
+        AddHandler Me.failedListView.SearchForVirtualItem, AddressOf Me.SentSearchItem
         Me.failedListView.Size = New System.Drawing.Size(776, 593)
         Me.failedListView.TabIndex = 4
         Me.failedListView.View = System.Windows.Forms.View.Details
@@ -1014,6 +1041,9 @@ Partial Class frmMain
         Me.unsentListView.HideSelection = False
         Me.unsentListView.Location = New System.Drawing.Point(0, 61)
         Me.unsentListView.Name = "unsentListView"
+        AddHandler Me.unsentListView.KeyDown, AddressOf Me.OnQueueDeleteKeyDown
+        AddHandler Me.unsentListView.RetrieveVirtualItem, AddressOf Me.InboxRetrieveItem
+        AddHandler Me.unsentListView.SearchForVirtualItem, AddressOf Me.InboxSearchItem
         Me.unsentListView.Size = New System.Drawing.Size(776, 593)
         Me.unsentListView.TabIndex = 2
         Me.unsentListView.View = System.Windows.Forms.View.Details
@@ -1029,6 +1059,9 @@ Partial Class frmMain
         Me.sentListView.HideSelection = False
         Me.sentListView.Location = New System.Drawing.Point(0, 61)
         Me.sentListView.Name = "sentListView"
+        AddHandler Me.sentListView.KeyDown, AddressOf Me.HandleInboxDelete
+        AddHandler Me.sentListView.RetrieveVirtualItem, AddressOf Me.OutboxRetrieveItem
+        AddHandler Me.sentListView.SearchForVirtualItem, AddressOf Me.OutboxSearchItem
         Me.sentListView.Size = New System.Drawing.Size(776, 593)
         Me.sentListView.TabIndex = 3
         Me.sentListView.View = System.Windows.Forms.View.Details
@@ -1324,6 +1357,7 @@ Partial Class frmMain
         'enterRegistrationKeyToolStripMenuItem
         '
         Me.enterRegistrationKeyToolStripMenuItem.Name = "enterRegistrationKeyToolStripMenuItem"
+        AddHandler Me.enterRegistrationKeyToolStripMenuItem.Click, AddressOf Me.OnEnterKeyClick
         Me.enterRegistrationKeyToolStripMenuItem.Text = "Enter registration key..."
         '
         'forwardUnsentButton
@@ -1364,6 +1398,7 @@ Partial Class frmMain
         'settingsButton
         '
         Me.settingsButton.Name = "settingsButton"
+        AddHandler Me.settingsButton.Click, AddressOf Me.OnOpenSettingsClick
         Me.settingsButton.Text = "Settings"
         '
         'selectAllContactItem
@@ -1642,6 +1677,7 @@ Partial Class frmMain
         Me.smsSettingsLinkLabel.AutoSize = True
         Me.smsSettingsLinkLabel.Location = New System.Drawing.Point(32, 320)
         Me.smsSettingsLinkLabel.Name = "smsSettingsLinkLabel"
+        AddHandler Me.smsSettingsLinkLabel.LinkClicked, AddressOf Me.OnOpenSettingsClick
         Me.smsSettingsLinkLabel.TabIndex = 14
         Me.smsSettingsLinkLabel.TabStop = True
         Me.smsSettingsLinkLabel.Text = "Settings"
@@ -1660,6 +1696,7 @@ Partial Class frmMain
         Me.smsContactLinkLabel.AutoSize = True
         Me.smsContactLinkLabel.Location = New System.Drawing.Point(32, 236)
         Me.smsContactLinkLabel.Name = "smsContactLinkLabel"
+        AddHandler Me.smsContactLinkLabel.LinkClicked, AddressOf Me.OnSelectDefaultNode
         Me.smsContactLinkLabel.TabIndex = 10
         Me.smsContactLinkLabel.TabStop = True
         Me.smsContactLinkLabel.Text = "Contacts"
@@ -1786,6 +1823,7 @@ Partial Class frmMain
         Me.addressBookContactLinkLabel.AutoSize = True
         Me.addressBookContactLinkLabel.Location = New System.Drawing.Point(32, 80)
         Me.addressBookContactLinkLabel.Name = "addressBookContactLinkLabel"
+        AddHandler Me.addressBookContactLinkLabel.LinkClicked, AddressOf Me.OnSelectDefaultNode
         Me.addressBookContactLinkLabel.TabIndex = 2
         Me.addressBookContactLinkLabel.TabStop = True
         Me.addressBookContactLinkLabel.Text = "Open contacts"
@@ -1827,6 +1865,7 @@ Partial Class frmMain
         'readSmsInboxButton
         '
         Me.readSmsInboxButton.Name = "readSmsInboxButton"
+        AddHandler Me.readSmsInboxButton.Click, AddressOf Me.OnStopAllClick
         Me.readSmsInboxButton.Text = "Read SMS"
         '
         'inboxListView
@@ -1838,6 +1877,9 @@ Partial Class frmMain
         Me.inboxListView.HideSelection = False
         Me.inboxListView.Location = New System.Drawing.Point(0, 61)
         Me.inboxListView.Name = "inboxListView"
+        AddHandler Me.inboxListView.KeyDown, AddressOf Me.OnDeleteKeyDown
+        AddHandler Me.inboxListView.RetrieveVirtualItem, AddressOf Me.RetrieveListItem
+        AddHandler Me.inboxListView.SearchForVirtualItem, AddressOf Me.SearchListItem
         Me.inboxListView.Size = New System.Drawing.Size(776, 593)
         Me.inboxListView.TabIndex = 0
         Me.inboxListView.View = System.Windows.Forms.View.Details
@@ -1881,6 +1923,7 @@ Partial Class frmMain
         'receiveToolStripMenuItem
         '
         Me.receiveToolStripMenuItem.Name = "receiveToolStripMenuItem"
+        AddHandler Me.receiveToolStripMenuItem.Click, AddressOf Me.OnStopAllClick
         Me.receiveToolStripMenuItem.ShortcutKeyDisplayString = "F4"
         Me.receiveToolStripMenuItem.Text = "Receive"
         '
@@ -1916,6 +1959,7 @@ Partial Class frmMain
         'settingsInboxButton
         '
         Me.settingsInboxButton.Name = "settingsInboxButton"
+        AddHandler Me.settingsInboxButton.Click, AddressOf Me.OnOpenSettingsClick
         Me.settingsInboxButton.Text = "Settings"
         '
         'smsUnreadLinkLabel
@@ -1930,6 +1974,7 @@ Partial Class frmMain
         'convertDatabaseToolStripMenuItem
         '
         Me.convertDatabaseToolStripMenuItem.Name = "convertDatabaseToolStripMenuItem"
+        AddHandler Me.convertDatabaseToolStripMenuItem.Click, AddressOf Me.OnConvertDatabaseClick
         Me.convertDatabaseToolStripMenuItem.Text = "Convert database..."
         '
         'toolStripMenuItem5
@@ -1959,16 +2004,19 @@ Partial Class frmMain
         'exportSmsToolStripMenuItem
         '
         Me.exportSmsToolStripMenuItem.Name = "exportSmsToolStripMenuItem"
+        AddHandler Me.exportSmsToolStripMenuItem.Click, AddressOf Me.OnExportSmsClick
         Me.exportSmsToolStripMenuItem.Text = "Export messages..."
         '
         'contactsExcelFileToolStripMenuItem
         '
         Me.contactsExcelFileToolStripMenuItem.Name = "contactsExcelFileToolStripMenuItem"
+        AddHandler Me.contactsExcelFileToolStripMenuItem.Click, AddressOf Me.OnImportFileClick
         Me.contactsExcelFileToolStripMenuItem.Text = "From Excel file..."
         '
         'contactsCsvFileToolStripMenuItem
         '
         Me.contactsCsvFileToolStripMenuItem.Name = "contactsCsvFileToolStripMenuItem"
+        AddHandler Me.contactsCsvFileToolStripMenuItem.Click, AddressOf Me.OnNewContactsClick
         Me.contactsCsvFileToolStripMenuItem.Text = "From CSV file..."
         '
         'importSplitButton
@@ -1980,20 +2028,24 @@ Partial Class frmMain
         'excelContactsToolStripMenuItem
         '
         Me.excelContactsToolStripMenuItem.Name = "excelContactsToolStripMenuItem"
+        AddHandler Me.excelContactsToolStripMenuItem.Click, AddressOf Me.OnImportDataClick
         Me.excelContactsToolStripMenuItem.Text = "From Excel file..."
         '
         'csvContactsToolStripMenuItem
         '
         Me.csvContactsToolStripMenuItem.Name = "csvContactsToolStripMenuItem"
+        AddHandler Me.csvContactsToolStripMenuItem.Click, AddressOf Me.OnNewContactsClick
         Me.csvContactsToolStripMenuItem.Text = "From CSV file..."
         '
         'scheduleTimer
         '
         Me.scheduleTimer.Interval = 1000
+        AddHandler Me.scheduleTimer.Tick, AddressOf Me.OnSchedulerTick
         '
         'queryTimer
         '
         Me.queryTimer.Interval = 60000
+        AddHandler Me.queryTimer.Tick, AddressOf Me.OnStartSchedulerClick
         '
         'schedulerListView
         '
@@ -2004,6 +2056,11 @@ Partial Class frmMain
         Me.schedulerListView.HideSelection = False
         Me.schedulerListView.Location = New System.Drawing.Point(0, 61)
         Me.schedulerListView.Name = "schedulerListView"
+        AddHandler Me.schedulerListView.DoubleClick, AddressOf Me.OnEditScheduleDoubleClick
+        AddHandler Me.schedulerListView.ColumnClick, AddressOf Me.OnColumnClick2
+        AddHandler Me.schedulerListView.KeyDown, AddressOf Me.HandleTemplateDelete
+        AddHandler Me.schedulerListView.RetrieveVirtualItem, AddressOf Me.PhonebookRetrieveItem
+        AddHandler Me.schedulerListView.SearchForVirtualItem, AddressOf Me.PhonebookSearchItem
         Me.schedulerListView.Size = New System.Drawing.Size(776, 593)
         Me.schedulerListView.TabIndex = 7
         Me.schedulerListView.View = System.Windows.Forms.View.Details
@@ -2023,16 +2080,19 @@ Partial Class frmMain
         'newScheduleButton
         '
         Me.newScheduleButton.Name = "newScheduleButton"
+        AddHandler Me.newScheduleButton.Click, AddressOf Me.OnAddScheduleClick
         Me.newScheduleButton.Text = "New schedule"
         '
         'editScheduleButton
         '
         Me.editScheduleButton.Name = "editScheduleButton"
+        AddHandler Me.editScheduleButton.Click, AddressOf Me.OnEditScheduleClick
         Me.editScheduleButton.Text = "Edit"
         '
         'deleteScheduleButton
         '
         Me.deleteScheduleButton.Name = "deleteScheduleButton"
+        AddHandler Me.deleteScheduleButton.Click, AddressOf Me.OnReloadClick2
         Me.deleteScheduleButton.Text = "Delete"
         '
         'scheduleContextMenu
@@ -2043,26 +2103,31 @@ Partial Class frmMain
         'newScheduleItem
         '
         Me.newScheduleItem.Name = "newScheduleItem"
+        AddHandler Me.newScheduleItem.Click, AddressOf Me.OnNewScheduleClick
         Me.newScheduleItem.Text = "New schedule"
         '
         'editScheduleItem
         '
         Me.editScheduleItem.Name = "editScheduleItem"
+        AddHandler Me.editScheduleItem.Click, AddressOf Me.OnEditScheduleClick
         Me.editScheduleItem.Text = "Edit"
         '
         'deleteScheduleItem
         '
         Me.deleteScheduleItem.Name = "deleteScheduleItem"
+        AddHandler Me.deleteScheduleItem.Click, AddressOf Me.OnReloadClick2
         Me.deleteScheduleItem.Text = "Delete"
         '
         'selectAllSchedulerItem
         '
         Me.selectAllSchedulerItem.Name = "selectAllSchedulerItem"
+        AddHandler Me.selectAllSchedulerItem.Click, AddressOf Me.OnSortAscendingClick
         Me.selectAllSchedulerItem.Text = "Select all"
         '
         'unselectAllSchedulerItem
         '
         Me.unselectAllSchedulerItem.Name = "unselectAllSchedulerItem"
+        AddHandler Me.unselectAllSchedulerItem.Click, AddressOf Me.OnSortDescendingClick
         Me.unselectAllSchedulerItem.Text = "Unselect all"
         '
         'toolStripSeparator6
@@ -2072,6 +2137,7 @@ Partial Class frmMain
         'pollInboxButton
         '
         Me.pollInboxButton.Name = "pollInboxButton"
+        AddHandler Me.pollInboxButton.Click, AddressOf Me.OnAutoRefreshToggled
         Me.pollInboxButton.Text = "Auto read"
         '
         'autoreplyToolStrip
@@ -2087,16 +2153,19 @@ Partial Class frmMain
         'newKeywordButton
         '
         Me.newKeywordButton.Name = "newKeywordButton"
+        AddHandler Me.newKeywordButton.Click, AddressOf Me.OnClearClick2
         Me.newKeywordButton.Text = "New keyword"
         '
         'deleteKeywordButton
         '
         Me.deleteKeywordButton.Name = "deleteKeywordButton"
+        AddHandler Me.deleteKeywordButton.Click, AddressOf Me.OnRefreshClick4
         Me.deleteKeywordButton.Text = "Delete"
         '
         'autoreplyButton
         '
         Me.autoreplyButton.Name = "autoreplyButton"
+        AddHandler Me.autoreplyButton.Click, AddressOf Me.OnStartClick2
         Me.autoreplyButton.Text = "Auto reply"
         '
         'autoreplyPanel
@@ -2120,6 +2189,7 @@ Partial Class frmMain
         '
         Me.saveKeywordButton.Location = New System.Drawing.Point(120, 149)
         Me.saveKeywordButton.Name = "saveKeywordButton"
+        AddHandler Me.saveKeywordButton.Click, AddressOf Me.OnSaveClick
         Me.saveKeywordButton.Size = New System.Drawing.Size(90, 23)
         Me.saveKeywordButton.TabIndex = 7
         Me.saveKeywordButton.Text = "Save"
@@ -2166,6 +2236,11 @@ Partial Class frmMain
         Me.autoreplyListView.HideSelection = False
         Me.autoreplyListView.Location = New System.Drawing.Point(0, 61)
         Me.autoreplyListView.Name = "autoreplyListView"
+        AddHandler Me.autoreplyListView.ColumnClick, AddressOf Me.OnColumnClick3
+        AddHandler Me.autoreplyListView.ItemSelectionChanged, AddressOf Me.OnItemSelectionChanged2
+        AddHandler Me.autoreplyListView.KeyDown, AddressOf Me.HandlePhonebookDelete
+        AddHandler Me.autoreplyListView.RetrieveVirtualItem, AddressOf Me.ScheduleRetrieveItem
+        AddHandler Me.autoreplyListView.SearchForVirtualItem, AddressOf Me.ScheduleSearchItem
         Me.autoreplyListView.Size = New System.Drawing.Size(776, 593)
         Me.autoreplyListView.TabIndex = 8
         Me.autoreplyListView.View = System.Windows.Forms.View.Details
@@ -2180,11 +2255,13 @@ Partial Class frmMain
         'selectAllKeywordItem
         '
         Me.selectAllKeywordItem.Name = "selectAllKeywordItem"
+        AddHandler Me.selectAllKeywordItem.Click, AddressOf Me.OnLoadInboxClick
         Me.selectAllKeywordItem.Text = "Select all"
         '
         'unselectAllKeywordItem
         '
         Me.unselectAllKeywordItem.Name = "unselectAllKeywordItem"
+        AddHandler Me.unselectAllKeywordItem.Click, AddressOf Me.OnLoadOutboxClick
         Me.unselectAllKeywordItem.Text = "Unselect all"
         '
         'toolStripSeparator7
@@ -2194,21 +2271,25 @@ Partial Class frmMain
         'newKeywordItem
         '
         Me.newKeywordItem.Name = "newKeywordItem"
+        AddHandler Me.newKeywordItem.Click, AddressOf Me.OnNewClick
         Me.newKeywordItem.Text = "New keyword"
         '
         'deleteKeywordItem
         '
         Me.deleteKeywordItem.Name = "deleteKeywordItem"
+        AddHandler Me.deleteKeywordItem.Click, AddressOf Me.OnReloadClick3
         Me.deleteKeywordItem.Text = "Delete"
         '
         'settingsKeywordButton
         '
         Me.settingsKeywordButton.Name = "settingsKeywordButton"
+        AddHandler Me.settingsKeywordButton.Click, AddressOf Me.OnStopClick2
         Me.settingsKeywordButton.Text = "Settings"
         '
         'inboxTimer
         '
         Me.inboxTimer.Interval = 60000
+        AddHandler Me.inboxTimer.Tick, AddressOf Me.OnTimerTick
         '
         'modemProgressTabControl
         '
@@ -2258,6 +2339,7 @@ Partial Class frmMain
         '
         Me.addMemberGroupButton.Location = New System.Drawing.Point(236, 70)
         Me.addMemberGroupButton.Name = "addMemberGroupButton"
+        AddHandler Me.addMemberGroupButton.Click, AddressOf Me.OnAddSelectedClick
         Me.addMemberGroupButton.Size = New System.Drawing.Size(90, 23)
         Me.addMemberGroupButton.TabIndex = 5
         Me.addMemberGroupButton.Text = "Add >"
@@ -2276,6 +2358,7 @@ Partial Class frmMain
         '
         Me.removeMemberGroupButton.Location = New System.Drawing.Point(236, 100)
         Me.removeMemberGroupButton.Name = "removeMemberGroupButton"
+        AddHandler Me.removeMemberGroupButton.Click, AddressOf Me.OnRemoveSelectedClick
         Me.removeMemberGroupButton.Size = New System.Drawing.Size(90, 23)
         Me.removeMemberGroupButton.TabIndex = 6
         Me.removeMemberGroupButton.Text = "< Remove"
@@ -2302,26 +2385,31 @@ Partial Class frmMain
         '
         Me.scheduleMessageButton.CheckOnClick = True
         Me.scheduleMessageButton.Name = "scheduleMessageButton"
+        AddHandler Me.scheduleMessageButton.Click, AddressOf Me.OnScheduleToggled
         Me.scheduleMessageButton.Text = "Schedule"
         '
         'messageZoomInButton
         '
         Me.messageZoomInButton.Name = "messageZoomInButton"
+        AddHandler Me.messageZoomInButton.Click, AddressOf Me.OnFontIncreaseClick
         Me.messageZoomInButton.Text = "Zoom in"
         '
         'messageZoomOutButton
         '
         Me.messageZoomOutButton.Name = "messageZoomOutButton"
+        AddHandler Me.messageZoomOutButton.Click, AddressOf Me.OnFontDecreaseClick
         Me.messageZoomOutButton.Text = "Zoom out"
         '
         'searchInboxButton
         '
         Me.searchInboxButton.Name = "searchInboxButton"
+        AddHandler Me.searchInboxButton.Click, AddressOf Me.OnOpenSearchClick
         Me.searchInboxButton.Text = "Search"
         '
         'searchContactButton
         '
         Me.searchContactButton.Name = "searchContactButton"
+        AddHandler Me.searchContactButton.Click, AddressOf Me.OnOpenDetailSearchClick
         Me.searchContactButton.Text = "Search"
         '
         'wpUrlLabel
@@ -2350,6 +2438,7 @@ Partial Class frmMain
         Me.wapPushCheckBox.AutoSize = True
         Me.wapPushCheckBox.Location = New System.Drawing.Point(8, 566)
         Me.wapPushCheckBox.Name = "wapPushCheckBox"
+        AddHandler Me.wapPushCheckBox.CheckedChanged, AddressOf Me.OnFilterCheckedChanged
         Me.wapPushCheckBox.TabIndex = 11
         Me.wapPushCheckBox.Text = "WAP push"
         Me.wapPushCheckBox.UseVisualStyleBackColor = True
@@ -2360,6 +2449,7 @@ Partial Class frmMain
         Me.pauseSendingButton.Enabled = False
         Me.pauseSendingButton.Location = New System.Drawing.Point(3, 248)
         Me.pauseSendingButton.Name = "pauseSendingButton"
+        AddHandler Me.pauseSendingButton.Click, AddressOf Me.OnShowResumeClick
         Me.pauseSendingButton.Size = New System.Drawing.Size(206, 23)
         Me.pauseSendingButton.TabIndex = 1
         Me.pauseSendingButton.Text = "Pause sending"
@@ -2374,6 +2464,7 @@ Partial Class frmMain
         'englishToolStripMenuItem
         '
         Me.englishToolStripMenuItem.Name = "englishToolStripMenuItem"
+        AddHandler Me.englishToolStripMenuItem.Click, AddressOf Me.OnRestartInLanguageOne
         Me.englishToolStripMenuItem.Text = "English"
         '
         'missCallListView
@@ -2385,6 +2476,10 @@ Partial Class frmMain
         Me.missCallListView.HideSelection = False
         Me.missCallListView.Location = New System.Drawing.Point(0, 61)
         Me.missCallListView.Name = "missCallListView"
+        AddHandler Me.missCallListView.ColumnClick, AddressOf Me.ContactColumnClick
+        AddHandler Me.missCallListView.KeyDown, AddressOf Me.HandleContactDelete
+        AddHandler Me.missCallListView.RetrieveVirtualItem, AddressOf Me.ContactRetrieveItem
+        AddHandler Me.missCallListView.SearchForVirtualItem, AddressOf Me.ContactSearchItem
         Me.missCallListView.Size = New System.Drawing.Size(776, 593)
         Me.missCallListView.TabIndex = 9
         Me.missCallListView.View = System.Windows.Forms.View.Details
@@ -2404,26 +2499,31 @@ Partial Class frmMain
         'readMissCallButton
         '
         Me.readMissCallButton.Name = "readMissCallButton"
+        AddHandler Me.readMissCallButton.Click, AddressOf Me.OnRefreshRequested
         Me.readMissCallButton.Text = "Read missed calls"
         '
         'replyMissCallButton
         '
         Me.replyMissCallButton.Name = "replyMissCallButton"
+        AddHandler Me.replyMissCallButton.Click, AddressOf Me.OnQueueRefresh
         Me.replyMissCallButton.Text = "Reply"
         '
         'deleteMissCallButton
         '
         Me.deleteMissCallButton.Name = "deleteMissCallButton"
+        AddHandler Me.deleteMissCallButton.Click, AddressOf Me.OnClearContactsClick
         Me.deleteMissCallButton.Text = "Delete"
         '
         'settingsMissCallButton
         '
         Me.settingsMissCallButton.Name = "settingsMissCallButton"
+        AddHandler Me.settingsMissCallButton.Click, AddressOf Me.OnSettingsClick4
         Me.settingsMissCallButton.Text = "Settings"
         '
         'pollMissCallButton
         '
         Me.pollMissCallButton.Name = "pollMissCallButton"
+        AddHandler Me.pollMissCallButton.Click, AddressOf Me.OnAutoTimerToggle
         Me.pollMissCallButton.Text = "Auto read"
         '
         'missCallAutoreplyCheckBox
@@ -2431,6 +2531,7 @@ Partial Class frmMain
         Me.missCallAutoreplyCheckBox.AutoSize = True
         Me.missCallAutoreplyCheckBox.Location = New System.Drawing.Point(390, 10)
         Me.missCallAutoreplyCheckBox.Name = "missCallAutoreplyCheckBox"
+        AddHandler Me.missCallAutoreplyCheckBox.CheckedChanged, AddressOf Me.OnAutoSendCheckedChanged
         Me.missCallAutoreplyCheckBox.TabIndex = 2
         Me.missCallAutoreplyCheckBox.Text = "Reply to missed calls"
         Me.missCallAutoreplyCheckBox.UseVisualStyleBackColor = True
@@ -2438,6 +2539,7 @@ Partial Class frmMain
         'missCallTimer
         '
         Me.missCallTimer.Interval = 60000
+        AddHandler Me.missCallTimer.Tick, AddressOf Me.OnTimerTick2
         '
         'missCallContextMenu
         '
@@ -2447,11 +2549,13 @@ Partial Class frmMain
         'selectAllMissCallItem
         '
         Me.selectAllMissCallItem.Name = "selectAllMissCallItem"
+        AddHandler Me.selectAllMissCallItem.Click, AddressOf Me.OnEnableSelectionClick2
         Me.selectAllMissCallItem.Text = "Select all"
         '
         'unselectAllMissCallItem
         '
         Me.unselectAllMissCallItem.Name = "unselectAllMissCallItem"
+        AddHandler Me.unselectAllMissCallItem.Click, AddressOf Me.OnDisableSelectionClick2
         Me.unselectAllMissCallItem.Text = "Unselect all"
         '
         'toolStripMenuItem7
@@ -2461,16 +2565,19 @@ Partial Class frmMain
         'replyMissCallItem
         '
         Me.replyMissCallItem.Name = "replyMissCallItem"
+        AddHandler Me.replyMissCallItem.Click, AddressOf Me.OnServiceRefresh
         Me.replyMissCallItem.Text = "Reply"
         '
         'deleteMissCallItem
         '
         Me.deleteMissCallItem.Name = "deleteMissCallItem"
+        AddHandler Me.deleteMissCallItem.Click, AddressOf Me.OnClearContactsMenu
         Me.deleteMissCallItem.Text = "Delete"
         '
         'updateToolStripMenuItem
         '
         Me.updateToolStripMenuItem.Name = "updateToolStripMenuItem"
+        AddHandler Me.updateToolStripMenuItem.Click, AddressOf Me.OnCheckUpdateClick
         Me.updateToolStripMenuItem.Text = "Check for update"
         '
         'autoReplyWapPushUrlTextBox
@@ -2486,6 +2593,7 @@ Partial Class frmMain
         Me.autoReplyWpUrlCheckBox.AutoSize = True
         Me.autoReplyWpUrlCheckBox.Location = New System.Drawing.Point(8, 123)
         Me.autoReplyWpUrlCheckBox.Name = "autoReplyWpUrlCheckBox"
+        AddHandler Me.autoReplyWpUrlCheckBox.CheckedChanged, AddressOf Me.OnSyncEnabledChanged
         Me.autoReplyWpUrlCheckBox.TabIndex = 5
         Me.autoReplyWpUrlCheckBox.Text = "WAP push URL:"
         Me.autoReplyWpUrlCheckBox.UseVisualStyleBackColor = True
@@ -2493,6 +2601,7 @@ Partial Class frmMain
         'arabicToolStripMenuItem
         '
         Me.arabicToolStripMenuItem.Name = "arabicToolStripMenuItem"
+        AddHandler Me.arabicToolStripMenuItem.Click, AddressOf Me.OnRestartInLanguageTwo
         Me.arabicToolStripMenuItem.Text = "Arabic"
         '
         'modemInfoPanel
