@@ -118,11 +118,11 @@ Partial Public Class frmMain
         modeLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411187138)) + StringResolver.ResolveString(1411210286) + InboxItems.Count.ToString + StringResolver.ResolveString(1411212469)
         ' The folder node shows icon 3 while this list has items and icon 2 when it is empty.
         If unsentListView.Items.Count > 0 Then
-            treeViewMain.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411211917)).SelectedImageIndex = 3
-            treeViewMain.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411211917)).ImageIndex = 3
+            treeViewMain.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411187138)).SelectedImageIndex = 3
+            treeViewMain.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411187138)).ImageIndex = 3
         Else
-            treeViewMain.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411211917)).SelectedImageIndex = 2
-            treeViewMain.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411211917)).ImageIndex = 2
+            treeViewMain.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411187138)).SelectedImageIndex = 2
+            treeViewMain.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411187138)).ImageIndex = 2
         End If
     End Sub
     ''' <summary>
@@ -520,6 +520,13 @@ Partial Public Class frmMain
         End Try
     End Sub
     Private Sub OnClearStatusClick(ByVal sender As Object, ByVal e As System.EventArgs)
+        RequestRefresh(String.Empty)
+    End Sub
+    ''' <summary>
+    ''' The compose panel's Send now: the message goes to the Unsent folder, and the folder is sent.
+    ''' </summary>
+    Private Sub OnSendNowClick(ByVal sender As Object, ByVal e As System.EventArgs)
+        SendMessages()
         RequestRefresh(String.Empty)
     End Sub
     Private Sub OnStopAllClick(ByVal sender As Object, ByVal e As System.EventArgs)

@@ -714,15 +714,14 @@ Partial Public Class frmMain
 
 #Region " Private Sub ResetComposeFields"
     ''' <summary>
-    ''' Empties the compose panel: recipients, groups, title, message and the WAP push address.
+    ''' Empties the contact editor of the panel OnSelectDefaultNode opens, ready for a new contact.
     ''' </summary>
     Private Sub ResetComposeFields()
-        toContactTextBox.Text = String.Empty
-        toGroupTextBox.Text = String.Empty
-        titleTextBox.Text = String.Empty
-        messageTextBox.Text = String.Empty
-        wapPushCheckBox.Checked = False
-        wpUrlTextBox.Text = String.Empty
+        nameTextBox.Text = String.Empty
+        mobileTextBox.Text = String.Empty
+        emailTextBox.Text = String.Empty
+        extraInfoTextBox.Text = String.Empty
+        groupTextBox.Text = String.Empty
     End Sub
 #End Region
 

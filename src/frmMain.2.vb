@@ -116,6 +116,7 @@ Partial Public Class frmMain
          LoadSchedules()
          AppHelper.StatusMessage = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411187130))
          LoadTemplates()
+         LoadContacts(0, String.Empty)
          RefreshRetryState()
 
          ' These icon updates rely on the list views the loads above have just filled. They

@@ -161,7 +161,7 @@ Partial Public Class frmMain
                 ' In the append branch the last row is only scrolled into view, not selected, so
                 ' the current selection survives.
                 inboxListView.TopItem = inboxListView.Items(inboxListView.Items.Count - 1)
-                If treeViewMain.SelectedNode.Text = StringResolver.ResolveString(1411212886) Then
+                If modeLabel.Tag = StringResolver.ResolveString(1411212886) Then
                     modeLabel.Text = StringResolver.ResolveString(1411211412) & MessageItems.Count.ToString & StringResolver.ResolveString(1411212469)
                 End If
             End If
@@ -213,7 +213,7 @@ Partial Public Class frmMain
                 End If
             Else
                 missCallListView.TopItem = missCallListView.Items(missCallListView.Items.Count - 1)
-                If treeViewMain.SelectedNode.Text = StringResolver.ResolveString(1411213149) Then
+                If modeLabel.Tag = StringResolver.ResolveString(1411213149) Then
                     modeLabel.Text = StringResolver.ResolveString(1411211412) & _contacts.Count.ToString & StringResolver.ResolveString(1411212469)
                 End If
             End If

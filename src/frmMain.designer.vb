@@ -1158,6 +1158,7 @@ Partial Class frmMain
         'sendSmsNowButton
         '
         Me.sendSmsNowButton.Name = "sendSmsNowButton"
+        AddHandler Me.sendSmsNowButton.Click, AddressOf Me.OnSendNowClick
         Me.sendSmsNowButton.Text = "Send now"
         '
         'failedToolStrip
@@ -1706,6 +1707,7 @@ Partial Class frmMain
         Me.smsResendLinkLabel.AutoSize = True
         Me.smsResendLinkLabel.Location = New System.Drawing.Point(200, 152)
         Me.smsResendLinkLabel.Name = "smsResendLinkLabel"
+        AddHandler Me.smsResendLinkLabel.LinkClicked, AddressOf Me.OnClearStatusClick
         Me.smsResendLinkLabel.TabIndex = 7
         Me.smsResendLinkLabel.TabStop = True
         Me.smsResendLinkLabel.Text = "Send the unsent messages"
@@ -1999,6 +2001,7 @@ Partial Class frmMain
         'importSmsToolStripMenuItem
         '
         Me.importSmsToolStripMenuItem.Name = "importSmsToolStripMenuItem"
+        AddHandler Me.importSmsToolStripMenuItem.Click, AddressOf Me.ImportMessages
         Me.importSmsToolStripMenuItem.Text = "Import messages..."
         '
         'exportSmsToolStripMenuItem

@@ -61,7 +61,8 @@ Public Class MainWindowTests
             {1411212970, {_main.bottomContactPanel, _main.contactListView}},
             {1411212987, {_main.bottomGroupPanel, _main.groupListView}},
             {1411213006, {_main.schedulerListView}},
-            {1411213022, {_main.autoreplyPanel, _main.autoreplyListView}}}
+            {1411213022, {_main.autoreplyPanel, _main.autoreplyListView}},
+            {1411213132, {_main.missCallListView}}}
         Dim nodes = _main.treeViewMain.Nodes.Cast(Of TreeNode)().SelectMany(Function(n) {n}.Concat(n.Nodes.Cast(Of TreeNode)())).ToList()
         Assert.That(nodes.Select(Function(n) n.Name), [Is].EquivalentTo(folders.Keys.Select(Function(k) StringResolver.ResolveString(k))))
 
