@@ -272,16 +272,17 @@ Partial Public Class frmMain
             Dim separator As String = StringResolver.ResolveString(1411201458)
             Dim recipients As New List(Of String())
             For Each name As String In Split(toContactTextBox.Text, separator)
-                Dim contact As Integer = OutboxItems.FindIndex(Function(row) row.Sender = name.Trim)
-                If name.Trim <> String.Empty Then recipients.Add(New String() {If(contact < 0, name.Trim, OutboxItems(contact).Received), String.Empty})
+                Dim contact As Integer = OutboxItems.FindIndex(Function(row) row.Received = name.Trim)
+                If name.Trim <> String.Empty Then recipients.Add(New String() {If(contact < 0, name.Trim, OutboxItems(contact).Sender), String.Empty})
             Next
             For Each group As String In Split(toGroupTextBox.Text, separator)
                 For Each row As ContactRow In OutboxItems
-                    If group.Trim <> String.Empty AndAlso Array.IndexOf(Split(row.Body, separator), group.Trim) >= 0 Then recipients.Add(New String() {row.Received, group.Trim})
+                    If group.Trim <> String.Empty AndAlso Array.IndexOf(Split(row.Body, separator), group.Trim) >= 0 Then recipients.Add(New String() {row.Sender, group.Trim})
                 Next
             Next
 
             Dim manager As New ItemManager
+            Dim ids As New List(Of String)
             manager.SetMode(0)
             For Each recipient As String() In recipients
                 Dim record As New PageRecord
@@ -295,7 +296,18 @@ Partial Public Class frmMain
                 record.SetCategory(recipient(1))
                 record.SetNotes(If(wapPushCheckBox.Checked, wpUrlTextBox.Text, String.Empty))
                 manager.SaveItem(record)
+                ids.Add(record.GetId().ToString)
             Next
+            ' A message scheduled with the compose panel's Schedule button waits in Unsent for the
+            ' entry the scheduler dialog made: that entry sends these ids (OnSchedulerTick).
+            If _isAutoreplyEnabled Then
+                Dim entry As EntryRecord = _scheduler.GetPendingEntry()
+                entry.SetEntryDescription(String.Join(",", ids.ToArray()))
+                Dim store As New ModalStore
+                store.SetMode(0)
+                store.SaveEntry(entry)
+                LoadSchedules()
+            End If
             LoadSentMessages()
         Catch ex As Exception
             Dim errorText As String = StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace
