@@ -64,7 +64,7 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub HandleInboxDelete(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         If (e.KeyCode = Keys.Delete) Then
-            DeleteFromCategory(ListCommand.Inbox)
+            DeleteFromCategory(ListCommand.Drafts)
             RefreshArchiveState()
         End If
     End Sub
@@ -115,7 +115,7 @@ Partial Public Class frmMain
 #Region " Private Sub HandleOutboxDelete"
     Private Sub HandleOutboxDelete(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         If (e.KeyCode = Keys.Delete) Then
-            DeleteFromCategory(ListCommand.Outbox)
+            DeleteFromCategory(ListCommand.Archive)
             UpdateContactButtons()
         End If
     End Sub

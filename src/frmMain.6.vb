@@ -467,7 +467,7 @@ Partial Public Class frmMain
 
             ' Clear removes columns as well as items, so the seven columns are rebuilt on every
             ' load in this fixed order. The widths are in pixels.
-            contactListView.Clear()
+            contactListView.Columns.Clear()
             contactListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411202087)), 130, HorizontalAlignment.Left)
             contactListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213192)), 110, HorizontalAlignment.Left)
             contactListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213205)), 100, HorizontalAlignment.Left)
@@ -545,7 +545,7 @@ Partial Public Class frmMain
             ' row ends up selected.
             If contactListView.Items.Count > 0 Then
                 contactListView.SelectedIndices.Clear()
-                contactListView.TopItem = contactListView.Items.Item(contactListView.Items.Count - 1)
+                contactListView.EnsureVisible(contactListView.Items.Count - 1)
                 contactListView.Items.Item(contactListView.Items.Count - 1).Selected = True
             End If
         Catch ex As Exception

@@ -11,7 +11,7 @@ Partial Public Class frmMain
             groupListBox.Items.Clear()
             ' ListView.Clear also removes the columns, which is why they are added again right
             ' after.
-            groupListView.Clear()
+            groupListView.Columns.Clear()
             groupListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213254)), 330, HorizontalAlignment.Left)
             groupListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213270)), 100, HorizontalAlignment.Left)
             ' The size is reset before ReportItems is cleared, for the same reason as in the other
@@ -35,10 +35,10 @@ Partial Public Class frmMain
             ClsTempContDetail.Close()
             groupListView.VirtualListSize = ReportItems.Count
             ' With no rows, Items(Count - 1) would ask for index -1, so selection is skipped.
-            ' TopItem brings the last row into view first, then that row is selected.
+            ' EnsureVisible brings the last row into view first, then that row is selected.
             If groupListView.Items.Count > 0 Then
                 groupListView.SelectedIndices.Clear()
-                groupListView.TopItem = groupListView.Items(groupListView.Items.Count - 1)
+                groupListView.EnsureVisible(groupListView.Items.Count - 1)
                 groupListView.Items(groupListView.Items.Count - 1).Selected = True
             End If
         Catch ex As Exception

@@ -1,0 +1,281 @@
+Imports System.IO
+Imports System.Reflection
+Imports LannoRel
+
+''' <summary>
+''' The main window's lists as a user works them, through the window's own handlers: the scheduler,
+''' the contacts and the groups, on a database that holds four schedules, four contacts and a group
+''' before the window loads them.
+''' </summary>
+<TestFixture, Apartment(Threading.ApartmentState.STA)>
+Public Class MainListsTests
+
+    ''' <summary>
+    ''' Calls the two factories the application framework calls at start.
+    ''' </summary>
+    Private Class Start
+        Inherits LannoRel.My.MyApplication
+
+        Public Function CreateForms() As frmMain
+            OnCreateSplashScreen()
+            OnCreateMainForm()
+            Return CType(MainForm, frmMain)
+        End Function
+    End Class
+
+    Private _main As frmMain
+    Private _folder As String
+    Private _monthlyId As Integer
+
+    <OneTimeSetUp>
+    Public Sub ShowMainWindowOnSeededDatabase()
+        DataFolderSetUp.ResetDatabase()
+        _folder = Path.Combine(Path.GetTempPath(), "LannoRel.Lists." & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(_folder)
+        ' Three daily schedules, and one monthly that the delete test removes.
+        For Each schedule In {Tuple.Create("Send", 1, #9:00:00 AM#), Tuple.Create("Receive", 1, #6:30:00 PM#), Tuple.Create("Send Receive", 1, #12:00:00 PM#), Tuple.Create("Receive", 3, #8:00:00 AM#)}
+            Dim entry As New EntryRecord
+            entry.SetEntryName(schedule.Item1)
+            entry.SetEntrySize(schedule.Item2)
+            entry.SetEntryDate(schedule.Item3)
+            entry.SetEntryRank(1)
+            entry.SetEntryCategory(String.Empty)
+            entry.SetEntryDescription(String.Empty)
+            Dim store As New ModalStore
+            store.SetMode(0)
+            store.SaveEntry(entry)
+            _monthlyId = entry.GetEntryId()
+        Next
+        ' Three contacts, and one in a group of its own that the delete test removes.
+        For Each contact In {Tuple.Create("Ann", "0711", ""), Tuple.Create("Bob", "0722", ""), Tuple.Create("Carl", "0733", ""), Tuple.Create("Zoe", "0799", "Old")}
+            Dim row As New ImportRow
+            row.Name = contact.Item1
+            row.Mobile = contact.Item2
+            row.Email = String.Empty
+            row.Extra = String.Empty
+            Dim book As New CacheHolder
+            book.Active = 0
+            book.Add(row)
+            Dim groups As New SessionHolder
+            groups.AddMember(contact.Item3, row.GroupID)
+        Next
+        _main = New Start().CreateForms()
+        ' The runner's own argument reaches the window's command-line handling, which answers a
+        ' word it does not know with a message box.
+        ClosingMessageBoxes(Sub() _main.Show())
+        Application.DoEvents()
+    End Sub
+
+    <OneTimeTearDown>
+    Public Sub CloseWindows()
+        For Each form As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            form.Dispose()
+        Next
+        Directory.Delete(_folder, True)
+    End Sub
+
+    ''' <summary>
+    ''' Selects the folder whose tree node has the key the resolver gives for the id, as a click does.
+    ''' </summary>
+    Private Sub OpenFolder(ByVal key As Integer)
+        Dim nodes = _main.treeViewMain.Nodes.Cast(Of TreeNode)().SelectMany(Function(n) {n}.Concat(n.Nodes.Cast(Of TreeNode)()))
+        _main.treeViewMain.SelectedNode = nodes.First(Function(n) n.Name = StringResolver.ResolveString(key))
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>
+    ''' Raises a control's event the way the user's mouse or keyboard does, through its On... method.
+    ''' </summary>
+    Private Shared Sub Raise(ByVal target As Control, ByVal onEvent As String, ByVal args As EventArgs)
+        target.GetType().GetMethod(onEvent, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {args.GetType()}, Nothing).Invoke(target, {args})
+    End Sub
+
+    ''' <summary>
+    ''' Runs the action that opens a modal dialog of type T, and fills in the dialog once it shows.
+    ''' Message boxes shown on the way are closed.
+    ''' </summary>
+    Private Shared Sub WithDialog(Of T As Form)(ByVal action As Action, ByVal fill As Action(Of T))
+        Dim driver As New Timer With {.Interval = 200}
+        AddHandler driver.Tick, Sub()
+                                    Dim dialog As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible AndAlso f.Modal)
+                                    If dialog IsNot Nothing Then
+                                        driver.Stop()
+                                        Try
+                                            fill(dialog)
+                                        Finally
+                                            If dialog.Visible Then dialog.Close()
+                                        End Try
+                                    End If
+                                End Sub
+        driver.Start()
+        Try
+            ClosingMessageBoxes(action)
+        Finally
+            driver.Dispose()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Runs the action and answers Yes to the question it asks.
+    ''' </summary>
+    Private Shared Sub AnsweringYes(ByVal action As Action)
+        Dim answer As New Timer With {.Interval = 100}
+        AddHandler answer.Tick, Sub()
+                                    For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToArray()
+                                        box.GetType().GetMethod("YesClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {box, EventArgs.Empty})
+                                    Next
+                                End Sub
+        answer.Start()
+        Try
+            action()
+        Finally
+            answer.Dispose()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Selects the row whose column reads text, presses Delete on the list and answers Yes; returns
+    ''' the column's texts after.
+    ''' </summary>
+    Private Shared Function DeleteRow(ByVal list As ListView, ByVal index As Integer, ByVal text As String) As List(Of String)
+        list.SelectedIndices.Clear()
+        list.Items(Column(list, index).IndexOf(text)).Selected = True
+        AnsweringYes(Sub() Raise(list, "OnKeyDown", New KeyEventArgs(Keys.Delete)))
+        Return Column(list, index)
+    End Function
+
+    Private Shared Function Column(ByVal list As ListView, ByVal index As Integer) As List(Of String)
+        Return Enumerable.Range(0, list.Items.Count).Select(Function(i) list.Items(i).SubItems(index).Text).ToList()
+    End Function
+
+    <Test>
+    Public Sub SortingAFolderByAColumnTurnsTheOrderAtTheNextClick()
+        OpenFolder(1411213006)
+        Dim list = _main.schedulerListView
+        Raise(list, "OnColumnClick", New ColumnClickEventArgs(0))
+        Assert.That(Column(list, 0), [Is].Ordered)
+        Raise(list, "OnColumnClick", New ColumnClickEventArgs(0))
+        Assert.That(Column(list, 0), [Is].Ordered.Descending)
+        Assert.That(Column(list, 0), [Is].SupersetOf({"Send", "Receive", "Send Receive"}))
+    End Sub
+
+    <Test>
+    Public Sub SelectAllThenUnselectAll()
+        OpenFolder(1411213006)
+        Dim list = _main.schedulerListView
+        _main.selectAllSchedulerItem.PerformClick()
+        Assert.That(list.SelectedIndices.Count, [Is].EqualTo(list.Items.Count).And.GreaterThan(0))
+        _main.unselectAllSchedulerItem.PerformClick()
+        Assert.That(list.SelectedIndices.Count, [Is].EqualTo(0))
+    End Sub
+
+    <Test>
+    Public Sub ContactsMoveIntoAGroupAndOutAgain()
+        OpenFolder(1411212987)
+        Dim all = _main.fullContactsListBox
+        Dim members = _main.groupContactsListBox
+        members.Items.Clear()
+        all.ClearSelected()
+        all.SetSelected(all.Items.IndexOf("0711"), True)
+        all.SetSelected(all.Items.IndexOf("0733"), True)
+        _main.addMemberGroupButton.PerformClick()
+        Assert.That(members.Items.Cast(Of Object)().Select(Function(i) i.ToString()), [Is].EqualTo({"0711", "0733"}))
+
+        ' One contact that is already a member is refused with a message; of several, the members
+        ' are skipped and the rest join.
+        all.ClearSelected()
+        all.SetSelected(all.Items.IndexOf("0733"), True)
+        Dim shown = ClosingMessageBoxes(Sub() _main.addMemberGroupButton.PerformClick())
+        Assert.That(shown.Count, [Is].EqualTo(1))
+        all.SetSelected(all.Items.IndexOf("0722"), True)
+        _main.addMemberGroupButton.PerformClick()
+        Assert.That(members.Items.Cast(Of Object)().Select(Function(i) i.ToString()), [Is].EqualTo({"0711", "0733", "0722"}))
+
+        members.ClearSelected()
+        members.SetSelected(0, True)
+        members.SetSelected(1, True)
+        _main.removeMemberGroupButton.PerformClick()
+        Assert.That(members.Items.Cast(Of Object)().Select(Function(i) i.ToString()), [Is].EqualTo({"0722"}))
+        Assert.That(members.SelectedIndex, [Is].EqualTo(0))
+    End Sub
+
+    <Test>
+    Public Sub AScheduleMadeInTheSchedulerDialogIsListed()
+        OpenFolder(1411213006)
+        Dim list = _main.schedulerListView
+        Dim before = list.Items.Count
+        WithDialog(Of frmScheduler)(Sub() _main.newScheduleButton.PerformClick(),
+                                    Sub(dialog)
+                                        dialog.TypeCombo.SelectedIndex = 1
+                                        dialog.ReceiveRadio.Checked = True
+                                        dialog.TimePicker.Value = Today.AddHours(7).AddMinutes(45)
+                                        dialog.OkBtn.PerformClick()
+                                    End Sub)
+        Assert.That(list.Items.Count, [Is].EqualTo(before + 1))
+        Dim added = list.Items(list.Items.Count - 1)
+        Assert.That({added.SubItems(0).Text, added.SubItems(1).Text, added.SubItems(2).Text},
+                    [Is].EqualTo({"Receive", AppHelper.Resources2.GetString("msg4"), Today.AddHours(7).AddMinutes(45).ToShortTimeString()}))
+    End Sub
+
+    <Test>
+    Public Sub ContactsImportedByTheWizardAreListed()
+        Dim csv = Path.Combine(_folder, "contacts.csv")
+        File.WriteAllText(csv, "Dora;0744" & vbCrLf & "Emil;0755" & vbCrLf)
+        OpenFolder(1411212970)
+        WithDialog(Of frmImportAddressBook)(Sub() _main.importAddressBookToolStripMenuItem.PerformClick(),
+                                            Sub(wizard)
+                                                wizard.FileNameTextBox.Text = csv
+                                                wizard.NextButton.PerformClick()
+                                                wizard.SemiColonRadio.Checked = True
+                                                wizard.NameCombo.SelectedIndex = 1
+                                                wizard.MobileCombo.SelectedIndex = 2
+                                                wizard.NextButton.PerformClick()
+                                                wizard.LineNoTextBox.Text = "1"
+                                                wizard.ImportButton.PerformClick()
+                                            End Sub)
+        Dim list = _main.contactListView
+        Assert.That(Column(list, 0), [Is].SupersetOf({"0744", "0755"}))
+        Assert.That(Column(list, 1), [Is].SupersetOf({"Dora", "Emil"}))
+    End Sub
+
+    <Test>
+    Public Sub TypingTheStartOfAFirstColumnFindsItsRow()
+        OpenFolder(1411212970)
+        Dim found = _main.contactListView.FindItemWithText("072")
+        Assert.That(found, [Is].Not.Null)
+        Assert.That(found.SubItems(1).Text, [Is].EqualTo("Bob"))
+        Assert.That(_main.contactListView.FindItemWithText("09"), [Is].Null)
+    End Sub
+
+    <Test>
+    Public Sub SearchingTheContactsListsTheMatchesUntilTheSearchCloses()
+        OpenFolder(1411212970)
+        _main.searchContactButton.PerformClick()
+        Dim search = OpenForm(Of frmSearch)()
+        search.txtSearch.Text = "Bo"
+        Assert.That(Column(_main.contactListView, 1), [Is].EqualTo({"Bob"}))
+        search.btnCancel.PerformClick()
+        Application.DoEvents()
+        Assert.That(Column(_main.contactListView, 1), [Is].SupersetOf({"Ann", "Bob", "Carl"}))
+        ' The rows fit the list, so the reload that selects the last one leaves the first in sight.
+        Assert.That(_main.contactListView.TopItem.Index, [Is].EqualTo(0))
+    End Sub
+
+    <Test>
+    Public Sub TheDeleteKeyRemovesTheSelectedRowOfItsOwnListAndItsRecord()
+        OpenFolder(1411212970)
+        Assert.That(DeleteRow(_main.contactListView, 0, "0799"), [Is].Not.Contains("0799").And.Contains("0711"))
+        OpenFolder(1411212987)
+        Assert.That(DeleteRow(_main.groupListView, 0, "Old"), [Is].Not.Contains("Old"))
+        OpenFolder(1411213006)
+        Dim monthly = AppHelper.Resources2.GetString("msg136")
+        Assert.That(DeleteRow(_main.schedulerListView, 1, monthly), [Is].Not.Contains(monthly).And.Contains(AppHelper.Resources2.GetString("msg4")))
+
+        Using contacts = New Database().GetContacts("0799", 1), groups = New SessionHolder().GetTemplateDetailList(), schedule = New ModalStore().LoadEntryById(_monthlyId)
+            Assert.That(contacts.HasRows, [Is].False)
+            Assert.That(groups.HasRows, [Is].False)
+            Assert.That(schedule.HasRows, [Is].False)
+        End Using
+    End Sub
+
+End Class
