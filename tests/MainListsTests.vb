@@ -92,9 +92,11 @@ Public Class MainListsTests
 
     ''' <summary>
     ''' Runs the action that opens a modal dialog of type T, and fills in the dialog once it shows.
-    ''' Message boxes shown on the way are closed.
+    ''' Message boxes shown on the way are closed; a failure in filling in closes the dialog and is
+    ''' thrown once the action is back.
     ''' </summary>
     Private Shared Sub WithDialog(Of T As Form)(ByVal action As Action, ByVal fill As Action(Of T))
+        Dim failure As Exception = Nothing
         Dim driver As New Timer With {.Interval = 200}
         AddHandler driver.Tick, Sub()
                                     Dim dialog As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible AndAlso f.Modal)
@@ -102,6 +104,8 @@ Public Class MainListsTests
                                         driver.Stop()
                                         Try
                                             fill(dialog)
+                                        Catch ex As Exception
+                                            failure = ex
                                         Finally
                                             If dialog.Visible Then dialog.Close()
                                         End Try
@@ -113,6 +117,7 @@ Public Class MainListsTests
         Finally
             driver.Dispose()
         End Try
+        If failure IsNot Nothing Then Throw failure
     End Sub
 
     ''' <summary>
