@@ -70,6 +70,39 @@ Public Class MainJobsTests
     End Function
 
     <Test>
+    Public Sub TheOverviewsContactsLinkOpensTheContactsWithAnEmptyEditor()
+        OpenFolder(1411212943)
+        _main.nameTextBox.Text = "Ann"
+        _main.mobileTextBox.Text = "+491"
+
+        GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(_main.addressBookContactLinkLabel, {New LinkLabelLinkClickedEventArgs(_main.addressBookContactLinkLabel.Links(0))})
+
+        Assert.That(_main.treeViewMain.SelectedNode.Name, [Is].EqualTo(StringResolver.ResolveString(1411212970)))
+        Assert.That(_main.contactListView.Visible AndAlso _main.bottomContactPanel.Visible, [Is].True)
+        Assert.That(_main.nameTextBox.Text & _main.mobileTextBox.Text, [Is].Empty)
+    End Sub
+
+    <Test>
+    Public Sub HelpAboutOpensTheAboutBox()
+        Dim shown As Boolean = False
+        Dim closer As New System.Windows.Forms.Timer With {.Interval = 100}
+        AddHandler closer.Tick, Sub()
+                                    Dim about As frmAbout = OpenForm(Of frmAbout)()
+                                    If about IsNot Nothing AndAlso about.Visible Then
+                                        shown = about.Modal
+                                        about.OkButton.PerformClick()
+                                    End If
+                                End Sub
+        closer.Start()
+        Try
+            _main.aboutToolStripMenuItem.PerformClick()
+        Finally
+            closer.Dispose()
+        End Try
+        Assert.That(shown, [Is].True)
+    End Sub
+
+    <Test>
     Public Sub AUnicodeTextFileBecomesTheMessage()
         Dim file As String = Path.Combine(Path.GetTempPath(), "LannoRel.Tests." & Guid.NewGuid().ToString("N") & ".txt")
         IO.File.WriteAllBytes(file, New Byte() {&HFF, &HFE}.Concat(Text.Encoding.Unicode.GetBytes("Привет, 5 €")).ToArray())
