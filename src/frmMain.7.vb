@@ -50,7 +50,7 @@ Partial Public Class frmMain
 
     Private Sub LoadScheduledMessages()
         Try
-            outboxListView.Clear()
+            outboxListView.Columns.Clear()
             outboxListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213282)), 100, HorizontalAlignment.Left)
             outboxListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411211279)), 100, HorizontalAlignment.Left)
             outboxListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411211294)), 100, HorizontalAlignment.Left)
@@ -115,7 +115,7 @@ Partial Public Class frmMain
             If GroupName.Length > 0 Then
                 PBCData = Conn.GetPhoneBookContactList(GroupName)
 
-                inboxListView.Clear()
+                inboxListView.Columns.Clear()
                 inboxListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213095)), 140, HorizontalAlignment.Left)
                 inboxListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411198621)), 450, HorizontalAlignment.Left)
                 inboxListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411211382)), 150, HorizontalAlignment.Left)
@@ -125,7 +125,7 @@ Partial Public Class frmMain
                 If index = 0 Then
                     PBCData = Conn.GetPhoneBookContactList(0)
 
-                    inboxListView.Clear()
+                    inboxListView.Columns.Clear()
                     inboxListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213095)), 140, HorizontalAlignment.Left)
                     inboxListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411198621)), 450, HorizontalAlignment.Left)
                     inboxListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411211382)), 150, HorizontalAlignment.Left)
@@ -181,7 +181,7 @@ Partial Public Class frmMain
             Dim strText As String
             If index = 0 Then
                 ContactInfoData = Conn.ReadById(0)
-                missCallListView.Clear()
+                missCallListView.Columns.Clear()
                 ' These headers take the resolved strings as they are, without the Resources2
                 ' lookup the other lists use.
                 missCallListView.Columns.Add(StringResolver.ResolveString(1411211434), 140, HorizontalAlignment.Left)
@@ -235,7 +235,7 @@ Partial Public Class frmMain
             Dim ContactInfoData As OleDbDataReader
             Dim strText, strContent, strStatus, strRead, strType As String
 
-            sentListView.Clear()
+            sentListView.Columns.Clear()
             sentListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213282)), 100, HorizontalAlignment.Left)
             sentListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411198605)), 100, HorizontalAlignment.Left)
             sentListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411198621)), 185, HorizontalAlignment.Left)
@@ -305,7 +305,7 @@ Partial Public Class frmMain
             Dim ContactInfoData As OleDbDataReader
             Dim strText, strContent, strStatus, strRead, strType, strGroup As String
 
-            unsentListView.Clear()
+            unsentListView.Columns.Clear()
             unsentListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213282)), 100, HorizontalAlignment.Left)
             unsentListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411198605)), 100, HorizontalAlignment.Left)
             unsentListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411198621)), 175, HorizontalAlignment.Left)
