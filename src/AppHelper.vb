@@ -83,7 +83,12 @@ Friend Module AppHelper
         End If
         Dim report As New frmErrorReport
         report.ErrorText = message
-        report.Show()
+        ' Over a modal dialog only another modal window takes the user's input.
+        If Application.OpenForms.Cast(Of Form)().Any(Function(f) f.Modal AndAlso f.Visible) Then
+            report.ShowDialog()
+        Else
+            report.Show()
+        End If
     End Sub
 
     ''' <summary>
