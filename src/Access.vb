@@ -484,6 +484,14 @@ Friend NotInheritable Class ScheduleRepository
         End Try
     End Function
 
+    Public Function ReadAllEntries() As OleDb.OleDbDataReader
+        Try
+            Return AppHelper.Database.ExecuteReader(SelectEntries & " ORDER BY ID", New OleDb.OleDbParameter() {})
+        Catch ex As Exception
+            Throw
+        End Try
+    End Function
+
     ' Due today: on this date, daily, on this weekday or on this day of the month; by time of day.
     Public Function ReadDailySummary() As OleDb.OleDbDataReader
         Try

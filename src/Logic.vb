@@ -519,6 +519,14 @@ Friend NotInheritable Class ModalStore
         End Try
     End Function
 
+    Public Function LoadAllEntries() As OleDb.OleDbDataReader
+        Try
+            Return Me.m_pAccess.ReadAllEntries()
+        Catch ex As Exception
+            Throw
+        End Try
+    End Function
+
 End Class
 
 #End Region

@@ -433,15 +433,14 @@ Partial Public Class frmMain
 
     ''' <summary>
     ''' Every schedule, kept in TemplateItems as DraftEntry: its id, its action, when it falls (the
-    ''' date of a one-time schedule, else how often) and its time. ModalStore reads one entry or
-    ''' those due today, so the list is read from its table here.
+    ''' date of a one-time schedule, else how often) and its time.
     ''' </summary>
     Private Sub LoadSchedules()
         Try
             schedulerListView.VirtualListSize = 0
             TemplateItems.Clear()
 
-            Using reader As OleDbDataReader = AppHelper.Database.ExecuteReader("SELECT ID, ScheduleMode, ScheduleType, dtDate, TimeOfSchedule FROM Scheduler ORDER BY ID", New OleDbParameter() {})
+            Using reader As OleDbDataReader = New ModalStore().LoadAllEntries()
                 While reader.Read
                     TemplateItems.Add(New DraftEntry(reader(0).ToString, reader(1).ToString, _
                     If(CInt(reader(2)) = 0, DateAdd(DateInterval.Day, CDbl(reader(3)), New DateTime(1970, 1, 1)).ToShortDateString, AppHelper.Resources2.GetString({"msg4", "msg19", "msg136"}(CInt(reader(2)) - 1))), _
