@@ -33,6 +33,9 @@ Friend Enum ListCommand
     Blacklist
     Contacts
     List
+    AddressBook
+    Groups
+    Messages
 End Enum
 
 Friend Enum EditMode

@@ -537,6 +537,34 @@ Partial Public Class frmMain
         SortListView(schedulerListView, m.Column, ListCommand.List)
     End Sub
 
+    Private Sub OnAddressBookColumnClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs)
+        SortListView(contactListView, e.Column, ListCommand.AddressBook)
+    End Sub
+
+    Private Sub OnGroupColumnClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs)
+        SortListView(groupListView, e.Column, ListCommand.Groups)
+    End Sub
+
+    Private Sub OnInboxColumnClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs)
+        SortListView(inboxListView, e.Column, ListCommand.Messages)
+    End Sub
+
+    Private Sub OnOutboxColumnClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs)
+        SortListView(outboxListView, e.Column, ListCommand.Outbox)
+    End Sub
+
+    Private Sub OnUnsentColumnClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs)
+        SortListView(unsentListView, e.Column, ListCommand.Inbox)
+    End Sub
+
+    Private Sub OnSentColumnClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs)
+        SortListView(sentListView, e.Column, ListCommand.Drafts)
+    End Sub
+
+    Private Sub OnFailedColumnClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs)
+        SortListView(failedListView, e.Column, ListCommand.Archive)
+    End Sub
+
     Private Sub OnSortAscendingClick(ByVal sender As Object, ByVal e As System.EventArgs)
         SetAllSelected(schedulerListView, True)
     End Sub
@@ -560,6 +588,20 @@ Partial Public Class frmMain
                 QueueItems.Sort(New AddressRowComparer(column, order))
             Case ListCommand.Contacts
                 _contacts.Sort(New LogEntryComparer(column, order))
+            Case ListCommand.AddressBook
+                OutboxItems.Sort(New ContactRowComparer(column, order))
+            Case ListCommand.Groups
+                ReportItems.Sort(New ItemRecordComparer(column, order))
+            Case ListCommand.Messages
+                MessageItems.Sort(New MessageComparer(column, order))
+            Case ListCommand.Outbox
+                SentItems.Sort(New NineFieldRowComparer(column, order))
+            Case ListCommand.Inbox
+                InboxItems.Sort(New ColumnComparer(column, order))
+            Case ListCommand.Drafts
+                DraftItems.Sort(New DraftComparer(column, order))
+            Case ListCommand.Archive
+                ArchiveItems.Sort(New ArchiveComparer(column, order))
         End Select
         lv.Refresh()
     End Sub

@@ -283,9 +283,11 @@ Partial Public Class frmMain
                     deleteBlocklist.SetId(Convert.ToInt32(contactListView.Items(contactListView.SelectedIndices(i)).Tag))
                     delBlocklist.DeleteRow(deleteBlocklist)
                     OutboxItems.RemoveAt(contactListView.SelectedIndices(i))
-                    ' The virtual list must always report the same count as its backing list.
-                    contactListView.VirtualListSize = OutboxItems.Count
                 Next
+                ' Setting VirtualListSize clears the selection, so it is set once the loop has read
+                ' every selected index.
+                ' The virtual list must always report the same count as its backing list.
+                contactListView.VirtualListSize = OutboxItems.Count
 
             End If
         Catch ex As Exception
@@ -307,8 +309,8 @@ Partial Public Class frmMain
                     callSigdelete.SetId(Convert.ToInt32(groupListView.Items(groupListView.SelectedIndices(i)).Tag))
                     delSignature.DeleteEntry(callSigdelete)
                     ReportItems.RemoveAt(groupListView.SelectedIndices(i))
-                    groupListView.VirtualListSize = ReportItems.Count
                 Next
+                groupListView.VirtualListSize = ReportItems.Count
 
             End If
         Catch ex As Exception
@@ -328,8 +330,8 @@ Partial Public Class frmMain
                     convErase.SetId(Convert.ToInt32(inboxListView.Items(inboxListView.SelectedIndices(i)).Tag))
                     delConversation.DeleteMessage(convErase)
                     MessageItems.RemoveAt(inboxListView.SelectedIndices(i))
-                    inboxListView.VirtualListSize = MessageItems.Count
                 Next
+                inboxListView.VirtualListSize = MessageItems.Count
 
             End If
         Catch ex As Exception
@@ -349,8 +351,8 @@ Partial Public Class frmMain
                     deleteHistory.SetId(Convert.ToInt32(missCallListView.Items(missCallListView.SelectedIndices(i)).Tag))
                     delSentSms.SaveEntry(deleteHistory)
                     _contacts.RemoveAt(missCallListView.SelectedIndices(i))
-                    missCallListView.VirtualListSize = _contacts.Count
                 Next
+                missCallListView.VirtualListSize = _contacts.Count
 
             End If
         Catch ex As Exception
@@ -370,8 +372,8 @@ Partial Public Class frmMain
                     deleteHistory.SetId(Convert.ToInt32(autoreplyListView.Items(autoreplyListView.SelectedIndices(i)).Tag))
                     delSentSms.DeleteProfile(deleteHistory)
                     QueueItems.RemoveAt(autoreplyListView.SelectedIndices(i))
-                    autoreplyListView.VirtualListSize = QueueItems.Count
                 Next
+                autoreplyListView.VirtualListSize = QueueItems.Count
 
             End If
         Catch ex As Exception
@@ -395,27 +397,27 @@ Partial Public Class frmMain
                             deleteHistory.SetId(Convert.ToInt32(unsentListView.Items(unsentListView.SelectedIndices(i)).Tag))
                             delSms.DeleteItem(deleteHistory)
                             InboxItems.RemoveAt(unsentListView.SelectedIndices(i))
-                            unsentListView.VirtualListSize = InboxItems.Count
 
                         Next
+                        unsentListView.VirtualListSize = InboxItems.Count
                     Case ListCommand.Drafts
                         For i As Integer = sentListView.SelectedIndices.Count - 1 To 0 Step -1
 
                             deleteHistory.SetId(Convert.ToInt32(sentListView.Items(sentListView.SelectedIndices(i)).Tag))
                             delSms.DeleteItem(deleteHistory)
                             DraftItems.RemoveAt(sentListView.SelectedIndices(i))
-                            sentListView.VirtualListSize = DraftItems.Count
 
                         Next
+                        sentListView.VirtualListSize = DraftItems.Count
                     Case ListCommand.Archive
                         For i As Integer = failedListView.SelectedIndices.Count - 1 To 0 Step -1
 
                             deleteHistory.SetId(Convert.ToInt32(failedListView.Items(failedListView.SelectedIndices(i)).Tag))
                             delSms.DeleteItem(deleteHistory)
                             ArchiveItems.RemoveAt(failedListView.SelectedIndices(i))
-                            failedListView.VirtualListSize = ArchiveItems.Count
 
                         Next
+                        failedListView.VirtualListSize = ArchiveItems.Count
                 End Select
 
             End If
@@ -436,9 +438,9 @@ Partial Public Class frmMain
                     deleteInbox.SetId(Convert.ToInt32(outboxListView.Items(outboxListView.SelectedIndices(i)).Tag))
                     delRefuseList.DeleteArticle(deleteInbox)
                     SentItems.RemoveAt(outboxListView.SelectedIndices(i))
-                    outboxListView.VirtualListSize = SentItems.Count
 
                 Next
+                outboxListView.VirtualListSize = SentItems.Count
 
             End If
         Catch ex As Exception
@@ -458,8 +460,8 @@ Partial Public Class frmMain
                     deleteTemplate.SetEntryId(Convert.ToInt32(schedulerListView.Items(schedulerListView.SelectedIndices(i)).Tag))
                     delTemplateList.DeleteEntry(deleteTemplate)
                     TemplateItems.RemoveAt(schedulerListView.SelectedIndices(i))
-                    schedulerListView.VirtualListSize = TemplateItems.Count
                 Next
+                schedulerListView.VirtualListSize = TemplateItems.Count
 
             End If
         Catch ex As Exception

@@ -969,6 +969,7 @@ Partial Class frmMain
         Me.contactListView.HideSelection = False
         Me.contactListView.Location = New System.Drawing.Point(0, 61)
         Me.contactListView.Name = "contactListView"
+        AddHandler Me.contactListView.ColumnClick, AddressOf Me.OnAddressBookColumnClick
         AddHandler Me.contactListView.KeyDown, AddressOf Me.HandleSentDelete
         AddHandler Me.contactListView.RetrieveVirtualItem, AddressOf Me.DraftRetrieveItem
         AddHandler Me.contactListView.SearchForVirtualItem, AddressOf Me.DraftSearchItem
@@ -987,6 +988,7 @@ Partial Class frmMain
         Me.groupListView.HideSelection = False
         Me.groupListView.Location = New System.Drawing.Point(0, 61)
         Me.groupListView.Name = "groupListView"
+        AddHandler Me.groupListView.ColumnClick, AddressOf Me.OnGroupColumnClick
         AddHandler Me.groupListView.KeyDown, AddressOf Me.HandleDraftDelete
         AddHandler Me.groupListView.RetrieveVirtualItem, AddressOf Me.TemplateRetrieveItem
         AddHandler Me.groupListView.SearchForVirtualItem, AddressOf Me.TemplateSearchItem
@@ -1005,6 +1007,7 @@ Partial Class frmMain
         Me.outboxListView.HideSelection = False
         Me.outboxListView.Location = New System.Drawing.Point(0, 61)
         Me.outboxListView.Name = "outboxListView"
+        AddHandler Me.outboxListView.ColumnClick, AddressOf Me.OnOutboxColumnClick
         AddHandler Me.outboxListView.KeyDown, AddressOf Me.OnDetailDeleteKeyDown
         AddHandler Me.outboxListView.RetrieveVirtualItem, AddressOf Me.RetrieveDetailItem
         AddHandler Me.outboxListView.SearchForVirtualItem, AddressOf Me.SearchDetailItem
@@ -1023,6 +1026,7 @@ Partial Class frmMain
         Me.failedListView.HideSelection = False
         Me.failedListView.Location = New System.Drawing.Point(0, 61)
         Me.failedListView.Name = "failedListView"
+        AddHandler Me.failedListView.ColumnClick, AddressOf Me.OnFailedColumnClick
         AddHandler Me.failedListView.KeyDown, AddressOf Me.HandleOutboxDelete
         AddHandler Me.failedListView.RetrieveVirtualItem, AddressOf Me.SentRetrieveItem
         AddHandler Me.failedListView.SearchForVirtualItem, AddressOf Me.SentSearchItem
@@ -1041,6 +1045,7 @@ Partial Class frmMain
         Me.unsentListView.HideSelection = False
         Me.unsentListView.Location = New System.Drawing.Point(0, 61)
         Me.unsentListView.Name = "unsentListView"
+        AddHandler Me.unsentListView.ColumnClick, AddressOf Me.OnUnsentColumnClick
         AddHandler Me.unsentListView.KeyDown, AddressOf Me.OnQueueDeleteKeyDown
         AddHandler Me.unsentListView.RetrieveVirtualItem, AddressOf Me.InboxRetrieveItem
         AddHandler Me.unsentListView.SearchForVirtualItem, AddressOf Me.InboxSearchItem
@@ -1059,6 +1064,7 @@ Partial Class frmMain
         Me.sentListView.HideSelection = False
         Me.sentListView.Location = New System.Drawing.Point(0, 61)
         Me.sentListView.Name = "sentListView"
+        AddHandler Me.sentListView.ColumnClick, AddressOf Me.OnSentColumnClick
         AddHandler Me.sentListView.KeyDown, AddressOf Me.HandleInboxDelete
         AddHandler Me.sentListView.RetrieveVirtualItem, AddressOf Me.OutboxRetrieveItem
         AddHandler Me.sentListView.SearchForVirtualItem, AddressOf Me.OutboxSearchItem
@@ -1879,6 +1885,7 @@ Partial Class frmMain
         Me.inboxListView.HideSelection = False
         Me.inboxListView.Location = New System.Drawing.Point(0, 61)
         Me.inboxListView.Name = "inboxListView"
+        AddHandler Me.inboxListView.ColumnClick, AddressOf Me.OnInboxColumnClick
         AddHandler Me.inboxListView.KeyDown, AddressOf Me.OnDeleteKeyDown
         AddHandler Me.inboxListView.RetrieveVirtualItem, AddressOf Me.RetrieveListItem
         AddHandler Me.inboxListView.SearchForVirtualItem, AddressOf Me.SearchListItem

@@ -25,14 +25,14 @@ Public Class MainListsTests
 
     Private _main As frmMain
     Private _folder As String
-    Private _monthlyId As Integer
+    Private _deletedScheduleIds As New List(Of Integer)
 
     <OneTimeSetUp>
     Public Sub ShowMainWindowOnSeededDatabase()
         DataFolderSetUp.ResetDatabase()
         _folder = Path.Combine(Path.GetTempPath(), "LannoRel.Lists." & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(_folder)
-        ' Three daily schedules, and one monthly that the delete test removes.
+        ' Three daily schedules, and one monthly that the delete test removes with the daily Send.
         For Each schedule In {Tuple.Create("Send", 1, #9:00:00 AM#), Tuple.Create("Receive", 1, #6:30:00 PM#), Tuple.Create("Send Receive", 1, #12:00:00 PM#), Tuple.Create("Receive", 3, #8:00:00 AM#)}
             Dim entry As New EntryRecord
             entry.SetEntryName(schedule.Item1)
@@ -44,10 +44,10 @@ Public Class MainListsTests
             Dim store As New ModalStore
             store.SetMode(0)
             store.SaveEntry(entry)
-            _monthlyId = entry.GetEntryId()
+            If schedule.Item1 = "Send" OrElse schedule.Item2 = 3 Then _deletedScheduleIds.Add(entry.GetEntryId())
         Next
-        ' Three contacts, and one in a group of its own that the delete test removes.
-        For Each contact In {Tuple.Create("Ann", "0711", ""), Tuple.Create("Bob", "0722", ""), Tuple.Create("Carl", "0733", ""), Tuple.Create("Zoe", "0799", "Old")}
+        ' Three contacts, and two in groups of their own that the delete test removes.
+        For Each contact In {Tuple.Create("Ann", "0711", ""), Tuple.Create("Bob", "0722", ""), Tuple.Create("Carl", "0733", ""), Tuple.Create("Yves", "0788", "Older"), Tuple.Create("Zoe", "0799", "Old")}
             Dim row As New ImportRow
             row.Name = contact.Item1
             row.Mobile = contact.Item2
@@ -139,12 +139,14 @@ Public Class MainListsTests
     End Sub
 
     ''' <summary>
-    ''' Selects the row whose column reads text, presses Delete on the list and answers Yes; returns
-    ''' the column's texts after.
+    ''' Selects the rows whose column reads one of the texts, presses Delete on the list and answers
+    ''' Yes; returns the column's texts after.
     ''' </summary>
-    Private Shared Function DeleteRow(ByVal list As ListView, ByVal index As Integer, ByVal text As String) As List(Of String)
+    Private Shared Function DeleteRows(ByVal list As ListView, ByVal index As Integer, ByVal ParamArray texts As String()) As List(Of String)
         list.SelectedIndices.Clear()
-        list.Items(Column(list, index).IndexOf(text)).Selected = True
+        For Each value As String In texts
+            list.Items(Column(list, index).IndexOf(value)).Selected = True
+        Next
         AnsweringYes(Sub() Raise(list, "OnKeyDown", New KeyEventArgs(Keys.Delete)))
         Return Column(list, index)
     End Function
@@ -155,13 +157,16 @@ Public Class MainListsTests
 
     <Test>
     Public Sub SortingAFolderByAColumnTurnsTheOrderAtTheNextClick()
-        OpenFolder(1411213006)
-        Dim list = _main.schedulerListView
-        Raise(list, "OnColumnClick", New ColumnClickEventArgs(0))
-        Assert.That(Column(list, 0), [Is].Ordered)
-        Raise(list, "OnColumnClick", New ColumnClickEventArgs(0))
-        Assert.That(Column(list, 0), [Is].Ordered.Descending)
-        Assert.That(Column(list, 0), [Is].SupersetOf({"Send", "Receive", "Send Receive"}))
+        For Each folder In {Tuple.Create(1411213006, _main.schedulerListView, {"Send", "Receive", "Send Receive"}), Tuple.Create(1411212970, _main.contactListView, {"Ann", "Bob", "Carl"})}
+            OpenFolder(folder.Item1)
+            Dim list = folder.Item2
+            Dim index = If(list Is _main.contactListView, 1, 0)
+            Raise(list, "OnColumnClick", New ColumnClickEventArgs(index))
+            Assert.That(Column(list, index), [Is].Ordered)
+            Raise(list, "OnColumnClick", New ColumnClickEventArgs(index))
+            Assert.That(Column(list, index), [Is].Ordered.Descending)
+            Assert.That(Column(list, index), [Is].SupersetOf(folder.Item3))
+        Next
     End Sub
 
     <Test>
@@ -267,19 +272,28 @@ Public Class MainListsTests
     End Sub
 
     <Test>
-    Public Sub TheDeleteKeyRemovesTheSelectedRowOfItsOwnListAndItsRecord()
+    Public Sub TheDeleteKeyRemovesTheSelectedRowsOfItsOwnListAndTheirRecords()
         OpenFolder(1411212970)
-        Assert.That(DeleteRow(_main.contactListView, 0, "0799"), [Is].Not.Contains("0799").And.Contains("0711"))
+        Assert.That(DeleteRows(_main.contactListView, 0, "0799", "0788"), [Is].Not.Contains("0799").And.Not.Contains("0788").And.Contains("0711"))
         OpenFolder(1411212987)
-        Assert.That(DeleteRow(_main.groupListView, 0, "Old"), [Is].Not.Contains("Old"))
+        Assert.That(DeleteRows(_main.groupListView, 0, "Old", "Older"), [Is].Empty)
         OpenFolder(1411213006)
-        Dim monthly = AppHelper.Resources2.GetString("msg136")
-        Assert.That(DeleteRow(_main.schedulerListView, 1, monthly), [Is].Not.Contains(monthly).And.Contains(AppHelper.Resources2.GetString("msg4")))
+        Dim times = {#9:00:00 AM#.ToShortTimeString(), #8:00:00 AM#.ToShortTimeString()}
+        Assert.That(DeleteRows(_main.schedulerListView, 2, times), [Is].Not.Contains(times(0)).And.Not.Contains(times(1)).And.Contains(#6:30:00 PM#.ToShortTimeString()))
 
-        Using contacts = New Database().GetContacts("0799", 1), groups = New SessionHolder().GetTemplateDetailList(), schedule = New ModalStore().LoadEntryById(_monthlyId)
-            Assert.That(contacts.HasRows, [Is].False)
+        Using contacts = New Database().GetContacts("07", 1), groups = New SessionHolder().GetTemplateDetailList(), schedules = New ModalStore().LoadAllEntries()
+            Dim mobiles As New List(Of String)
+            While contacts.Read()
+                mobiles.Add(contacts("Mobile").ToString())
+            End While
+            Assert.That(mobiles, [Is].SupersetOf({"0711", "0722"}).And.Not.Contains("0799").And.Not.Contains("0788"))
             Assert.That(groups.HasRows, [Is].False)
-            Assert.That(schedule.HasRows, [Is].False)
+            Dim ids As New List(Of Integer)
+            While schedules.Read()
+                ids.Add(Convert.ToInt32(schedules(0)))
+            End While
+            Assert.That(ids, [Is].Not.Empty)
+            Assert.That(ids.Intersect(_deletedScheduleIds), [Is].Empty)
         End Using
     End Sub
 
