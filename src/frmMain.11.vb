@@ -523,11 +523,11 @@ Partial Public Class frmMain
         RequestRefresh(String.Empty)
     End Sub
     ''' <summary>
-    ''' The compose panel's Send now: the message goes to the Unsent folder, and the folder is sent.
+    ''' The compose panel's Send now: the message goes to the Unsent folder, and the folder is sent
+    ''' unless the message was refused.
     ''' </summary>
     Private Sub OnSendNowClick(ByVal sender As Object, ByVal e As System.EventArgs)
-        SendMessages()
-        RequestRefresh(String.Empty)
+        If SendMessages() Then RequestRefresh(String.Empty)
     End Sub
     Private Sub OnStopAllClick(ByVal sender As Object, ByVal e As System.EventArgs)
         StartSendThread()

@@ -265,9 +265,10 @@ Partial Public Class frmMain
     ''' <summary>
     ''' Puts the message of the compose panel in the Unsent folder, once per recipient: each number
     ''' or contact name of the number box, and each member of the groups named in the group box,
-    ''' with the group as its category. RequestRefresh sends what is queued.
+    ''' with the group as its category. RequestRefresh sends what is queued. Returns False when the
+    ''' message is refused and reported.
     ''' </summary>
-    Private Sub SendMessages()
+    Private Function SendMessages() As Boolean
         Try
             Dim separator As String = StringResolver.ResolveString(1411201458)
             Dim recipients As New List(Of String())
@@ -280,6 +281,8 @@ Partial Public Class frmMain
                     If group.Trim <> String.Empty AndAlso Array.IndexOf(Split(row.Body, separator), group.Trim) >= 0 Then recipients.Add(New String() {row.Sender, group.Trim})
                 Next
             Next
+            ' With no recipient the record's own check refuses the message: its name is empty.
+            If recipients.Count = 0 Then recipients.Add(New String() {String.Empty, String.Empty})
 
             Dim manager As New ItemManager
             Dim ids As New List(Of String)
@@ -309,11 +312,12 @@ Partial Public Class frmMain
                 LoadSchedules()
             End If
             LoadSentMessages()
+            Return True
         Catch ex As Exception
             Dim errorText As String = StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace
             AppHelper.ReportError(errorText)
         End Try
-    End Sub
+    End Function
 
     ''' <summary>
     ''' Sends the Unsent folder, or only the messages whose ids the comma-separated list names. Each

@@ -297,4 +297,39 @@ Public Class MainListsTests
         End Using
     End Sub
 
+    <Test>
+    Public Sub SendNowWithNoRecipientIsRefusedAndNothingIsScheduledOrSent()
+        OpenFolder(1411212906)
+        _main.toContactTextBox.Text = String.Empty
+        _main.toGroupTextBox.Text = String.Empty
+        _main.messageTextBox.Text = "Hello"
+        WithDialog(Of frmScheduler)(Sub() _main.scheduleMessageButton.PerformClick(), Sub(dialog) dialog.OkBtn.PerformClick())
+        Dim schedules = _main.schedulerListView.Items.Count
+        Dim unsent = _main.unsentListView.Items.Count
+        Dim status = _main.modemStatusLabel.Text
+        Try
+            _main.sendSmsNowButton.PerformClick()
+            Application.DoEvents()
+
+            Dim report = OpenForm(Of frmErrorReport)()
+            Assert.That(report, [Is].Not.Null)
+            Assert.That(report.ErrorText, Does.Contain("PageRecord.SetName"))
+            Assert.That(_main.schedulerListView.Items.Count, [Is].EqualTo(schedules))
+            Assert.That(_main.unsentListView.Items.Count, [Is].EqualTo(unsent))
+            Assert.That(_main.modemStatusLabel.Text, [Is].EqualTo(status))
+            Using reader = New ModalStore().LoadAllEntries()
+                Dim rows As Integer = 0
+                While reader.Read()
+                    rows += 1
+                End While
+                Assert.That(rows, [Is].EqualTo(schedules))
+            End Using
+        Finally
+            _main.scheduleMessageButton.PerformClick()
+            For Each report As frmErrorReport In Application.OpenForms.OfType(Of frmErrorReport)().ToList()
+                report.Close()
+            Next
+        End Try
+    End Sub
+
 End Class
