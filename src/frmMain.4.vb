@@ -417,5 +417,14 @@ Partial Public Class frmMain
         End Select
     End Sub
 
+    ''' <summary>
+    ''' Does with a command line that another start hands on what DefWndProc does with one.
+    ''' </summary>
+    Friend Sub RunCommands(ByVal topics As String())
+        ProcessCommands(topics)
+        ResetForm()
+        Activate()
+    End Sub
+
 #End Region
 End Class

@@ -34,3 +34,20 @@ Friend Module FormsSupport
     End Function
 
 End Module
+
+''' <summary>
+''' Calls what the application framework calls at start, and at a second start.
+''' </summary>
+Friend Class Start
+    Inherits LannoRel.My.MyApplication
+
+    Public Function CreateForms() As LannoRel.frmMain
+        OnCreateSplashScreen()
+        OnCreateMainForm()
+        Return CType(MainForm, LannoRel.frmMain)
+    End Function
+
+    Public Sub StartAgain(ByVal ParamArray args As String())
+        OnStartupNextInstance(New ApplicationServices.StartupNextInstanceEventArgs(New ObjectModel.ReadOnlyCollection(Of String)(args), True))
+    End Sub
+End Class

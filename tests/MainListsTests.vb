@@ -10,19 +10,6 @@ Imports LannoRel
 <TestFixture, Apartment(Threading.ApartmentState.STA)>
 Public Class MainListsTests
 
-    ''' <summary>
-    ''' Calls the two factories the application framework calls at start.
-    ''' </summary>
-    Private Class Start
-        Inherits LannoRel.My.MyApplication
-
-        Public Function CreateForms() As frmMain
-            OnCreateSplashScreen()
-            OnCreateMainForm()
-            Return CType(MainForm, frmMain)
-        End Function
-    End Class
-
     Private _main As frmMain
     Private _folder As String
     Private _deletedScheduleIds As New List(Of Integer)

@@ -7,24 +7,12 @@ Imports LannoRel
 <TestFixture, Apartment(Threading.ApartmentState.STA)>
 Public Class MainWindowTests
 
-    ''' <summary>
-    ''' Calls the two factories the application framework calls at start.
-    ''' </summary>
-    Private Class Start
-        Inherits LannoRel.My.MyApplication
-
-        Public Function CreateForms() As frmMain
-            OnCreateSplashScreen()
-            OnCreateMainForm()
-            Return CType(MainForm, frmMain)
-        End Function
-    End Class
-
+    Private _start As New Start
     Private _main As frmMain
 
     <OneTimeSetUp>
     Public Sub ShowMainWindow()
-        _main = New Start().CreateForms()
+        _main = _start.CreateForms()
         ' The runner's own argument reaches the window's command-line handling, which answers a
         ' word it does not know with a message box.
         ClosingMessageBoxes(Sub() _main.Show())
@@ -73,6 +61,16 @@ Public Class MainWindowTests
             Next
             Assert.That(lists.Where(Function(l) l.Visible), [Is].EquivalentTo(folder.Value.OfType(Of ListView)()), folder.Key.ToString)
         Next
+    End Sub
+
+    <Test>
+    Public Sub ASecondStartHandsItsArgumentsToTheRunningWindow()
+        _main.treeViewMain.SelectedNode = _main.treeViewMain.Nodes(0)
+        Dim shown = ClosingMessageBoxes(Sub() _start.StartAgain("hello", "world"))
+        Assert.That(shown.Count, [Is].EqualTo(2))
+        Assert.That(shown(0), Does.EndWith("hello"))
+        Assert.That(shown(1), Does.EndWith("world"))
+        Assert.That(_main.treeViewMain.SelectedNode.Name, [Is].EqualTo(StringResolver.ResolveString(1411212906)))
     End Sub
 
 End Class

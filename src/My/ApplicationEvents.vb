@@ -11,6 +11,14 @@ Namespace My
             e.ExitApplication = False
         End Sub
 
+        ''' <summary>
+        ''' A second start hands its command line, behind the executable's path, to the running copy
+        ''' and ends.
+        ''' </summary>
+        Private Sub OnStartupNextInstance(ByVal sender As Object, ByVal e As ApplicationServices.StartupNextInstanceEventArgs) Handles Me.StartupNextInstance
+            CType(MainForm, frmMain).RunCommands({Environment.GetCommandLineArgs()(0)}.Concat(e.CommandLine).ToArray())
+        End Sub
+
     End Class
 
 End Namespace
