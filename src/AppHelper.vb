@@ -93,10 +93,11 @@ Friend Module AppHelper
 
     ''' <summary>
     ''' The key for a name and a licence type. The key algorithm is not in the files, so no key is
-    ''' made: the text returned is one no user can enter, and every entered or stored key is refused.
+    ''' made: each call returns a new random text that no entered or stored key can equal, and every
+    ''' key is refused.
     ''' </summary>
     Public Function ValidateLicKey(ByVal name As String, ByVal licType As String) As String
-        Return vbNullChar
+        Return Guid.NewGuid().ToString()
     End Function
 
     ''' <summary>

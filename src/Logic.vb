@@ -36,10 +36,6 @@ Friend NotInheritable Class CacheHolder
         End Try
     End Sub
 
-    Public Sub Add(ByRef p_sender As ImportRow)
-        Me.AddContact(p_sender)
-    End Sub
-
     Public Function ContainsContact(ByRef p_sender As ImportRow) As Boolean
         Try
             Return Me.m_pTag.CountContact(p_sender) > 0
@@ -85,10 +81,6 @@ Friend NotInheritable Class SessionHolder
         Catch ex As Exception
             Throw
         End Try
-    End Sub
-
-    Public Sub AddSuffix(ByVal p_group As String, ByVal p_contactId As Integer)
-        Me.AddMember(p_group, p_contactId)
     End Sub
 
     Public Sub DeleteEntry(ByRef p_sender As ErrorInfo)

@@ -233,7 +233,7 @@ Public Class frmImportAddressBook
                             .Extra = strExtra
                         End With
                         oAddressBook.Active = 0
-                        oAddressBook.Add(objData)
+                        oAddressBook.AddContact(objData)
                         oGroup.AddMember(strGroup, objData.GroupID)
                         imported = imported + 1
                     Catch ex As Exception

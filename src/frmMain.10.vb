@@ -239,7 +239,7 @@ Partial Public Class frmMain
                         mbrList.AddContact(mbr)
                         ' This runs after AddContact, so it receives mbr.Id as that call leaves
                         ' it.
-                        newSfx.AddSuffix(dset.Tables(0).Rows(i).Item(2).ToString, mbr.Id)
+                        newSfx.AddMember(dset.Tables(0).Rows(i).Item(2).ToString, mbr.Id)
                         qtyimported += 1
                     Else
                         qtyfound += 1

@@ -465,7 +465,7 @@ Partial Public Class frmMain
             contactListBox.Items.Clear()
             fullContactsListBox.Items.Clear()
 
-            ' Clear removes columns as well as items, so the seven columns are rebuilt on every
+            ' The seven columns are rebuilt on every
             ' load in this fixed order. The widths are in pixels.
             contactListView.Columns.Clear()
             contactListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411202087)), 130, HorizontalAlignment.Left)

@@ -9,8 +9,6 @@ Partial Public Class frmMain
         Try
             Dim strTemp As String = String.Empty
             groupListBox.Items.Clear()
-            ' ListView.Clear also removes the columns, which is why they are added again right
-            ' after.
             groupListView.Columns.Clear()
             groupListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213254)), 330, HorizontalAlignment.Left)
             groupListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213270)), 100, HorizontalAlignment.Left)

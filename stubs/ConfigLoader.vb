@@ -1,10 +1,9 @@
 ' Stand-in for ConfigLoader, the GSM modem component the program drives, and for the modem itself;
 ' neither is in the files. The modem sits on the serial port that the ModemPort setting of the
-' program's own config file names; on every other port no modem answers. What the program sets is
-' kept on each instance. The modem's store is one for the whole process: the messages and missed
-' calls it holds (put there only by Deliver and Ring, the network's side) and what the program sends.
-' The short and readable names called by the code are both here; where both plainly mean one
-' operation, the short one hands on to the readable one.
+' program's own config file names; on every other port no modem answers. It accepts what the
+' program sets and sends there. Its memory of messages and missed calls is one for the whole
+' process and holds none, as no network reaches it. The short and readable names called by the code
+' are both here; where both plainly mean one operation, the short one hands on to the readable one.
 Imports System.Configuration
 Imports System.Globalization
 Imports System.IO
@@ -31,34 +30,6 @@ Friend NotInheritable Class ConfigLoader
     Private Shared ReadOnly m_pLock As New Object
     Private Shared ReadOnly m_pInbox As New List(Of StoredMessage)
     Private Shared ReadOnly m_pMissedCalls As New List(Of String)
-    Private Shared ReadOnly m_pSent As New List(Of String())
-
-    ''' <summary>
-    ''' The network delivers a message to the modem.
-    ''' </summary>
-    Friend Shared Sub Deliver(ByVal number As String, ByVal text As String)
-        SyncLock m_pLock
-            m_pInbox.Add(New StoredMessage(number, text))
-        End SyncLock
-    End Sub
-
-    ''' <summary>
-    ''' A call to the modem that nobody answers; the newest is listed first.
-    ''' </summary>
-    Friend Shared Sub Ring(ByVal number As String)
-        SyncLock m_pLock
-            m_pMissedCalls.Insert(0, number)
-        End SyncLock
-    End Sub
-
-    ''' <summary>
-    ''' What the program has sent, oldest first: number, text (and the suffix where one was given).
-    ''' </summary>
-    Friend Shared Function SentMessages() As List(Of String())
-        SyncLock m_pLock
-            Return New List(Of String())(m_pSent)
-        End SyncLock
-    End Function
 
     Private Shared Function ModemPort() As String
         Dim setting As KeyValueConfigurationElement = ConfigurationManager.OpenExeConfiguration(GetType(ConfigLoader).Assembly.Location).AppSettings.Settings("ModemPort")
@@ -75,7 +46,6 @@ Friend NotInheritable Class ConfigLoader
 
 #Region "Instance"
 
-    Private ReadOnly m_pSettings As New Dictionary(Of String, Object)
     Private m_sDevice As String = String.Empty
     Private m_sLogFile As String = String.Empty
     Private m_bLogging As Boolean
@@ -107,18 +77,6 @@ Friend NotInheritable Class ConfigLoader
         End If
     End Sub
 
-    Private Sub Send(ByVal ParamArray message As String())
-        If Reach("send " & message(0)) Then
-            SyncLock m_pLock
-                m_pSent.Add(message)
-            End SyncLock
-        End If
-    End Sub
-
-    Private Sub Keep(ByVal name As String, ByVal value As Object)
-        m_pSettings(name) = value
-    End Sub
-
     Public Sub Dispose() Implements IDisposable.Dispose
         m_pRead.Clear()
         m_pCalls.Clear()
@@ -138,7 +96,6 @@ Friend NotInheritable Class ConfigLoader
     End Sub
 
     Public Sub SetParity(ByVal value As String)
-        Keep("SetParity", value)
     End Sub
 
     Public Sub os(ByVal value As String)
@@ -146,7 +103,6 @@ Friend NotInheritable Class ConfigLoader
     End Sub
 
     Public Sub SetStopBits(ByVal value As String)
-        Keep("SetStopBits", value)
     End Sub
 
     Public Sub ot(ByVal value As String)
@@ -154,7 +110,6 @@ Friend NotInheritable Class ConfigLoader
     End Sub
 
     Public Sub SetTimeout(ByVal value As Integer)
-        Keep("SetTimeout", value)
     End Sub
 
     Public Sub ow(ByVal value As Integer)
@@ -178,7 +133,6 @@ Friend NotInheritable Class ConfigLoader
     End Sub
 
     Public Sub SendInit(ByVal first As String, ByVal second As String, ByVal third As String)
-        Keep("SendInit", New String() {first, second, third})
     End Sub
 
     Public Sub os(ByVal first As String, ByVal second As String, ByVal third As String)
@@ -186,63 +140,48 @@ Friend NotInheritable Class ConfigLoader
     End Sub
 
     Public Sub SetPortNumber(ByVal value As Integer)
-        Keep("SetPortNumber", value)
     End Sub
 
     Public Sub SetBaudRate(ByVal value As Integer)
-        Keep("SetBaudRate", value)
     End Sub
 
     Public Sub SetDataBits(ByVal value As Integer)
-        Keep("SetDataBits", value)
     End Sub
 
     Public Sub os(ByVal value As Integer)
-        Keep("os(Integer)", value)
     End Sub
 
     Public Sub os(ByVal value As Boolean)
-        Keep("os(Boolean)", value)
     End Sub
 
     Public Sub ot(ByVal value As Integer)
-        Keep("ot(Integer)", value)
     End Sub
 
     Public Sub ot(ByVal value As Boolean)
-        Keep("ot(Boolean)", value)
     End Sub
 
     Public Sub ou(ByVal value As Integer)
-        Keep("ou(Integer)", value)
     End Sub
 
     Public Sub ou(ByVal value As Boolean)
-        Keep("ou(Boolean)", value)
     End Sub
 
     Public Sub ov(ByVal value As Integer)
-        Keep("ov(Integer)", value)
     End Sub
 
     Public Sub ov(ByVal value As String)
-        Keep("ov(String)", value)
     End Sub
 
     Public Sub ow(ByVal value As String)
-        Keep("ow(String)", value)
     End Sub
 
     Public Sub ox(ByVal value As Integer)
-        Keep("ox(Integer)", value)
     End Sub
 
     Public Sub oy(ByVal value As Integer)
-        Keep("oy(Integer)", value)
     End Sub
 
     Public Sub oz(ByVal value As String)
-        Keep("oz(String)", value)
     End Sub
 
 #End Region
@@ -274,7 +213,7 @@ Friend NotInheritable Class ConfigLoader
     End Function
 
     Public Sub Connect(ByVal value As String)
-        If Reach(value) Then Keep("Connect", value)
+        Reach(value)
     End Sub
 
     Public Sub ox(ByVal value As String)
@@ -325,11 +264,11 @@ Friend NotInheritable Class ConfigLoader
     ''' Chooses the message memory the modem reads.
     ''' </summary>
     Public Sub oy(ByVal value As String)
-        If Reach("memory " & value) Then Keep("oy(String)", value)
+        Reach("memory " & value)
     End Sub
 
     Public Sub ImportSettings(ByVal file As String)
-        If Reach("settings " & file) Then Keep("ImportSettings", file)
+        Reach("settings " & file)
     End Sub
 
     ''' <summary>
@@ -397,15 +336,13 @@ Friend NotInheritable Class ConfigLoader
     End Function
 
     Public Sub os(ByVal text As String, ByVal number As String, ByVal flag As Boolean, ByVal report As Boolean)
-        Keep("os(String, String, Boolean, Boolean)", New Object() {flag, report})
-        Send(number, text)
+        Reach("send " & number)
     End Sub
 
     ''' <summary>
     ''' Makes ready a message that pj sends.
     ''' </summary>
     Public Sub os(ByVal number As String, ByVal text As String, ByVal suffix As String, ByVal flag As Boolean)
-        Keep("os(String, String, String, Boolean)", flag)
         m_pPending = New String() {number, text, suffix}
     End Sub
 
@@ -415,7 +352,7 @@ Friend NotInheritable Class ConfigLoader
             m_sLastError = "No message to send."
             Exit Sub
         End If
-        Send(m_pPending)
+        Reach("send " & m_pPending(0))
         m_pPending = Nothing
     End Sub
 

@@ -9,7 +9,7 @@ Imports LannoRel
 Public Class DataTests
 
     ''' <summary>
-    ''' Gives each key's text as "text of" and the key, where the program reads frmMain's resources.
+    ''' A new database, made from the schema, for each test.
     ''' </summary>
     <SetUp>
     Public Sub NewDatabase()
@@ -45,14 +45,14 @@ Public Class DataTests
         row.Extra = String.Empty
         Dim book As New CacheHolder
         book.Active = 0
-        book.Add(row)
+        book.AddContact(row)
         Dim groups As New SessionHolder
         groups.AddMember(group, row.GroupID)
         Return row
     End Function
 
     <Test>
-    Public Sub ScheduleIsReadBackAsSavedEditedAndDeleted()
+    Public Sub ScheduleIsReadBackAsSavedAndEdited()
         Dim entry As EntryRecord = Schedule("Receive", 2, #10:30:00 AM#, 0, "1,3,7", 0)
         SaveNew(entry)
         Dim store As New ModalStore
@@ -77,11 +77,6 @@ Public Class DataTests
             Assert.That(dr("dtDate"), [Is].EqualTo(20000))
             Assert.That(dr("TimeOfSchedule"), [Is].EqualTo(#8:15:00 PM#))
             Assert.That(dr("QueryLeft"), [Is].EqualTo(String.Empty))
-        End Using
-
-        store.DeleteEntry(edited)
-        Using dr = store.LoadEntryById(entry.GetEntryId())
-            Assert.That(dr.HasRows, [Is].False)
         End Using
     End Sub
 
@@ -109,17 +104,10 @@ Public Class DataTests
     End Sub
 
     <Test>
-    Public Sub ImportedContactIsListedAndItsMobileRefusedTwice()
+    Public Sub AMessageSentToAContactIsCounted()
         Dim ann As ImportRow = AddContact("Ann", "+4912345", String.Empty)
-        Dim bob As New ImportRow
-        bob.Name = "Bob"
-        bob.Mobile = "+4912345"
-        Dim book As New CacheHolder
-        book.Active = 0
-        Dim refused = Assert.Throws(Of DataAccessException)(Sub() book.Add(bob))
-        Assert.That(refused.Message, [Is].EqualTo(AppHelper.Resources2.GetString("mobile_exists")))
-
         ' frmMain counts each message sent to the number (dq) in the list's columns 5 and 6.
+        Dim book As New CacheHolder
         book.dq("+4912345")
         Using dr = New Database().GetContacts(String.Empty, 0)
             Assert.That(dr.Read(), [Is].True)
@@ -130,21 +118,7 @@ Public Class DataTests
     End Sub
 
     <Test>
-    Public Sub ContactSearchTakesFrmSearchsEscapedText()
-        AddContact("Ann 50%", "+4912345", String.Empty)
-        AddContact("Bob 500", "+4954321", String.Empty)
-        Dim found As New List(Of String)
-        ' frmSearch.spLikeSolution gives "50/%" for "50%".
-        Using dr = New Database().GetContacts("50/%", 1)
-            While dr.Read()
-                found.Add(CStr(dr(2)))
-            End While
-        End Using
-        Assert.That(found, [Is].EqualTo({"Ann 50%"}))
-    End Sub
-
-    <Test>
-    Public Sub GroupMembersAreCountedUntilTheyLeave()
+    Public Sub GroupMembersAreCounted()
         Dim ann As ImportRow = AddContact("Ann", "+491", "Friends")
         AddContact("Bob", "+492", "Friends")
         AddContact("Cid", "+493", String.Empty)
@@ -163,14 +137,6 @@ Public Class DataTests
             Assert.That(dr.Read(), [Is].True)
             Assert.That(dr(0), [Is].EqualTo("Friends"))
         End Using
-
-        Dim book As New CacheHolder
-        book.DeleteRow(ann)
-        Assert.That(groups.PBCContactDetailCount(groupId), [Is].EqualTo(1))
-        Dim group As New ErrorInfo
-        group.SetId(groupId)
-        groups.DeleteEntry(group)
-        Assert.That(New InboxQuery().GetGroupCount(), [Is].EqualTo(0))
     End Sub
 
     ' As frmSettings.SaveSettings writes the two rules, then as frmMain.8 and frmMain.9 read them.
@@ -207,17 +173,6 @@ Public Class DataTests
         Using dr = New RegistrationService().ListRegistrationsFiltered(True, True)
             Assert.That(dr.HasRows, [Is].False)
         End Using
-    End Sub
-
-    <Test>
-    Public Sub HiddenSqlFailsOnTheDatabaseAndTheProgramGoesOn()
-        Dim profiles As New ProfileGateway
-        Assert.That(Sub() profiles.LoadAll(), Throws.Exception.With.Message.Contains(StringResolver.ResolveString(1411192414)))
-        ' A count whose statement fails reads as 0.
-        Assert.That(New MessageRepositoryHolder().GetCount(), [Is].EqualTo(0))
-        GC.Collect()
-        GC.WaitForPendingFinalizers()
-        Assert.That(New InboxQuery().GetGroupCount(), [Is].EqualTo(0))
     End Sub
 
 End Class

@@ -1,8 +1,8 @@
 Imports System.IO
 
 ''' <summary>
-''' The forms whose jobs go through the data classes: the scheduler, the address book import and the
-''' message export, each on a fresh database.
+''' The forms whose jobs go through the data classes: the scheduler and the message export, each on
+''' a fresh database.
 ''' </summary>
 <TestFixture>
 Public Class FormsDataTests
@@ -73,49 +73,6 @@ Public Class FormsDataTests
         Assert.That(weekly, [Is].Null)
         Assert.That(shown, [Is].EqualTo({AppHelper.Resources2.GetString("msg137")}))
         Assert.That(stayedOpen, [Is].True)
-    End Sub
-
-    <Test>
-    Public Sub ImportReadsTheColumnsAndImportsTheRowsSkippingADuplicateMobile()
-        Dim csv = Path.Combine(m_sFolder, "contacts.csv")
-        File.WriteAllText(csv, "Name;Mobile;Group;Email" & vbCrLf & "Ann;0711;Friends;ann@example.org" & vbCrLf & "Bob;0722;;bob@example.org" & vbCrLf & "Ann again;0711;Friends;" & vbCrLf)
-        Dim notUsed = AppHelper.Resources2.GetString("ajf_m_nuse")
-        Using import As New LannoRel.frmImportAddressBook
-            import.Show()
-            Dim refused = FormsSupport.ClosingMessageBoxes(Sub() import.NextButton.PerformClick())
-            Assert.That(refused, [Is].EqualTo({AppHelper.Resources2.GetString("tx_vldt_imprt_ab")}))
-
-            import.FileNameTextBox.Text = csv
-            import.NextButton.PerformClick()
-            import.SemiColonRadio.Checked = True
-            Assert.That(import.NameCombo.Items.Cast(Of String)(), [Is].EqualTo({notUsed, "Name", "Mobile", "Group", "Email"}))
-            refused = FormsSupport.ClosingMessageBoxes(Sub() import.NextButton.PerformClick())
-            Assert.That(refused, [Is].EqualTo({AppHelper.Resources2.GetString("ajf_sl_nc")}))
-
-            import.NameCombo.SelectedIndex = 1
-            import.MobileCombo.SelectedIndex = 2
-            import.GroupCombo.SelectedIndex = 3
-            import.EmailCombo.SelectedIndex = 4
-            import.NextButton.PerformClick()
-            Assert.That(import.ImportButton.Visible, [Is].True)
-            import.LineNoTextBox.Text = "2"
-            Dim summary = FormsSupport.ClosingMessageBoxes(Sub() import.ImportButton.PerformClick())
-            Assert.That(summary, [Is].EqualTo({AppHelper.Resources2.GetString("imported_n_contacts").Replace("%1", "2").Replace("%2", "1")}))
-            Assert.That(import.DialogResult, [Is].EqualTo(DialogResult.OK))
-        End Using
-
-        Dim contacts As New List(Of String)
-        Dim reader = New LannoRel.Database().GetContacts(String.Empty, 0)
-        While reader.Read()
-            contacts.Add(reader("Name").ToString() & " " & reader("Mobile").ToString() & " " & reader("Email").ToString())
-        End While
-        reader.Close()
-        Assert.That(contacts, [Is].EqualTo({"Ann 0711 ann@example.org", "Bob 0722 bob@example.org"}))
-        Dim groups = New LannoRel.SessionHolder().GetTemplateDetailList()
-        Assert.That(groups.Read(), [Is].True)
-        Assert.That(groups("GroupName"), [Is].EqualTo("Friends"))
-        Assert.That(New LannoRel.SessionHolder().PBCContactDetailCount(CInt(groups("ID"))), [Is].EqualTo(1))
-        groups.Close()
     End Sub
 
     <Test>

@@ -42,7 +42,7 @@ Public Class MainListsTests
             row.Extra = String.Empty
             Dim book As New CacheHolder
             book.Active = 0
-            book.Add(row)
+            book.AddContact(row)
             Dim groups As New SessionHolder
             groups.AddMember(contact.Item3, row.GroupID)
         Next
@@ -79,10 +79,10 @@ Public Class MainListsTests
 
     ''' <summary>
     ''' Runs the action that opens a modal dialog of type T, and fills in the dialog once it shows.
-    ''' Message boxes shown on the way are closed; a failure in filling in closes the dialog and is
-    ''' thrown once the action is back.
+    ''' Message boxes shown on the way are closed and their texts returned; a failure in filling in
+    ''' closes the dialog and is thrown once the action is back.
     ''' </summary>
-    Private Shared Sub WithDialog(Of T As Form)(ByVal action As Action, ByVal fill As Action(Of T))
+    Private Shared Function WithDialog(Of T As Form)(ByVal action As Action, ByVal fill As Action(Of T)) As List(Of String)
         Dim failure As Exception = Nothing
         Dim driver As New Timer With {.Interval = 200}
         AddHandler driver.Tick, Sub()
@@ -99,13 +99,15 @@ Public Class MainListsTests
                                     End If
                                 End Sub
         driver.Start()
+        Dim shown As List(Of String)
         Try
-            ClosingMessageBoxes(action)
+            shown = ClosingMessageBoxes(action)
         Finally
             driver.Dispose()
         End Try
         If failure IsNot Nothing Then Throw failure
-    End Sub
+        Return shown
+    End Function
 
     ''' <summary>
     ''' Runs the action and answers Yes to the question it asks.
@@ -215,24 +217,28 @@ Public Class MainListsTests
     End Sub
 
     <Test>
-    Public Sub ContactsImportedByTheWizardAreListed()
+    Public Sub ContactsImportedByTheWizardAreListedAndADuplicateMobileSkipped()
         Dim csv = Path.Combine(_folder, "contacts.csv")
-        File.WriteAllText(csv, "Dora;0744" & vbCrLf & "Emil;0755" & vbCrLf)
+        File.WriteAllText(csv, "Dora;0744" & vbCrLf & "Emil;0755" & vbCrLf & "Ann again;0711" & vbCrLf)
         OpenFolder(1411212970)
-        WithDialog(Of frmImportAddressBook)(Sub() _main.importAddressBookToolStripMenuItem.PerformClick(),
-                                            Sub(wizard)
-                                                wizard.FileNameTextBox.Text = csv
-                                                wizard.NextButton.PerformClick()
-                                                wizard.SemiColonRadio.Checked = True
-                                                wizard.NameCombo.SelectedIndex = 1
-                                                wizard.MobileCombo.SelectedIndex = 2
-                                                wizard.NextButton.PerformClick()
-                                                wizard.LineNoTextBox.Text = "1"
-                                                wizard.ImportButton.PerformClick()
-                                            End Sub)
+        ' Next without a file, then without a column, is refused.
+        Dim shown = WithDialog(Of frmImportAddressBook)(Sub() _main.importAddressBookToolStripMenuItem.PerformClick(),
+                                                        Sub(wizard)
+                                                            wizard.NextButton.PerformClick()
+                                                            wizard.FileNameTextBox.Text = csv
+                                                            wizard.NextButton.PerformClick()
+                                                            wizard.SemiColonRadio.Checked = True
+                                                            wizard.NextButton.PerformClick()
+                                                            wizard.NameCombo.SelectedIndex = 1
+                                                            wizard.MobileCombo.SelectedIndex = 2
+                                                            wizard.NextButton.PerformClick()
+                                                            wizard.LineNoTextBox.Text = "1"
+                                                            wizard.ImportButton.PerformClick()
+                                                        End Sub)
+        Assert.That(shown, [Is].EqualTo({AppHelper.Resources2.GetString("tx_vldt_imprt_ab"), AppHelper.Resources2.GetString("ajf_sl_nc"), AppHelper.Resources2.GetString("imported_n_contacts").Replace("%1", "2").Replace("%2", "1")}))
         Dim list = _main.contactListView
         Assert.That(Column(list, 0), [Is].SupersetOf({"0744", "0755"}))
-        Assert.That(Column(list, 1), [Is].SupersetOf({"Dora", "Emil"}))
+        Assert.That(Column(list, 1), [Is].SupersetOf({"Dora", "Emil"}).And.Not.Contains("Ann again"))
     End Sub
 
     <Test>
@@ -251,6 +257,9 @@ Public Class MainListsTests
         Dim search = OpenForm(Of frmSearch)()
         search.txtSearch.Text = "Bo"
         Assert.That(Column(_main.contactListView, 1), [Is].EqualTo({"Bob"}))
+        ' A wildcard typed in the search is taken as the character itself.
+        search.txtSearch.Text = "B%b"
+        Assert.That(Column(_main.contactListView, 1), [Is].Empty)
         search.btnCancel.PerformClick()
         Application.DoEvents()
         Assert.That(Column(_main.contactListView, 1), [Is].SupersetOf({"Ann", "Bob", "Carl"}))

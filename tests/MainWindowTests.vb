@@ -12,6 +12,11 @@ Public Class MainWindowTests
 
     <OneTimeSetUp>
     Public Sub ShowMainWindow()
+        DataFolderSetUp.ResetDatabase()
+        Dim contact As New ImportRow With {.Name = "Ann", .Mobile = "0711", .Email = String.Empty, .Extra = String.Empty}
+        Dim book As New CacheHolder
+        book.Active = 0
+        book.AddContact(contact)
         _main = _start.CreateForms()
         ' The runner's own argument reaches the window's command-line handling, which answers a
         ' word it does not know with a message box.
@@ -27,10 +32,11 @@ Public Class MainWindowTests
     End Sub
 
     <Test>
-    Public Sub TheStartShowsTheMainWindowAndReleasesTheSplash()
+    Public Sub TheStartShowsTheFoldersAndTheContactsOfTheDatabase()
         Assert.That(_main.Visible, [Is].True)
-        Assert.That(AppHelper.StatusMessage, [Is].EqualTo("READY"))
-        Assert.That(_main.treeViewMain.Nodes.Count, [Is].GreaterThan(0))
+        Assert.That(_main.treeViewMain.Nodes.Cast(Of TreeNode)().Sum(Function(n) 1 + n.Nodes.Count), [Is].EqualTo(13))
+        Assert.That(_main.contactListView.Items.Count, [Is].EqualTo(1))
+        Assert.That(_main.contactListView.Items(0).SubItems(1).Text, [Is].EqualTo("Ann"))
     End Sub
 
     <Test>

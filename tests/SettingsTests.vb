@@ -39,24 +39,6 @@ Public Class SettingsTests
         Next
     End Sub
 
-    ' Runs the action while a timer closes the message box it shows.
-    Private Shared Function ClosingMessages(ByVal action As Action) As Integer
-        Dim closed As Integer = 0
-        Using timer As New Timer With {.Interval = 100}
-            AddHandler timer.Tick, Sub()
-                                       For Each open As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                           If open.Modal Then
-                                               open.Close()
-                                               closed += 1
-                                           End If
-                                       Next
-                                   End Sub
-            timer.Start()
-            action()
-        End Using
-        Return closed
-    End Function
-
     Private Shared Function Typed(ByVal box As TextBox, ByVal key As Char) As Char
         Dim e As New KeyPressEventArgs(key)
         GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, New Object() {e})
@@ -66,7 +48,7 @@ Public Class SettingsTests
     <Test>
     Public Sub SaveStopsAtTheFieldToMendOnItsTab()
         m_pForm.txtSMSDelay.Text = "61"
-        Assert.That(ClosingMessages(AddressOf m_pForm.btnApplySettings.PerformClick), [Is].EqualTo(1))
+        Assert.That(ClosingMessageBoxes(AddressOf m_pForm.btnApplySettings.PerformClick).Count, [Is].EqualTo(1))
         Assert.That(m_pForm.TabControl1.SelectedTab, [Is].SameAs(m_pForm.tabSend))
         Assert.That(m_pForm.ActiveControl, [Is].SameAs(m_pForm.txtSMSDelay))
 
@@ -76,7 +58,7 @@ Public Class SettingsTests
         m_pForm.chkAutoReply.Checked = True
         m_pForm.chkAutoreplyNational.Checked = True
         m_pForm.TabControl1.SelectedTab = m_pForm.tabPort
-        Assert.That(ClosingMessages(AddressOf m_pForm.btnApplySettings.PerformClick), [Is].EqualTo(1))
+        Assert.That(ClosingMessageBoxes(AddressOf m_pForm.btnApplySettings.PerformClick).Count, [Is].EqualTo(1))
         Assert.That(m_pForm.TabControl1.SelectedTab, [Is].SameAs(m_pForm.tabAutoReply))
         Assert.That(m_pForm.ActiveControl, [Is].SameAs(m_pForm.txtAutoreplyNatonalCode))
         Assert.That(m_pForm.Visible, [Is].True)

@@ -19,22 +19,10 @@ Namespace com.jalnoto
     Partial Public Class SmsClient
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
         
-        Private VersionOperationCompleted As System.Threading.SendOrPostCallback
-        
-        Private NewVersionOperationCompleted As System.Threading.SendOrPostCallback
-        
-        Private UpdateOperationCompleted As System.Threading.SendOrPostCallback
-        
         Public Sub New()
             MyBase.New
             Me.Url = Global.LannoRel.My.MySettings.Default.LannoRel_com_jalnoto_gsmcl
         End Sub
-        
-        Public Event VersionCompleted As VersionCompletedEventHandler
-        
-        Public Event NewVersionCompleted As NewVersionCompletedEventHandler
-        
-        Public Event UpdateCompleted As UpdateCompletedEventHandler
         
         <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/Version", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function Version(ByVal ver As Single) As String
@@ -42,59 +30,17 @@ Namespace com.jalnoto
             Return CType(results(0),String)
         End Function
         
-        Public Sub VersionAsync(ByVal ver As Single, ByVal userState As Object)
-            If (Me.VersionOperationCompleted Is Nothing) Then
-                Me.VersionOperationCompleted = AddressOf Me.OnVersionOperationCompleted
-            End If
-            Me.InvokeAsync("Version", New Object() {ver}, Me.VersionOperationCompleted, userState)
-        End Sub
-        
-        Private Sub OnVersionOperationCompleted(ByVal arg As Object)
-            If (Not (Me.VersionCompletedEvent) Is Nothing) Then
-                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
-                RaiseEvent VersionCompleted(Me, New VersionCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
-            End If
-        End Sub
-        
         <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/NewVersion", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function NewVersion(ByVal name As String, ByVal licType As String, ByVal ver As Single) As Boolean
             Dim results() As Object = Me.Invoke("NewVersion", New Object() {name, licType, ver})
             Return CType(results(0),Boolean)
         End Function
         
-        Public Sub NewVersionAsync(ByVal name As String, ByVal licType As String, ByVal ver As Single, ByVal userState As Object)
-            If (Me.NewVersionOperationCompleted Is Nothing) Then
-                Me.NewVersionOperationCompleted = AddressOf Me.OnNewVersionOperationCompleted
-            End If
-            Me.InvokeAsync("NewVersion", New Object() {name, licType, ver}, Me.NewVersionOperationCompleted, userState)
-        End Sub
-        
-        Private Sub OnNewVersionOperationCompleted(ByVal arg As Object)
-            If (Not (Me.NewVersionCompletedEvent) Is Nothing) Then
-                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
-                RaiseEvent NewVersionCompleted(Me, New NewVersionCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
-            End If
-        End Sub
-        
         <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/Update", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function Update(ByVal ver As Single) As Boolean
             Dim results() As Object = Me.Invoke("Update", New Object() {ver})
             Return CType(results(0),Boolean)
         End Function
-        
-        Public Sub UpdateAsync(ByVal ver As Single, ByVal userState As Object)
-            If (Me.UpdateOperationCompleted Is Nothing) Then
-                Me.UpdateOperationCompleted = AddressOf Me.OnUpdateOperationCompleted
-            End If
-            Me.InvokeAsync("Update", New Object() {ver}, Me.UpdateOperationCompleted, userState)
-        End Sub
-        
-        Private Sub OnUpdateOperationCompleted(ByVal arg As Object)
-            If (Not (Me.UpdateCompletedEvent) Is Nothing) Then
-                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
-                RaiseEvent UpdateCompleted(Me, New UpdateCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
-            End If
-        End Sub
     End Class
     
     ''' <summary>
