@@ -37,20 +37,6 @@ Public Class DataTests
         store.SaveEntry(entry)
     End Sub
 
-    Private Shared Function AddContact(ByVal name As String, ByVal mobile As String, ByVal group As String) As ImportRow
-        Dim row As New ImportRow
-        row.Name = name
-        row.Mobile = mobile
-        row.Email = name & "@example.org"
-        row.Extra = String.Empty
-        Dim book As New CacheHolder
-        book.Active = 0
-        book.AddContact(row)
-        Dim groups As New SessionHolder
-        groups.AddMember(group, row.GroupID)
-        Return row
-    End Function
-
     <Test>
     Public Sub ScheduleIsReadBackAsSavedAndEdited()
         Dim entry As EntryRecord = Schedule("Receive", 2, #10:30:00 AM#, 0, "1,3,7", 0)

@@ -33,6 +33,37 @@ Friend Module FormsSupport
         Return Application.OpenForms.OfType(Of T)().LastOrDefault()
     End Function
 
+    Public Sub DisposeOpenForms()
+        For Each form As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            form.Dispose()
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Selects the folder whose tree node has the key the resolver gives for the id, as a click does.
+    ''' </summary>
+    Public Sub OpenFolder(ByVal main As LannoRel.frmMain, ByVal key As Integer)
+        main.treeViewMain.SelectedNode = main.treeViewMain.Nodes.Find(LannoRel.StringResolver.ResolveString(key), True)(0)
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>
+    ''' Adds a contact as the address book import does, as a member of the group named, if any.
+    ''' </summary>
+    Public Function AddContact(ByVal name As String, ByVal mobile As String, ByVal group As String) As LannoRel.ImportRow
+        Dim row As New LannoRel.ImportRow
+        row.Name = name
+        row.Mobile = mobile
+        row.Email = name & "@example.org"
+        row.Extra = String.Empty
+        Dim book As New LannoRel.CacheHolder
+        book.Active = 0
+        book.AddContact(row)
+        Dim groups As New LannoRel.SessionHolder
+        groups.AddMember(group, row.GroupID)
+        Return row
+    End Function
+
 End Module
 
 ''' <summary>
@@ -41,9 +72,15 @@ End Module
 Friend Class Start
     Inherits LannoRel.My.MyApplication
 
-    Public Function CreateForms() As LannoRel.frmMain
+    ''' <summary>
+    ''' The splash screen, then the main window, shown. The runner's own argument reaches the
+    ''' window's command-line handling, which answers a word it does not know with a message box.
+    ''' </summary>
+    Public Function ShowMainWindow() As LannoRel.frmMain
         OnCreateSplashScreen()
         OnCreateMainForm()
+        ClosingMessageBoxes(Sub() MainForm.Show())
+        Application.DoEvents()
         Return CType(MainForm, LannoRel.frmMain)
     End Function
 

@@ -14,28 +14,17 @@ Public Class MainJobsTests
 
     <OneTimeSetUp>
     Public Sub ShowMainWindow()
-        _main = New frmMain()
-        ' The runner's own argument reaches the window's command-line handling, which answers a
-        ' word it does not know with a message box.
-        ClosingMessageBoxes(Sub() _main.Show())
-        Application.DoEvents()
+        _main = New Start().ShowMainWindow()
     End Sub
 
     <OneTimeTearDown>
     Public Sub CloseWindows()
-        For Each form As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            form.Dispose()
-        Next
+        DisposeOpenForms()
     End Sub
 
     Private Function Field(ByVal name As String) As Object
         Return GetType(frmMain).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(_main)
     End Function
-
-    Private Sub OpenFolder(ByVal key As Integer)
-        _main.treeViewMain.SelectedNode = _main.treeViewMain.Nodes.Find(StringResolver.ResolveString(key), True)(0)
-        Application.DoEvents()
-    End Sub
 
     ''' <summary>
     ''' Runs the action while a timer answers the window's file dialog with the given file.
@@ -71,7 +60,7 @@ Public Class MainJobsTests
 
     <Test>
     Public Sub TheOverviewsContactsLinkOpensTheContactsWithAnEmptyEditor()
-        OpenFolder(1411212943)
+        OpenFolder(_main, 1411212943)
         _main.nameTextBox.Text = "Ann"
         _main.mobileTextBox.Text = "+491"
 
@@ -107,7 +96,7 @@ Public Class MainJobsTests
         Dim file As String = Path.Combine(Path.GetTempPath(), "LannoRel.Tests." & Guid.NewGuid().ToString("N") & ".txt")
         IO.File.WriteAllBytes(file, New Byte() {&HFF, &HFE}.Concat(Text.Encoding.Unicode.GetBytes("Привет, 5 €")).ToArray())
         Try
-            OpenFolder(1411212906)
+            OpenFolder(_main, 1411212906)
             _main.characterToolStripComboBox.SelectedIndex = 2
             Assert.That(_main.unicodeButton.Visible, [Is].True)
 
@@ -126,7 +115,7 @@ Public Class MainJobsTests
         Dim file As String = Path.Combine(Path.GetTempPath(), "LannoRel.Tests." & Guid.NewGuid().ToString("N") & ".txt")
         IO.File.WriteAllText(file, "plain text")
         Try
-            OpenFolder(1411212906)
+            OpenFolder(_main, 1411212906)
             _main.messageTextBox.Text = "before"
             _main.characterToolStripComboBox.SelectedIndex = 2
 
@@ -142,7 +131,7 @@ Public Class MainJobsTests
 
     <Test>
     Public Sub TheZoomButtonsGrowAndShrinkTheMessageDownToItsSmallestSize()
-        OpenFolder(1411212906)
+        OpenFolder(_main, 1411212906)
         Dim size As Single = _main.messageTextBox.Font.Size
 
         _main.messageZoomInButton.PerformClick()
@@ -192,7 +181,7 @@ Public Class MainJobsTests
         Dim counted As frmMain.CompletionCallback = Sub() Interlocked.Increment(ends)
         AddHandler _main.ReadMissCallComplete, counted
         Try
-            OpenFolder(1411213132)
+            OpenFolder(_main, 1411213132)
             _main.readMissCallButton.PerformClick()
             Assert.That(Within(Function() ends = 1 AndAlso CInt(Field("_pendingCount")) = 0), [Is].True)
 

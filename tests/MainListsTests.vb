@@ -35,39 +35,15 @@ Public Class MainListsTests
         Next
         ' Three contacts, and two in groups of their own that the delete test removes.
         For Each contact In {Tuple.Create("Ann", "0711", ""), Tuple.Create("Bob", "0722", ""), Tuple.Create("Carl", "0733", ""), Tuple.Create("Yves", "0788", "Older"), Tuple.Create("Zoe", "0799", "Old")}
-            Dim row As New ImportRow
-            row.Name = contact.Item1
-            row.Mobile = contact.Item2
-            row.Email = String.Empty
-            row.Extra = String.Empty
-            Dim book As New CacheHolder
-            book.Active = 0
-            book.AddContact(row)
-            Dim groups As New SessionHolder
-            groups.AddMember(contact.Item3, row.GroupID)
+            AddContact(contact.Item1, contact.Item2, contact.Item3)
         Next
-        _main = New Start().CreateForms()
-        ' The runner's own argument reaches the window's command-line handling, which answers a
-        ' word it does not know with a message box.
-        ClosingMessageBoxes(Sub() _main.Show())
-        Application.DoEvents()
+        _main = New Start().ShowMainWindow()
     End Sub
 
     <OneTimeTearDown>
     Public Sub CloseWindows()
-        For Each form As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            form.Dispose()
-        Next
+        DisposeOpenForms()
         Directory.Delete(_folder, True)
-    End Sub
-
-    ''' <summary>
-    ''' Selects the folder whose tree node has the key the resolver gives for the id, as a click does.
-    ''' </summary>
-    Private Sub OpenFolder(ByVal key As Integer)
-        Dim nodes = _main.treeViewMain.Nodes.Cast(Of TreeNode)().SelectMany(Function(n) {n}.Concat(n.Nodes.Cast(Of TreeNode)()))
-        _main.treeViewMain.SelectedNode = nodes.First(Function(n) n.Name = StringResolver.ResolveString(key))
-        Application.DoEvents()
     End Sub
 
     ''' <summary>
@@ -147,7 +123,7 @@ Public Class MainListsTests
     <Test>
     Public Sub SortingAFolderByAColumnTurnsTheOrderAtTheNextClick()
         For Each folder In {Tuple.Create(1411213006, _main.schedulerListView, {"Send", "Receive", "Send Receive"}), Tuple.Create(1411212970, _main.contactListView, {"Ann", "Bob", "Carl"})}
-            OpenFolder(folder.Item1)
+            OpenFolder(_main, folder.Item1)
             Dim list = folder.Item2
             Dim index = If(list Is _main.contactListView, 1, 0)
             Raise(list, "OnColumnClick", New ColumnClickEventArgs(index))
@@ -160,7 +136,7 @@ Public Class MainListsTests
 
     <Test>
     Public Sub SelectAllThenUnselectAll()
-        OpenFolder(1411213006)
+        OpenFolder(_main, 1411213006)
         Dim list = _main.schedulerListView
         _main.selectAllSchedulerItem.PerformClick()
         Assert.That(list.SelectedIndices.Count, [Is].EqualTo(list.Items.Count).And.GreaterThan(0))
@@ -170,7 +146,7 @@ Public Class MainListsTests
 
     <Test>
     Public Sub ContactsMoveIntoAGroupAndOutAgain()
-        OpenFolder(1411212987)
+        OpenFolder(_main, 1411212987)
         Dim all = _main.fullContactsListBox
         Dim members = _main.groupContactsListBox
         members.Items.Clear()
@@ -200,7 +176,7 @@ Public Class MainListsTests
 
     <Test>
     Public Sub AScheduleMadeInTheSchedulerDialogIsListed()
-        OpenFolder(1411213006)
+        OpenFolder(_main, 1411213006)
         Dim list = _main.schedulerListView
         Dim before = list.Items.Count
         WithDialog(Of frmScheduler)(Sub() _main.newScheduleButton.PerformClick(),
@@ -220,7 +196,7 @@ Public Class MainListsTests
     Public Sub ContactsImportedByTheWizardAreListedAndADuplicateMobileSkipped()
         Dim csv = Path.Combine(_folder, "contacts.csv")
         File.WriteAllText(csv, "Dora;0744" & vbCrLf & "Emil;0755" & vbCrLf & "Ann again;0711" & vbCrLf)
-        OpenFolder(1411212970)
+        OpenFolder(_main, 1411212970)
         ' Next without a file, then without a column, is refused.
         Dim shown = WithDialog(Of frmImportAddressBook)(Sub() _main.importAddressBookToolStripMenuItem.PerformClick(),
                                                         Sub(wizard)
@@ -243,7 +219,7 @@ Public Class MainListsTests
 
     <Test>
     Public Sub TypingTheStartOfAFirstColumnFindsItsRow()
-        OpenFolder(1411212970)
+        OpenFolder(_main, 1411212970)
         Dim found = _main.contactListView.FindItemWithText("072")
         Assert.That(found, [Is].Not.Null)
         Assert.That(found.SubItems(1).Text, [Is].EqualTo("Bob"))
@@ -252,7 +228,7 @@ Public Class MainListsTests
 
     <Test>
     Public Sub SearchingTheContactsListsTheMatchesUntilTheSearchCloses()
-        OpenFolder(1411212970)
+        OpenFolder(_main, 1411212970)
         _main.searchContactButton.PerformClick()
         Dim search = OpenForm(Of frmSearch)()
         search.txtSearch.Text = "Bo"
@@ -269,11 +245,11 @@ Public Class MainListsTests
 
     <Test>
     Public Sub TheDeleteKeyRemovesTheSelectedRowsOfItsOwnListAndTheirRecords()
-        OpenFolder(1411212970)
+        OpenFolder(_main, 1411212970)
         Assert.That(DeleteRows(_main.contactListView, 0, "0799", "0788"), [Is].Not.Contains("0799").And.Not.Contains("0788").And.Contains("0711"))
-        OpenFolder(1411212987)
+        OpenFolder(_main, 1411212987)
         Assert.That(DeleteRows(_main.groupListView, 0, "Old", "Older"), [Is].Empty)
-        OpenFolder(1411213006)
+        OpenFolder(_main, 1411213006)
         Dim times = {#9:00:00 AM#.ToShortTimeString(), #8:00:00 AM#.ToShortTimeString()}
         Assert.That(DeleteRows(_main.schedulerListView, 2, times), [Is].Not.Contains(times(0)).And.Not.Contains(times(1)).And.Contains(#6:30:00 PM#.ToShortTimeString()))
 
@@ -295,7 +271,7 @@ Public Class MainListsTests
 
     <Test>
     Public Sub SendNowWithNoRecipientIsRefusedAndNothingIsScheduledOrSent()
-        OpenFolder(1411212906)
+        OpenFolder(_main, 1411212906)
         _main.toContactTextBox.Text = String.Empty
         _main.toGroupTextBox.Text = String.Empty
         _main.messageTextBox.Text = "Hello"

@@ -13,22 +13,13 @@ Public Class MainWindowTests
     <OneTimeSetUp>
     Public Sub ShowMainWindow()
         DataFolderSetUp.ResetDatabase()
-        Dim contact As New ImportRow With {.Name = "Ann", .Mobile = "0711", .Email = String.Empty, .Extra = String.Empty}
-        Dim book As New CacheHolder
-        book.Active = 0
-        book.AddContact(contact)
-        _main = _start.CreateForms()
-        ' The runner's own argument reaches the window's command-line handling, which answers a
-        ' word it does not know with a message box.
-        ClosingMessageBoxes(Sub() _main.Show())
-        Application.DoEvents()
+        AddContact("Ann", "0711", String.Empty)
+        _main = _start.ShowMainWindow()
     End Sub
 
     <OneTimeTearDown>
     Public Sub CloseWindows()
-        For Each form As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            form.Dispose()
-        Next
+        DisposeOpenForms()
     End Sub
 
     <Test>
