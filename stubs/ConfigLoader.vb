@@ -1,9 +1,9 @@
 ' Stand-in for ConfigLoader, the GSM modem component the program drives, and for the modem itself;
 ' neither is in the files. The modem sits on the serial port that the ModemPort setting of the
 ' program's own config file names; on every other port no modem answers. It accepts what the
-' program sets and sends there. Its memory of messages and missed calls is one for the whole
-' process and holds none, as no network reaches it. The short and readable names called by the code
-' are both here; where both plainly mean one operation, the short one hands on to the readable one.
+' program sets and sends there. It holds no messages or missed calls, as no network reaches it,
+' so its lists are empty. The short and readable names called by the code are both here; where
+' both plainly mean one operation, the short one hands on to the readable one.
 Imports System.Configuration
 Imports System.Globalization
 Imports System.IO
@@ -14,22 +14,7 @@ Friend NotInheritable Class ConfigLoader
 
 #Region "Modem"
 
-    Private NotInheritable Class StoredMessage
-        Public ReadOnly Number, Text, Stamp As String
-        ' 0 received unread, 1 received read: the status a message list asks for.
-        Public Status As Integer
-
-        Public Sub New(ByVal number As String, ByVal text As String)
-            Me.Number = number
-            Me.Text = text
-            Me.Stamp = Now.ToString("dd/MM/yy,HH:mm:ss", CultureInfo.InvariantCulture)
-        End Sub
-    End Class
-
     Private Const ModelName As String = "GSM modem (stand-in)"
-    Private Shared ReadOnly m_pLock As New Object
-    Private Shared ReadOnly m_pInbox As New List(Of StoredMessage)
-    Private Shared ReadOnly m_pMissedCalls As New List(Of String)
 
     Private Shared Function ModemPort() As String
         Dim setting As KeyValueConfigurationElement = ConfigurationManager.OpenExeConfiguration(GetType(ConfigLoader).Assembly.Location).AppSettings.Settings("ModemPort")
@@ -51,7 +36,8 @@ Friend NotInheritable Class ConfigLoader
     Private m_bLogging As Boolean
     Private m_iResult As Integer
     Private m_sLastError As String = String.Empty
-    Private m_pRead As New List(Of StoredMessage)
+    ' The messages (number, text, time) and missed calls the last reads gave.
+    Private m_pRead As New List(Of String())
     Private m_pCalls As New List(Of String)
     Private m_pPending As String()
 
@@ -272,20 +258,11 @@ Friend NotInheritable Class ConfigLoader
     End Sub
 
     ''' <summary>
-    ''' Lists the messages held with the status asked (0 unread, 1 read, 4 all); unread ones listed
-    ''' become read.
+    ''' Lists the messages held with the status asked (0 unread, 1 read, 4 all).
     ''' </summary>
     Public Sub cfj(ByVal mode As Integer)
         m_pRead.Clear()
-        If Not Reach("list " & mode) Then Exit Sub
-        SyncLock m_pLock
-            For Each message As StoredMessage In m_pInbox
-                If mode = 4 OrElse message.Status = mode Then m_pRead.Add(message)
-            Next
-            For Each message As StoredMessage In m_pRead
-                message.Status = 1
-            Next
-        End SyncLock
+        Reach("list " & mode)
     End Sub
 
     Public Function cgw() As Integer
@@ -293,27 +270,22 @@ Friend NotInheritable Class ConfigLoader
     End Function
 
     Public Function cgh(ByVal index As Integer) As String
-        Return m_pRead(index - 1).Stamp
+        Return m_pRead(index - 1)(2)
     End Function
 
     Public Function cfv(ByVal index As Integer) As String
-        Return m_pRead(index - 1).Number
+        Return m_pRead(index - 1)(0)
     End Function
 
     Public Function cfi(ByVal index As Integer) As String
-        Return m_pRead(index - 1).Text
+        Return m_pRead(index - 1)(1)
     End Function
 
     ''' <summary>
     ''' Deletes from the modem the messages the last list gave.
     ''' </summary>
     Public Sub cgs()
-        If Not Reach("delete") Then Exit Sub
-        SyncLock m_pLock
-            For Each message As StoredMessage In m_pRead
-                m_pInbox.Remove(message)
-            Next
-        End SyncLock
+        Reach("delete")
     End Sub
 
     ''' <summary>
@@ -321,10 +293,7 @@ Friend NotInheritable Class ConfigLoader
     ''' </summary>
     Public Sub FlushStorage()
         m_pCalls.Clear()
-        If Not Reach("missed calls") Then Exit Sub
-        SyncLock m_pLock
-            m_pCalls.AddRange(m_pMissedCalls)
-        End SyncLock
+        Reach("missed calls")
     End Sub
 
     Public Function CheckMissCall() As Integer
