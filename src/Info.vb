@@ -392,7 +392,7 @@ Friend NotInheritable Class Article
     End Function
 
     Public Sub SetContent(ByVal Value As String)
-        If Value.Length = 0 And Me.GetSummary().Length = 0 Then
+        If Value.Length = 0 AndAlso Me.GetSummary().Length = 0 Then
             Throw New DataAccessException(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411196134)))
         End If
         Me.m_sContent = Value

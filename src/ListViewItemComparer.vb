@@ -41,7 +41,7 @@ NotInheritable Class ListViewItemComparer
             ' Numeric order applies only when both texts are numeric, so "9" sorts before "10"; a
             ' mixed pair falls through to date, then text comparison.
             If (IsNumeric(stringX) And IsNumeric(stringY)) Then
-                Return Val(stringX).CompareTo(Val(stringY))
+                Return CDbl(stringX).CompareTo(CDbl(stringY))
             ElseIf (IsDate(stringX) And IsDate(stringY)) Then
                 Return DateTime.Parse(stringX).CompareTo(DateTime.Parse(stringY))
             Else
@@ -50,7 +50,7 @@ NotInheritable Class ListViewItemComparer
         Else
             ' Descending swaps the operands rather than negating the result.
             If (IsNumeric(stringX) And IsNumeric(stringY)) Then
-                Return Val(stringY).CompareTo(Val(stringX))
+                Return CDbl(stringY).CompareTo(CDbl(stringX))
             ElseIf (IsDate(stringX) And IsDate(stringY)) Then
                 Return DateTime.Parse(stringY).CompareTo(DateTime.Parse(stringX))
             Else

@@ -41,6 +41,7 @@ Friend NotInheritable Class SerialPortClient
         Dim parts() As String
         On Error GoTo Finish
         With _port
+            If .IsOpen Then .Close()
             ' Both buffers are 8192, the same size Write splits long text into.
             .WriteBufferSize = 8192
             .ReadBufferSize = 8192
@@ -135,7 +136,7 @@ Finish:
             Dim remaining As Integer = data.Length
             Dim start As Integer = 1
             While remaining > 0
-                Write(Mid(data, start, 8192).Trim())
+                Write(Mid(data, start, 8192))
                 remaining = remaining - 8192
                 start = start + 8192
             End While

@@ -55,7 +55,7 @@ Public Class frmConvert
 
         ' The chosen file is never altered. Every change below goes to this copy, and the copy
         ' overwrites any earlier one.
-        My.Computer.FileSystem.CopyFile(OpenFileDialog1.FileName, strBkup, True)
+        My.Computer.FileSystem.CopyFile(txtFileName.Text, strBkup, True)
 
         ' Only the path is appended, followed by a closing quote and a semicolon, so the resolved
         ' prefix must end just where the file path starts.
@@ -110,10 +110,11 @@ Public Class frmConvert
             objCmd.ExecuteNonQuery()
         Catch ex As Exception
         End Try
-        ' This step has no Try, so if it fails the handler stops and the install prompt never
-        ' appears.
-        objCmd.CommandText = "alter table PhoneBook add notes text"
-        objCmd.ExecuteNonQuery()
+        Try
+            objCmd.CommandText = "alter table PhoneBook add notes text"
+            objCmd.ExecuteNonQuery()
+        Catch ex As Exception
+        End Try
         Try
             objCmd.CommandText = "alter table ErrorReport alter Column exception text"
             objCmd.ExecuteNonQuery()
@@ -191,6 +192,7 @@ Public Class frmConvert
             Application.Restart()
             Exit Sub
         End If
+        objConn.Close()
 
     End Sub
 

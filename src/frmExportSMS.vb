@@ -129,9 +129,11 @@ Public Class frmExportSMS
                     While readerSMSinbox.Read()
                         swFile.WriteLine(readerSMSinbox(1).ToString & vbTab & readerSMSinbox(2).ToString & vbTab & readerSMSinbox(3).ToString)
                     End While
+                    readerSMSinbox.Close()
                 Else
                     'Message is empty
                     MessageBox.Show(AppHelper.Resources2.GetString("CP_NoMessageFound"), Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, AppHelper.MessageOptions)
+                    readerSMSinbox.Close()
                     swFile.Close()
                     Exit Sub
                 End If
@@ -151,9 +153,11 @@ Public Class frmExportSMS
                     While readerSMSOut.Read()
                         swFile.WriteLine(readerSMSOut(1).ToString & vbTab & readerSMSOut(2).ToString & vbTab & readerSMSOut(3).ToString & vbTab & readerSMSOut(4).ToString & vbTab & readerSMSOut(6).ToString)
                     End While
+                    readerSMSOut.Close()
                 Else
                     'Message is empty
                     MessageBox.Show(AppHelper.Resources2.GetString("CP_NoMessageFound"), Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, AppHelper.MessageOptions)
+                    readerSMSOut.Close()
                     swFile.Close()
                     Exit Sub
                 End If
@@ -163,11 +167,11 @@ Public Class frmExportSMS
                 End If
                 MessageBox.Show(AppHelper.Resources2.GetString("CP_MessagesExported"), Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, AppHelper.MessageOptions)
             End If
-            ' The form closes only after a successful export; on an exception the error is logged
+            ' The form closes only after a successful export; on an exception the error is reported
             ' and the form stays open.
             Me.Close()
         Catch ex As Exception
-            AppHelper.AppendLog("Export messages: " & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
+            AppHelper.ReportError("Export messages: " & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
         End Try
     End Sub
 

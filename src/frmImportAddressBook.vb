@@ -216,16 +216,15 @@ Public Class frmImportAddressBook
                     If i < Val(LineNoTextBox.Text) Then GoTo skipadd
                     ' Index 0 of each combo is the "not used" entry, so combo index n maps to
                     ' field n-1. Name and mobile need no check because page 2 blocks index 0.
-                    ' These lookups sit outside the inner Try, so a record with too few fields
-                    ' ends the whole import in the outer handler.
-                    strName = currentRow(NameCombo.SelectedIndex - 1)
-                    strMobile = currentRow(MobileCombo.SelectedIndex - 1)
-                    ' Optional fields are assigned only when mapped. The mapping cannot change
-                    ' during the loop, so unmapped ones stay empty for every record.
-                    If GroupCombo.SelectedIndex > 0 Then strGroup = currentRow(GroupCombo.SelectedIndex - 1)
-                    If EmailCombo.SelectedIndex > 0 Then strEmail = currentRow(EmailCombo.SelectedIndex - 1)
-                    If ExtraCombo.SelectedIndex > 0 Then strExtra = currentRow(ExtraCombo.SelectedIndex - 1)
+                    ' A record with too few fields is reported and skipped like any other failure.
                     Try
+                        strName = currentRow(NameCombo.SelectedIndex - 1)
+                        strMobile = currentRow(MobileCombo.SelectedIndex - 1)
+                        ' Optional fields are assigned only when mapped. The mapping cannot change
+                        ' during the loop, so unmapped ones stay empty for every record.
+                        If GroupCombo.SelectedIndex > 0 Then strGroup = currentRow(GroupCombo.SelectedIndex - 1)
+                        If EmailCombo.SelectedIndex > 0 Then strEmail = currentRow(EmailCombo.SelectedIndex - 1)
+                        If ExtraCombo.SelectedIndex > 0 Then strExtra = currentRow(ExtraCombo.SelectedIndex - 1)
                         With objData
                             .Name = strName
                             .Mobile = strMobile

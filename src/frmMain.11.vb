@@ -253,11 +253,10 @@ Partial Public Class frmMain
     ''' so one row means one send call.
     ''' </summary>
     Private Sub LoadMessageList(ByVal recordId As Long)
+        Dim reader As OleDb.OleDbDataReader = Nothing
+        Dim writer As StreamWriter = Nothing
         Try
             Dim sql As String = String.Empty
-            Dim reader As OleDb.OleDbDataReader
-
-            Dim writer As StreamWriter = Nothing
 
             If _enableAutoReply = True Then
                 sql = StringResolver.ResolveString(1411209988) & recordId & StringResolver.ResolveString(1411212469)
@@ -327,6 +326,8 @@ Partial Public Class frmMain
             End If
             reader.Close()
         Catch ex As Exception
+            If writer IsNot Nothing Then writer.Close()
+            If reader IsNot Nothing Then reader.Close()
             AppHelper.ReportError(StringResolver.ResolveString(1411188288) + ex.Message + Environment.NewLine + Environment.NewLine + ex.StackTrace)
         End Try
     End Sub
@@ -335,11 +336,10 @@ Partial Public Class frmMain
     ''' they are, and the saved line has no third field.
     ''' </summary>
     Private Sub LoadDetailRecords(ByVal recordId As Long)
+        Dim reader As OleDb.OleDbDataReader = Nothing
+        Dim writer As StreamWriter = Nothing
         Try
             Dim sql As String = String.Empty
-            Dim reader As OleDb.OleDbDataReader
-
-            Dim writer As StreamWriter = Nothing
 
             sql = StringResolver.ResolveString(1411208313) & recordId & StringResolver.ResolveString(1411212469)
 
@@ -386,6 +386,8 @@ Partial Public Class frmMain
             End If
             reader.Close()
         Catch ex As Exception
+            If writer IsNot Nothing Then writer.Close()
+            If reader IsNot Nothing Then reader.Close()
             AppHelper.ReportError(StringResolver.ResolveString(1411188288) + ex.Message + Environment.NewLine + Environment.NewLine + ex.StackTrace)
         End Try
     End Sub
@@ -488,6 +490,7 @@ Partial Public Class frmMain
             End If
             Monitor.Exit(MonitorLock)
         Catch ex As Exception
+            If Monitor.IsEntered(MonitorLock) Then Monitor.Exit(MonitorLock)
             AppHelper.ReportError(StringResolver.ResolveString(1411188288) + ex.Message + Environment.NewLine + Environment.NewLine + ex.StackTrace)
         End Try
     End Sub

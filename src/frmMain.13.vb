@@ -160,7 +160,7 @@ Partial Public Class frmMain
                         ' "10" sort as 9 then 10, while text order would put "10" first. And
                         ' does not short-circuit, so both IsNumeric calls always run.
                         If IsNumeric(x.Value) And IsNumeric(y.Value) Then
-                            Return Val(x.Value).CompareTo(Val(y.Value))
+                            Return CDbl(x.Value).CompareTo(CDbl(y.Value))
                         ElseIf IsDate(x.Value) And IsDate(y.Value) Then
                             ' IsDate and DateTime.Parse both use the current culture, so the
                             ' same strings can sort differently under different regional
@@ -177,7 +177,7 @@ Partial Public Class frmMain
                         ' Descending swaps the operands instead of negating the result, so the
                         ' same three tests apply with the order reversed.
                         If IsNumeric(x.Value) And IsNumeric(y.Value) Then
-                            Return Val(y.Value).CompareTo(Val(x.Value))
+                            Return CDbl(y.Value).CompareTo(CDbl(x.Value))
                         ElseIf IsDate(x.Value) And IsDate(y.Value) Then
                             Return DateTime.Parse(y.Value).CompareTo(DateTime.Parse(x.Value))
                         Else
@@ -187,7 +187,7 @@ Partial Public Class frmMain
                 Case 1
                     If _sortOrder = SortOrder.Ascending Then
                         If IsNumeric(x.Detail) And IsNumeric(y.Detail) Then
-                            Return Val(x.Detail).CompareTo(Val(y.Detail))
+                            Return CDbl(x.Detail).CompareTo(CDbl(y.Detail))
                         ElseIf IsDate(x.Detail) And IsDate(y.Detail) Then
                             Return DateTime.Parse(x.Detail).CompareTo(DateTime.Parse(y.Detail))
                         Else
@@ -197,7 +197,7 @@ Partial Public Class frmMain
                         ' This branch tests y before x, which gives the same outcome as the
                         ' ascending branch because both values must pass each test.
                         If IsNumeric(y.Detail) And IsNumeric(x.Detail) Then
-                            Return Val(y.Detail).CompareTo(Val(x.Detail))
+                            Return CDbl(y.Detail).CompareTo(CDbl(x.Detail))
                         ElseIf IsDate(y.Detail) And IsDate(x.Detail) Then
                             Return DateTime.Parse(y.Detail).CompareTo(DateTime.Parse(x.Detail))
                         Else
@@ -233,7 +233,7 @@ Partial Public Class frmMain
                 Case 0
                     If _sortOrder = SortOrder.Ascending Then
                         If IsNumeric(x.Name) And IsNumeric(y.Name) Then
-                            Return Val(x.Name).CompareTo(Val(y.Name))
+                            Return CDbl(x.Name).CompareTo(CDbl(y.Name))
                         ElseIf IsDate(x.Name) And IsDate(y.Name) Then
                             Return DateTime.Parse(x.Name).CompareTo(DateTime.Parse(y.Name))
                         Else
@@ -241,7 +241,7 @@ Partial Public Class frmMain
                         End If
                     Else
                         If IsNumeric(x.Name) And IsNumeric(y.Name) Then
-                            Return Val(y.Name).CompareTo(Val(x.Name))
+                            Return CDbl(y.Name).CompareTo(CDbl(x.Name))
                         ElseIf IsDate(x.Name) And IsDate(y.Name) Then
                             Return DateTime.Parse(y.Name).CompareTo(DateTime.Parse(x.Name))
                         Else
@@ -251,7 +251,7 @@ Partial Public Class frmMain
                 Case 1
                     If _sortOrder = SortOrder.Ascending Then
                         If IsNumeric(x.Amount) And IsNumeric(y.Amount) Then
-                            Return Val(x.Amount).CompareTo(Val(y.Amount))
+                            Return CDbl(x.Amount).CompareTo(CDbl(y.Amount))
                         ElseIf IsDate(x.Amount) And IsDate(y.Amount) Then
                             Return DateTime.Parse(x.Amount).CompareTo(DateTime.Parse(y.Amount))
                         Else
@@ -259,7 +259,7 @@ Partial Public Class frmMain
                         End If
                     Else
                         If IsNumeric(y.Amount) And IsNumeric(x.Amount) Then
-                            Return Val(y.Amount).CompareTo(Val(x.Amount))
+                            Return CDbl(y.Amount).CompareTo(CDbl(x.Amount))
                         ElseIf IsDate(y.Amount) And IsDate(x.Amount) Then
                             Return DateTime.Parse(y.Amount).CompareTo(DateTime.Parse(x.Amount))
                         Else
@@ -269,7 +269,7 @@ Partial Public Class frmMain
                 Case 2
                     If _sortOrder = SortOrder.Ascending Then
                         If IsNumeric(x.Comment) And IsNumeric(y.Comment) Then
-                            Return Val(x.Comment).CompareTo(Val(y.Comment))
+                            Return CDbl(x.Comment).CompareTo(CDbl(y.Comment))
                         ElseIf IsDate(x.Comment) And IsDate(y.Comment) Then
                             Return DateTime.Parse(x.Comment).CompareTo(DateTime.Parse(y.Comment))
                         Else
@@ -277,7 +277,7 @@ Partial Public Class frmMain
                         End If
                     Else
                         If IsNumeric(y.Comment) And IsNumeric(x.Comment) Then
-                            Return Val(y.Comment).CompareTo(Val(x.Comment))
+                            Return CDbl(y.Comment).CompareTo(CDbl(x.Comment))
                         ElseIf IsDate(y.Comment) And IsDate(x.Comment) Then
                             Return DateTime.Parse(y.Comment).CompareTo(DateTime.Parse(x.Comment))
                         Else

@@ -457,6 +457,8 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub LoadMessages(ByVal e As String)
+        Dim oRead As OleDb.OleDbDataReader = Nothing
+        Dim oSelectRead As OleDb.OleDbDataReader = Nothing
         Try
             Dim sSelect As String = String.Empty
 
@@ -484,8 +486,6 @@ Partial Public Class frmMain
 
             Dim oContacts As New Database
             Dim oGroups As New MessageRepository
-            Dim oRead As OleDb.OleDbDataReader
-            Dim oSelectRead As OleDb.OleDbDataReader
 
             ' An empty filter loads every contact with mode 0. Any other text is passed through
             ' with mode 1.
@@ -549,6 +549,8 @@ Partial Public Class frmMain
                 contactListView.Items.Item(contactListView.Items.Count - 1).Selected = True
             End If
         Catch ex As Exception
+            If oRead IsNot Nothing Then oRead.Close()
+            If oSelectRead IsNot Nothing Then oSelectRead.Close()
             ' Logs and swallows the error. The view keeps whatever rows were loaded before the
             ' failure, and its size stays at 0 if the failure came before the size was set.
             AppHelper.AppendLog(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)

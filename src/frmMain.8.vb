@@ -109,7 +109,7 @@ Partial Public Class frmMain
                     _pauseEvent.WaitOne()
                 End If
                 If _contactTable(rowIndex, 0) = StringResolver.ResolveString(1411193272) Then
-                    _sentCount += 1
+                    Interlocked.Increment(_sentCount)
                     SetSecondaryStatusText(Replace(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411210267)).Replace(StringResolver.ResolveString(1411186851), (_sentCount + _completedCount).ToString), StringResolver.ResolveString(1411190879), _columnCount.ToString, 1, -1))
                     messageId = CLng(_contactTable(rowIndex, 1))
                     recipientGroup = _contactTable(rowIndex, 2)
@@ -179,7 +179,9 @@ Partial Public Class frmMain
 
                         ' Coding values 7, 8 and 16 each get their own name, and any other value
                         ' gets a fallback name.
-                        If CDbl(codingType) = 7 Then
+                        If Not IsNumeric(codingType) Then
+                            codingName = StringResolver.ResolveString(1411211361)
+                        ElseIf CDbl(codingType) = 7 Then
                             codingName = StringResolver.ResolveString(1411211337)
                         ElseIf CDbl(codingType) = 8 Then
                             codingName = StringResolver.ResolveString(1411211359)
@@ -213,12 +215,14 @@ Partial Public Class frmMain
                         ' row in flight, 3 sends and 1 failure leave _sentCount at 3 and
                         ' _completedCount at 1. The status text then shows 4 processed, while the
                         ' progress bar shows 3.
-                        _sentCount -= 1
+                        Interlocked.Decrement(_sentCount)
                         _completedCount += 1
 
                         Dim failedCodingName As String
 
-                        If CDbl(codingType) = 7 Then
+                        If Not IsNumeric(codingType) Then
+                            failedCodingName = StringResolver.ResolveString(1411211361)
+                        ElseIf CDbl(codingType) = 7 Then
                             failedCodingName = StringResolver.ResolveString(1411211337)
                         ElseIf CDbl(codingType) = 8 Then
                             failedCodingName = StringResolver.ResolveString(1411211359)
@@ -252,6 +256,9 @@ Partial Public Class frmMain
 
             SetListViewSubItemText(groupIndex, 1, Replace(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411210296)).Replace(StringResolver.ResolveString(1411186851), portName), StringResolver.ResolveString(1411190879), Now.ToLongTimeString.ToString, 1, -1))
         Catch ex As Exception
+            ' A row that fails midway leaves its lock to the other workers.
+            If Monitor.IsEntered(MonitorLock) Then Monitor.Exit(MonitorLock)
+            If Monitor.IsEntered(MonitorLock2) Then Monitor.Exit(MonitorLock2)
             Dim errorText As String = StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace
             AppHelper.ReportError(errorText)
         Finally
@@ -607,6 +614,8 @@ Partial Public Class frmMain
                             messageData.Tables(StringResolver.ResolveString(1411200495)).Rows.Add(newRow)
                         End If
                     Catch ex As Exception
+                        ' The skipped message is not copied, so it is not deleted from the modem.
+                        deleteAfterRead = False
                         Continue For
                     End Try
                 Next
@@ -640,6 +649,7 @@ Partial Public Class frmMain
                                     messageData.Tables(StringResolver.ResolveString(1411200495)).Rows.Add(secondRow)
                                 End If
                             Catch ex As Exception
+                                deleteAfterRead = False
                                 Continue For
                             End Try
                         Next

@@ -42,8 +42,9 @@ Public Class frmSearch
         Dim ValueString As String
 
         ValueString = pSearch
-        ' "/" is the escape mark and is itself left unescaped. Order doesn't matter, because no
-        ' inserted "/" is a later target. Example: 50%_a"b becomes 50/%/_ab.
+        ' "/" is the escape mark, so it is doubled first, before the marks below add theirs.
+        ' Example: 5/0%_a"b becomes 5//0/%/_ab.
+        ValueString = ValueString.Replace("/", "//")
         ValueString = ValueString.Replace("%", "/%")
         ValueString = ValueString.Replace("^", "/^")
         ValueString = ValueString.Replace("_", "/_")

@@ -1,8 +1,8 @@
 Imports System.IO
 
 ''' <summary>
-''' The forms whose jobs go through the data classes: the scheduler and the message export, each on
-''' a fresh database.
+''' The forms whose jobs go through the data classes: the scheduler, the message export and the
+''' database conversion, each on a fresh database.
 ''' </summary>
 <TestFixture>
 Public Class FormsDataTests
@@ -73,6 +73,21 @@ Public Class FormsDataTests
         Assert.That(weekly, [Is].Null)
         Assert.That(shown, [Is].EqualTo({AppHelper.Resources2.GetString("msg137")}))
         Assert.That(stayedOpen, [Is].True)
+    End Sub
+
+    <Test>
+    Public Sub ConvertCopiesTheFileItShowsAfterABrowseWasCancelled()
+        Dim chosen = Path.Combine(m_sFolder, "old.mdb")
+        File.WriteAllText(chosen, "old database")
+        Using convert As New LannoRel.frmConvert
+            convert.Show()
+            convert.txtFileName.Text = chosen
+            ' What a cancelled Browse leaves: the dialog's file name cleared, the box unchanged.
+            convert.OpenFileDialog1.FileName = String.Empty
+            ' The copy's connection string is hidden (frmConvert.vb:62), so the conversion stops there.
+            Assert.Catch(Sub() convert.btnConvert.PerformClick())
+        End Using
+        Assert.That(File.ReadAllText(Path.Combine(LannoRel.AppHelper.DataFolder(), "backup.mdb")), [Is].EqualTo("old database"))
     End Sub
 
     <Test>

@@ -176,6 +176,26 @@ Public Class MainJobsTests
     End Sub
 
     <Test>
+    Public Sub TheEndOfASendRunFreesTheSendLockEvenWhenItsSummaryFails()
+        ' The last worker of a run of one message ends. Its summary text is a hidden resource key
+        ' (frmMain.11.vb:473), so the summary fails and is reported.
+        GetType(frmMain).GetField("_errorCount", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(_main, 1)
+        GetType(frmMain).GetField("_columnCount", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(_main, 1)
+        CType(Field("_failureCallback"), frmMain.SendSmsCompleteHandler).Invoke()
+        Dim taken As Boolean
+        Dim worker As New Thread(Sub()
+                                     taken = Monitor.TryEnter(frmMain.MonitorLock, 1000)
+                                     If taken Then Monitor.Exit(frmMain.MonitorLock)
+                                 End Sub)
+        worker.Start()
+        worker.Join()
+        For Each report As frmErrorReport In Application.OpenForms.OfType(Of frmErrorReport)().ToList()
+            report.Close()
+        Next
+        Assert.That(taken, [Is].True)
+    End Sub
+
+    <Test>
     Public Sub EachMissedCallReadEndsInItsHandlerSoTheNextCanStart()
         Dim ends As Integer = 0
         Dim counted As frmMain.CompletionCallback = Sub() Interlocked.Increment(ends)
