@@ -253,7 +253,7 @@ Partial Public Class frmMain
     ''' so one row means one send call.
     ''' </summary>
     Private Sub LoadMessageList(ByVal recordId As Long)
-        Dim reader As OleDb.OleDbDataReader = Nothing
+        Dim reader As OleDb.OleDbDataReader
         Dim writer As StreamWriter = Nothing
         Try
             Dim sql As String = String.Empty
@@ -336,7 +336,7 @@ Partial Public Class frmMain
     ''' they are, and the saved line has no third field.
     ''' </summary>
     Private Sub LoadDetailRecords(ByVal recordId As Long)
-        Dim reader As OleDb.OleDbDataReader = Nothing
+        Dim reader As OleDb.OleDbDataReader
         Dim writer As StreamWriter = Nothing
         Try
             Dim sql As String = String.Empty

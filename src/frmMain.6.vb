@@ -457,8 +457,8 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub LoadMessages(ByVal e As String)
-        Dim oRead As OleDb.OleDbDataReader = Nothing
-        Dim oSelectRead As OleDb.OleDbDataReader = Nothing
+        Dim oRead As OleDb.OleDbDataReader
+        Dim oSelectRead As OleDb.OleDbDataReader
         Try
             Dim sSelect As String = String.Empty
 

@@ -106,8 +106,10 @@ Public Class FormsDataTests
             Assert.That(export.ExportButton.Visible, [Is].True)
             FormsSupport.ClosingMessageBoxes(Sub() export.ExportButton.PerformClick())
             Assert.That(File.Exists(target), [Is].True)
-            ' The inbox query is hidden (Access.vb:75), so the export stops there and the form stays open.
+            ' The inbox query is hidden (Access.vb:75), so the export stops there, is reported, and the
+            ' form stays open.
             Assert.That(export.Visible, [Is].True)
+            FormsSupport.CloseErrorReports()
         End Using
     End Sub
 

@@ -33,6 +33,12 @@ Friend Module FormsSupport
         Return Application.OpenForms.OfType(Of T)().LastOrDefault()
     End Function
 
+    Public Sub CloseErrorReports()
+        For Each report As LannoRel.frmErrorReport In Application.OpenForms.OfType(Of LannoRel.frmErrorReport)().ToList()
+            report.Close()
+        Next
+    End Sub
+
     Public Sub DisposeOpenForms()
         For Each form As Form In Application.OpenForms.Cast(Of Form)().ToList()
             form.Dispose()

@@ -189,9 +189,7 @@ Public Class MainJobsTests
                                  End Sub)
         worker.Start()
         worker.Join()
-        For Each report As frmErrorReport In Application.OpenForms.OfType(Of frmErrorReport)().ToList()
-            report.Close()
-        Next
+        CloseErrorReports()
         Assert.That(taken, [Is].True)
     End Sub
 
@@ -229,9 +227,7 @@ Public Class MainJobsTests
             RemoveHandler _main.ReadPollSMSComplete, counted
             Within(Function() CInt(Field("_activeJobs")) = 0)
             Application.DoEvents()
-            For Each report As frmErrorReport In Application.OpenForms.OfType(Of frmErrorReport)().ToList()
-                report.Close()
-            Next
+            CloseErrorReports()
         End Try
     End Sub
 

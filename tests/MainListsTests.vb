@@ -298,9 +298,7 @@ Public Class MainListsTests
             End Using
         Finally
             _main.scheduleMessageButton.PerformClick()
-            For Each report As frmErrorReport In Application.OpenForms.OfType(Of frmErrorReport)().ToList()
-                report.Close()
-            Next
+            CloseErrorReports()
         End Try
     End Sub
 
