@@ -309,7 +309,7 @@ Partial Public Class frmMain
         Try
             Dim info = String.Empty
             Dim config As New ConfigLoader
-            Dim lines = config.cfh()
+            Dim lines = config.GetPortNames()
             Dim line As String
             AppHelper.pp = StringResolver.ResolveString(1411212499)
             Activate()

@@ -46,42 +46,42 @@ Partial Public Class frmMain
                 Me.AddListViewItem(deviceName, groupIndex, AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212115)) & portName, StringResolver.ResolveString(1411193272))
             End SyncLock
 
-            modem.ou(portName)
-            modem.os(CInt(_groupTable(groupIndex, 2)))
-            modem.ou(CInt(_groupTable(groupIndex, 3)))
-            modem.os(_groupTable(groupIndex, 4))
-            modem.ot(_groupTable(groupIndex, 5))
-            modem.oy(CInt(_groupTable(groupIndex, 6)))
+            modem.SetDeviceName(portName)
+            modem.SetBaudRate(CInt(_groupTable(groupIndex, 2)))
+            modem.SetDataBits(CInt(_groupTable(groupIndex, 3)))
+            modem.SetParity(_groupTable(groupIndex, 4))
+            modem.SetStopBits(_groupTable(groupIndex, 5))
+            modem.SetFlowControl(CInt(_groupTable(groupIndex, 6)))
             initCommand = _groupTable(groupIndex, 7)
             modem.ow(_groupTable(groupIndex, 8))
-            modem.ow(CInt(_groupTable(groupIndex, 9)))
-            modem.ov(_retryCount)
-            modem.ox(_maxRetries)
-            modem.ov(_defaultSender)
-            modem.oz(_connectionString)
-            modem.ou(_deliveryReport)
-            ' A non-empty _lastCommand turns on ov(True) and passes pa a text built from it and
-            ' this worker's device name.
+            modem.SetTimeout(CInt(_groupTable(groupIndex, 9)))
+            modem.SetRetryCount(_retryCount)
+            modem.SetMaxRetries(_maxRetries)
+            modem.SetDefaultSender(_defaultSender)
+            modem.SetConnectionString(_connectionString)
+            modem.SetDeliveryReport(_deliveryReport)
+            ' A non-empty _lastCommand turns on SetLogging(True) and passes SetLogFile a text built
+            ' from it and this worker's device name.
             If _lastCommand.Length > 0 Then
-                modem.ov(True)
-                modem.pa(_lastCommand & StringResolver.ResolveString(1411199805) & deviceName & StringResolver.ResolveString(1411212134))
+                modem.SetLogging(True)
+                modem.SetLogFile(_lastCommand & StringResolver.ResolveString(1411199805) & deviceName & StringResolver.ResolveString(1411212134))
             End If
 
             ' Basic, Standard, Enterprise and Corporate get the first set of values, and
             ' Professional and Ultimate get the second. None skips the call.
             If _currentState <> ModemState.None Then
                 If _currentState = ModemState.Basic Or _currentState = ModemState.Standard Or _currentState = ModemState.Enterprise Or _currentState = ModemState.Corporate Then
-                    modem.os(StringResolver.ResolveString(1411212155), StringResolver.ResolveString(1411212166), StringResolver.ResolveString(1411212178))
+                    modem.SendInit(StringResolver.ResolveString(1411212155), StringResolver.ResolveString(1411212166), StringResolver.ResolveString(1411212178))
                 Else
-                    modem.os(StringResolver.ResolveString(1411212155), StringResolver.ResolveString(1411212210), StringResolver.ResolveString(1411212254))
+                    modem.SendInit(StringResolver.ResolveString(1411212155), StringResolver.ResolveString(1411212210), StringResolver.ResolveString(1411212254))
                 End If
             End If
 
-            ' With an init command, the result of ox is judged by oz() = 0. Without one, cgm()
-            ' decides. Either failure ends this worker before any row of _contactTable is touched.
+            ' With an init command, the result of Connect is judged by GetResults() = 0. Without one,
+            ' AutoConnect() decides. Either failure ends this worker before any row of _contactTable is touched.
             If initCommand <> String.Empty Then
-                modem.ox(initCommand)
-                Select Case modem.oz()
+                modem.Connect(initCommand)
+                Select Case modem.GetResults()
                     Case 0
                         ' Replace with start 1 and count -1 replaces every occurrence of the
                         ' second placeholder, here with the current time.
@@ -91,11 +91,11 @@ Partial Public Class frmMain
                         Return
                 End Select
             Else
-                connected = modem.cgm()
+                connected = modem.AutoConnect()
                 If connected Then
                     SetListViewSubItemText(groupIndex, 1, Replace(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212258)).Replace(StringResolver.ResolveString(1411186851), portName), StringResolver.ResolveString(1411190879), Now.ToLongTimeString.ToString, 1, -1))
                 Else
-                    SetListViewSubItemText(groupIndex, 1, Replace(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411210244)).Replace(StringResolver.ResolveString(1411186851), portName), StringResolver.ResolveString(1411190879), modem.cgi(), 1, -1))
+                    SetListViewSubItemText(groupIndex, 1, Replace(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411210244)).Replace(StringResolver.ResolveString(1411186851), portName), StringResolver.ResolveString(1411190879), modem.GetLastError(), 1, -1))
                     Return
                 End If
             End If
@@ -128,14 +128,15 @@ Partial Public Class frmMain
                     Monitor.Exit(MonitorLock)
 
                     ' One coding value takes the path that also sends messageSuffix and calls
-                    ' pj(). Every other value must parse as an integer for ot.
+                    ' SendPreparedMessage(). Every other value must parse as an integer for
+                    ' SetCodingType.
                     If codingType = StringResolver.ResolveString(1411210273) Then
-                        modem.os(phoneNumber, messageText, messageSuffix, _autoSend)
-                        modem.pj()
+                        modem.PrepareMessage(phoneNumber, messageText, messageSuffix, _autoSend)
+                        modem.SendPreparedMessage()
                     Else
-                        modem.ot(CInt(codingType))
+                        modem.SetCodingType(CInt(codingType))
                         modem.os(extraFlag)
-                        modem.os(messageText, phoneNumber, _autoSend, reportFlag)
+                        modem.SendMessage(messageText, phoneNumber, _autoSend, reportFlag)
                     End If
 
                     sentTime = Now
@@ -144,8 +145,8 @@ Partial Public Class frmMain
                     ' database save, the list updates and the progress value.
                     Monitor.Enter(MonitorLock2)
                     ' A result of 0 counts as success for the send just made. Any other value goes
-                    ' to the failure branch, which stores cgi() as the record's slug.
-                    If modem.oz() = 0 Then
+                    ' to the failure branch, which stores GetLastError() as the record's slug.
+                    If modem.GetResults() = 0 Then
                         Dim record As PageRecord = New PageRecord
                         Dim itemManager As ItemManager = New ItemManager
 
@@ -205,7 +206,7 @@ Partial Public Class frmMain
                             .SetParentId(2)
                             .SetUpdatedAt(sentTime)
                             .SetAuthor(deviceName)
-                            .SetSlug(modem.cgi())
+                            .SetSlug(modem.GetLastError())
                             .SetId(CInt(messageId))
                             failedManager.SetMode(1)
                             failedManager.SaveItem(failedRecord)
@@ -232,7 +233,7 @@ Partial Public Class frmMain
                             failedCodingName = StringResolver.ResolveString(1411211361)
                         End If
 
-                        ArchiveItems.Add(New ContactEntry(messageId.ToString, recipientGroup, phoneNumber, CStr(messageText & IIf(codingType = StringResolver.ResolveString(1411210273), StringResolver.ResolveString(1411211461) & messageSuffix, String.Empty)), deviceName, scheduledDate.ToString, sentTime.ToString, modem.cgi(), failedCodingName, If(reportFlag, StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324)), If(extraFlag, StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324))))
+                        ArchiveItems.Add(New ContactEntry(messageId.ToString, recipientGroup, phoneNumber, CStr(messageText & IIf(codingType = StringResolver.ResolveString(1411210273), StringResolver.ResolveString(1411211461) & messageSuffix, String.Empty)), deviceName, scheduledDate.ToString, sentTime.ToString, modem.GetLastError(), failedCodingName, If(reportFlag, StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324)), If(extraFlag, StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324))))
                         RefreshMissCallView()
                     End If
 
@@ -493,7 +494,7 @@ Partial Public Class frmMain
                     ' Unlike the send path, every edition other than None gets the first set of
                     ' values here.
                     If _currentState <> ModemState.None Then
-                        modem.os(StringResolver.ResolveString(1411212155), StringResolver.ResolveString(1411212166), StringResolver.ResolveString(1411212178))
+                        modem.SendInit(StringResolver.ResolveString(1411212155), StringResolver.ResolveString(1411212166), StringResolver.ResolveString(1411212178))
                     End If
                 End If
             End Using
@@ -506,22 +507,22 @@ Partial Public Class frmMain
                     reader.Read()
                     portName = CStr(reader(StringResolver.ResolveString(1411196469)))
                     SetSecondaryStatusText(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212115)) & portName)
-                    modem.ou(portName)
-                    modem.os(CInt(reader(StringResolver.ResolveString(1411196510))))
-                    modem.ou(CInt(reader(StringResolver.ResolveString(1411196543))))
-                    modem.os(CStr(reader(StringResolver.ResolveString(1411196546))))
-                    modem.ot(CStr(reader(StringResolver.ResolveString(1411196577))))
-                    modem.oy(CInt(reader(StringResolver.ResolveString(1411196611))))
+                    modem.SetDeviceName(portName)
+                    modem.SetBaudRate(CInt(reader(StringResolver.ResolveString(1411196510))))
+                    modem.SetDataBits(CInt(reader(StringResolver.ResolveString(1411196543))))
+                    modem.SetParity(CStr(reader(StringResolver.ResolveString(1411196546))))
+                    modem.SetStopBits(CStr(reader(StringResolver.ResolveString(1411196577))))
+                    modem.SetFlowControl(CInt(reader(StringResolver.ResolveString(1411196611))))
                     initCommand = CStr(reader(StringResolver.ResolveString(1411196646)))
-                    modem.ow(CInt(reader(StringResolver.ResolveString(1411196694))))
-                    modem.ot(CBool(reader(StringResolver.ResolveString(1411195395))))
+                    modem.SetTimeout(CInt(reader(StringResolver.ResolveString(1411196694))))
+                    modem.SetConcatenate(CBool(reader(StringResolver.ResolveString(1411195395))))
                     memoryType = CStr(reader(StringResolver.ResolveString(1411195445)))
                     readMode = CShort(reader(StringResolver.ResolveString(1411195474)))
                     deleteAfterRead = CBool(reader(StringResolver.ResolveString(1411195369)))
 
                     If _lastCommand.Length > 0 Then
-                        modem.ov(True)
-                        modem.pa(CStr(_lastCommand & StringResolver.ResolveString(1411199805) & reader(StringResolver.ResolveString(1411197028)) & StringResolver.ResolveString(1411212134)))
+                        modem.SetLogging(True)
+                        modem.SetLogFile(CStr(_lastCommand & StringResolver.ResolveString(1411199805) & reader(StringResolver.ResolveString(1411197028)) & StringResolver.ResolveString(1411212134)))
                     End If
                 Else
                     MessageBox.Show(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411210319)), AppHelper.Resources2.GetString(StringResolver.ResolveString(1411210307)), MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, AppHelper.MessageOptions)
@@ -537,26 +538,26 @@ Partial Public Class frmMain
 
             If initCommand <> String.Empty Then
                 SetSecondaryStatusText(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212115)) & portName)
-                modem.ox(initCommand)
-                Select Case modem.oz()
+                modem.Connect(initCommand)
+                Select Case modem.GetResults()
                     Case 0
                         SetStatusText(Replace(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212258)).Replace(StringResolver.ResolveString(1411186851), portName), StringResolver.ResolveString(1411190879), Now.ToLongTimeString.ToString, 1, -1))
                     Case Else
                         SetSecondaryStatusText(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212273)))
                         Exit Sub
                 End Select
-            ElseIf modem.cgm() Then
+            ElseIf modem.AutoConnect() Then
                 SetSecondaryStatusText(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212115)) & portName)
                 SetStatusText(Replace(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212258)).Replace(StringResolver.ResolveString(1411186851), portName), StringResolver.ResolveString(1411190879), Now.ToLongTimeString.ToString, 1, -1))
             Else
-                SetSecondaryStatusText(Replace(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411210244)).Replace(StringResolver.ResolveString(1411186851), portName), StringResolver.ResolveString(1411190879), modem.cgi(), 1, -1))
+                SetSecondaryStatusText(Replace(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411210244)).Replace(StringResolver.ResolveString(1411186851), portName), StringResolver.ResolveString(1411190879), modem.GetLastError(), 1, -1))
                 Exit Sub
             End If
 
-            modem.oy(memoryType)
+            modem.SelectMemory(memoryType)
             SetSecondaryStatusText(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411210327)))
-            If modem.oz() <> 0 Then
-                SetSecondaryStatusText(modem.cgi())
+            If modem.GetResults() <> 0 Then
+                SetSecondaryStatusText(modem.GetLastError())
                 Exit Sub
             End If
 
@@ -575,21 +576,21 @@ Partial Public Class frmMain
 
             ' Mode 4 reads with 1 here and adds a second pass with 0 after the first batch.
             If readMode <> 4 Then
-                modem.cfj(readMode)
+                modem.ListMessages(readMode)
             Else
-                modem.cfj(1)
+                modem.ListMessages(1)
             End If
 
-            If modem.oz() <> 0 Then
-                SetSecondaryStatusText(modem.cgi())
+            If modem.GetResults() <> 0 Then
+                SetSecondaryStatusText(modem.GetLastError())
                 Exit Sub
             End If
 
             boldFont = New Font(inboxListView.Font, FontStyle.Bold)
             messageData = repository.ccj()
 
-            If modem.cgw() > 0 Then
-                messageCount = modem.cgw()
+            If modem.GetMessageCount() > 0 Then
+                messageCount = modem.GetMessageCount()
                 For index = 1 To messageCount
                     ' A stamp that is too short or not numeric throws, and only that message is
                     ' skipped.
@@ -599,8 +600,8 @@ Partial Public Class frmMain
                         ' 05/03/24,14:07:09 gives day 5, month 3, year 24 and 14:07:09.
                         ' ToFourDigitYear places 24 in a century by the calendar's
                         ' TwoDigitYearMax.
-                        year = calendar.ToFourDigitYear(CInt(modem.cgh(index).Substring(6, 2)))
-                        receivedTime = New DateTime(year, CInt(modem.cgh(index).Substring(3, 2)), CInt(modem.cgh(index).Substring(0, 2)), CInt(modem.cgh(index).Substring(9, 2)), CInt(modem.cgh(index).Substring(12, 2)), CInt(modem.cgh(index).Substring(15, 2)))
+                        year = calendar.ToFourDigitYear(CInt(modem.GetMessageTime(index).Substring(6, 2)))
+                        receivedTime = New DateTime(year, CInt(modem.GetMessageTime(index).Substring(3, 2)), CInt(modem.GetMessageTime(index).Substring(0, 2)), CInt(modem.GetMessageTime(index).Substring(9, 2)), CInt(modem.GetMessageTime(index).Substring(12, 2)), CInt(modem.GetMessageTime(index).Substring(15, 2)))
                         ' A row is added only when the filter built from receivedTime finds
                         ' nothing, so a message matching an existing row is not stored twice. CStr
                         ' formats the time with the thread's current culture.
@@ -608,8 +609,8 @@ Partial Public Class frmMain
 
                         If matches.Length = 0 Then
                             newRow = messageData.Tables(StringResolver.ResolveString(1411200495)).NewRow()
-                            newRow(1) = modem.cfv(index)
-                            newRow(2) = modem.cfi(index)
+                            newRow(1) = modem.GetMessageNumber(index)
+                            newRow(2) = modem.GetMessageText(index)
                             newRow(3) = receivedTime
                             messageData.Tables(StringResolver.ResolveString(1411200495)).Rows.Add(newRow)
                         End If
@@ -624,27 +625,27 @@ Partial Public Class frmMain
                 ' copied into messageData, and only when the count was above zero.
                 If deleteAfterRead Then
                     SetSecondaryStatusText(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411210423)).Replace(StringResolver.ResolveString(1411190879), modeLabel))
-                    modem.cgs()
+                    modem.DeleteListedMessages()
                 End If
             End If
 
             If readMode = 4 Then
                 SetSecondaryStatusText(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411210437)))
-                modem.cfj(0)
-                If modem.oz() = 0 Then
-                    If modem.cgw() > 0 Then
+                modem.ListMessages(0)
+                If modem.GetResults() = 0 Then
+                    If modem.GetMessageCount() > 0 Then
                         previousCount = messageCount
-                        messageCount = modem.cgw()
+                        messageCount = modem.GetMessageCount()
                         For secondIndex = 1 To messageCount
                             Try
-                                year = calendar.ToFourDigitYear(CInt(modem.cgh(secondIndex).Substring(6, 2)))
-                                receivedTime = New DateTime(year, CInt(modem.cgh(secondIndex).Substring(3, 2)), CInt(modem.cgh(secondIndex).Substring(0, 2)), CInt(modem.cgh(secondIndex).Substring(9, 2)), CInt(modem.cgh(secondIndex).Substring(12, 2)), CInt(modem.cgh(secondIndex).Substring(15, 2)))
+                                year = calendar.ToFourDigitYear(CInt(modem.GetMessageTime(secondIndex).Substring(6, 2)))
+                                receivedTime = New DateTime(year, CInt(modem.GetMessageTime(secondIndex).Substring(3, 2)), CInt(modem.GetMessageTime(secondIndex).Substring(0, 2)), CInt(modem.GetMessageTime(secondIndex).Substring(9, 2)), CInt(modem.GetMessageTime(secondIndex).Substring(12, 2)), CInt(modem.GetMessageTime(secondIndex).Substring(15, 2)))
                                 secondMatches = messageData.Tables(StringResolver.ResolveString(1411200495)).Select(StringResolver.ResolveString(1411210408) & CStr(receivedTime) & StringResolver.ResolveString(1411211874))
 
                                 If secondMatches.Length = 0 Then
                                     secondRow = messageData.Tables(StringResolver.ResolveString(1411200495)).NewRow()
-                                    secondRow(1) = modem.cfv(secondIndex)
-                                    secondRow(2) = modem.cfi(secondIndex)
+                                    secondRow(1) = modem.GetMessageNumber(secondIndex)
+                                    secondRow(2) = modem.GetMessageText(secondIndex)
                                     secondRow(3) = receivedTime
                                     messageData.Tables(StringResolver.ResolveString(1411200495)).Rows.Add(secondRow)
                                 End If
@@ -656,7 +657,7 @@ Partial Public Class frmMain
 
                         If deleteAfterRead Then
                             SetSecondaryStatusText(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411210459)))
-                            modem.cgs()
+                            modem.DeleteListedMessages()
                         End If
 
                         ' The total covers both passes, so 3 messages in the first pass and 2 in

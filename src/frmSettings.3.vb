@@ -509,7 +509,7 @@ Partial Public Class frmSettings
             ''take the last part of the command
             strPartialCommand = arrCommand(UBound(arrCommand))
             ' The terminating key, either carriage return or Ctrl+Z, is sent with the command.
-            strFullCommand = _modem.cfz(strPartialCommand & pE.KeyChar)
+            strFullCommand = _modem.SendCommand(strPartialCommand & pE.KeyChar)
             If _modem.GetResults() = 0 Then
                 ' Len is used as a Boolean here, so an empty response appends nothing.
                 If Len(strFullCommand) Then
@@ -584,22 +584,22 @@ Partial Public Class frmSettings
             pnlModemDetect.Visible = True
 
             ''Set the settings in PORT detection
-            oPort.os(CInt(cboBaudRate.SelectedItem.ToString))
-            oPort.ou(CInt(cboDataBits.SelectedItem.ToString))
+            oPort.SetBaudRate(CInt(cboBaudRate.SelectedItem.ToString))
+            oPort.SetDataBits(CInt(cboDataBits.SelectedItem.ToString))
             oPort.SetParity(cboParity.SelectedItem.ToString.Substring(0, 1))
             oPort.SetStopBits(cboStopBits.SelectedItem.ToString)
             Dim strFlowControl As String = cboFlowControl.SelectedItem.ToString
             Select Case strFlowControl
                 Case StringResolver.ResolveString(1411206133)
-                    oPort.oy(0)
+                    oPort.SetFlowControl(0)
                 Case StringResolver.ResolveString(1411204110)
-                    oPort.oy(1)
+                    oPort.SetFlowControl(1)
                 Case StringResolver.ResolveString(1411204127)
-                    oPort.oy(2)
+                    oPort.SetFlowControl(2)
             End Select
 
             ''Get the list of ports
-            arrPorts = oPort.cfh()
+            arrPorts = oPort.GetPortNames()
 
             ''Set lower bound, upper bound and current value
             With pgModemDetect
@@ -619,7 +619,7 @@ Partial Public Class frmSettings
                 ' This lets the status label repaint while each port is probed in turn on the UI
                 ' thread.
                 Application.DoEvents()
-                strPortDetected = oPort.os(arrPorts(intCount), 500)
+                strPortDetected = oPort.DetectModem(arrPorts(intCount), 500)
                 If strPortDetected <> String.Empty Then
                     blnPortFound = True
 

@@ -41,7 +41,7 @@ Partial Public Class frmSettings
             cboFlowControl.SelectedIndex = 0
 
             ' Element 0 of the port list is not a port.
-            Dim arrPorts() As String = oPort.cfh()
+            Dim arrPorts() As String = oPort.GetPortNames()
             For intCount As Integer = 1 To arrPorts.GetUpperBound(0)
                 lvPorts.Items.Add(New ListViewItem(New String() {arrPorts(intCount), String.Empty, String.Empty, String.Empty, String.Empty, String.Empty, String.Empty}))
             Next

@@ -2,8 +2,8 @@
 ' neither is in the files. The modem sits on the serial port that the ModemPort setting of the
 ' program's own config file names; on every other port no modem answers. It accepts what the
 ' program sets and sends there. It holds no messages or missed calls, as no network reaches it,
-' so its lists are empty. The short and readable names called by the code are both here; where
-' both plainly mean one operation, the short one hands on to the readable one.
+' so its lists are empty. The two setters whose meaning the code does not show keep their short
+' names.
 Imports System.Configuration
 Imports System.Globalization
 Imports System.IO
@@ -77,97 +77,60 @@ Friend NotInheritable Class ConfigLoader
         m_sDevice = value
     End Sub
 
-    Public Sub ou(ByVal value As String)
-        SetDeviceName(value)
-    End Sub
-
-    Public Sub SetParity(ByVal value As String)
-    End Sub
-
-    Public Sub os(ByVal value As String)
-        SetParity(value)
-    End Sub
-
-    Public Sub SetStopBits(ByVal value As String)
-    End Sub
-
-    Public Sub ot(ByVal value As String)
-        SetStopBits(value)
-    End Sub
-
-    Public Sub SetTimeout(ByVal value As Integer)
-    End Sub
-
-    Public Sub ow(ByVal value As Integer)
-        SetTimeout(value)
-    End Sub
-
-    Public Sub SetLogging(ByVal value As Boolean)
-        m_bLogging = value
-    End Sub
-
-    Public Sub ov(ByVal value As Boolean)
-        SetLogging(value)
-    End Sub
-
-    Public Sub SetLogFile(ByVal value As String)
-        m_sLogFile = value
-    End Sub
-
-    Public Sub pa(ByVal value As String)
-        SetLogFile(value)
-    End Sub
-
-    Public Sub SendInit(ByVal first As String, ByVal second As String, ByVal third As String)
-    End Sub
-
-    Public Sub os(ByVal first As String, ByVal second As String, ByVal third As String)
-        SendInit(first, second, third)
-    End Sub
-
-    Public Sub SetPortNumber(ByVal value As Integer)
-    End Sub
-
     Public Sub SetBaudRate(ByVal value As Integer)
     End Sub
 
     Public Sub SetDataBits(ByVal value As Integer)
     End Sub
 
-    Public Sub os(ByVal value As Integer)
+    Public Sub SetParity(ByVal value As String)
+    End Sub
+
+    Public Sub SetStopBits(ByVal value As String)
+    End Sub
+
+    Public Sub SetFlowControl(ByVal value As Integer)
+    End Sub
+
+    Public Sub SetTimeout(ByVal value As Integer)
+    End Sub
+
+    Public Sub SetLogging(ByVal value As Boolean)
+        m_bLogging = value
+    End Sub
+
+    Public Sub SetLogFile(ByVal value As String)
+        m_sLogFile = value
+    End Sub
+
+    Public Sub SendInit(ByVal first As String, ByVal second As String, ByVal third As String)
+    End Sub
+
+    Public Sub SetRetryCount(ByVal value As Integer)
+    End Sub
+
+    Public Sub SetMaxRetries(ByVal value As Integer)
+    End Sub
+
+    Public Sub SetDefaultSender(ByVal value As String)
+    End Sub
+
+    Public Sub SetConnectionString(ByVal value As String)
+    End Sub
+
+    Public Sub SetDeliveryReport(ByVal value As Boolean)
+    End Sub
+
+    Public Sub SetCodingType(ByVal value As Integer)
+    End Sub
+
+    Public Sub SetConcatenate(ByVal value As Boolean)
     End Sub
 
     Public Sub os(ByVal value As Boolean)
     End Sub
 
-    Public Sub ot(ByVal value As Integer)
-    End Sub
-
-    Public Sub ot(ByVal value As Boolean)
-    End Sub
-
-    Public Sub ou(ByVal value As Integer)
-    End Sub
-
-    Public Sub ou(ByVal value As Boolean)
-    End Sub
-
-    Public Sub ov(ByVal value As Integer)
-    End Sub
-
-    Public Sub ov(ByVal value As String)
-    End Sub
-
     Public Sub ow(ByVal value As String)
-    End Sub
-
-    Public Sub ox(ByVal value As Integer)
-    End Sub
-
-    Public Sub oy(ByVal value As Integer)
-    End Sub
-
-    Public Sub oz(ByVal value As String)
     End Sub
 
 #End Region
@@ -177,7 +140,7 @@ Friend NotInheritable Class ConfigLoader
     ''' <summary>
     ''' The system's serial ports and the modem's, from index 1; index 0 is left empty.
     ''' </summary>
-    Public Function cfh() As String()
+    Public Function GetPortNames() As String()
         Dim ports As New List(Of String)
         ports.Add(Nothing)
         ports.AddRange(SerialPort.GetPortNames())
@@ -189,7 +152,7 @@ Friend NotInheritable Class ConfigLoader
     ''' <summary>
     ''' Asks the port for a modem: its port and name when one answers, else an empty string.
     ''' </summary>
-    Public Function os(ByVal port As String, ByVal timeout As Integer) As String
+    Public Function DetectModem(ByVal port As String, ByVal timeout As Integer) As String
         Dim device As String = m_sDevice
         m_sDevice = port
         Dim found As Boolean = Reach("ATI")
@@ -202,38 +165,22 @@ Friend NotInheritable Class ConfigLoader
         Reach(value)
     End Sub
 
-    Public Sub ox(ByVal value As String)
-        Connect(value)
-    End Sub
-
     Public Function AutoConnect() As Boolean
         Return Reach("AT")
-    End Function
-
-    Public Function cgm() As Boolean
-        Return AutoConnect()
     End Function
 
     Public Function GetResults() As Integer
         Return m_iResult
     End Function
 
-    Public Function oz() As Integer
-        Return GetResults()
-    End Function
-
     Public Function GetLastError() As String
         Return m_sLastError
-    End Function
-
-    Public Function cgi() As String
-        Return GetLastError()
     End Function
 
     ''' <summary>
     ''' A terminal command, ended by a carriage return or Ctrl+Z: the modem's acknowledgement.
     ''' </summary>
-    Public Function cfz(ByVal command As String) As String
+    Public Function SendCommand(ByVal command As String) As String
         Dim text As String = command.TrimEnd(ControlChars.Cr, ControlChars.Lf, ChrW(26)).Trim()
         If Not Reach(text) Then Return String.Empty
         Dim reply As String = "ERROR"
@@ -249,7 +196,7 @@ Friend NotInheritable Class ConfigLoader
     ''' <summary>
     ''' Chooses the message memory the modem reads.
     ''' </summary>
-    Public Sub oy(ByVal value As String)
+    Public Sub SelectMemory(ByVal value As String)
         Reach("memory " & value)
     End Sub
 
@@ -260,31 +207,31 @@ Friend NotInheritable Class ConfigLoader
     ''' <summary>
     ''' Lists the messages held with the status asked (0 unread, 1 read, 4 all).
     ''' </summary>
-    Public Sub cfj(ByVal mode As Integer)
+    Public Sub ListMessages(ByVal mode As Integer)
         m_pRead.Clear()
         Reach("list " & mode)
     End Sub
 
-    Public Function cgw() As Integer
+    Public Function GetMessageCount() As Integer
         Return m_pRead.Count
     End Function
 
-    Public Function cgh(ByVal index As Integer) As String
+    Public Function GetMessageTime(ByVal index As Integer) As String
         Return m_pRead(index - 1)(2)
     End Function
 
-    Public Function cfv(ByVal index As Integer) As String
+    Public Function GetMessageNumber(ByVal index As Integer) As String
         Return m_pRead(index - 1)(0)
     End Function
 
-    Public Function cfi(ByVal index As Integer) As String
+    Public Function GetMessageText(ByVal index As Integer) As String
         Return m_pRead(index - 1)(1)
     End Function
 
     ''' <summary>
     ''' Deletes from the modem the messages the last list gave.
     ''' </summary>
-    Public Sub cgs()
+    Public Sub DeleteListedMessages()
         Reach("delete")
     End Sub
 
@@ -304,18 +251,18 @@ Friend NotInheritable Class ConfigLoader
         Return m_pCalls(index - 1)
     End Function
 
-    Public Sub os(ByVal text As String, ByVal number As String, ByVal flag As Boolean, ByVal report As Boolean)
+    Public Sub SendMessage(ByVal text As String, ByVal number As String, ByVal flag As Boolean, ByVal report As Boolean)
         Reach("send " & number)
     End Sub
 
     ''' <summary>
-    ''' Makes ready a message that pj sends.
+    ''' Makes ready a message that SendPreparedMessage sends.
     ''' </summary>
-    Public Sub os(ByVal number As String, ByVal text As String, ByVal suffix As String, ByVal flag As Boolean)
+    Public Sub PrepareMessage(ByVal number As String, ByVal text As String, ByVal suffix As String, ByVal flag As Boolean)
         m_pPending = New String() {number, text, suffix}
     End Sub
 
-    Public Sub pj()
+    Public Sub SendPreparedMessage()
         If m_pPending Is Nothing Then
             m_iResult = 2
             m_sLastError = "No message to send."
