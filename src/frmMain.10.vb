@@ -99,12 +99,12 @@ Partial Public Class frmMain
 
                     End With
 
-                    SentItems.Add(New DetailRow(ID.ToString, StringResolver.ResolveString(1411209589), dset.Tables(0).Rows(i).Item(0).ToString, String.Empty, dset.Tables(0).Rows(i).Item(1).ToString, PopDate.ToString, SmsTypeText, If(alertButton.Checked, StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324)), If(concatenateButton.Checked, StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324))))
+                    OutboxItems.Add(New DetailRow(ID.ToString, StringResolver.ResolveString(1411209589), dset.Tables(0).Rows(i).Item(0).ToString, String.Empty, dset.Tables(0).Rows(i).Item(1).ToString, PopDate.ToString, SmsTypeText, If(alertButton.Checked, StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324)), If(concatenateButton.Checked, StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324))))
 
                     ' In virtual mode Items.Count equals VirtualListSize, so the size must be
                     ' raised before the last item is fetched for TopItem. With the new size, index
                     ' Count - 1 is the row just added.
-                    outboxListView.VirtualListSize = SentItems.Count
+                    outboxListView.VirtualListSize = OutboxItems.Count
                     outboxListView.TopItem = outboxListView.Items.Item(outboxListView.Items.Count - 1)
                     outboxListView.Refresh()
 
@@ -130,9 +130,9 @@ Partial Public Class frmMain
 
                     End With
 
-                    InboxItems.Add(New InboxMessage(ID.ToString, StringResolver.ResolveString(1411209589), dset.Tables(0).Rows(i).Item(0).ToString, dset.Tables(0).Rows(i).Item(1).ToString, PopDate.ToString, SmsTypeText, If(alertButton.Checked, StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324)), If(concatenateButton.Checked, StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324)), StringResolver.ResolveString(1411211815)))
+                    UnsentItems.Add(New InboxMessage(ID.ToString, StringResolver.ResolveString(1411209589), dset.Tables(0).Rows(i).Item(0).ToString, dset.Tables(0).Rows(i).Item(1).ToString, PopDate.ToString, SmsTypeText, If(alertButton.Checked, StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324)), If(concatenateButton.Checked, StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324)), StringResolver.ResolveString(1411211815)))
 
-                    unsentListView.VirtualListSize = InboxItems.Count
+                    unsentListView.VirtualListSize = UnsentItems.Count
                     unsentListView.TopItem = unsentListView.Items.Item(unsentListView.Items.Count - 1)
                     unsentListView.Refresh()
 
@@ -583,25 +583,25 @@ Partial Public Class frmMain
         lv.Columns(column).Tag = order
         Select Case kind
             Case ListCommand.List
-                TemplateItems.Sort(New DataRowComparer(column, order))
+                ScheduleItems.Sort(New DataRowComparer(column, order))
             Case ListCommand.Blacklist
-                QueueItems.Sort(New AddressRowComparer(column, order))
+                KeywordItems.Sort(New AddressRowComparer(column, order))
             Case ListCommand.Contacts
-                _contacts.Sort(New LogEntryComparer(column, order))
+                MissedCallItems.Sort(New LogEntryComparer(column, order))
             Case ListCommand.AddressBook
-                OutboxItems.Sort(New ContactRowComparer(column, order))
+                ContactItems.Sort(New ContactRowComparer(column, order))
             Case ListCommand.Groups
-                ReportItems.Sort(New ItemRecordComparer(column, order))
+                GroupItems.Sort(New ItemRecordComparer(column, order))
             Case ListCommand.Messages
-                MessageItems.Sort(New MessageComparer(column, order))
+                InboxItems.Sort(New MessageComparer(column, order))
             Case ListCommand.Outbox
-                SentItems.Sort(New NineFieldRowComparer(column, order))
+                OutboxItems.Sort(New NineFieldRowComparer(column, order))
             Case ListCommand.Inbox
-                InboxItems.Sort(New ColumnComparer(column, order))
+                UnsentItems.Sort(New ColumnComparer(column, order))
             Case ListCommand.Drafts
-                DraftItems.Sort(New DraftComparer(column, order))
+                SentItems.Sort(New DraftComparer(column, order))
             Case ListCommand.Archive
-                ArchiveItems.Sort(New ArchiveComparer(column, order))
+                FailedItems.Sort(New ArchiveComparer(column, order))
         End Select
         lv.Refresh()
     End Sub
@@ -723,7 +723,7 @@ Partial Public Class frmMain
 
         Dim enabled As Boolean
 
-        ' The buttons follow whether contactListView has rows, while the status text counts OutboxItems.
+        ' The buttons follow whether contactListView has rows, while the status text counts ContactItems.
         If contactListView.Items.Count = 0 Then enabled = False Else enabled = True
 
         composeContactItem.Enabled = enabled
@@ -734,7 +734,7 @@ Partial Public Class frmMain
         deleteContactButton.Enabled = enabled
         searchContactButton.Enabled = enabled
 
-        modeLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212970)) & StringResolver.ResolveString(1411210286) & OutboxItems.Count.ToString & StringResolver.ResolveString(1411212469)
+        modeLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212970)) & StringResolver.ResolveString(1411210286) & ContactItems.Count.ToString & StringResolver.ResolveString(1411212469)
 
     End Sub
 
@@ -750,7 +750,7 @@ Partial Public Class frmMain
         deleteKeywordButton.Enabled = enabled
         autoreplyButton.Enabled = enabled
 
-        modeLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411199908)) & StringResolver.ResolveString(1411210286) & QueueItems.Count.ToString & StringResolver.ResolveString(1411212469)
+        modeLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411199908)) & StringResolver.ResolveString(1411210286) & KeywordItems.Count.ToString & StringResolver.ResolveString(1411212469)
 
     End Sub
 
@@ -845,7 +845,7 @@ Partial Public Class frmMain
         forwardFailedButton.Enabled = enabled
         deleteFailedButton.Enabled = enabled
         resendFailedButton.Enabled = enabled
-        modeLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411187153)) & StringResolver.ResolveString(1411210286) & ArchiveItems.Count.ToString & StringResolver.ResolveString(1411212469)
+        modeLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411187153)) & StringResolver.ResolveString(1411210286) & FailedItems.Count.ToString & StringResolver.ResolveString(1411212469)
 
         ' Nodes(key) returns Nothing for an unknown key, so both folder keys must exist in
         ' treeViewMain. Image 3 marks a folder with entries and image 2 an empty one.
@@ -872,7 +872,7 @@ Partial Public Class frmMain
         composeGroupButton.Enabled = enabled
         deleteGroupButton.Enabled = enabled
 
-        modeLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212987)) & StringResolver.ResolveString(1411210286) & ReportItems.Count.ToString & StringResolver.ResolveString(1411212469)
+        modeLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212987)) & StringResolver.ResolveString(1411210286) & GroupItems.Count.ToString & StringResolver.ResolveString(1411212469)
 
     End Sub
 
@@ -911,7 +911,7 @@ Partial Public Class frmMain
             treeViewMain.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411212886)).ImageIndex = 2
         End If
 
-        modeLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212886)) & StringResolver.ResolveString(1411210286) & MessageItems.Count.ToString & StringResolver.ResolveString(1411212469)
+        modeLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212886)) & StringResolver.ResolveString(1411210286) & InboxItems.Count.ToString & StringResolver.ResolveString(1411212469)
 
     End Sub
 

@@ -33,7 +33,7 @@ Partial Public Class frmMain
             treeViewMain.Nodes(StringResolver.ResolveString(1411213132)).SelectedImageIndex = 2
             treeViewMain.Nodes(StringResolver.ResolveString(1411213132)).ImageIndex = 2
         End If
-        modeLabel.Text = StringResolver.ResolveString(1411209978) + _contacts.Count.ToString + StringResolver.ResolveString(1411212469)
+        modeLabel.Text = StringResolver.ResolveString(1411209978) + MissedCallItems.Count.ToString + StringResolver.ResolveString(1411212469)
     End Sub
     Private Sub RefreshContactState()
         ' An empty list also clears the three preview boxes, so no stale text stays on screen.
@@ -55,7 +55,7 @@ Partial Public Class frmMain
             forwardOutboxButton.Enabled = True
             deleteOutboxButton.Enabled = True
         End If
-        modeLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212920)) + StringResolver.ResolveString(1411210286) + SentItems.Count.ToString + StringResolver.ResolveString(1411212469)
+        modeLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212920)) + StringResolver.ResolveString(1411210286) + OutboxItems.Count.ToString + StringResolver.ResolveString(1411212469)
     End Sub
     Private Sub RefreshTemplateState()
         If schedulerListView.Items.Count = 0 Then
@@ -73,7 +73,7 @@ Partial Public Class frmMain
             deleteScheduleButton.Enabled = True
             editScheduleButton.Enabled = True
         End If
-        modeLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213006)) + StringResolver.ResolveString(1411210286) + TemplateItems.Count.ToString + StringResolver.ResolveString(1411212469)
+        modeLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213006)) + StringResolver.ResolveString(1411210286) + ScheduleItems.Count.ToString + StringResolver.ResolveString(1411212469)
     End Sub
     Private Sub RefreshArchiveState()
         If sentListView.Items.Count = 0 Then
@@ -94,7 +94,7 @@ Partial Public Class frmMain
             forwardSentButton.Enabled = True
             deleteSentButton.Enabled = True
         End If
-        modeLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212461)) + StringResolver.ResolveString(1411210286) + DraftItems.Count.ToString + StringResolver.ResolveString(1411212469)
+        modeLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212461)) + StringResolver.ResolveString(1411210286) + SentItems.Count.ToString + StringResolver.ResolveString(1411212469)
     End Sub
     Private Sub RefreshQueueState()
         If unsentListView.Items.Count = 0 Then
@@ -115,7 +115,7 @@ Partial Public Class frmMain
             forwardUnsentButton.Enabled = True
             deleteUnsentButton.Enabled = True
         End If
-        modeLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411187138)) + StringResolver.ResolveString(1411210286) + InboxItems.Count.ToString + StringResolver.ResolveString(1411212469)
+        modeLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411187138)) + StringResolver.ResolveString(1411210286) + UnsentItems.Count.ToString + StringResolver.ResolveString(1411212469)
         ' The folder node shows icon 3 while this list has items and icon 2 when it is empty.
         If unsentListView.Items.Count > 0 Then
             treeViewMain.Nodes(StringResolver.ResolveString(1411187144)).Nodes(StringResolver.ResolveString(1411187138)).SelectedImageIndex = 3
@@ -161,10 +161,10 @@ Partial Public Class frmMain
             Return
         End If
         _editMode = EditMode.Edit
-        autoreplyKeywordTextBox.Text = QueueItems(index).Name
-        autoReplyMessageTextBox.Text = QueueItems(index).Amount
-        autoReplyWapPushUrlTextBox.Text = QueueItems(index).Comment
-        autoReplyWpUrlCheckBox.Checked = QueueItems(index).Comment <> String.Empty
+        autoreplyKeywordTextBox.Text = KeywordItems(index).Name
+        autoReplyMessageTextBox.Text = KeywordItems(index).Amount
+        autoReplyWapPushUrlTextBox.Text = KeywordItems(index).Comment
+        autoReplyWpUrlCheckBox.Checked = KeywordItems(index).Comment <> String.Empty
     End Sub
     ''' <summary>
     ''' Reads the stored settings again and brings the polling timers and the auto-reply state in
@@ -202,10 +202,10 @@ Partial Public Class frmMain
                 profile.SetId(Convert.ToInt32(autoreplyListView.Items(autoreplyListView.SelectedIndices.Item(0)).Tag))
                 service.SaveProfile(profile)
 
-                ' The row is changed and then stored back at the same index. This keeps QueueItems
+                ' The row is changed and then stored back at the same index. This keeps KeywordItems
                 ' in step whether AddressRow is a class or a structure. autoreplyListView then redraws
-                ' from QueueItems.
-                Dim row As AddressRow = QueueItems(autoreplyListView.SelectedIndices.Item(0))
+                ' from KeywordItems.
+                Dim row As AddressRow = KeywordItems(autoreplyListView.SelectedIndices.Item(0))
                 row.Name = autoreplyKeywordTextBox.Text.Trim
                 row.Amount = autoReplyMessageTextBox.Text.Trim
                 If autoReplyWpUrlCheckBox.Checked = True Then
@@ -213,16 +213,16 @@ Partial Public Class frmMain
                 Else
                     row.Comment = String.Empty
                 End If
-                QueueItems(autoreplyListView.SelectedIndices.Item(0)) = row
+                KeywordItems(autoreplyListView.SelectedIndices.Item(0)) = row
                 autoreplyListView.Refresh()
             Else
                 service.SaveProfile(profile)
                 ' The id is read after SaveProfile and becomes the key text of the new row.
                 Dim newId As Long = profile.GetId()
-                QueueItems.Add(New AddressRow(newId.ToString, autoreplyKeywordTextBox.Text.Trim, autoReplyMessageTextBox.Text.Trim, IIf(autoReplyWpUrlCheckBox.Checked = True, autoReplyWapPushUrlTextBox.Text, String.Empty)))
+                KeywordItems.Add(New AddressRow(newId.ToString, autoreplyKeywordTextBox.Text.Trim, autoReplyMessageTextBox.Text.Trim, IIf(autoReplyWpUrlCheckBox.Checked = True, autoReplyWapPushUrlTextBox.Text, String.Empty)))
                 ' In virtual mode, VirtualListSize must grow before the last item can be indexed.
                 ' The new row is then scrolled into view and made the only selection.
-                autoreplyListView.VirtualListSize = QueueItems.Count
+                autoreplyListView.VirtualListSize = KeywordItems.Count
                 autoreplyListView.TopItem = autoreplyListView.Items(autoreplyListView.Items.Count - 1)
                 autoreplyListView.Refresh()
                 autoreplyListView.SelectedIndices.Clear()
@@ -660,13 +660,13 @@ Partial Public Class frmMain
         End If
     End Sub
     ''' <summary>
-    ''' Virtual-mode callback. The entry at e.ItemIndex in MessageItems supplies three columns, its
+    ''' Virtual-mode callback. The entry at e.ItemIndex in InboxItems supplies three columns, its
     ''' FirstText goes into Tag, and its Style sets the font.
     ''' </summary>
     Private Sub RetrieveListItem(ByVal sender As Object, ByVal e As System.Windows.Forms.RetrieveVirtualItemEventArgs)
         Try
-            Dim entry As GroupEntry = MessageItems(e.ItemIndex)
-            e.Item = New System.Windows.Forms.ListViewItem(New String() {(entry.SecondText), (entry.ThirdText), (entry.FourthText)}) With {.Tag = entry.FirstText, .Font = New Font(inboxListView.Font, MessageItems(e.ItemIndex).Style)}
+            Dim entry As GroupEntry = InboxItems(e.ItemIndex)
+            e.Item = New System.Windows.Forms.ListViewItem(New String() {(entry.SecondText), (entry.ThirdText), (entry.FourthText)}) With {.Tag = entry.FirstText, .Font = New Font(inboxListView.Font, InboxItems(e.ItemIndex).Style)}
         Catch ex As Exception
             AppHelper.ReportError(StringResolver.ResolveString(1411188288) + ex.Message + Environment.NewLine + Environment.NewLine + ex.StackTrace)
         End Try
@@ -679,7 +679,7 @@ Partial Public Class frmMain
         Dim searchState As New ImportSearchState
         searchState.ImportSearchArgs = e
         Try
-            searchState.ImportSearchArgs.Index = MessageItems.FindIndex(searchState.ImportSearchArgs.StartIndex, AddressOf searchState.MatchesImportText)
+            searchState.ImportSearchArgs.Index = InboxItems.FindIndex(searchState.ImportSearchArgs.StartIndex, AddressOf searchState.MatchesImportText)
         Catch ex As Exception
             AppHelper.ReportError(StringResolver.ResolveString(1411188288) + ex.Message + Environment.NewLine + Environment.NewLine + ex.StackTrace)
         End Try
@@ -692,7 +692,7 @@ Partial Public Class frmMain
     End Sub
     Private Sub RetrieveDetailItem(ByVal sender As Object, ByVal e As System.Windows.Forms.RetrieveVirtualItemEventArgs)
         Try
-            Dim row As DetailRow = SentItems(e.ItemIndex)
+            Dim row As DetailRow = OutboxItems(e.ItemIndex)
             e.Item = New System.Windows.Forms.ListViewItem(New String() {(row.Name), (row.Type), (row.Date), (row.Status), (row.Quantity), (row.Price), (row.Location), (row.Notes)}) With {.Tag = row.Code}
         Catch ex As Exception
             AppHelper.ReportError(StringResolver.ResolveString(1411188288) + ex.Message + Environment.NewLine + Environment.NewLine + ex.StackTrace)
@@ -702,7 +702,7 @@ Partial Public Class frmMain
         Dim searchState As New DetailSearchState
         searchState.DraftSearchArgs = e
         Try
-            searchState.DraftSearchArgs.Index = SentItems.FindIndex(searchState.DraftSearchArgs.StartIndex, AddressOf searchState.MatchesDraftText)
+            searchState.DraftSearchArgs.Index = OutboxItems.FindIndex(searchState.DraftSearchArgs.StartIndex, AddressOf searchState.MatchesDraftText)
         Catch ex As Exception
             AppHelper.ReportError(StringResolver.ResolveString(1411188288) + ex.Message + Environment.NewLine + Environment.NewLine + ex.StackTrace)
         End Try

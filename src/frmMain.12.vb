@@ -10,13 +10,13 @@ Partial Public Class frmMain
     ''' <summary>
     ''' Builds the row the virtual ListView asks for. The array order must match the column order,
     ''' and the key goes in Tag instead of a visible column. An ItemIndex at or past
-    ''' InboxItems.Count throws and is logged here, so VirtualListSize must not exceed the list's
+    ''' UnsentItems.Count throws and is logged here, so VirtualListSize must not exceed the list's
     ''' count.
     ''' </summary>
     Private Sub InboxRetrieveItem(ByVal sender As Object, _
             ByVal e As System.Windows.Forms.RetrieveVirtualItemEventArgs)
         Try
-            Dim info As InboxMessage = InboxItems.Item(e.ItemIndex)
+            Dim info As InboxMessage = UnsentItems.Item(e.ItemIndex)
             Dim arr() As String = New String() _
                 {info.Timestamp, _
                  info.Sender, _
@@ -49,7 +49,7 @@ Partial Public Class frmMain
         Try
             ' The search state object carries the event args into the predicate, because
             ' Predicate(Of T) takes only the entry.
-            search.InboxSearchArgs.Index = InboxItems.FindIndex(search.InboxSearchArgs.StartIndex, _
+            search.InboxSearchArgs.Index = UnsentItems.FindIndex(search.InboxSearchArgs.StartIndex, _
                 New Predicate(Of InboxMessage)(AddressOf search.MatchesInboxText))
         Catch ex As Exception
             AppHelper.AppendLog((StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace))
@@ -72,13 +72,13 @@ Partial Public Class frmMain
 
 #Region " Private Sub OutboxRetrieveItem"
     ''' <summary>
-    ''' Each field of an ArchiveItem from DraftItems becomes one column, with FirstText kept in Tag.
+    ''' Each field of an ArchiveItem from SentItems becomes one column, with FirstText kept in Tag.
     ''' The array order must follow the ListView's column order.
     ''' </summary>
     Private Sub OutboxRetrieveItem(ByVal sender As Object, _
             ByVal e As System.Windows.Forms.RetrieveVirtualItemEventArgs)
         Try
-            Dim info As ArchiveItem = DraftItems.Item(e.ItemIndex)
+            Dim info As ArchiveItem = SentItems.Item(e.ItemIndex)
             Dim arr() As String = New String() _
                 {info.SecondText, _
                  info.ThirdText, _
@@ -104,7 +104,7 @@ Partial Public Class frmMain
         Dim search As New OutboxSearchState()
         search.OutboxSearchArgs = e
         Try
-            search.OutboxSearchArgs.Index = DraftItems.FindIndex(search.OutboxSearchArgs.StartIndex, _
+            search.OutboxSearchArgs.Index = SentItems.FindIndex(search.OutboxSearchArgs.StartIndex, _
                 New Predicate(Of ArchiveItem)(AddressOf search.MatchesOutboxText))
         Catch ex As Exception
             AppHelper.AppendLog((StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace))
@@ -123,13 +123,13 @@ Partial Public Class frmMain
 
 #Region " Private Sub SentRetrieveItem"
     ''' <summary>
-    ''' Ten fields of a ContactEntry from ArchiveItems are shown, and Key is kept in Tag.
+    ''' Ten fields of a ContactEntry from FailedItems are shown, and Key is kept in Tag.
     ''' Out-of-range indexes are logged as in the other retrieve handlers.
     ''' </summary>
     Private Sub SentRetrieveItem(ByVal sender As Object, _
             ByVal e As System.Windows.Forms.RetrieveVirtualItemEventArgs)
         Try
-            Dim info As ContactEntry = ArchiveItems.Item(e.ItemIndex)
+            Dim info As ContactEntry = FailedItems.Item(e.ItemIndex)
             Dim arr() As String = New String() _
                 {info.Name, _
                  info.Number, _
@@ -156,7 +156,7 @@ Partial Public Class frmMain
         Dim search As New PrefixFilterRow()
         search.SearchArgs = e
         Try
-            search.SearchArgs.Index = ArchiveItems.FindIndex(search.SearchArgs.StartIndex, _
+            search.SearchArgs.Index = FailedItems.FindIndex(search.SearchArgs.StartIndex, _
                 New Predicate(Of ContactEntry)(AddressOf search.MatchesPrefix))
         Catch ex As Exception
             AppHelper.AppendLog((StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace))
@@ -178,13 +178,13 @@ Partial Public Class frmMain
 
 #Region " Private Sub DraftRetrieveItem"
     ''' <summary>
-    ''' Reads from OutboxItems, and Key is kept in Tag. This ListView needs seven columns in this
+    ''' Reads from ContactItems, and Key is kept in Tag. This ListView needs seven columns in this
     ''' order.
     ''' </summary>
     Private Sub DraftRetrieveItem(ByVal sender As Object, _
             ByVal e As System.Windows.Forms.RetrieveVirtualItemEventArgs)
         Try
-            Dim info As ContactRow = OutboxItems.Item(e.ItemIndex)
+            Dim info As ContactRow = ContactItems.Item(e.ItemIndex)
             Dim arr() As String = New String() _
                 {info.Sender, _
                  info.Received, _
@@ -208,7 +208,7 @@ Partial Public Class frmMain
         Dim search As New PrefixFilterContact()
         search.SearchArgs = e
         Try
-            search.SearchArgs.Index = OutboxItems.FindIndex(search.SearchArgs.StartIndex, _
+            search.SearchArgs.Index = ContactItems.FindIndex(search.SearchArgs.StartIndex, _
                 New Predicate(Of ContactRow)(AddressOf search.MatchesPrefix))
         Catch ex As Exception
             AppHelper.AppendLog((StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace))
@@ -232,7 +232,7 @@ Partial Public Class frmMain
     Private Sub TemplateRetrieveItem(ByVal sender As Object, _
             ByVal e As System.Windows.Forms.RetrieveVirtualItemEventArgs)
         Try
-            Dim info As CallLogEntry = ReportItems.Item(e.ItemIndex)
+            Dim info As CallLogEntry = GroupItems.Item(e.ItemIndex)
             Dim arr() As String = New String() _
                 {info.SecondText, _
                  info.ThirdText}
@@ -254,7 +254,7 @@ Partial Public Class frmMain
             ByVal e As System.Windows.Forms.SearchForVirtualItemEventArgs)
         Dim search As New PrefixFilterLog()
         search.SearchArgs = e
-        search.SearchArgs.Index = ReportItems.FindIndex(search.SearchArgs.StartIndex, _
+        search.SearchArgs.Index = GroupItems.FindIndex(search.SearchArgs.StartIndex, _
             New Predicate(Of CallLogEntry)(AddressOf search.MatchesPrefix))
     End Sub
 #End Region
@@ -272,7 +272,7 @@ Partial Public Class frmMain
     Private Sub PhonebookRetrieveItem(ByVal sender As Object, _
             ByVal e As System.Windows.Forms.RetrieveVirtualItemEventArgs)
         Try
-            Dim info As DraftEntry = TemplateItems.Item(e.ItemIndex)
+            Dim info As DraftEntry = ScheduleItems.Item(e.ItemIndex)
             Dim arr() As String = New String() _
                 {info.SecondText, _
                  info.ThirdText, _
@@ -292,7 +292,7 @@ Partial Public Class frmMain
         Dim search As New PhonebookSearchState()
         search.SearchArgs = e
         Try
-            search.SearchArgs.Index = TemplateItems.FindIndex(search.SearchArgs.StartIndex, _
+            search.SearchArgs.Index = ScheduleItems.FindIndex(search.SearchArgs.StartIndex, _
                 New Predicate(Of DraftEntry)(AddressOf search.MatchesPrefix))
         Catch ex As Exception
             AppHelper.AppendLog((StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace))
@@ -316,7 +316,7 @@ Partial Public Class frmMain
     Private Sub ScheduleRetrieveItem(ByVal sender As Object, _
             ByVal e As System.Windows.Forms.RetrieveVirtualItemEventArgs)
         Try
-            Dim info As AddressRow = QueueItems.Item(e.ItemIndex)
+            Dim info As AddressRow = KeywordItems.Item(e.ItemIndex)
             Dim arr() As String = New String() _
                 {info.Name, _
                  info.Amount, _
@@ -336,7 +336,7 @@ Partial Public Class frmMain
         Dim search As New PrefixFilterAddress()
         search.SearchArgs = e
         Try
-            search.SearchArgs.Index = QueueItems.FindIndex(search.SearchArgs.StartIndex, _
+            search.SearchArgs.Index = KeywordItems.FindIndex(search.SearchArgs.StartIndex, _
                 New Predicate(Of AddressRow)(AddressOf search.MatchesPrefix))
         Catch ex As Exception
             AppHelper.AppendLog((StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace))
@@ -400,7 +400,7 @@ Partial Public Class frmMain
     Private Sub ContactRetrieveItem(ByVal sender As Object, _
             ByVal e As System.Windows.Forms.RetrieveVirtualItemEventArgs)
         Try
-            Dim info As ContactRecord2 = _contacts.Item(e.ItemIndex)
+            Dim info As ContactRecord2 = MissedCallItems.Item(e.ItemIndex)
             Dim arr() As String = New String() _
                 {info.Value, _
                  info.Detail}
@@ -419,7 +419,7 @@ Partial Public Class frmMain
         Dim search As New ContactSearchState()
         search.ContactSearchArgs = e
         Try
-            search.ContactSearchArgs.Index = _contacts.FindIndex(search.ContactSearchArgs.StartIndex, _
+            search.ContactSearchArgs.Index = MissedCallItems.FindIndex(search.ContactSearchArgs.StartIndex, _
                 New Predicate(Of ContactRecord2)(AddressOf search.MatchesContactName))
         Catch ex As Exception
             AppHelper.AppendLog((StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace))
@@ -696,7 +696,7 @@ Partial Public Class frmMain
     Private Sub LoadSelectedContact()
         Dim numbers As New List(Of String)
         For Each index As Integer In missCallListView.SelectedIndices
-            numbers.Add(_contacts(index).Value)
+            numbers.Add(MissedCallItems(index).Value)
         Next
         toContactTextBox.Text = String.Join(StringResolver.ResolveString(1411201458), numbers.ToArray())
         ResetForm()

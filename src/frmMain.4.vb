@@ -204,15 +204,15 @@ Partial Public Class frmMain
             Return
         End If
 
-        ' Assumes DraftItems is not empty: TopItem is set to the last row, and this method has no
+        ' Assumes SentItems is not empty: TopItem is set to the last row, and this method has no
         ' handler for a failing index.
-        sentListView.VirtualListSize = DraftItems.Count
+        sentListView.VirtualListSize = SentItems.Count
         sentListView.TopItem = sentListView.Items(sentListView.Items.Count - 1)
         sentListView.Refresh()
 
         ' The count is shown only while modeLabel.Tag marks this list as the current view.
         If (modeLabel.Tag = StringResolver.ResolveString(1411212461)) Then
-            modeLabel.Text = StringResolver.ResolveString(1411212454) & DraftItems.Count.ToString() & StringResolver.ResolveString(1411212469)
+            modeLabel.Text = StringResolver.ResolveString(1411212454) & SentItems.Count.ToString() & StringResolver.ResolveString(1411212469)
         End If
     End Sub
 
@@ -223,11 +223,11 @@ Partial Public Class frmMain
             Return
         End If
 
-        unsentListView.VirtualListSize = InboxItems.Count
+        unsentListView.VirtualListSize = UnsentItems.Count
         unsentListView.Refresh()
 
         If (modeLabel.Tag = StringResolver.ResolveString(1411187138)) Then
-            modeLabel.Text = StringResolver.ResolveString(1411212493) & InboxItems.Count.ToString() & StringResolver.ResolveString(1411212469)
+            modeLabel.Text = StringResolver.ResolveString(1411212493) & UnsentItems.Count.ToString() & StringResolver.ResolveString(1411212469)
         End If
     End Sub
 
@@ -238,14 +238,14 @@ Partial Public Class frmMain
             Return
         End If
 
-        ' Assumes ArchiveItems is not empty; the list is scrolled to its last row.
-        failedListView.VirtualListSize = ArchiveItems.Count
+        ' Assumes FailedItems is not empty; the list is scrolled to its last row.
+        failedListView.VirtualListSize = FailedItems.Count
         failedListView.TopItem = failedListView.Items(failedListView.Items.Count - 1)
 
         failedListView.Refresh()
 
         If (modeLabel.Tag = StringResolver.ResolveString(1411187153)) Then
-            modeLabel.Text = StringResolver.ResolveString(1411212482) & ArchiveItems.Count.ToString() & StringResolver.ResolveString(1411212469)
+            modeLabel.Text = StringResolver.ResolveString(1411212482) & FailedItems.Count.ToString() & StringResolver.ResolveString(1411212469)
         End If
     End Sub
 

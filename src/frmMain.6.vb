@@ -433,14 +433,14 @@ Partial Public Class frmMain
     ''' The inbox row at index: sender, message and date.
     ''' </summary>
     Private Sub LoadSelectedMessage(ByVal isSelected As Boolean, ByVal index As Integer)
-        ShowMessageDetails(isSelected, MessageItems(index).SecondText, MessageItems(index).ThirdText, MessageItems(index).FourthText)
+        ShowMessageDetails(isSelected, InboxItems(index).SecondText, InboxItems(index).ThirdText, InboxItems(index).FourthText)
     End Sub
 
     ''' <summary>
     ''' The outbox row at index.
     ''' </summary>
     Private Sub ShowItemDetails(ByVal isSelected As Boolean, ByVal index As Integer)
-        ShowMessageDetails(isSelected, SentItems(index).Type, SentItems(index).Status, SentItems(index).Quantity)
+        ShowMessageDetails(isSelected, OutboxItems(index).Type, OutboxItems(index).Status, OutboxItems(index).Quantity)
     End Sub
 
     ''' <summary>
@@ -448,11 +448,11 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub ShowListItemDetails(ByVal isSelected As Boolean, ByVal index As Integer, ByVal lv As ListView)
         If lv Is unsentListView Then
-            ShowMessageDetails(isSelected, InboxItems(index).Sender, InboxItems(index).Recipient, InboxItems(index).Body)
+            ShowMessageDetails(isSelected, UnsentItems(index).Sender, UnsentItems(index).Recipient, UnsentItems(index).Body)
         ElseIf lv Is sentListView Then
-            ShowMessageDetails(isSelected, DraftItems(index).ThirdText, DraftItems(index).FourthText, DraftItems(index).SeventhText)
+            ShowMessageDetails(isSelected, SentItems(index).ThirdText, SentItems(index).FourthText, SentItems(index).SeventhText)
         Else
-            ShowMessageDetails(isSelected, ArchiveItems(index).Number, ArchiveItems(index).Email, ArchiveItems(index).City)
+            ShowMessageDetails(isSelected, FailedItems(index).Number, FailedItems(index).Email, FailedItems(index).City)
         End If
     End Sub
 
@@ -478,11 +478,11 @@ Partial Public Class frmMain
             contactListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213238)), 70, HorizontalAlignment.Left)
             contactListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411201371)), 130, HorizontalAlignment.Left)
 
-            ' The view reads its rows from OutboxItems by index, so its size drops to 0 before
+            ' The view reads its rows from ContactItems by index, so its size drops to 0 before
             ' that list is emptied. A redraw in between then cannot ask for a row that no longer
             ' exists.
             contactListView.VirtualListSize = 0
-            OutboxItems.Clear()
+            ContactItems.Clear()
 
             Dim oContacts As New Database
             Dim oGroups As New MessageRepository
@@ -526,7 +526,7 @@ Partial Public Class frmMain
                     ' database null there becomes an empty string. The other columns are passed as
                     ' read.
                     Dim oItem As New ContactRow(oSelectRead.Item(0), oSelectRead.Item(1), oSelectRead.Item(2), sSelect, oSelectRead.Item(3), oSelectRead.Item(4), oSelectRead.Item(5), oSelectRead.Item(6).ToString)
-                    OutboxItems.Add(oItem)
+                    ContactItems.Add(oItem)
                     ' The group reader is closed before the next contact's reader is opened, so
                     ' only one is open at a time.
                     oRead.Close()
@@ -539,7 +539,7 @@ Partial Public Class frmMain
 
             ' The size is set only after every contact is loaded, so each index the view requests,
             ' from 0 to Count - 1, already has a ContactRow behind it.
-            contactListView.VirtualListSize = OutboxItems.Count
+            contactListView.VirtualListSize = ContactItems.Count
 
             ' Selects and scrolls to the last row. The selection is cleared first, so only that
             ' row ends up selected.

@@ -12,26 +12,26 @@ Partial Public Class frmMain
             groupListView.Columns.Clear()
             groupListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213254)), 330, HorizontalAlignment.Left)
             groupListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213270)), 100, HorizontalAlignment.Left)
-            ' The size is reset before ReportItems is cleared, for the same reason as in the other
+            ' The size is reset before GroupItems is cleared, for the same reason as in the other
             ' loaders.
             groupListView.VirtualListSize = 0
-            ReportItems.Clear()
+            GroupItems.Clear()
             Dim Conn As New SessionHolder
             Dim ClsTempContDetail As OleDbDataReader = Conn.GetTemplateDetailList
             If ClsTempContDetail.HasRows Then
                 While ClsTempContDetail.Read
-                    ' groupListBox gets column 1 in the same order as ReportItems, so index i
+                    ' groupListBox gets column 1 in the same order as GroupItems, so index i
                     ' refers to the same row in both.
                     groupListBox.Items.Add(ClsTempContDetail(1))
                     ' One extra count query runs per row, keyed by column 0 converted to Integer.
                     ' The result becomes the third field of the entry.
                     Dim tempCount As Long = Conn.PBCContactDetailCount(CInt(ClsTempContDetail(0)))
-                    ReportItems.Add(New CallLogEntry(CStr(ClsTempContDetail(0)), CStr(ClsTempContDetail(1)), tempCount.ToString))
+                    GroupItems.Add(New CallLogEntry(CStr(ClsTempContDetail(0)), CStr(ClsTempContDetail(1)), tempCount.ToString))
                     strTemp = String.Empty
                 End While
             End If
             ClsTempContDetail.Close()
-            groupListView.VirtualListSize = ReportItems.Count
+            groupListView.VirtualListSize = GroupItems.Count
             ' With no rows, Items(Count - 1) would ask for index -1, so selection is skipped.
             ' EnsureVisible brings the last row into view first, then that row is selected.
             If groupListView.Items.Count > 0 Then
@@ -57,11 +57,11 @@ Partial Public Class frmMain
             outboxListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411211311)), 70, HorizontalAlignment.Left)
             outboxListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411198688)), 60, HorizontalAlignment.Left)
             outboxListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411198721)), 100, HorizontalAlignment.Left)
-            ' The size drops to 0 before SentItems is cleared, so the virtual view is not asked
+            ' The size drops to 0 before OutboxItems is cleared, so the virtual view is not asked
             ' for a row the emptied list no longer holds. The real count is set only after the
             ' reader is fully read.
             outboxListView.VirtualListSize = 0
-            SentItems.Clear()
+            OutboxItems.Clear()
             Dim Conn As New ArticleService
             Dim tmpData As OleDbDataReader = Conn.ListArticles
             If tmpData.HasRows Then
@@ -80,11 +80,11 @@ Partial Public Class frmMain
                     Else
                         encoding = StringResolver.ResolveString(1411211361)
                     End If
-                    SentItems.Add(New DetailRow(CStr(tmpData(0)), CStr(tmpData(1)), CStr(tmpData(2)), CStr(tmpData(3)), CStr(tmpData(4)), CStr(tmpData(6)), encoding, UsedPort, NotifyReport))
+                    OutboxItems.Add(New DetailRow(CStr(tmpData(0)), CStr(tmpData(1)), CStr(tmpData(2)), CStr(tmpData(3)), CStr(tmpData(4)), CStr(tmpData(6)), encoding, UsedPort, NotifyReport))
                 End While
             End If
             tmpData.Close()
-            outboxListView.VirtualListSize = SentItems.Count
+            outboxListView.VirtualListSize = OutboxItems.Count
             If outboxListView.Items.Count > 0 Then
                 outboxListView.SelectedIndices.Clear()
                 outboxListView.TopItem = outboxListView.Items(outboxListView.Items.Count - 1)
@@ -100,7 +100,7 @@ Partial Public Class frmMain
 
     ''' <summary>
     ''' GroupName takes precedence over index. A non-empty name reloads that group from scratch, and
-    ''' index 0 reloads everything. Any other index appends its rows to MessageItems without
+    ''' index 0 reloads everything. Any other index appends its rows to InboxItems without
     ''' clearing the columns or the existing rows.
     ''' </summary>
     Private Sub LoadSmsList(ByVal index As Integer, ByVal GroupName As String)
@@ -118,7 +118,7 @@ Partial Public Class frmMain
                 inboxListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411198621)), 450, HorizontalAlignment.Left)
                 inboxListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411211382)), 150, HorizontalAlignment.Left)
                 inboxListView.VirtualListSize = 0
-                MessageItems.Clear()
+                InboxItems.Clear()
             Else
                 If index = 0 Then
                     PBCData = Conn.GetPhoneBookContactList(0)
@@ -128,7 +128,7 @@ Partial Public Class frmMain
                     inboxListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411198621)), 450, HorizontalAlignment.Left)
                     inboxListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411211382)), 150, HorizontalAlignment.Left)
                     inboxListView.VirtualListSize = 0
-                    MessageItems.Clear()
+                    InboxItems.Clear()
                 Else
                     PBCData = Conn.GetPhoneBookContactList(index)
                 End If
@@ -144,11 +144,11 @@ Partial Public Class frmMain
                     End If
                     ' Rows with column 4 false are drawn bold and the others regular. A null value
                     ' makes CBool throw, which ends the load at that row.
-                    MessageItems.Add(New GroupEntry(CStr(PBCData(0)), strText, PBCData(2).ToString, CStr(PBCData(3)), If(CBool(PBCData(4)), FontStyle.Regular, FontStyle.Bold)))
+                    InboxItems.Add(New GroupEntry(CStr(PBCData(0)), strText, PBCData(2).ToString, CStr(PBCData(3)), If(CBool(PBCData(4)), FontStyle.Regular, FontStyle.Bold)))
                 End While
             End If
             PBCData.Close()
-            inboxListView.VirtualListSize = MessageItems.Count
+            inboxListView.VirtualListSize = InboxItems.Count
             If GroupName.Length > 0 Or index = 0 Then
                 If inboxListView.Items.Count > 0 Then
                     inboxListView.SelectedIndices.Clear()
@@ -160,7 +160,7 @@ Partial Public Class frmMain
                 ' the current selection survives.
                 inboxListView.TopItem = inboxListView.Items(inboxListView.Items.Count - 1)
                 If modeLabel.Tag = StringResolver.ResolveString(1411212886) Then
-                    modeLabel.Text = StringResolver.ResolveString(1411211412) & MessageItems.Count.ToString & StringResolver.ResolveString(1411212469)
+                    modeLabel.Text = StringResolver.ResolveString(1411211412) & InboxItems.Count.ToString & StringResolver.ResolveString(1411212469)
                 End If
             End If
         Catch ex As Exception
@@ -169,7 +169,7 @@ Partial Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' index 0 clears the view and reloads it, while any other index appends to _contacts.
+    ''' index 0 clears the view and reloads it, while any other index appends to MissedCallItems.
     ''' GroupName plays no part in the query.
     ''' </summary>
     Private Sub LoadContacts(ByVal index As Integer, ByVal GroupName As String)
@@ -185,7 +185,7 @@ Partial Public Class frmMain
                 missCallListView.Columns.Add(StringResolver.ResolveString(1411211434), 140, HorizontalAlignment.Left)
                 missCallListView.Columns.Add(StringResolver.ResolveString(1411211449), 150, HorizontalAlignment.Left)
                 missCallListView.VirtualListSize = 0
-                _contacts.Clear()
+                MissedCallItems.Clear()
             Else
                 ContactInfoData = Conn.ReadById(index)
             End If
@@ -196,11 +196,11 @@ Partial Public Class frmMain
                     Else
                         strText = ContactInfoData(StringResolver.ResolveString(1411211395)).ToString
                     End If
-                    _contacts.Add(New ContactRecord2(CStr(ContactInfoData(0)), strText, ContactInfoData(2).ToString))
+                    MissedCallItems.Add(New ContactRecord2(CStr(ContactInfoData(0)), strText, ContactInfoData(2).ToString))
                 End While
             End If
             ContactInfoData.Close()
-            missCallListView.VirtualListSize = _contacts.Count
+            missCallListView.VirtualListSize = MissedCallItems.Count
             ' GroupName only decides whether the last row is reselected or just scrolled into
             ' view.
             If GroupName.Length > 0 Or index = 0 Then
@@ -212,7 +212,7 @@ Partial Public Class frmMain
             Else
                 missCallListView.TopItem = missCallListView.Items(missCallListView.Items.Count - 1)
                 If modeLabel.Tag = StringResolver.ResolveString(1411213149) Then
-                    modeLabel.Text = StringResolver.ResolveString(1411211412) & _contacts.Count.ToString & StringResolver.ResolveString(1411212469)
+                    modeLabel.Text = StringResolver.ResolveString(1411211412) & MissedCallItems.Count.ToString & StringResolver.ResolveString(1411212469)
                 End If
             End If
         Catch ex As Exception
@@ -224,7 +224,7 @@ Partial Public Class frmMain
 #Region "Load Inbox Msg List"
 
     ''' <summary>
-    ''' Rows come from LoadItemById(1) and go to DraftItems as ArchiveItem, shown in the fourth list
+    ''' Rows come from LoadItemById(1) and go to SentItems as ArchiveItem, shown in the fourth list
     ''' view.
     ''' </summary>
     Private Sub LoadInboxMessages()
@@ -244,7 +244,7 @@ Partial Public Class frmMain
             sentListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411198688)), 60, HorizontalAlignment.Left)
             sentListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411198721)), 100, HorizontalAlignment.Left)
             sentListView.VirtualListSize = 0
-            DraftItems.Clear()
+            SentItems.Clear()
 
             Conn = New ItemManager
             ContactInfoData = Conn.LoadItemById(1)
@@ -274,12 +274,12 @@ Partial Public Class frmMain
                     strRead = If(CBool(ContactInfoData(9)), StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324))
                     strType = If(CBool(ContactInfoData(10)), StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324))
 
-                    DraftItems.Add(New ArchiveItem(CStr(ContactInfoData(0)), CStr(ContactInfoData(1)), strText, strContent, _
+                    SentItems.Add(New ArchiveItem(CStr(ContactInfoData(0)), CStr(ContactInfoData(1)), strText, strContent, _
                     ContactInfoData(11).ToString, CStr(ContactInfoData(5)), ContactInfoData(6).ToString, strStatus, strRead, strType))
                 End While
             End If
             ContactInfoData.Close()
-            sentListView.VirtualListSize = DraftItems.Count
+            sentListView.VirtualListSize = SentItems.Count
             If sentListView.Items.Count > 0 Then
                 sentListView.SelectedIndices.Clear()
                 sentListView.TopItem = sentListView.Items(sentListView.Items.Count - 1)
@@ -294,7 +294,7 @@ Partial Public Class frmMain
 #Region "Load Sent item List"
 
     ''' <summary>
-    ''' Rows come from LoadItemById(0) and go to InboxItems as InboxMessage, shown in the third list
+    ''' Rows come from LoadItemById(0) and go to UnsentItems as InboxMessage, shown in the third list
     ''' view. Unlike the fourth view, it carries column 12 and leaves out columns 6 and 11.
     ''' </summary>
     Private Sub LoadSentMessages()
@@ -313,7 +313,7 @@ Partial Public Class frmMain
             unsentListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411198721)), 100, HorizontalAlignment.Left)
             unsentListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411211484)), 140, HorizontalAlignment.Left)
             unsentListView.VirtualListSize = 0
-            InboxItems.Clear()
+            UnsentItems.Clear()
 
             Conn = New ItemManager
             ContactInfoData = Conn.LoadItemById(0)
@@ -337,12 +337,12 @@ Partial Public Class frmMain
                     strRead = If(CBool(ContactInfoData(9)), StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324))
                     strType = If(CBool(ContactInfoData(10)), StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324))
                     strGroup = CStr(ContactInfoData(12))
-                    InboxItems.Add(New InboxMessage(CStr(ContactInfoData(0)), CStr(ContactInfoData(1)), strText, strContent, _
+                    UnsentItems.Add(New InboxMessage(CStr(ContactInfoData(0)), CStr(ContactInfoData(1)), strText, strContent, _
                     CStr(ContactInfoData(5)), strStatus, strRead, strType, strGroup))
                 End While
             End If
             ContactInfoData.Close()
-            unsentListView.VirtualListSize = InboxItems.Count
+            unsentListView.VirtualListSize = UnsentItems.Count
             If unsentListView.Items.Count > 0 Then
                 unsentListView.SelectedIndices.Clear()
                 unsentListView.TopItem = unsentListView.Items(unsentListView.Items.Count - 1)
@@ -361,20 +361,20 @@ Partial Public Class frmMain
     ''' for the row at an index of its list, so its VirtualListSize must follow that list's Count.
     ''' </summary>
     Private Sub InitializeListViews()
-        _contacts = New List(Of ContactRecord2)
-        MessageItems = New List(Of GroupEntry)
-        SentItems = New List(Of DetailRow)
-        InboxItems = New List(Of InboxMessage)
-        DraftItems = New List(Of ArchiveItem)
-        ArchiveItems = New List(Of ContactEntry)
-        OutboxItems = New List(Of ContactRow)
-        ReportItems = New List(Of CallLogEntry)
-        TemplateItems = New List(Of DraftEntry)
-        QueueItems = New List(Of AddressRow)
+        MissedCallItems = New List(Of ContactRecord2)
+        InboxItems = New List(Of GroupEntry)
+        OutboxItems = New List(Of DetailRow)
+        UnsentItems = New List(Of InboxMessage)
+        SentItems = New List(Of ArchiveItem)
+        FailedItems = New List(Of ContactEntry)
+        ContactItems = New List(Of ContactRow)
+        GroupItems = New List(Of CallLogEntry)
+        ScheduleItems = New List(Of DraftEntry)
+        KeywordItems = New List(Of AddressRow)
     End Sub
 
     ''' <summary>
-    ''' Rows come from LoadItemById(2), the messages whose send failed, and go to ArchiveItems as
+    ''' Rows come from LoadItemById(2), the messages whose send failed, and go to FailedItems as
     ''' ContactEntry, shown in the failed list view with the modem's error after the send time.
     ''' </summary>
     Private Sub LoadMessages()
@@ -382,7 +382,7 @@ Partial Public Class frmMain
             Dim strText, strStatus As String
 
             failedListView.VirtualListSize = 0
-            ArchiveItems.Clear()
+            FailedItems.Clear()
 
             Dim Conn As New ItemManager
             Using ContactInfoData As OleDbDataReader = Conn.LoadItemById(2)
@@ -395,14 +395,14 @@ Partial Public Class frmMain
                         Case 16 : strStatus = StringResolver.ResolveString(1411211347)
                         Case Else : strStatus = StringResolver.ResolveString(1411211361)
                     End Select
-                    ArchiveItems.Add(New ContactEntry(CStr(ContactInfoData(0)), CStr(ContactInfoData(1)), strText, _
+                    FailedItems.Add(New ContactEntry(CStr(ContactInfoData(0)), CStr(ContactInfoData(1)), strText, _
                     ContactInfoData(3).ToString & If(ContactInfoData(4) = 32, StringResolver.ResolveString(1411211461) & ContactInfoData(13), String.Empty), _
                     ContactInfoData(11).ToString, CStr(ContactInfoData(5)), ContactInfoData(6).ToString, ContactInfoData(StringResolver.ResolveString(1411197060)).ToString, strStatus, _
                     If(CBool(ContactInfoData(9)), StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324)), _
                     If(CBool(ContactInfoData(10)), StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324))))
                 End While
             End Using
-            failedListView.VirtualListSize = ArchiveItems.Count
+            failedListView.VirtualListSize = FailedItems.Count
         Catch ex As Exception
             AppHelper.AppendLog(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
         End Try
@@ -410,42 +410,42 @@ Partial Public Class frmMain
 
     ''' <summary>
     ''' The auto-reply keywords: each row is a keyword, its reply and the WAP push address sent with
-    ''' it, kept in QueueItems as AddressRow with the record id as Code.
+    ''' it, kept in KeywordItems as AddressRow with the record id as Code.
     ''' </summary>
     Private Sub LoadTemplates()
         Try
             autoreplyListView.VirtualListSize = 0
-            QueueItems.Clear()
+            KeywordItems.Clear()
 
             Dim service As New UserProfileService
             Using reader As OleDbDataReader = service.GetProfiles()
                 While reader.Read
-                    QueueItems.Add(New AddressRow(reader(0).ToString, reader(1).ToString, reader(2).ToString, reader(3).ToString))
+                    KeywordItems.Add(New AddressRow(reader(0).ToString, reader(1).ToString, reader(2).ToString, reader(3).ToString))
                 End While
             End Using
-            autoreplyListView.VirtualListSize = QueueItems.Count
+            autoreplyListView.VirtualListSize = KeywordItems.Count
         Catch ex As Exception
             AppHelper.AppendLog(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
         End Try
     End Sub
 
     ''' <summary>
-    ''' Every schedule, kept in TemplateItems as DraftEntry: its id, its action, when it falls (the
+    ''' Every schedule, kept in ScheduleItems as DraftEntry: its id, its action, when it falls (the
     ''' date of a one-time schedule, else how often) and its time.
     ''' </summary>
     Private Sub LoadSchedules()
         Try
             schedulerListView.VirtualListSize = 0
-            TemplateItems.Clear()
+            ScheduleItems.Clear()
 
             Using reader As OleDbDataReader = New ModalStore().LoadAllEntries()
                 While reader.Read
-                    TemplateItems.Add(New DraftEntry(reader(0).ToString, reader(1).ToString, _
+                    ScheduleItems.Add(New DraftEntry(reader(0).ToString, reader(1).ToString, _
                     If(CInt(reader(2)) = 0, DateAdd(DateInterval.Day, CDbl(reader(3)), New DateTime(1970, 1, 1)).ToShortDateString, AppHelper.Resources2.GetString({"msg4", "msg19", "msg136"}(CInt(reader(2)) - 1))), _
                     CDate(reader(4)).ToShortTimeString))
                 End While
             End Using
-            schedulerListView.VirtualListSize = TemplateItems.Count
+            schedulerListView.VirtualListSize = ScheduleItems.Count
         Catch ex As Exception
             AppHelper.AppendLog(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
         End Try

@@ -193,7 +193,7 @@ Partial Public Class frmMain
                         End If
 
                         ' The suffix is appended to the stored text only on that same coding path.
-                        DraftItems.Add(New ArchiveItem(messageId.ToString, recipientGroup, phoneNumber, CStr(messageText & IIf(codingType = StringResolver.ResolveString(1411210273), StringResolver.ResolveString(1411211461) & messageSuffix, String.Empty)), deviceName, scheduledDate.ToString, sentTime.ToString, codingName, If(reportFlag, StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324)), If(extraFlag, StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324))))
+                        SentItems.Add(New ArchiveItem(messageId.ToString, recipientGroup, phoneNumber, CStr(messageText & IIf(codingType = StringResolver.ResolveString(1411210273), StringResolver.ResolveString(1411211461) & messageSuffix, String.Empty)), deviceName, scheduledDate.ToString, sentTime.ToString, codingName, If(reportFlag, StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324)), If(extraFlag, StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324))))
 
                         RefreshInboxView()
                         sentCount += 1
@@ -233,18 +233,18 @@ Partial Public Class frmMain
                             failedCodingName = StringResolver.ResolveString(1411211361)
                         End If
 
-                        ArchiveItems.Add(New ContactEntry(messageId.ToString, recipientGroup, phoneNumber, CStr(messageText & IIf(codingType = StringResolver.ResolveString(1411210273), StringResolver.ResolveString(1411211461) & messageSuffix, String.Empty)), deviceName, scheduledDate.ToString, sentTime.ToString, modem.GetLastError(), failedCodingName, If(reportFlag, StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324)), If(extraFlag, StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324))))
+                        FailedItems.Add(New ContactEntry(messageId.ToString, recipientGroup, phoneNumber, CStr(messageText & IIf(codingType = StringResolver.ResolveString(1411210273), StringResolver.ResolveString(1411211461) & messageSuffix, String.Empty)), deviceName, scheduledDate.ToString, sentTime.ToString, modem.GetLastError(), failedCodingName, If(reportFlag, StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324)), If(extraFlag, StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324))))
                         RefreshMissCallView()
                     End If
 
                     SetProgressValue(_sentCount)
 
-                    ' InboxItems is removed at the same index as the matching item in the third
+                    ' UnsentItems is removed at the same index as the matching item in the third
                     ' list view, so the list and the view must keep the same order and length. The
                     ' backward walk stops at the first item whose Tag equals messageId.
                     For listIndex = unsentListView.Items.Count - 1 To 0 Step -1
                         If CLng(unsentListView.Items(listIndex).Tag) = messageId Then
-                            InboxItems.RemoveAt(listIndex)
+                            UnsentItems.RemoveAt(listIndex)
                             RefreshPollView()
                             Exit For
                         End If
@@ -281,11 +281,11 @@ Partial Public Class frmMain
             Dim separator As String = StringResolver.ResolveString(1411201458)
             Dim recipients As New List(Of String())
             For Each name As String In Split(toContactTextBox.Text, separator)
-                Dim contact As Integer = OutboxItems.FindIndex(Function(row) row.Received = name.Trim)
-                If name.Trim <> String.Empty Then recipients.Add(New String() {If(contact < 0, name.Trim, OutboxItems(contact).Sender), String.Empty})
+                Dim contact As Integer = ContactItems.FindIndex(Function(row) row.Received = name.Trim)
+                If name.Trim <> String.Empty Then recipients.Add(New String() {If(contact < 0, name.Trim, ContactItems(contact).Sender), String.Empty})
             Next
             For Each group As String In Split(toGroupTextBox.Text, separator)
-                For Each row As ContactRow In OutboxItems
+                For Each row As ContactRow In ContactItems
                     If group.Trim <> String.Empty AndAlso Array.IndexOf(Split(row.Body, separator), group.Trim) >= 0 Then recipients.Add(New String() {row.Sender, group.Trim})
                 Next
             Next

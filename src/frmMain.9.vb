@@ -282,12 +282,12 @@ Partial Public Class frmMain
                     ' item, so an exception stops the loop with later items untouched.
                     deleteBlocklist.SetId(Convert.ToInt32(contactListView.Items(contactListView.SelectedIndices(i)).Tag))
                     delBlocklist.DeleteRow(deleteBlocklist)
-                    OutboxItems.RemoveAt(contactListView.SelectedIndices(i))
+                    ContactItems.RemoveAt(contactListView.SelectedIndices(i))
                 Next
                 ' Setting VirtualListSize clears the selection, so it is set once the loop has read
                 ' every selected index.
                 ' The virtual list must always report the same count as its backing list.
-                contactListView.VirtualListSize = OutboxItems.Count
+                contactListView.VirtualListSize = ContactItems.Count
 
             End If
         Catch ex As Exception
@@ -308,9 +308,9 @@ Partial Public Class frmMain
                     groupListBox.Items.Remove(groupListView.Items(groupListView.SelectedIndices(i)).SubItems(0).Text)
                     callSigdelete.SetId(Convert.ToInt32(groupListView.Items(groupListView.SelectedIndices(i)).Tag))
                     delSignature.DeleteEntry(callSigdelete)
-                    ReportItems.RemoveAt(groupListView.SelectedIndices(i))
+                    GroupItems.RemoveAt(groupListView.SelectedIndices(i))
                 Next
-                groupListView.VirtualListSize = ReportItems.Count
+                groupListView.VirtualListSize = GroupItems.Count
 
             End If
         Catch ex As Exception
@@ -329,9 +329,9 @@ Partial Public Class frmMain
 
                     convErase.SetId(Convert.ToInt32(inboxListView.Items(inboxListView.SelectedIndices(i)).Tag))
                     delConversation.DeleteMessage(convErase)
-                    MessageItems.RemoveAt(inboxListView.SelectedIndices(i))
+                    InboxItems.RemoveAt(inboxListView.SelectedIndices(i))
                 Next
-                inboxListView.VirtualListSize = MessageItems.Count
+                inboxListView.VirtualListSize = InboxItems.Count
 
             End If
         Catch ex As Exception
@@ -350,9 +350,9 @@ Partial Public Class frmMain
 
                     deleteHistory.SetId(Convert.ToInt32(missCallListView.Items(missCallListView.SelectedIndices(i)).Tag))
                     delSentSms.SaveEntry(deleteHistory)
-                    _contacts.RemoveAt(missCallListView.SelectedIndices(i))
+                    MissedCallItems.RemoveAt(missCallListView.SelectedIndices(i))
                 Next
-                missCallListView.VirtualListSize = _contacts.Count
+                missCallListView.VirtualListSize = MissedCallItems.Count
 
             End If
         Catch ex As Exception
@@ -371,9 +371,9 @@ Partial Public Class frmMain
 
                     deleteHistory.SetId(Convert.ToInt32(autoreplyListView.Items(autoreplyListView.SelectedIndices(i)).Tag))
                     delSentSms.DeleteProfile(deleteHistory)
-                    QueueItems.RemoveAt(autoreplyListView.SelectedIndices(i))
+                    KeywordItems.RemoveAt(autoreplyListView.SelectedIndices(i))
                 Next
-                autoreplyListView.VirtualListSize = QueueItems.Count
+                autoreplyListView.VirtualListSize = KeywordItems.Count
 
             End If
         Catch ex As Exception
@@ -396,28 +396,28 @@ Partial Public Class frmMain
 
                             deleteHistory.SetId(Convert.ToInt32(unsentListView.Items(unsentListView.SelectedIndices(i)).Tag))
                             delSms.DeleteItem(deleteHistory)
-                            InboxItems.RemoveAt(unsentListView.SelectedIndices(i))
+                            UnsentItems.RemoveAt(unsentListView.SelectedIndices(i))
 
                         Next
-                        unsentListView.VirtualListSize = InboxItems.Count
+                        unsentListView.VirtualListSize = UnsentItems.Count
                     Case ListCommand.Drafts
                         For i As Integer = sentListView.SelectedIndices.Count - 1 To 0 Step -1
 
                             deleteHistory.SetId(Convert.ToInt32(sentListView.Items(sentListView.SelectedIndices(i)).Tag))
                             delSms.DeleteItem(deleteHistory)
-                            DraftItems.RemoveAt(sentListView.SelectedIndices(i))
+                            SentItems.RemoveAt(sentListView.SelectedIndices(i))
 
                         Next
-                        sentListView.VirtualListSize = DraftItems.Count
+                        sentListView.VirtualListSize = SentItems.Count
                     Case ListCommand.Archive
                         For i As Integer = failedListView.SelectedIndices.Count - 1 To 0 Step -1
 
                             deleteHistory.SetId(Convert.ToInt32(failedListView.Items(failedListView.SelectedIndices(i)).Tag))
                             delSms.DeleteItem(deleteHistory)
-                            ArchiveItems.RemoveAt(failedListView.SelectedIndices(i))
+                            FailedItems.RemoveAt(failedListView.SelectedIndices(i))
 
                         Next
-                        failedListView.VirtualListSize = ArchiveItems.Count
+                        failedListView.VirtualListSize = FailedItems.Count
                 End Select
 
             End If
@@ -437,10 +437,10 @@ Partial Public Class frmMain
 
                     deleteInbox.SetId(Convert.ToInt32(outboxListView.Items(outboxListView.SelectedIndices(i)).Tag))
                     delRefuseList.DeleteArticle(deleteInbox)
-                    SentItems.RemoveAt(outboxListView.SelectedIndices(i))
+                    OutboxItems.RemoveAt(outboxListView.SelectedIndices(i))
 
                 Next
-                outboxListView.VirtualListSize = SentItems.Count
+                outboxListView.VirtualListSize = OutboxItems.Count
 
             End If
         Catch ex As Exception
@@ -459,9 +459,9 @@ Partial Public Class frmMain
 
                     deleteTemplate.SetEntryId(Convert.ToInt32(schedulerListView.Items(schedulerListView.SelectedIndices(i)).Tag))
                     delTemplateList.DeleteEntry(deleteTemplate)
-                    TemplateItems.RemoveAt(schedulerListView.SelectedIndices(i))
+                    ScheduleItems.RemoveAt(schedulerListView.SelectedIndices(i))
                 Next
-                schedulerListView.VirtualListSize = TemplateItems.Count
+                schedulerListView.VirtualListSize = ScheduleItems.Count
 
             End If
         Catch ex As Exception

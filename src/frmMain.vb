@@ -225,16 +225,16 @@ Partial Public Class frmMain
    ''' wait event, the scheduler form or the string tables is created by its declaration, so each
    ''' must be assigned before its first use.
    ''' </summary>
-   Private _contacts As List(Of ContactRecord2)
-   Private MessageItems As List(Of GroupEntry)
-   Private SentItems As List(Of DetailRow)
-   Private InboxItems As List(Of InboxMessage)
-   Private DraftItems As List(Of ArchiveItem)
-   Private ArchiveItems As List(Of ContactEntry)
-   Private OutboxItems As List(Of ContactRow)
-   Private ReportItems As List(Of CallLogEntry)
-   Private TemplateItems As List(Of DraftEntry)
-   Private QueueItems As List(Of AddressRow)
+   Private MissedCallItems As List(Of ContactRecord2)
+   Private InboxItems As List(Of GroupEntry)
+   Private OutboxItems As List(Of DetailRow)
+   Private UnsentItems As List(Of InboxMessage)
+   Private SentItems As List(Of ArchiveItem)
+   Private FailedItems As List(Of ContactEntry)
+   Private ContactItems As List(Of ContactRow)
+   Private GroupItems As List(Of CallLogEntry)
+   Private ScheduleItems As List(Of DraftEntry)
+   Private KeywordItems As List(Of AddressRow)
    Private _currentIndex As Integer
    Private _progressValue As Integer
    Private _isAutoreplyEnabled As Boolean
