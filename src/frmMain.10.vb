@@ -533,7 +533,7 @@ Partial Public Class frmMain
 
 #Region "Sms lists"
 
-    Private Sub OnColumnClick2(ByVal sender As System.Object, ByVal m As System.Windows.Forms.ColumnClickEventArgs)
+    Private Sub OnScheduleColumnClick(ByVal sender As System.Object, ByVal m As System.Windows.Forms.ColumnClickEventArgs)
         SortListView(schedulerListView, m.Column, ListCommand.List)
     End Sub
 

@@ -242,7 +242,7 @@ Partial Public Class frmMain
         DeleteSelectedBlacklist()
         UpdateRuleButtons()
     End Sub
-    Private Sub OnColumnClick3(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs)
+    Private Sub OnKeywordColumnClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs)
         SortListView(autoreplyListView, e.Column, ListCommand.Blacklist)
     End Sub
     Private Sub OnItemSelectionChanged2(ByVal sender As Object, ByVal e As System.Windows.Forms.ListViewItemSelectionChangedEventArgs)
@@ -652,7 +652,7 @@ Partial Public Class frmMain
         characterToolStripComboBox.Enabled = Not isChecked
         encodingToolStripLabel.Enabled = Not isChecked
     End Sub
-    Private Sub OnDeleteKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub HandleInboxDelete(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         ' After a delete, the buttons are updated to match what is left in the list.
         If e.KeyCode = Keys.Delete Then
             DeleteSelectedGroups()
@@ -663,7 +663,7 @@ Partial Public Class frmMain
     ''' Virtual-mode callback. The entry at e.ItemIndex in InboxItems supplies three columns, its
     ''' FirstText goes into Tag, and its Style sets the font.
     ''' </summary>
-    Private Sub RetrieveListItem(ByVal sender As Object, ByVal e As System.Windows.Forms.RetrieveVirtualItemEventArgs)
+    Private Sub InboxRetrieveItem(ByVal sender As Object, ByVal e As System.Windows.Forms.RetrieveVirtualItemEventArgs)
         Try
             Dim entry As GroupEntry = InboxItems(e.ItemIndex)
             e.Item = New System.Windows.Forms.ListViewItem(New String() {(entry.SecondText), (entry.ThirdText), (entry.FourthText)}) With {.Tag = entry.FirstText, .Font = New Font(inboxListView.Font, InboxItems(e.ItemIndex).Style)}
@@ -675,7 +675,7 @@ Partial Public Class frmMain
     ''' FindIndex starts at the ListView's start index. No match gives -1, which the ListView treats
     ''' as not found.
     ''' </summary>
-    Private Sub SearchListItem(ByVal sender As Object, ByVal e As System.Windows.Forms.SearchForVirtualItemEventArgs)
+    Private Sub InboxSearchItem(ByVal sender As Object, ByVal e As System.Windows.Forms.SearchForVirtualItemEventArgs)
         Dim searchState As New ImportSearchState
         searchState.ImportSearchArgs = e
         Try
@@ -684,13 +684,13 @@ Partial Public Class frmMain
             AppHelper.ReportError(StringResolver.ResolveString(1411188288) + ex.Message + Environment.NewLine + Environment.NewLine + ex.StackTrace)
         End Try
     End Sub
-    Private Sub OnDetailDeleteKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub HandleOutboxDelete(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         If e.KeyCode = Keys.Delete Then
             DeleteSelectedSignatures()
             RefreshContactState()
         End If
     End Sub
-    Private Sub RetrieveDetailItem(ByVal sender As Object, ByVal e As System.Windows.Forms.RetrieveVirtualItemEventArgs)
+    Private Sub OutboxRetrieveItem(ByVal sender As Object, ByVal e As System.Windows.Forms.RetrieveVirtualItemEventArgs)
         Try
             Dim row As DetailRow = OutboxItems(e.ItemIndex)
             e.Item = New System.Windows.Forms.ListViewItem(New String() {(row.Name), (row.Type), (row.Date), (row.Status), (row.Quantity), (row.Price), (row.Location), (row.Notes)}) With {.Tag = row.Code}
@@ -698,7 +698,7 @@ Partial Public Class frmMain
             AppHelper.ReportError(StringResolver.ResolveString(1411188288) + ex.Message + Environment.NewLine + Environment.NewLine + ex.StackTrace)
         End Try
     End Sub
-    Private Sub SearchDetailItem(ByVal sender As Object, ByVal e As System.Windows.Forms.SearchForVirtualItemEventArgs)
+    Private Sub OutboxSearchItem(ByVal sender As Object, ByVal e As System.Windows.Forms.SearchForVirtualItemEventArgs)
         Dim searchState As New DetailSearchState
         searchState.DraftSearchArgs = e
         Try
@@ -707,7 +707,7 @@ Partial Public Class frmMain
             AppHelper.ReportError(StringResolver.ResolveString(1411188288) + ex.Message + Environment.NewLine + Environment.NewLine + ex.StackTrace)
         End Try
     End Sub
-    Private Sub OnQueueDeleteKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub HandleUnsentDelete(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         If e.KeyCode = Keys.Delete Then
             DeleteFromCategory(ListCommand.Inbox)
             RefreshQueueState()

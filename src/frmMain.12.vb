@@ -6,14 +6,14 @@ Imports System.Data.OleDb
 Partial Public Class frmMain
     Inherits Form
 
-#Region " Private Sub InboxRetrieveItem"
+#Region " Private Sub UnsentRetrieveItem"
     ''' <summary>
     ''' Builds the row the virtual ListView asks for. The array order must match the column order,
     ''' and the key goes in Tag instead of a visible column. An ItemIndex at or past
     ''' UnsentItems.Count throws and is logged here, so VirtualListSize must not exceed the list's
     ''' count.
     ''' </summary>
-    Private Sub InboxRetrieveItem(ByVal sender As Object, _
+    Private Sub UnsentRetrieveItem(ByVal sender As Object, _
             ByVal e As System.Windows.Forms.RetrieveVirtualItemEventArgs)
         Try
             Dim info As InboxMessage = UnsentItems.Item(e.ItemIndex)
@@ -35,14 +35,14 @@ Partial Public Class frmMain
     End Sub
 #End Region
 
-#Region " Private Sub InboxSearchItem"
+#Region " Private Sub UnsentSearchItem"
     ''' <summary>
     ''' Finds the first entry at or after StartIndex whose first column starts with the typed text,
     ''' ignoring case under the current culture. Empty text matches the entry at StartIndex. When
     ''' nothing matches, FindIndex returns -1. A StartIndex greater than the count throws, and the
     ''' exception is logged.
     ''' </summary>
-    Private Sub InboxSearchItem(ByVal sender As Object, _
+    Private Sub UnsentSearchItem(ByVal sender As Object, _
             ByVal e As System.Windows.Forms.SearchForVirtualItemEventArgs)
         Dim search As New InboxSearchState()
         search.InboxSearchArgs = e
@@ -57,12 +57,12 @@ Partial Public Class frmMain
     End Sub
 #End Region
 
-#Region " Private Sub HandleInboxDelete"
+#Region " Private Sub HandleSentDelete"
     ''' <summary>
     ''' The entries are deleted first and the dependent state is refreshed afterwards, so the
     ''' refresh sees the list after deletion.
     ''' </summary>
-    Private Sub HandleInboxDelete(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub HandleSentDelete(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         If (e.KeyCode = Keys.Delete) Then
             DeleteFromCategory(ListCommand.Drafts)
             RefreshArchiveState()
@@ -70,12 +70,12 @@ Partial Public Class frmMain
     End Sub
 #End Region
 
-#Region " Private Sub OutboxRetrieveItem"
+#Region " Private Sub SentRetrieveItem"
     ''' <summary>
     ''' Each field of an ArchiveItem from SentItems becomes one column, with FirstText kept in Tag.
     ''' The array order must follow the ListView's column order.
     ''' </summary>
-    Private Sub OutboxRetrieveItem(ByVal sender As Object, _
+    Private Sub SentRetrieveItem(ByVal sender As Object, _
             ByVal e As System.Windows.Forms.RetrieveVirtualItemEventArgs)
         Try
             Dim info As ArchiveItem = SentItems.Item(e.ItemIndex)
@@ -98,8 +98,8 @@ Partial Public Class frmMain
     End Sub
 #End Region
 
-#Region " Private Sub OutboxSearchItem"
-    Private Sub OutboxSearchItem(ByVal sender As Object, _
+#Region " Private Sub SentSearchItem"
+    Private Sub SentSearchItem(ByVal sender As Object, _
             ByVal e As System.Windows.Forms.SearchForVirtualItemEventArgs)
         Dim search As New OutboxSearchState()
         search.OutboxSearchArgs = e
@@ -112,8 +112,8 @@ Partial Public Class frmMain
     End Sub
 #End Region
 
-#Region " Private Sub HandleOutboxDelete"
-    Private Sub HandleOutboxDelete(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+#Region " Private Sub HandleFailedDelete"
+    Private Sub HandleFailedDelete(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         If (e.KeyCode = Keys.Delete) Then
             DeleteFromCategory(ListCommand.Archive)
             UpdateContactButtons()
@@ -121,12 +121,12 @@ Partial Public Class frmMain
     End Sub
 #End Region
 
-#Region " Private Sub SentRetrieveItem"
+#Region " Private Sub FailedRetrieveItem"
     ''' <summary>
     ''' Ten fields of a ContactEntry from FailedItems are shown, and Key is kept in Tag.
     ''' Out-of-range indexes are logged as in the other retrieve handlers.
     ''' </summary>
-    Private Sub SentRetrieveItem(ByVal sender As Object, _
+    Private Sub FailedRetrieveItem(ByVal sender As Object, _
             ByVal e As System.Windows.Forms.RetrieveVirtualItemEventArgs)
         Try
             Dim info As ContactEntry = FailedItems.Item(e.ItemIndex)
@@ -150,8 +150,8 @@ Partial Public Class frmMain
     End Sub
 #End Region
 
-#Region " Private Sub SentSearchItem"
-    Private Sub SentSearchItem(ByVal sender As Object, _
+#Region " Private Sub FailedSearchItem"
+    Private Sub FailedSearchItem(ByVal sender As Object, _
             ByVal e As System.Windows.Forms.SearchForVirtualItemEventArgs)
         Dim search As New PrefixFilterRow()
         search.SearchArgs = e
@@ -164,11 +164,11 @@ Partial Public Class frmMain
     End Sub
 #End Region
 
-#Region " Private Sub HandleSentDelete"
+#Region " Private Sub HandleContactDelete"
     ''' <summary>
     ''' Deletes, then updates the outbox buttons to match the remaining selection.
     ''' </summary>
-    Private Sub HandleSentDelete(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub HandleContactDelete(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         If (e.KeyCode = Keys.Delete) Then
             DeleteSelectedInbox()
             UpdateOutboxButtons()
@@ -176,12 +176,12 @@ Partial Public Class frmMain
     End Sub
 #End Region
 
-#Region " Private Sub DraftRetrieveItem"
+#Region " Private Sub ContactRetrieveItem"
     ''' <summary>
     ''' Reads from ContactItems, and Key is kept in Tag. This ListView needs seven columns in this
     ''' order.
     ''' </summary>
-    Private Sub DraftRetrieveItem(ByVal sender As Object, _
+    Private Sub ContactRetrieveItem(ByVal sender As Object, _
             ByVal e As System.Windows.Forms.RetrieveVirtualItemEventArgs)
         Try
             Dim info As ContactRow = ContactItems.Item(e.ItemIndex)
@@ -202,8 +202,8 @@ Partial Public Class frmMain
     End Sub
 #End Region
 
-#Region " Private Sub DraftSearchItem"
-    Private Sub DraftSearchItem(ByVal sender As Object, _
+#Region " Private Sub ContactSearchItem"
+    Private Sub ContactSearchItem(ByVal sender As Object, _
             ByVal e As System.Windows.Forms.SearchForVirtualItemEventArgs)
         Dim search As New PrefixFilterContact()
         search.SearchArgs = e
@@ -216,8 +216,8 @@ Partial Public Class frmMain
     End Sub
 #End Region
 
-#Region " Private Sub HandleDraftDelete"
-    Private Sub HandleDraftDelete(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+#Region " Private Sub HandleGroupDelete"
+    Private Sub HandleGroupDelete(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         If (e.KeyCode = Keys.Delete) Then
             DeleteSelectedSchedules()
             UpdateTemplateButtons()
@@ -225,11 +225,11 @@ Partial Public Class frmMain
     End Sub
 #End Region
 
-#Region " Private Sub TemplateRetrieveItem"
+#Region " Private Sub GroupRetrieveItem"
     ''' <summary>
     ''' Only SecondText and ThirdText are shown, and FirstText goes in Tag.
     ''' </summary>
-    Private Sub TemplateRetrieveItem(ByVal sender As Object, _
+    Private Sub GroupRetrieveItem(ByVal sender As Object, _
             ByVal e As System.Windows.Forms.RetrieveVirtualItemEventArgs)
         Try
             Dim info As CallLogEntry = GroupItems.Item(e.ItemIndex)
@@ -245,12 +245,12 @@ Partial Public Class frmMain
     End Sub
 #End Region
 
-#Region " Private Sub TemplateSearchItem"
+#Region " Private Sub GroupSearchItem"
     ''' <summary>
     ''' The prefix is matched the same way as in the other search handlers, but FindIndex is not
     ''' wrapped in a Try here, so its exceptions reach the caller.
     ''' </summary>
-    Private Sub TemplateSearchItem(ByVal sender As Object, _
+    Private Sub GroupSearchItem(ByVal sender As Object, _
             ByVal e As System.Windows.Forms.SearchForVirtualItemEventArgs)
         Dim search As New PrefixFilterLog()
         search.SearchArgs = e
@@ -259,8 +259,8 @@ Partial Public Class frmMain
     End Sub
 #End Region
 
-#Region " Private Sub HandleTemplateDelete"
-    Private Sub HandleTemplateDelete(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+#Region " Private Sub HandleScheduleDelete"
+    Private Sub HandleScheduleDelete(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         If (e.KeyCode = Keys.Delete) Then
             DeleteSelectedDrafts()
             RefreshTemplateState()
@@ -268,8 +268,8 @@ Partial Public Class frmMain
     End Sub
 #End Region
 
-#Region " Private Sub PhonebookRetrieveItem"
-    Private Sub PhonebookRetrieveItem(ByVal sender As Object, _
+#Region " Private Sub ScheduleRetrieveItem"
+    Private Sub ScheduleRetrieveItem(ByVal sender As Object, _
             ByVal e As System.Windows.Forms.RetrieveVirtualItemEventArgs)
         Try
             Dim info As DraftEntry = ScheduleItems.Item(e.ItemIndex)
@@ -286,8 +286,8 @@ Partial Public Class frmMain
     End Sub
 #End Region
 
-#Region " Private Sub PhonebookSearchItem"
-    Private Sub PhonebookSearchItem(ByVal sender As Object, _
+#Region " Private Sub ScheduleSearchItem"
+    Private Sub ScheduleSearchItem(ByVal sender As Object, _
             ByVal e As System.Windows.Forms.SearchForVirtualItemEventArgs)
         Dim search As New PhonebookSearchState()
         search.SearchArgs = e
@@ -300,8 +300,8 @@ Partial Public Class frmMain
     End Sub
 #End Region
 
-#Region " Private Sub HandlePhonebookDelete"
-    Private Sub HandlePhonebookDelete(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+#Region " Private Sub HandleKeywordDelete"
+    Private Sub HandleKeywordDelete(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         If (e.KeyCode = Keys.Delete) Then
             DeleteSelectedBlacklist()
             UpdateRuleButtons()
@@ -309,11 +309,11 @@ Partial Public Class frmMain
     End Sub
 #End Region
 
-#Region " Private Sub ScheduleRetrieveItem"
+#Region " Private Sub KeywordRetrieveItem"
     ''' <summary>
     ''' Name, Amount and Comment become the columns, and Code is kept in Tag.
     ''' </summary>
-    Private Sub ScheduleRetrieveItem(ByVal sender As Object, _
+    Private Sub KeywordRetrieveItem(ByVal sender As Object, _
             ByVal e As System.Windows.Forms.RetrieveVirtualItemEventArgs)
         Try
             Dim info As AddressRow = KeywordItems.Item(e.ItemIndex)
@@ -330,8 +330,8 @@ Partial Public Class frmMain
     End Sub
 #End Region
 
-#Region " Private Sub ScheduleSearchItem"
-    Private Sub ScheduleSearchItem(ByVal sender As Object, _
+#Region " Private Sub KeywordSearchItem"
+    Private Sub KeywordSearchItem(ByVal sender As Object, _
             ByVal e As System.Windows.Forms.SearchForVirtualItemEventArgs)
         Dim search As New PrefixFilterAddress()
         search.SearchArgs = e
@@ -378,14 +378,14 @@ Partial Public Class frmMain
     End Sub
 #End Region
 
-#Region " Private Sub ContactColumnClick"
-    Private Sub ContactColumnClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs)
+#Region " Private Sub OnMissedCallColumnClick"
+    Private Sub OnMissedCallColumnClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs)
         SortListView(missCallListView, e.Column, ListCommand.Contacts)
     End Sub
 #End Region
 
-#Region " Private Sub HandleContactDelete"
-    Private Sub HandleContactDelete(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+#Region " Private Sub HandleMissedCallDelete"
+    Private Sub HandleMissedCallDelete(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         If (e.KeyCode = Keys.Delete) Then
             DeleteSelectedTemplates()
             RefreshGroupState()
@@ -393,11 +393,11 @@ Partial Public Class frmMain
     End Sub
 #End Region
 
-#Region " Private Sub ContactRetrieveItem"
+#Region " Private Sub MissedCallRetrieveItem"
     ''' <summary>
     ''' Value and Detail become the columns, and Title is kept in Tag.
     ''' </summary>
-    Private Sub ContactRetrieveItem(ByVal sender As Object, _
+    Private Sub MissedCallRetrieveItem(ByVal sender As Object, _
             ByVal e As System.Windows.Forms.RetrieveVirtualItemEventArgs)
         Try
             Dim info As ContactRecord2 = MissedCallItems.Item(e.ItemIndex)
@@ -413,8 +413,8 @@ Partial Public Class frmMain
     End Sub
 #End Region
 
-#Region " Private Sub ContactSearchItem"
-    Private Sub ContactSearchItem(ByVal sender As Object, _
+#Region " Private Sub MissedCallSearchItem"
+    Private Sub MissedCallSearchItem(ByVal sender As Object, _
             ByVal e As System.Windows.Forms.SearchForVirtualItemEventArgs)
         Dim search As New ContactSearchState()
         search.ContactSearchArgs = e

@@ -970,9 +970,9 @@ Partial Class frmMain
         Me.contactListView.Location = New System.Drawing.Point(0, 61)
         Me.contactListView.Name = "contactListView"
         AddHandler Me.contactListView.ColumnClick, AddressOf Me.OnAddressBookColumnClick
-        AddHandler Me.contactListView.KeyDown, AddressOf Me.HandleSentDelete
-        AddHandler Me.contactListView.RetrieveVirtualItem, AddressOf Me.DraftRetrieveItem
-        AddHandler Me.contactListView.SearchForVirtualItem, AddressOf Me.DraftSearchItem
+        AddHandler Me.contactListView.KeyDown, AddressOf Me.HandleContactDelete
+        AddHandler Me.contactListView.RetrieveVirtualItem, AddressOf Me.ContactRetrieveItem
+        AddHandler Me.contactListView.SearchForVirtualItem, AddressOf Me.ContactSearchItem
         Me.contactListView.Size = New System.Drawing.Size(776, 593)
         Me.contactListView.TabIndex = 5
         Me.contactListView.View = System.Windows.Forms.View.Details
@@ -989,9 +989,9 @@ Partial Class frmMain
         Me.groupListView.Location = New System.Drawing.Point(0, 61)
         Me.groupListView.Name = "groupListView"
         AddHandler Me.groupListView.ColumnClick, AddressOf Me.OnGroupColumnClick
-        AddHandler Me.groupListView.KeyDown, AddressOf Me.HandleDraftDelete
-        AddHandler Me.groupListView.RetrieveVirtualItem, AddressOf Me.TemplateRetrieveItem
-        AddHandler Me.groupListView.SearchForVirtualItem, AddressOf Me.TemplateSearchItem
+        AddHandler Me.groupListView.KeyDown, AddressOf Me.HandleGroupDelete
+        AddHandler Me.groupListView.RetrieveVirtualItem, AddressOf Me.GroupRetrieveItem
+        AddHandler Me.groupListView.SearchForVirtualItem, AddressOf Me.GroupSearchItem
         Me.groupListView.Size = New System.Drawing.Size(776, 593)
         Me.groupListView.TabIndex = 6
         Me.groupListView.View = System.Windows.Forms.View.Details
@@ -1008,9 +1008,9 @@ Partial Class frmMain
         Me.outboxListView.Location = New System.Drawing.Point(0, 61)
         Me.outboxListView.Name = "outboxListView"
         AddHandler Me.outboxListView.ColumnClick, AddressOf Me.OnOutboxColumnClick
-        AddHandler Me.outboxListView.KeyDown, AddressOf Me.OnDetailDeleteKeyDown
-        AddHandler Me.outboxListView.RetrieveVirtualItem, AddressOf Me.RetrieveDetailItem
-        AddHandler Me.outboxListView.SearchForVirtualItem, AddressOf Me.SearchDetailItem
+        AddHandler Me.outboxListView.KeyDown, AddressOf Me.HandleOutboxDelete
+        AddHandler Me.outboxListView.RetrieveVirtualItem, AddressOf Me.OutboxRetrieveItem
+        AddHandler Me.outboxListView.SearchForVirtualItem, AddressOf Me.OutboxSearchItem
         Me.outboxListView.Size = New System.Drawing.Size(776, 593)
         Me.outboxListView.TabIndex = 1
         Me.outboxListView.View = System.Windows.Forms.View.Details
@@ -1027,9 +1027,9 @@ Partial Class frmMain
         Me.failedListView.Location = New System.Drawing.Point(0, 61)
         Me.failedListView.Name = "failedListView"
         AddHandler Me.failedListView.ColumnClick, AddressOf Me.OnFailedColumnClick
-        AddHandler Me.failedListView.KeyDown, AddressOf Me.HandleOutboxDelete
-        AddHandler Me.failedListView.RetrieveVirtualItem, AddressOf Me.SentRetrieveItem
-        AddHandler Me.failedListView.SearchForVirtualItem, AddressOf Me.SentSearchItem
+        AddHandler Me.failedListView.KeyDown, AddressOf Me.HandleFailedDelete
+        AddHandler Me.failedListView.RetrieveVirtualItem, AddressOf Me.FailedRetrieveItem
+        AddHandler Me.failedListView.SearchForVirtualItem, AddressOf Me.FailedSearchItem
         Me.failedListView.Size = New System.Drawing.Size(776, 593)
         Me.failedListView.TabIndex = 4
         Me.failedListView.View = System.Windows.Forms.View.Details
@@ -1046,9 +1046,9 @@ Partial Class frmMain
         Me.unsentListView.Location = New System.Drawing.Point(0, 61)
         Me.unsentListView.Name = "unsentListView"
         AddHandler Me.unsentListView.ColumnClick, AddressOf Me.OnUnsentColumnClick
-        AddHandler Me.unsentListView.KeyDown, AddressOf Me.OnQueueDeleteKeyDown
-        AddHandler Me.unsentListView.RetrieveVirtualItem, AddressOf Me.InboxRetrieveItem
-        AddHandler Me.unsentListView.SearchForVirtualItem, AddressOf Me.InboxSearchItem
+        AddHandler Me.unsentListView.KeyDown, AddressOf Me.HandleUnsentDelete
+        AddHandler Me.unsentListView.RetrieveVirtualItem, AddressOf Me.UnsentRetrieveItem
+        AddHandler Me.unsentListView.SearchForVirtualItem, AddressOf Me.UnsentSearchItem
         Me.unsentListView.Size = New System.Drawing.Size(776, 593)
         Me.unsentListView.TabIndex = 2
         Me.unsentListView.View = System.Windows.Forms.View.Details
@@ -1065,9 +1065,9 @@ Partial Class frmMain
         Me.sentListView.Location = New System.Drawing.Point(0, 61)
         Me.sentListView.Name = "sentListView"
         AddHandler Me.sentListView.ColumnClick, AddressOf Me.OnSentColumnClick
-        AddHandler Me.sentListView.KeyDown, AddressOf Me.HandleInboxDelete
-        AddHandler Me.sentListView.RetrieveVirtualItem, AddressOf Me.OutboxRetrieveItem
-        AddHandler Me.sentListView.SearchForVirtualItem, AddressOf Me.OutboxSearchItem
+        AddHandler Me.sentListView.KeyDown, AddressOf Me.HandleSentDelete
+        AddHandler Me.sentListView.RetrieveVirtualItem, AddressOf Me.SentRetrieveItem
+        AddHandler Me.sentListView.SearchForVirtualItem, AddressOf Me.SentSearchItem
         Me.sentListView.Size = New System.Drawing.Size(776, 593)
         Me.sentListView.TabIndex = 3
         Me.sentListView.View = System.Windows.Forms.View.Details
@@ -1886,9 +1886,9 @@ Partial Class frmMain
         Me.inboxListView.Location = New System.Drawing.Point(0, 61)
         Me.inboxListView.Name = "inboxListView"
         AddHandler Me.inboxListView.ColumnClick, AddressOf Me.OnInboxColumnClick
-        AddHandler Me.inboxListView.KeyDown, AddressOf Me.OnDeleteKeyDown
-        AddHandler Me.inboxListView.RetrieveVirtualItem, AddressOf Me.RetrieveListItem
-        AddHandler Me.inboxListView.SearchForVirtualItem, AddressOf Me.SearchListItem
+        AddHandler Me.inboxListView.KeyDown, AddressOf Me.HandleInboxDelete
+        AddHandler Me.inboxListView.RetrieveVirtualItem, AddressOf Me.InboxRetrieveItem
+        AddHandler Me.inboxListView.SearchForVirtualItem, AddressOf Me.InboxSearchItem
         Me.inboxListView.Size = New System.Drawing.Size(776, 593)
         Me.inboxListView.TabIndex = 0
         Me.inboxListView.View = System.Windows.Forms.View.Details
@@ -2067,10 +2067,10 @@ Partial Class frmMain
         Me.schedulerListView.Location = New System.Drawing.Point(0, 61)
         Me.schedulerListView.Name = "schedulerListView"
         AddHandler Me.schedulerListView.DoubleClick, AddressOf Me.OnEditScheduleDoubleClick
-        AddHandler Me.schedulerListView.ColumnClick, AddressOf Me.OnColumnClick2
-        AddHandler Me.schedulerListView.KeyDown, AddressOf Me.HandleTemplateDelete
-        AddHandler Me.schedulerListView.RetrieveVirtualItem, AddressOf Me.PhonebookRetrieveItem
-        AddHandler Me.schedulerListView.SearchForVirtualItem, AddressOf Me.PhonebookSearchItem
+        AddHandler Me.schedulerListView.ColumnClick, AddressOf Me.OnScheduleColumnClick
+        AddHandler Me.schedulerListView.KeyDown, AddressOf Me.HandleScheduleDelete
+        AddHandler Me.schedulerListView.RetrieveVirtualItem, AddressOf Me.ScheduleRetrieveItem
+        AddHandler Me.schedulerListView.SearchForVirtualItem, AddressOf Me.ScheduleSearchItem
         Me.schedulerListView.Size = New System.Drawing.Size(776, 593)
         Me.schedulerListView.TabIndex = 7
         Me.schedulerListView.View = System.Windows.Forms.View.Details
@@ -2246,11 +2246,11 @@ Partial Class frmMain
         Me.autoreplyListView.HideSelection = False
         Me.autoreplyListView.Location = New System.Drawing.Point(0, 61)
         Me.autoreplyListView.Name = "autoreplyListView"
-        AddHandler Me.autoreplyListView.ColumnClick, AddressOf Me.OnColumnClick3
+        AddHandler Me.autoreplyListView.ColumnClick, AddressOf Me.OnKeywordColumnClick
         AddHandler Me.autoreplyListView.ItemSelectionChanged, AddressOf Me.OnItemSelectionChanged2
-        AddHandler Me.autoreplyListView.KeyDown, AddressOf Me.HandlePhonebookDelete
-        AddHandler Me.autoreplyListView.RetrieveVirtualItem, AddressOf Me.ScheduleRetrieveItem
-        AddHandler Me.autoreplyListView.SearchForVirtualItem, AddressOf Me.ScheduleSearchItem
+        AddHandler Me.autoreplyListView.KeyDown, AddressOf Me.HandleKeywordDelete
+        AddHandler Me.autoreplyListView.RetrieveVirtualItem, AddressOf Me.KeywordRetrieveItem
+        AddHandler Me.autoreplyListView.SearchForVirtualItem, AddressOf Me.KeywordSearchItem
         Me.autoreplyListView.Size = New System.Drawing.Size(776, 593)
         Me.autoreplyListView.TabIndex = 8
         Me.autoreplyListView.View = System.Windows.Forms.View.Details
@@ -2486,10 +2486,10 @@ Partial Class frmMain
         Me.missCallListView.HideSelection = False
         Me.missCallListView.Location = New System.Drawing.Point(0, 61)
         Me.missCallListView.Name = "missCallListView"
-        AddHandler Me.missCallListView.ColumnClick, AddressOf Me.ContactColumnClick
-        AddHandler Me.missCallListView.KeyDown, AddressOf Me.HandleContactDelete
-        AddHandler Me.missCallListView.RetrieveVirtualItem, AddressOf Me.ContactRetrieveItem
-        AddHandler Me.missCallListView.SearchForVirtualItem, AddressOf Me.ContactSearchItem
+        AddHandler Me.missCallListView.ColumnClick, AddressOf Me.OnMissedCallColumnClick
+        AddHandler Me.missCallListView.KeyDown, AddressOf Me.HandleMissedCallDelete
+        AddHandler Me.missCallListView.RetrieveVirtualItem, AddressOf Me.MissedCallRetrieveItem
+        AddHandler Me.missCallListView.SearchForVirtualItem, AddressOf Me.MissedCallSearchItem
         Me.missCallListView.Size = New System.Drawing.Size(776, 593)
         Me.missCallListView.TabIndex = 9
         Me.missCallListView.View = System.Windows.Forms.View.Details
