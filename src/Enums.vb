@@ -26,16 +26,16 @@ End Enum
 ''' The list a sort or a delete acts on.
 ''' </summary>
 Friend Enum ListCommand
-    Inbox
-    Drafts
-    Archive
+    Unsent
+    Sent
+    Failed
     Outbox
-    Blacklist
-    Contacts
-    List
+    Keywords
+    MissedCalls
+    Schedules
     AddressBook
     Groups
-    Messages
+    Inbox
 End Enum
 
 Friend Enum EditMode

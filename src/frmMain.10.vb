@@ -472,7 +472,7 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub OnReloadClick2(ByVal sender As Object, ByVal e As System.EventArgs)
-        DeleteSelectedDrafts()
+        DeleteSelectedSchedules()
         RefreshTemplateState()
     End Sub
 
@@ -534,7 +534,7 @@ Partial Public Class frmMain
 #Region "Sms lists"
 
     Private Sub OnScheduleColumnClick(ByVal sender As System.Object, ByVal m As System.Windows.Forms.ColumnClickEventArgs)
-        SortListView(schedulerListView, m.Column, ListCommand.List)
+        SortListView(schedulerListView, m.Column, ListCommand.Schedules)
     End Sub
 
     Private Sub OnAddressBookColumnClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs)
@@ -546,7 +546,7 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub OnInboxColumnClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs)
-        SortListView(inboxListView, e.Column, ListCommand.Messages)
+        SortListView(inboxListView, e.Column, ListCommand.Inbox)
     End Sub
 
     Private Sub OnOutboxColumnClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs)
@@ -554,15 +554,15 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub OnUnsentColumnClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs)
-        SortListView(unsentListView, e.Column, ListCommand.Inbox)
+        SortListView(unsentListView, e.Column, ListCommand.Unsent)
     End Sub
 
     Private Sub OnSentColumnClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs)
-        SortListView(sentListView, e.Column, ListCommand.Drafts)
+        SortListView(sentListView, e.Column, ListCommand.Sent)
     End Sub
 
     Private Sub OnFailedColumnClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs)
-        SortListView(failedListView, e.Column, ListCommand.Archive)
+        SortListView(failedListView, e.Column, ListCommand.Failed)
     End Sub
 
     Private Sub OnSortAscendingClick(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -582,25 +582,25 @@ Partial Public Class frmMain
         Dim order As SortOrder = If(Equals(lv.Columns(column).Tag, SortOrder.Ascending), SortOrder.Descending, SortOrder.Ascending)
         lv.Columns(column).Tag = order
         Select Case kind
-            Case ListCommand.List
+            Case ListCommand.Schedules
                 ScheduleItems.Sort(New DataRowComparer(column, order))
-            Case ListCommand.Blacklist
+            Case ListCommand.Keywords
                 KeywordItems.Sort(New AddressRowComparer(column, order))
-            Case ListCommand.Contacts
+            Case ListCommand.MissedCalls
                 MissedCallItems.Sort(New LogEntryComparer(column, order))
             Case ListCommand.AddressBook
                 ContactItems.Sort(New ContactRowComparer(column, order))
             Case ListCommand.Groups
                 GroupItems.Sort(New ItemRecordComparer(column, order))
-            Case ListCommand.Messages
+            Case ListCommand.Inbox
                 InboxItems.Sort(New MessageComparer(column, order))
             Case ListCommand.Outbox
                 OutboxItems.Sort(New NineFieldRowComparer(column, order))
-            Case ListCommand.Inbox
+            Case ListCommand.Unsent
                 UnsentItems.Sort(New ColumnComparer(column, order))
-            Case ListCommand.Drafts
+            Case ListCommand.Sent
                 SentItems.Sort(New DraftComparer(column, order))
-            Case ListCommand.Archive
+            Case ListCommand.Failed
                 FailedItems.Sort(New ArchiveComparer(column, order))
         End Select
         lv.Refresh()

@@ -239,11 +239,11 @@ Partial Public Class frmMain
         ClearInputFields()
     End Sub
     Private Sub OnRefreshClick4(ByVal sender As Object, ByVal e As System.EventArgs)
-        DeleteSelectedBlacklist()
+        DeleteSelectedKeywords()
         UpdateRuleButtons()
     End Sub
     Private Sub OnKeywordColumnClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs)
-        SortListView(autoreplyListView, e.Column, ListCommand.Blacklist)
+        SortListView(autoreplyListView, e.Column, ListCommand.Keywords)
     End Sub
     Private Sub OnItemSelectionChanged2(ByVal sender As Object, ByVal e As System.Windows.Forms.ListViewItemSelectionChangedEventArgs)
         FillTemplateDetails(e.IsSelected, e.ItemIndex)
@@ -407,7 +407,7 @@ Partial Public Class frmMain
         ClearInputFields()
     End Sub
     Private Sub OnReloadClick3(ByVal sender As Object, ByVal e As System.EventArgs)
-        DeleteSelectedBlacklist()
+        DeleteSelectedKeywords()
         UpdateRuleButtons()
     End Sub
     Private Sub OnLoadInboxClick(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -655,7 +655,7 @@ Partial Public Class frmMain
     Private Sub HandleInboxDelete(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         ' After a delete, the buttons are updated to match what is left in the list.
         If e.KeyCode = Keys.Delete Then
-            DeleteSelectedGroups()
+            DeleteSelectedInbox()
             UpdateGroupButtons()
         End If
     End Sub
@@ -686,7 +686,7 @@ Partial Public Class frmMain
     End Sub
     Private Sub HandleOutboxDelete(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         If e.KeyCode = Keys.Delete Then
-            DeleteSelectedSignatures()
+            DeleteSelectedOutbox()
             RefreshContactState()
         End If
     End Sub
@@ -709,7 +709,7 @@ Partial Public Class frmMain
     End Sub
     Private Sub HandleUnsentDelete(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         If e.KeyCode = Keys.Delete Then
-            DeleteFromCategory(ListCommand.Inbox)
+            DeleteFromCategory(ListCommand.Unsent)
             RefreshQueueState()
         End If
     End Sub

@@ -64,7 +64,7 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub HandleSentDelete(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         If (e.KeyCode = Keys.Delete) Then
-            DeleteFromCategory(ListCommand.Drafts)
+            DeleteFromCategory(ListCommand.Sent)
             RefreshArchiveState()
         End If
     End Sub
@@ -115,7 +115,7 @@ Partial Public Class frmMain
 #Region " Private Sub HandleFailedDelete"
     Private Sub HandleFailedDelete(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         If (e.KeyCode = Keys.Delete) Then
-            DeleteFromCategory(ListCommand.Archive)
+            DeleteFromCategory(ListCommand.Failed)
             UpdateContactButtons()
         End If
     End Sub
@@ -170,7 +170,7 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub HandleContactDelete(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         If (e.KeyCode = Keys.Delete) Then
-            DeleteSelectedInbox()
+            DeleteSelectedContacts()
             UpdateOutboxButtons()
         End If
     End Sub
@@ -219,7 +219,7 @@ Partial Public Class frmMain
 #Region " Private Sub HandleGroupDelete"
     Private Sub HandleGroupDelete(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         If (e.KeyCode = Keys.Delete) Then
-            DeleteSelectedSchedules()
+            DeleteSelectedGroups()
             UpdateTemplateButtons()
         End If
     End Sub
@@ -262,7 +262,7 @@ Partial Public Class frmMain
 #Region " Private Sub HandleScheduleDelete"
     Private Sub HandleScheduleDelete(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         If (e.KeyCode = Keys.Delete) Then
-            DeleteSelectedDrafts()
+            DeleteSelectedSchedules()
             RefreshTemplateState()
         End If
     End Sub
@@ -303,7 +303,7 @@ Partial Public Class frmMain
 #Region " Private Sub HandleKeywordDelete"
     Private Sub HandleKeywordDelete(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         If (e.KeyCode = Keys.Delete) Then
-            DeleteSelectedBlacklist()
+            DeleteSelectedKeywords()
             UpdateRuleButtons()
         End If
     End Sub
@@ -380,14 +380,14 @@ Partial Public Class frmMain
 
 #Region " Private Sub OnMissedCallColumnClick"
     Private Sub OnMissedCallColumnClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs)
-        SortListView(missCallListView, e.Column, ListCommand.Contacts)
+        SortListView(missCallListView, e.Column, ListCommand.MissedCalls)
     End Sub
 #End Region
 
 #Region " Private Sub HandleMissedCallDelete"
     Private Sub HandleMissedCallDelete(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         If (e.KeyCode = Keys.Delete) Then
-            DeleteSelectedTemplates()
+            DeleteSelectedMissedCalls()
             RefreshGroupState()
         End If
     End Sub
@@ -451,7 +451,7 @@ Partial Public Class frmMain
 
 #Region " Private Sub OnClearContactsClick"
     Private Sub OnClearContactsClick(ByVal sender As Object, ByVal e As System.EventArgs)
-        DeleteSelectedTemplates()
+        DeleteSelectedMissedCalls()
         RefreshGroupState()
     End Sub
 #End Region
@@ -527,7 +527,7 @@ Partial Public Class frmMain
 
 #Region " Private Sub OnClearContactsMenu"
     Private Sub OnClearContactsMenu(ByVal sender As Object, ByVal e As System.EventArgs)
-        DeleteSelectedTemplates()
+        DeleteSelectedMissedCalls()
         RefreshGroupState()
     End Sub
 #End Region

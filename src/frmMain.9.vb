@@ -261,7 +261,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub DeleteSelectedInbox()
+    Private Sub DeleteSelectedContacts()
         Try
             If MessageBox.Show("Are you sure you want to delete the selected Block No's?", Application.ProductName, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
 
@@ -295,7 +295,7 @@ Partial Public Class frmMain
         End Try
     End Sub
 
-    Private Sub DeleteSelectedSchedules()
+    Private Sub DeleteSelectedGroups()
         Try
             If MessageBox.Show("Are you sure you want to delete the selected No's?", Application.ProductName, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
 
@@ -318,7 +318,7 @@ Partial Public Class frmMain
         End Try
     End Sub
 
-    Private Sub DeleteSelectedGroups()
+    Private Sub DeleteSelectedInbox()
         Try
             If MessageBox.Show("Are you sure you want to delete the selected Sms(s)?", Application.ProductName, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
 
@@ -339,7 +339,7 @@ Partial Public Class frmMain
         End Try
     End Sub
 
-    Private Sub DeleteSelectedTemplates()
+    Private Sub DeleteSelectedMissedCalls()
         Try
             If MessageBox.Show("Are you sure you want to delete the selected Sms(s)?", Application.ProductName, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
 
@@ -360,7 +360,7 @@ Partial Public Class frmMain
         End Try
     End Sub
 
-    Private Sub DeleteSelectedBlacklist()
+    Private Sub DeleteSelectedKeywords()
         Try
             If MessageBox.Show("Are you sure you want to delete the selected Sms(s)?", Application.ProductName, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
 
@@ -391,7 +391,7 @@ Partial Public Class frmMain
                 ' One entity object is reused for every id. Any other ListCommand value deletes
                 ' nothing.
                 Select Case e
-                    Case ListCommand.Inbox
+                    Case ListCommand.Unsent
                         For i As Integer = unsentListView.SelectedIndices.Count - 1 To 0 Step -1
 
                             deleteHistory.SetId(Convert.ToInt32(unsentListView.Items(unsentListView.SelectedIndices(i)).Tag))
@@ -400,7 +400,7 @@ Partial Public Class frmMain
 
                         Next
                         unsentListView.VirtualListSize = UnsentItems.Count
-                    Case ListCommand.Drafts
+                    Case ListCommand.Sent
                         For i As Integer = sentListView.SelectedIndices.Count - 1 To 0 Step -1
 
                             deleteHistory.SetId(Convert.ToInt32(sentListView.Items(sentListView.SelectedIndices(i)).Tag))
@@ -409,7 +409,7 @@ Partial Public Class frmMain
 
                         Next
                         sentListView.VirtualListSize = SentItems.Count
-                    Case ListCommand.Archive
+                    Case ListCommand.Failed
                         For i As Integer = failedListView.SelectedIndices.Count - 1 To 0 Step -1
 
                             deleteHistory.SetId(Convert.ToInt32(failedListView.Items(failedListView.SelectedIndices(i)).Tag))
@@ -426,7 +426,7 @@ Partial Public Class frmMain
         End Try
     End Sub
 
-    Private Sub DeleteSelectedSignatures()
+    Private Sub DeleteSelectedOutbox()
         Try
             If MessageBox.Show("Are you sure you want to delete the selected Sms(s)?", Application.ProductName, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
 
@@ -448,7 +448,7 @@ Partial Public Class frmMain
         End Try
     End Sub
 
-    Private Sub DeleteSelectedDrafts()
+    Private Sub DeleteSelectedSchedules()
         Try
             If MessageBox.Show("Are you sure you want to delete the selected Template?", Application.ProductName, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
 
