@@ -270,7 +270,7 @@ Partial Public Class frmMain
             End If
             ' The call log reloads after every import attempt, whether it succeeded or failed, but
             ' not when the file dialog is cancelled.
-            LoadCallLog()
+            LoadGroups()
 
         End Try
     End Sub
@@ -286,11 +286,11 @@ Partial Public Class frmMain
         dlg.ShowDialog()
 
         If dlg.DialogResult = DialogResult.OK Then
-            LoadMessages(String.Empty)
+            LoadContacts(String.Empty)
             ' The outbox buttons are refreshed only when the status label is tagged with the same
-            ' key that UpdateOutboxButtons writes into its text.
+            ' key that UpdateContactButtons writes into its text.
             If modeLabel.Tag = StringResolver.ResolveString(1411212970) Then
-                UpdateOutboxButtons()
+                UpdateContactButtons()
             End If
 
         End If
@@ -303,9 +303,9 @@ Partial Public Class frmMain
         ' always runs.
         ImportContacts()
 
-        LoadMessages(String.Empty)
+        LoadContacts(String.Empty)
         If modeLabel.Tag = StringResolver.ResolveString(1411212970) Then
-            UpdateOutboxButtons()
+            UpdateContactButtons()
         End If
 
     End Sub
@@ -313,9 +313,9 @@ Partial Public Class frmMain
     Private Sub OnImportDataClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
         ImportContacts()
-        LoadMessages(String.Empty)
+        LoadContacts(String.Empty)
         If modeLabel.Tag = StringResolver.ResolveString(1411212970) Then
-            UpdateOutboxButtons()
+            UpdateContactButtons()
         End If
 
     End Sub
@@ -326,9 +326,9 @@ Partial Public Class frmMain
         dlg.ShowDialog()
 
         If dlg.DialogResult = DialogResult.OK Then
-            LoadMessages(String.Empty)
+            LoadContacts(String.Empty)
             If modeLabel.Tag = StringResolver.ResolveString(1411212970) Then
-                UpdateOutboxButtons()
+                UpdateContactButtons()
             End If
 
         End If
@@ -473,7 +473,7 @@ Partial Public Class frmMain
 
     Private Sub OnReloadClick2(ByVal sender As Object, ByVal e As System.EventArgs)
         DeleteSelectedSchedules()
-        RefreshTemplateState()
+        RefreshScheduleState()
     End Sub
 
     Private Sub OnNewScheduleClick(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -516,7 +516,7 @@ Partial Public Class frmMain
             ' This runs after the dialog closes, including on Cancel, so the scheduler always
             ' re-reads the stored entries.
             LoadSchedules()
-            RefreshTemplateState()
+            RefreshScheduleState()
             StartScheduler()
 
         Catch ex As Exception
@@ -719,7 +719,7 @@ Partial Public Class frmMain
 
 #Region "Toggle tool buttons"
 
-    Private Sub UpdateOutboxButtons()
+    Private Sub UpdateContactButtons()
 
         Dim enabled As Boolean
 
@@ -738,7 +738,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub UpdateRuleButtons()
+    Private Sub UpdateKeywordButtons()
 
         Dim enabled As Boolean
 
@@ -821,7 +821,7 @@ Partial Public Class frmMain
 
 #Region "Toggle list tools"
 
-    Private Sub UpdateContactButtons()
+    Private Sub UpdateFailedButtons()
 
         Dim enabled As Boolean
 
@@ -859,7 +859,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub UpdateTemplateButtons()
+    Private Sub UpdateGroupButtons()
 
         Dim enabled As Boolean
 
@@ -876,7 +876,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub UpdateGroupButtons()
+    Private Sub UpdateInboxButtons()
 
         Dim enabled As Boolean
 

@@ -9,7 +9,7 @@ Partial Public Class frmMain
     ''' follows the record count in the database, not the list: 7 when there are records and 2 when
     ''' there are none.
     ''' </summary>
-    Private Sub RefreshGroupState()
+    Private Sub RefreshMissedCallState()
         If missCallListView.Items.Count = 0 Then
             deleteMissCallItem.Enabled = False
             selectAllMissCallItem.Enabled = False
@@ -35,7 +35,7 @@ Partial Public Class frmMain
         End If
         modeLabel.Text = StringResolver.ResolveString(1411209978) + MissedCallItems.Count.ToString + StringResolver.ResolveString(1411212469)
     End Sub
-    Private Sub RefreshContactState()
+    Private Sub RefreshOutboxState()
         ' An empty list also clears the three preview boxes, so no stale text stays on screen.
         If outboxListView.Items.Count = 0 Then
             forwardOutboxItem.Enabled = False
@@ -57,7 +57,7 @@ Partial Public Class frmMain
         End If
         modeLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212920)) + StringResolver.ResolveString(1411210286) + OutboxItems.Count.ToString + StringResolver.ResolveString(1411212469)
     End Sub
-    Private Sub RefreshTemplateState()
+    Private Sub RefreshScheduleState()
         If schedulerListView.Items.Count = 0 Then
             selectAllSchedulerItem.Enabled = False
             unselectAllSchedulerItem.Enabled = False
@@ -75,7 +75,7 @@ Partial Public Class frmMain
         End If
         modeLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213006)) + StringResolver.ResolveString(1411210286) + ScheduleItems.Count.ToString + StringResolver.ResolveString(1411212469)
     End Sub
-    Private Sub RefreshArchiveState()
+    Private Sub RefreshSentState()
         If sentListView.Items.Count = 0 Then
             forwardSentItem.Enabled = False
             deleteSentItem.Enabled = False
@@ -96,7 +96,7 @@ Partial Public Class frmMain
         End If
         modeLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212461)) + StringResolver.ResolveString(1411210286) + SentItems.Count.ToString + StringResolver.ResolveString(1411212469)
     End Sub
-    Private Sub RefreshQueueState()
+    Private Sub RefreshUnsentState()
         If unsentListView.Items.Count = 0 Then
             forwardUnsentItem.Enabled = False
             deleteUnsentItem.Enabled = False
@@ -228,7 +228,7 @@ Partial Public Class frmMain
                 autoreplyListView.SelectedIndices.Clear()
                 autoreplyListView.Items(autoreplyListView.Items.Count - 1).Selected = True
             End If
-            UpdateRuleButtons()
+            UpdateKeywordButtons()
         Catch ex As DataAccessException
             MessageBox.Show(ex.Message, Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, AppHelper.MessageOptions)
         Catch ex As Exception
@@ -240,7 +240,7 @@ Partial Public Class frmMain
     End Sub
     Private Sub OnRefreshClick4(ByVal sender As Object, ByVal e As System.EventArgs)
         DeleteSelectedKeywords()
-        UpdateRuleButtons()
+        UpdateKeywordButtons()
     End Sub
     Private Sub OnKeywordColumnClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs)
         SortListView(autoreplyListView, e.Column, ListCommand.Keywords)
@@ -408,7 +408,7 @@ Partial Public Class frmMain
     End Sub
     Private Sub OnReloadClick3(ByVal sender As Object, ByVal e As System.EventArgs)
         DeleteSelectedKeywords()
-        UpdateRuleButtons()
+        UpdateKeywordButtons()
     End Sub
     Private Sub OnLoadInboxClick(ByVal sender As Object, ByVal e As System.EventArgs)
         SetAllSelected(autoreplyListView, True)
@@ -627,7 +627,7 @@ Partial Public Class frmMain
         End Try
     End Sub
     Private Sub OnSearchTextChanged(ByVal searchText As String)
-        LoadSmsList(0, searchText)
+        LoadInbox(0, searchText)
     End Sub
     Private Sub OnOpenDetailSearchClick(ByVal sender As Object, ByVal e As System.EventArgs)
         Try
@@ -640,7 +640,7 @@ Partial Public Class frmMain
         End Try
     End Sub
     Private Sub OnDetailSearchTextChanged(ByVal searchText As String)
-        LoadMessages(searchText)
+        LoadContacts(searchText)
     End Sub
     Private Sub OnFilterCheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim isChecked As Boolean = wapPushCheckBox.Checked
@@ -656,7 +656,7 @@ Partial Public Class frmMain
         ' After a delete, the buttons are updated to match what is left in the list.
         If e.KeyCode = Keys.Delete Then
             DeleteSelectedInbox()
-            UpdateGroupButtons()
+            UpdateInboxButtons()
         End If
     End Sub
     ''' <summary>
@@ -687,7 +687,7 @@ Partial Public Class frmMain
     Private Sub HandleOutboxDelete(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         If e.KeyCode = Keys.Delete Then
             DeleteSelectedOutbox()
-            RefreshContactState()
+            RefreshOutboxState()
         End If
     End Sub
     Private Sub OutboxRetrieveItem(ByVal sender As Object, ByVal e As System.Windows.Forms.RetrieveVirtualItemEventArgs)
@@ -710,7 +710,7 @@ Partial Public Class frmMain
     Private Sub HandleUnsentDelete(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         If e.KeyCode = Keys.Delete Then
             DeleteFromCategory(ListCommand.Unsent)
-            RefreshQueueState()
+            RefreshUnsentState()
         End If
     End Sub
 End Class

@@ -65,7 +65,7 @@ Partial Public Class frmMain
     Private Sub HandleSentDelete(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         If (e.KeyCode = Keys.Delete) Then
             DeleteFromCategory(ListCommand.Sent)
-            RefreshArchiveState()
+            RefreshSentState()
         End If
     End Sub
 #End Region
@@ -116,7 +116,7 @@ Partial Public Class frmMain
     Private Sub HandleFailedDelete(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         If (e.KeyCode = Keys.Delete) Then
             DeleteFromCategory(ListCommand.Failed)
-            UpdateContactButtons()
+            UpdateFailedButtons()
         End If
     End Sub
 #End Region
@@ -171,7 +171,7 @@ Partial Public Class frmMain
     Private Sub HandleContactDelete(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         If (e.KeyCode = Keys.Delete) Then
             DeleteSelectedContacts()
-            UpdateOutboxButtons()
+            UpdateContactButtons()
         End If
     End Sub
 #End Region
@@ -220,7 +220,7 @@ Partial Public Class frmMain
     Private Sub HandleGroupDelete(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         If (e.KeyCode = Keys.Delete) Then
             DeleteSelectedGroups()
-            UpdateTemplateButtons()
+            UpdateGroupButtons()
         End If
     End Sub
 #End Region
@@ -263,7 +263,7 @@ Partial Public Class frmMain
     Private Sub HandleScheduleDelete(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         If (e.KeyCode = Keys.Delete) Then
             DeleteSelectedSchedules()
-            RefreshTemplateState()
+            RefreshScheduleState()
         End If
     End Sub
 #End Region
@@ -304,7 +304,7 @@ Partial Public Class frmMain
     Private Sub HandleKeywordDelete(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         If (e.KeyCode = Keys.Delete) Then
             DeleteSelectedKeywords()
-            UpdateRuleButtons()
+            UpdateKeywordButtons()
         End If
     End Sub
 #End Region
@@ -388,7 +388,7 @@ Partial Public Class frmMain
     Private Sub HandleMissedCallDelete(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         If (e.KeyCode = Keys.Delete) Then
             DeleteSelectedMissedCalls()
-            RefreshGroupState()
+            RefreshMissedCallState()
         End If
     End Sub
 #End Region
@@ -452,7 +452,7 @@ Partial Public Class frmMain
 #Region " Private Sub OnClearContactsClick"
     Private Sub OnClearContactsClick(ByVal sender As Object, ByVal e As System.EventArgs)
         DeleteSelectedMissedCalls()
-        RefreshGroupState()
+        RefreshMissedCallState()
     End Sub
 #End Region
 
@@ -528,7 +528,7 @@ Partial Public Class frmMain
 #Region " Private Sub OnClearContactsMenu"
     Private Sub OnClearContactsMenu(ByVal sender As Object, ByVal e As System.EventArgs)
         DeleteSelectedMissedCalls()
-        RefreshGroupState()
+        RefreshMissedCallState()
     End Sub
 #End Region
 

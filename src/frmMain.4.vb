@@ -197,7 +197,7 @@ Partial Public Class frmMain
         sendingMessagesStatusLabel.Text = message
     End Sub
 
-    Private Sub RefreshInboxView()
+    Private Sub RefreshSentView()
 
         If (InvokeRequired) Then
             Invoke(_refreshInvoker)
@@ -216,7 +216,7 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub RefreshPollView()
+    Private Sub RefreshUnsentView()
 
         If (InvokeRequired) Then
             Invoke(_locationInvoker)
@@ -231,7 +231,7 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub RefreshMissCallView()
+    Private Sub RefreshFailedView()
 
         If (InvokeRequired) Then
             Invoke(_loadInvoker)

@@ -223,7 +223,7 @@ Partial Public Class frmMain
 
             .Nodes.Add(StringResolver.ResolveString(1411213006), AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213006)), 8, 8)
             .Nodes.Add(StringResolver.ResolveString(1411213022), AppHelper.Resources2.GetString(StringResolver.ResolveString(1411199908)), 9, 9)
-            ' The missed calls, the section SelectPanel and RefreshGroupState know by this key.
+            ' The missed calls, the section SelectPanel and RefreshMissedCallState know by this key.
             .Nodes.Add(StringResolver.ResolveString(1411213132), AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213132)), 2, 2)
 
             .ExpandAll()

@@ -123,7 +123,7 @@ Partial Public Class frmMain
                     messageDetailsLabel2.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213112)) & StringResolver.ResolveString(1411212690)
 
                     modeLabel.Tag = StringResolver.ResolveString(1411212886)
-                    Call UpdateGroupButtons()
+                    Call UpdateInboxButtons()
 
                     ' Coming back to a section redisplays its current selection. SelectedIndices
                     ' lists indexes in ascending order, so Item(0) is the lowest selected row.
@@ -154,7 +154,7 @@ Partial Public Class frmMain
 
                     modeLabel.Tag = StringResolver.ResolveString(1411213149)
                     ' Refreshes this section's button state after its list is made visible.
-                    Call RefreshGroupState()
+                    Call RefreshMissedCallState()
 
 
                 Case StringResolver.ResolveString(1411212906)
@@ -206,7 +206,7 @@ Partial Public Class frmMain
                     messageDetailsLabel2.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213159)) & StringResolver.ResolveString(1411212690)
 
                     modeLabel.Tag = StringResolver.ResolveString(1411212920)
-                    Call RefreshContactState()
+                    Call RefreshOutboxState()
 
                     ' Detail loading only runs when a row is selected. With no selection the
                     ' detail area keeps whatever it showed before.
@@ -239,7 +239,7 @@ Partial Public Class frmMain
                     unsentToolStrip.BringToFront()
 
                     modeLabel.Tag = StringResolver.ResolveString(1411187138)
-                    Call RefreshQueueState()
+                    Call RefreshUnsentState()
 
                     If unsentListView.SelectedIndices.Count > 0 Then
                         Call ShowListItemDetails(True, unsentListView.SelectedIndices.Item(0), unsentListView)
@@ -270,7 +270,7 @@ Partial Public Class frmMain
                     sentToolStrip.BringToFront()
 
                     modeLabel.Tag = StringResolver.ResolveString(1411212461)
-                    Call RefreshArchiveState()
+                    Call RefreshSentState()
 
                     If sentListView.SelectedIndices.Count > 0 Then
                         Call ShowListItemDetails(True, sentListView.SelectedIndices.Item(0), sentListView)
@@ -301,7 +301,7 @@ Partial Public Class frmMain
                     failedToolStrip.BringToFront()
 
                     modeLabel.Tag = StringResolver.ResolveString(1411187153)
-                    Call UpdateContactButtons()
+                    Call UpdateFailedButtons()
 
                     If failedListView.SelectedIndices.Count > 0 Then
                         Call ShowListItemDetails(True, failedListView.SelectedIndices.Item(0), failedListView)
@@ -329,7 +329,7 @@ Partial Public Class frmMain
                     contactToolStrip.BringToFront()
 
                     modeLabel.Tag = StringResolver.ResolveString(1411212970)
-                    Call UpdateOutboxButtons()
+                    Call UpdateContactButtons()
 
                 Case StringResolver.ResolveString(1411212987)
                     messagePanel.Visible = False
@@ -353,7 +353,7 @@ Partial Public Class frmMain
                     groupToolStrip.BringToFront()
 
                     modeLabel.Tag = StringResolver.ResolveString(1411212987)
-                    Call UpdateTemplateButtons()
+                    Call UpdateGroupButtons()
 
                 Case StringResolver.ResolveString(1411213006)
                     messagePanel.Visible = False
@@ -377,7 +377,7 @@ Partial Public Class frmMain
                     schedulerToolStrip.BringToFront()
 
                     modeLabel.Tag = StringResolver.ResolveString(1411213179)
-                    Call RefreshTemplateState()
+                    Call RefreshScheduleState()
 
                 Case StringResolver.ResolveString(1411213022)
                     messagePanel.Visible = False
@@ -401,7 +401,7 @@ Partial Public Class frmMain
                     autoreplyToolStrip.BringToFront()
 
                     modeLabel.Tag = StringResolver.ResolveString(1411213022)
-                    Call UpdateRuleButtons()
+                    Call UpdateKeywordButtons()
             End Select
         Catch ex As Exception
             ' Errors are logged and not rethrown. Visibility changes made before the failure stay
@@ -456,7 +456,7 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub LoadMessages(ByVal e As String)
+    Private Sub LoadContacts(ByVal e As String)
         Dim oRead As OleDb.OleDbDataReader
         Dim oSelectRead As OleDb.OleDbDataReader
         Try

@@ -5,7 +5,7 @@ Partial Public Class frmMain
 
 
 #Region "Outbox Msg and Template Msg"
-    Private Sub LoadCallLog()
+    Private Sub LoadGroups()
         Try
             Dim strTemp As String = String.Empty
             groupListBox.Items.Clear()
@@ -46,7 +46,7 @@ Partial Public Class frmMain
         End Try
     End Sub
 
-    Private Sub LoadScheduledMessages()
+    Private Sub LoadOutbox()
         Try
             outboxListView.Columns.Clear()
             outboxListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213282)), 100, HorizontalAlignment.Left)
@@ -103,7 +103,7 @@ Partial Public Class frmMain
     ''' index 0 reloads everything. Any other index appends its rows to InboxItems without
     ''' clearing the columns or the existing rows.
     ''' </summary>
-    Private Sub LoadSmsList(ByVal index As Integer, ByVal GroupName As String)
+    Private Sub LoadInbox(ByVal index As Integer, ByVal GroupName As String)
         ' This is created outside the Try, so a constructor failure reaches the caller instead of
         ' the log.
         Dim Conn As New MessageRepositoryHolder
@@ -172,7 +172,7 @@ Partial Public Class frmMain
     ''' index 0 clears the view and reloads it, while any other index appends to MissedCallItems.
     ''' GroupName plays no part in the query.
     ''' </summary>
-    Private Sub LoadContacts(ByVal index As Integer, ByVal GroupName As String)
+    Private Sub LoadMissedCalls(ByVal index As Integer, ByVal GroupName As String)
         Try
             Dim Conn As New DatabaseGateway
             Dim ContactInfoData As OleDbDataReader
@@ -227,7 +227,7 @@ Partial Public Class frmMain
     ''' Rows come from LoadItemById(1) and go to SentItems as ArchiveItem, shown in the fourth list
     ''' view.
     ''' </summary>
-    Private Sub LoadInboxMessages()
+    Private Sub LoadSentMessages()
         Try
             Dim Conn As ItemManager
             Dim ContactInfoData As OleDbDataReader
@@ -297,7 +297,7 @@ Partial Public Class frmMain
     ''' Rows come from LoadItemById(0) and go to UnsentItems as InboxMessage, shown in the third list
     ''' view. Unlike the fourth view, it carries column 12 and leaves out columns 6 and 11.
     ''' </summary>
-    Private Sub LoadSentMessages()
+    Private Sub LoadUnsentMessages()
         Try
             Dim Conn As ItemManager
             Dim ContactInfoData As OleDbDataReader
@@ -377,7 +377,7 @@ Partial Public Class frmMain
     ''' Rows come from LoadItemById(2), the messages whose send failed, and go to FailedItems as
     ''' ContactEntry, shown in the failed list view with the modem's error after the send time.
     ''' </summary>
-    Private Sub LoadMessages()
+    Private Sub LoadFailedMessages()
         Try
             Dim strText, strStatus As String
 
@@ -412,7 +412,7 @@ Partial Public Class frmMain
     ''' The auto-reply keywords: each row is a keyword, its reply and the WAP push address sent with
     ''' it, kept in KeywordItems as AddressRow with the record id as Code.
     ''' </summary>
-    Private Sub LoadTemplates()
+    Private Sub LoadKeywords()
         Try
             autoreplyListView.VirtualListSize = 0
             KeywordItems.Clear()

@@ -195,7 +195,7 @@ Partial Public Class frmMain
                         ' The suffix is appended to the stored text only on that same coding path.
                         SentItems.Add(New ArchiveItem(messageId.ToString, recipientGroup, phoneNumber, CStr(messageText & IIf(codingType = StringResolver.ResolveString(1411210273), StringResolver.ResolveString(1411211461) & messageSuffix, String.Empty)), deviceName, scheduledDate.ToString, sentTime.ToString, codingName, If(reportFlag, StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324)), If(extraFlag, StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324))))
 
-                        RefreshInboxView()
+                        RefreshSentView()
                         sentCount += 1
                         SetListViewSubItemText(groupIndex, 2, sentCount.ToString)
                     Else
@@ -234,7 +234,7 @@ Partial Public Class frmMain
                         End If
 
                         FailedItems.Add(New ContactEntry(messageId.ToString, recipientGroup, phoneNumber, CStr(messageText & IIf(codingType = StringResolver.ResolveString(1411210273), StringResolver.ResolveString(1411211461) & messageSuffix, String.Empty)), deviceName, scheduledDate.ToString, sentTime.ToString, modem.GetLastError(), failedCodingName, If(reportFlag, StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324)), If(extraFlag, StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324))))
-                        RefreshMissCallView()
+                        RefreshFailedView()
                     End If
 
                     SetProgressValue(_sentCount)
@@ -245,7 +245,7 @@ Partial Public Class frmMain
                     For listIndex = unsentListView.Items.Count - 1 To 0 Step -1
                         If CLng(unsentListView.Items(listIndex).Tag) = messageId Then
                             UnsentItems.RemoveAt(listIndex)
-                            RefreshPollView()
+                            RefreshUnsentView()
                             Exit For
                         End If
                     Next
@@ -319,7 +319,7 @@ Partial Public Class frmMain
                 store.SaveEntry(entry)
                 LoadSchedules()
             End If
-            LoadSentMessages()
+            LoadUnsentMessages()
             Return True
         Catch ex As Exception
             Dim errorText As String = StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace
@@ -673,9 +673,9 @@ Partial Public Class frmMain
             SetSecondaryStatusText(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411210473)))
 
             If messageCount > 0 Then
-                ' Invoke runs LoadSmsList on the UI thread with the index read from et() at
+                ' Invoke runs LoadInbox on the UI thread with the index read from et() at
                 ' the start.
-                Me.Invoke(New Action(Of Integer, String)(AddressOf LoadSmsList), _currentIndex, String.Empty)
+                Me.Invoke(New Action(Of Integer, String)(AddressOf LoadInbox), _currentIndex, String.Empty)
             End If
 
             SetSecondaryStatusText(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411210495)))

@@ -223,9 +223,9 @@ Partial Public Class frmMain
 
             If intMissCall > 0 Then
 
-                ' Invoke runs LoadContacts on the UI thread and waits for it. The index
+                ' Invoke runs LoadMissedCalls on the UI thread and waits for it. The index
                 ' comes from the row count read at the start.
-                Me.Invoke(New Action(Of Integer, String)(AddressOf LoadContacts), _progressValue, String.Empty)
+                Me.Invoke(New Action(Of Integer, String)(AddressOf LoadMissedCalls), _progressValue, String.Empty)
 
             End If
 
