@@ -99,7 +99,7 @@ Partial Public Class frmMain
 
                     End With
 
-                    OutboxItems.Add(New DetailRow(ID.ToString, StringResolver.ResolveString(1411209589), dset.Tables(0).Rows(i).Item(0).ToString, String.Empty, dset.Tables(0).Rows(i).Item(1).ToString, PopDate.ToString, SmsTypeText, If(alertButton.Checked, StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324)), If(concatenateButton.Checked, StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324))))
+                    OutboxItems.Add(New OutboxRow(ID.ToString, StringResolver.ResolveString(1411209589), dset.Tables(0).Rows(i).Item(0).ToString, String.Empty, dset.Tables(0).Rows(i).Item(1).ToString, PopDate.ToString, SmsTypeText, If(alertButton.Checked, StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324)), If(concatenateButton.Checked, StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324))))
 
                     ' In virtual mode Items.Count equals VirtualListSize, so the size must be
                     ' raised before the last item is fetched for TopItem. With the new size, index
@@ -130,7 +130,7 @@ Partial Public Class frmMain
 
                     End With
 
-                    UnsentItems.Add(New InboxMessage(ID.ToString, StringResolver.ResolveString(1411209589), dset.Tables(0).Rows(i).Item(0).ToString, dset.Tables(0).Rows(i).Item(1).ToString, PopDate.ToString, SmsTypeText, If(alertButton.Checked, StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324)), If(concatenateButton.Checked, StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324)), StringResolver.ResolveString(1411211815)))
+                    UnsentItems.Add(New UnsentRow(ID.ToString, StringResolver.ResolveString(1411209589), dset.Tables(0).Rows(i).Item(0).ToString, dset.Tables(0).Rows(i).Item(1).ToString, PopDate.ToString, SmsTypeText, If(alertButton.Checked, StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324)), If(concatenateButton.Checked, StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324)), StringResolver.ResolveString(1411211815)))
 
                     unsentListView.VirtualListSize = UnsentItems.Count
                     unsentListView.TopItem = unsentListView.Items.Item(unsentListView.Items.Count - 1)
@@ -583,25 +583,25 @@ Partial Public Class frmMain
         lv.Columns(column).Tag = order
         Select Case kind
             Case ListCommand.Schedules
-                ScheduleItems.Sort(New DataRowComparer(column, order))
+                ScheduleItems.Sort(New ScheduleRowComparer(column, order))
             Case ListCommand.Keywords
-                KeywordItems.Sort(New AddressRowComparer(column, order))
+                KeywordItems.Sort(New KeywordRowComparer(column, order))
             Case ListCommand.MissedCalls
-                MissedCallItems.Sort(New LogEntryComparer(column, order))
+                MissedCallItems.Sort(New MissedCallRowComparer(column, order))
             Case ListCommand.AddressBook
                 ContactItems.Sort(New ContactRowComparer(column, order))
             Case ListCommand.Groups
-                GroupItems.Sort(New ItemRecordComparer(column, order))
+                GroupItems.Sort(New GroupRowComparer(column, order))
             Case ListCommand.Inbox
-                InboxItems.Sort(New MessageComparer(column, order))
+                InboxItems.Sort(New InboxRowComparer(column, order))
             Case ListCommand.Outbox
-                OutboxItems.Sort(New NineFieldRowComparer(column, order))
+                OutboxItems.Sort(New OutboxRowComparer(column, order))
             Case ListCommand.Unsent
-                UnsentItems.Sort(New ColumnComparer(column, order))
+                UnsentItems.Sort(New UnsentRowComparer(column, order))
             Case ListCommand.Sent
-                SentItems.Sort(New DraftComparer(column, order))
+                SentItems.Sort(New SentRowComparer(column, order))
             Case ListCommand.Failed
-                FailedItems.Sort(New ArchiveComparer(column, order))
+                FailedItems.Sort(New FailedRowComparer(column, order))
         End Select
         lv.Refresh()
     End Sub

@@ -203,9 +203,9 @@ Partial Public Class frmMain
                 service.SaveProfile(profile)
 
                 ' The row is changed and then stored back at the same index. This keeps KeywordItems
-                ' in step whether AddressRow is a class or a structure. autoreplyListView then redraws
+                ' in step whether KeywordRow is a class or a structure. autoreplyListView then redraws
                 ' from KeywordItems.
-                Dim row As AddressRow = KeywordItems(autoreplyListView.SelectedIndices.Item(0))
+                Dim row As KeywordRow = KeywordItems(autoreplyListView.SelectedIndices.Item(0))
                 row.Name = autoreplyKeywordTextBox.Text.Trim
                 row.Amount = autoReplyMessageTextBox.Text.Trim
                 If autoReplyWpUrlCheckBox.Checked = True Then
@@ -219,7 +219,7 @@ Partial Public Class frmMain
                 service.SaveProfile(profile)
                 ' The id is read after SaveProfile and becomes the key text of the new row.
                 Dim newId As Long = profile.GetId()
-                KeywordItems.Add(New AddressRow(newId.ToString, autoreplyKeywordTextBox.Text.Trim, autoReplyMessageTextBox.Text.Trim, IIf(autoReplyWpUrlCheckBox.Checked = True, autoReplyWapPushUrlTextBox.Text, String.Empty)))
+                KeywordItems.Add(New KeywordRow(newId.ToString, autoreplyKeywordTextBox.Text.Trim, autoReplyMessageTextBox.Text.Trim, IIf(autoReplyWpUrlCheckBox.Checked = True, autoReplyWapPushUrlTextBox.Text, String.Empty)))
                 ' In virtual mode, VirtualListSize must grow before the last item can be indexed.
                 ' The new row is then scrolled into view and made the only selection.
                 autoreplyListView.VirtualListSize = KeywordItems.Count
@@ -665,7 +665,7 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub InboxRetrieveItem(ByVal sender As Object, ByVal e As System.Windows.Forms.RetrieveVirtualItemEventArgs)
         Try
-            Dim entry As GroupEntry = InboxItems(e.ItemIndex)
+            Dim entry As InboxRow = InboxItems(e.ItemIndex)
             e.Item = New System.Windows.Forms.ListViewItem(New String() {(entry.SecondText), (entry.ThirdText), (entry.FourthText)}) With {.Tag = entry.FirstText, .Font = New Font(inboxListView.Font, InboxItems(e.ItemIndex).Style)}
         Catch ex As Exception
             AppHelper.ReportError(StringResolver.ResolveString(1411188288) + ex.Message + Environment.NewLine + Environment.NewLine + ex.StackTrace)
@@ -692,7 +692,7 @@ Partial Public Class frmMain
     End Sub
     Private Sub OutboxRetrieveItem(ByVal sender As Object, ByVal e As System.Windows.Forms.RetrieveVirtualItemEventArgs)
         Try
-            Dim row As DetailRow = OutboxItems(e.ItemIndex)
+            Dim row As OutboxRow = OutboxItems(e.ItemIndex)
             e.Item = New System.Windows.Forms.ListViewItem(New String() {(row.Name), (row.Type), (row.Date), (row.Status), (row.Quantity), (row.Price), (row.Location), (row.Notes)}) With {.Tag = row.Code}
         Catch ex As Exception
             AppHelper.ReportError(StringResolver.ResolveString(1411188288) + ex.Message + Environment.NewLine + Environment.NewLine + ex.StackTrace)

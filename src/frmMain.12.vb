@@ -16,7 +16,7 @@ Partial Public Class frmMain
     Private Sub UnsentRetrieveItem(ByVal sender As Object, _
             ByVal e As System.Windows.Forms.RetrieveVirtualItemEventArgs)
         Try
-            Dim info As InboxMessage = UnsentItems.Item(e.ItemIndex)
+            Dim info As UnsentRow = UnsentItems.Item(e.ItemIndex)
             Dim arr() As String = New String() _
                 {info.Timestamp, _
                  info.Sender, _
@@ -50,7 +50,7 @@ Partial Public Class frmMain
             ' The search state object carries the event args into the predicate, because
             ' Predicate(Of T) takes only the entry.
             search.InboxSearchArgs.Index = UnsentItems.FindIndex(search.InboxSearchArgs.StartIndex, _
-                New Predicate(Of InboxMessage)(AddressOf search.MatchesInboxText))
+                New Predicate(Of UnsentRow)(AddressOf search.MatchesInboxText))
         Catch ex As Exception
             AppHelper.AppendLog((StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace))
         End Try
@@ -72,13 +72,13 @@ Partial Public Class frmMain
 
 #Region " Private Sub SentRetrieveItem"
     ''' <summary>
-    ''' Each field of an ArchiveItem from SentItems becomes one column, with FirstText kept in Tag.
+    ''' Each field of a SentRow from SentItems becomes one column, with FirstText kept in Tag.
     ''' The array order must follow the ListView's column order.
     ''' </summary>
     Private Sub SentRetrieveItem(ByVal sender As Object, _
             ByVal e As System.Windows.Forms.RetrieveVirtualItemEventArgs)
         Try
-            Dim info As ArchiveItem = SentItems.Item(e.ItemIndex)
+            Dim info As SentRow = SentItems.Item(e.ItemIndex)
             Dim arr() As String = New String() _
                 {info.SecondText, _
                  info.ThirdText, _
@@ -105,7 +105,7 @@ Partial Public Class frmMain
         search.OutboxSearchArgs = e
         Try
             search.OutboxSearchArgs.Index = SentItems.FindIndex(search.OutboxSearchArgs.StartIndex, _
-                New Predicate(Of ArchiveItem)(AddressOf search.MatchesOutboxText))
+                New Predicate(Of SentRow)(AddressOf search.MatchesOutboxText))
         Catch ex As Exception
             AppHelper.AppendLog((StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace))
         End Try
@@ -123,13 +123,13 @@ Partial Public Class frmMain
 
 #Region " Private Sub FailedRetrieveItem"
     ''' <summary>
-    ''' Ten fields of a ContactEntry from FailedItems are shown, and Key is kept in Tag.
+    ''' Ten fields of a FailedRow from FailedItems are shown, and Key is kept in Tag.
     ''' Out-of-range indexes are logged as in the other retrieve handlers.
     ''' </summary>
     Private Sub FailedRetrieveItem(ByVal sender As Object, _
             ByVal e As System.Windows.Forms.RetrieveVirtualItemEventArgs)
         Try
-            Dim info As ContactEntry = FailedItems.Item(e.ItemIndex)
+            Dim info As FailedRow = FailedItems.Item(e.ItemIndex)
             Dim arr() As String = New String() _
                 {info.Name, _
                  info.Number, _
@@ -157,7 +157,7 @@ Partial Public Class frmMain
         search.SearchArgs = e
         Try
             search.SearchArgs.Index = FailedItems.FindIndex(search.SearchArgs.StartIndex, _
-                New Predicate(Of ContactEntry)(AddressOf search.MatchesPrefix))
+                New Predicate(Of FailedRow)(AddressOf search.MatchesPrefix))
         Catch ex As Exception
             AppHelper.AppendLog((StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace))
         End Try
@@ -232,7 +232,7 @@ Partial Public Class frmMain
     Private Sub GroupRetrieveItem(ByVal sender As Object, _
             ByVal e As System.Windows.Forms.RetrieveVirtualItemEventArgs)
         Try
-            Dim info As CallLogEntry = GroupItems.Item(e.ItemIndex)
+            Dim info As GroupRow = GroupItems.Item(e.ItemIndex)
             Dim arr() As String = New String() _
                 {info.SecondText, _
                  info.ThirdText}
@@ -255,7 +255,7 @@ Partial Public Class frmMain
         Dim search As New PrefixFilterLog()
         search.SearchArgs = e
         search.SearchArgs.Index = GroupItems.FindIndex(search.SearchArgs.StartIndex, _
-            New Predicate(Of CallLogEntry)(AddressOf search.MatchesPrefix))
+            New Predicate(Of GroupRow)(AddressOf search.MatchesPrefix))
     End Sub
 #End Region
 
@@ -272,7 +272,7 @@ Partial Public Class frmMain
     Private Sub ScheduleRetrieveItem(ByVal sender As Object, _
             ByVal e As System.Windows.Forms.RetrieveVirtualItemEventArgs)
         Try
-            Dim info As DraftEntry = ScheduleItems.Item(e.ItemIndex)
+            Dim info As ScheduleRow = ScheduleItems.Item(e.ItemIndex)
             Dim arr() As String = New String() _
                 {info.SecondText, _
                  info.ThirdText, _
@@ -293,7 +293,7 @@ Partial Public Class frmMain
         search.SearchArgs = e
         Try
             search.SearchArgs.Index = ScheduleItems.FindIndex(search.SearchArgs.StartIndex, _
-                New Predicate(Of DraftEntry)(AddressOf search.MatchesPrefix))
+                New Predicate(Of ScheduleRow)(AddressOf search.MatchesPrefix))
         Catch ex As Exception
             AppHelper.AppendLog((StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace))
         End Try
@@ -316,7 +316,7 @@ Partial Public Class frmMain
     Private Sub KeywordRetrieveItem(ByVal sender As Object, _
             ByVal e As System.Windows.Forms.RetrieveVirtualItemEventArgs)
         Try
-            Dim info As AddressRow = KeywordItems.Item(e.ItemIndex)
+            Dim info As KeywordRow = KeywordItems.Item(e.ItemIndex)
             Dim arr() As String = New String() _
                 {info.Name, _
                  info.Amount, _
@@ -337,7 +337,7 @@ Partial Public Class frmMain
         search.SearchArgs = e
         Try
             search.SearchArgs.Index = KeywordItems.FindIndex(search.SearchArgs.StartIndex, _
-                New Predicate(Of AddressRow)(AddressOf search.MatchesPrefix))
+                New Predicate(Of KeywordRow)(AddressOf search.MatchesPrefix))
         Catch ex As Exception
             AppHelper.AppendLog((StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace))
         End Try
@@ -400,7 +400,7 @@ Partial Public Class frmMain
     Private Sub MissedCallRetrieveItem(ByVal sender As Object, _
             ByVal e As System.Windows.Forms.RetrieveVirtualItemEventArgs)
         Try
-            Dim info As ContactRecord2 = MissedCallItems.Item(e.ItemIndex)
+            Dim info As MissedCallRow = MissedCallItems.Item(e.ItemIndex)
             Dim arr() As String = New String() _
                 {info.Value, _
                  info.Detail}
@@ -420,7 +420,7 @@ Partial Public Class frmMain
         search.ContactSearchArgs = e
         Try
             search.ContactSearchArgs.Index = MissedCallItems.FindIndex(search.ContactSearchArgs.StartIndex, _
-                New Predicate(Of ContactRecord2)(AddressOf search.MatchesContactName))
+                New Predicate(Of MissedCallRow)(AddressOf search.MatchesContactName))
         Catch ex As Exception
             AppHelper.AppendLog((StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace))
         End Try
@@ -734,7 +734,7 @@ Partial Public Class frmMain
     Friend NotInheritable Class ImportSearchState
         Public ImportSearchArgs As SearchForVirtualItemEventArgs
 
-        Public Function MatchesImportText(ByVal entry As GroupEntry) As Boolean
+        Public Function MatchesImportText(ByVal entry As InboxRow) As Boolean
             Return entry _
                 .SecondText _
                 .StartsWith(ImportSearchArgs.Text, StringComparison.CurrentCultureIgnoreCase)
@@ -746,7 +746,7 @@ Partial Public Class frmMain
     Friend NotInheritable Class ContactSearchState
         Public ContactSearchArgs As SearchForVirtualItemEventArgs
 
-        Public Function MatchesContactName(ByVal entry As ContactRecord2) As Boolean
+        Public Function MatchesContactName(ByVal entry As MissedCallRow) As Boolean
             Return entry _
                 .Value _
                 .StartsWith(ContactSearchArgs.Text, StringComparison.CurrentCultureIgnoreCase)
@@ -758,7 +758,7 @@ Partial Public Class frmMain
     Friend NotInheritable Class DetailSearchState
         Public DraftSearchArgs As SearchForVirtualItemEventArgs
 
-        Public Function MatchesDraftText(ByVal entry As DetailRow) As Boolean
+        Public Function MatchesDraftText(ByVal entry As OutboxRow) As Boolean
             Return entry _
                 .Name _
                 .StartsWith(DraftSearchArgs.Text, StringComparison.CurrentCultureIgnoreCase)
@@ -770,7 +770,7 @@ Partial Public Class frmMain
     Friend NotInheritable Class OutboxSearchState
         Public OutboxSearchArgs As SearchForVirtualItemEventArgs
 
-        Public Function MatchesOutboxText(ByVal entry As ArchiveItem) As Boolean
+        Public Function MatchesOutboxText(ByVal entry As SentRow) As Boolean
             Return entry _
                 .SecondText _
                 .StartsWith(OutboxSearchArgs.Text, StringComparison.CurrentCultureIgnoreCase)
@@ -786,7 +786,7 @@ Partial Public Class frmMain
         ''' Matches on Timestamp, the first column of the inbox list, rather than on the message
         ''' body.
         ''' </summary>
-        Public Function MatchesInboxText(ByVal entry As InboxMessage) As Boolean
+        Public Function MatchesInboxText(ByVal entry As UnsentRow) As Boolean
             Return entry _
                 .Timestamp _
                 .StartsWith(InboxSearchArgs.Text, StringComparison.CurrentCultureIgnoreCase)

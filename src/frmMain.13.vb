@@ -11,7 +11,7 @@ Partial Public Class frmMain
         ''' "Anna". An empty search text matches every entry. An entry whose Name is Nothing
         ''' throws instead of returning False.
         ''' </summary>
-        Public Function MatchesPrefix(ByVal entry As ContactEntry) As Boolean
+        Public Function MatchesPrefix(ByVal entry As FailedRow) As Boolean
             Return entry.Name.StartsWith(SearchArgs.Text, StringComparison.CurrentCultureIgnoreCase)
         End Function
     End Class
@@ -29,23 +29,23 @@ Partial Public Class frmMain
     End Class
 
     ''' <summary>
-    ''' Matches on SecondText of a CallLogEntry, using the same case-insensitive prefix rule.
+    ''' Matches on SecondText of a GroupRow, using the same case-insensitive prefix rule.
     ''' </summary>
     Friend NotInheritable Class PrefixFilterLog
         Public SearchArgs As SearchForVirtualItemEventArgs
 
-        Public Function MatchesPrefix(ByVal entry As CallLogEntry) As Boolean
+        Public Function MatchesPrefix(ByVal entry As GroupRow) As Boolean
             Return entry.SecondText.StartsWith(SearchArgs.Text, StringComparison.CurrentCultureIgnoreCase)
         End Function
     End Class
 
     ''' <summary>
-    ''' Matches on SecondText of a DraftEntry, in the same way as PrefixFilterLog.
+    ''' Matches on SecondText of a ScheduleRow, in the same way as PrefixFilterLog.
     ''' </summary>
     Friend NotInheritable Class PhonebookSearchState
         Public SearchArgs As SearchForVirtualItemEventArgs
 
-        Public Function MatchesPrefix(ByVal entry As DraftEntry) As Boolean
+        Public Function MatchesPrefix(ByVal entry As ScheduleRow) As Boolean
             Return entry.SecondText.StartsWith(SearchArgs.Text, StringComparison.CurrentCultureIgnoreCase)
         End Function
     End Class
@@ -56,7 +56,7 @@ Partial Public Class frmMain
     Friend NotInheritable Class PrefixFilterAddress
         Public SearchArgs As SearchForVirtualItemEventArgs
 
-        Public Function MatchesPrefix(ByVal entry As AddressRow) As Boolean
+        Public Function MatchesPrefix(ByVal entry As KeywordRow) As Boolean
             Return entry.Name.StartsWith(SearchArgs.Text, StringComparison.CurrentCultureIgnoreCase)
         End Function
     End Class
@@ -68,7 +68,7 @@ Partial Public Class frmMain
     ''' the comparers. A default-constructed value leaves every field Nothing, which makes a
     ''' text comparison on it throw.
     ''' </summary>
-    Public Structure ContactRecord2
+    Public Structure MissedCallRow
         Public Title As String
         Public Value As String
         Public Detail As String
@@ -81,10 +81,10 @@ Partial Public Class frmMain
     End Structure
 
     ''' <summary>
-    ''' Code is stored, but no comparer column reaches it. Column 0 of NineFieldRowComparer
+    ''' Code is stored, but no comparer column reaches it. Column 0 of OutboxRowComparer
     ''' starts at Name.
     ''' </summary>
-    Public Structure DetailRow
+    Public Structure OutboxRow
         Public Code As String
         Public Name As String
         Public [Type] As String
@@ -108,7 +108,7 @@ Partial Public Class frmMain
         End Sub
     End Structure
 
-    Public Structure AddressRow
+    Public Structure KeywordRow
         Public Code As String
         Public Name As String
         Public Amount As String
@@ -125,11 +125,11 @@ Partial Public Class frmMain
 
 #Region "Comparers"
     ''' <summary>
-    ''' Sorts ContactRecord2 values by column: column 0 is Value and column 1 is Detail. Title
+    ''' Sorts MissedCallRow values by column: column 0 is Value and column 1 is Detail. Title
     ''' is never a sort key.
     ''' </summary>
-    Public NotInheritable Class LogEntryComparer
-        Implements IComparer(Of ContactRecord2)
+    Public NotInheritable Class MissedCallRowComparer
+        Implements IComparer(Of MissedCallRow)
 
         Private _sortOrder As SortOrder
         Private ReadOnly _columnIndex As Integer
@@ -148,7 +148,7 @@ Partial Public Class frmMain
         ''' numbers. Otherwise, if both are dates, they compare as dates. Otherwise they compare
         ''' as text. A pair where only one side is numeric or a date falls through to text.
         ''' </summary>
-        Public Function Compare(ByVal x As ContactRecord2, ByVal y As ContactRecord2) As Integer Implements IComparer(Of ContactRecord2).Compare
+        Public Function Compare(ByVal x As MissedCallRow, ByVal y As MissedCallRow) As Integer Implements IComparer(Of MissedCallRow).Compare
             Dim result As Integer
             Select Case _columnIndex
                 Case 0
@@ -216,8 +216,8 @@ Partial Public Class frmMain
     ''' Column 0 is Name, 1 is Amount and 2 is Comment. Code is never a sort key, so each column
     ''' number is one less than the field's position.
     ''' </summary>
-    Public NotInheritable Class AddressRowComparer
-        Implements IComparer(Of AddressRow)
+    Public NotInheritable Class KeywordRowComparer
+        Implements IComparer(Of KeywordRow)
 
         Private _sortOrder As SortOrder
         Private ReadOnly _columnIndex As Integer
@@ -227,7 +227,7 @@ Partial Public Class frmMain
             _sortOrder = order
         End Sub
 
-        Public Function Compare(ByVal x As AddressRow, ByVal y As AddressRow) As Integer Implements IComparer(Of AddressRow).Compare
+        Public Function Compare(ByVal x As KeywordRow, ByVal y As KeywordRow) As Integer Implements IComparer(Of KeywordRow).Compare
             Dim result As Integer
             Select Case _columnIndex
                 Case 0
@@ -294,8 +294,8 @@ Partial Public Class frmMain
     ''' Columns 0 to 7 map to the fields from Name through Notes in declared order, skipping
     ''' Code. For example, column 3 compares Status and column 5 compares Price.
     ''' </summary>
-    Public NotInheritable Class NineFieldRowComparer
-        Implements IComparer(Of DetailRow)
+    Public NotInheritable Class OutboxRowComparer
+        Implements IComparer(Of OutboxRow)
 
         Private _sortOrder As SortOrder
         Private ReadOnly _columnIndex As Integer
@@ -305,7 +305,7 @@ Partial Public Class frmMain
             _sortOrder = order
         End Sub
 
-        Public Function Compare(ByVal x As DetailRow, ByVal y As DetailRow) As Integer Implements IComparer(Of DetailRow).Compare
+        Public Function Compare(ByVal x As OutboxRow, ByVal y As OutboxRow) As Integer Implements IComparer(Of OutboxRow).Compare
             Dim result As Integer
             Select Case _columnIndex
                 Case 0

@@ -204,12 +204,12 @@ Partial Public Class frmMain
     End Structure
 
     ''' <summary>
-    ''' Sorts ContactEntry values by columns 0 to 9, using the same number, date and text rules and
+    ''' Sorts FailedRow values by columns 0 to 9, using the same number, date and text rules and
     ''' the same descending swap as ContactRowComparer. Column and direction are fixed when the
     ''' instance is created.
     ''' </summary>
-    Public NotInheritable Class ArchiveComparer
-        Implements IComparer(Of ContactEntry)
+    Public NotInheritable Class FailedRowComparer
+        Implements IComparer(Of FailedRow)
         Private _sortOrder As SortOrder
         Private ReadOnly _columnIndex As Integer
         ''' <summary>
@@ -221,7 +221,7 @@ Partial Public Class frmMain
             _columnIndex = column
             _sortOrder = order
         End Sub
-        Public Function Compare(first As ContactEntry, second As ContactEntry) As Integer Implements IComparer(Of ContactEntry).Compare
+        Public Function Compare(first As FailedRow, second As FailedRow) As Integer Implements IComparer(Of FailedRow).Compare
             Select Case _columnIndex
                 ' Column 0 is Name. Key has no column, so column n reads the field one place after
                 ' n in declaration order, up to Extra at 9.
@@ -417,10 +417,10 @@ Partial Public Class frmMain
         End Function
     End Class
 
-    Public Structure ContactEntry
+    Public Structure FailedRow
 
         ''' <summary>
-        ''' Key is stored with the entry but ArchiveComparer never reads it.
+        ''' Key is stored with the entry but FailedRowComparer never reads it.
         ''' </summary>
         Dim Key As String
         Dim Name As String
@@ -457,11 +457,11 @@ Partial Public Class frmMain
     End Structure
 
     ''' <summary>
-    ''' Sorts CallLogEntry values on column 0 (SecondText) or column 1 (ThirdText), using the same
+    ''' Sorts GroupRow values on column 0 (SecondText) or column 1 (ThirdText), using the same
     ''' number, date and text rules. Every other column compares equal.
     ''' </summary>
-    Public NotInheritable Class ItemRecordComparer
-        Implements IComparer(Of CallLogEntry)
+    Public NotInheritable Class GroupRowComparer
+        Implements IComparer(Of GroupRow)
         Private _sortOrder As SortOrder
         Private ReadOnly _columnIndex As Integer
         ''' <summary>
@@ -472,7 +472,7 @@ Partial Public Class frmMain
             _columnIndex = column
             _sortOrder = order
         End Sub
-        Public Function Compare(first As CallLogEntry, second As CallLogEntry) As Integer Implements IComparer(Of CallLogEntry).Compare
+        Public Function Compare(first As GroupRow, second As GroupRow) As Integer Implements IComparer(Of GroupRow).Compare
             Select Case _columnIndex
                 Case 0
                     If _sortOrder = SortOrder.Ascending Then
@@ -524,8 +524,8 @@ Partial Public Class frmMain
         End Function
     End Class
 
-    Partial Public NotInheritable Class DataRowComparer
-        Implements IComparer(Of DraftEntry)
+    Partial Public NotInheritable Class ScheduleRowComparer
+        Implements IComparer(Of ScheduleRow)
         Private _sortOrder As SortOrder
         Private ReadOnly _columnIndex As Integer
         ''' <summary>

@@ -5,15 +5,15 @@ Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
 #Region "Sorting"
-    Partial Public NotInheritable Class DataRowComparer
-        Implements IComparer(Of DraftEntry)
+    Partial Public NotInheritable Class ScheduleRowComparer
+        Implements IComparer(Of ScheduleRow)
 
         ''' <summary>
-        ''' Orders two DraftEntry values by one field picked by _columnIndex: 0 reads SecondText, 1
+        ''' Orders two ScheduleRow values by one field picked by _columnIndex: 0 reads SecondText, 1
         ''' ThirdText and 2 FourthText. FirstText is never compared. There is no tie-breaker, so
         ''' entries with equal keys keep no guaranteed relative order.
         ''' </summary>
-        Public Function Compare(ByVal x As DraftEntry, ByVal y As DraftEntry) As Integer Implements IComparer(Of DraftEntry).Compare
+        Public Function Compare(ByVal x As ScheduleRow, ByVal y As ScheduleRow) As Integer Implements IComparer(Of ScheduleRow).Compare
             Dim result As Integer
             ' A field is compared as a number only when both sides pass IsNumeric. It is compared
             ' as a date only when both pass IsDate, and otherwise as text. A number paired with a
@@ -93,11 +93,11 @@ Partial Public Class frmMain
     End Class
 
     ''' <summary>
-    ''' Orders GroupEntry values with the same tests, culture rules and column mapping as
-    ''' DataRowComparer: 0 to 2 read SecondText to FourthText.
+    ''' Orders InboxRow values with the same tests, culture rules and column mapping as
+    ''' ScheduleRowComparer: 0 to 2 read SecondText to FourthText.
     ''' </summary>
-    Public NotInheritable Class MessageComparer
-        Implements IComparer(Of GroupEntry)
+    Public NotInheritable Class InboxRowComparer
+        Implements IComparer(Of InboxRow)
 
         Private _sortOrder As SortOrder
         Private ReadOnly _columnIndex As Integer
@@ -114,7 +114,7 @@ Partial Public Class frmMain
         ''' <summary>
         ''' Style takes no part in this ordering; only the text fields are compared.
         ''' </summary>
-        Public Function Compare(ByVal x As GroupEntry, ByVal y As GroupEntry) As Integer Implements IComparer(Of GroupEntry).Compare
+        Public Function Compare(ByVal x As InboxRow, ByVal y As InboxRow) As Integer Implements IComparer(Of InboxRow).Compare
             Dim result As Integer
             Select Case _columnIndex
                 Case 0
@@ -182,7 +182,7 @@ Partial Public Class frmMain
     ''' As structures, these entries are copied on assignment and when passed ByVal, so each
     ''' comparer works on its own copies of x and y.
     ''' </summary>
-    Public Structure CallLogEntry
+    Public Structure GroupRow
         Public FirstText As String
         Public SecondText As String
         Public ThirdText As String
@@ -195,10 +195,10 @@ Partial Public Class frmMain
     End Structure
 
     ''' <summary>
-    ''' Columns 0 to 2 of DataRowComparer map to SecondText, ThirdText and FourthText. FirstText
+    ''' Columns 0 to 2 of ScheduleRowComparer map to SecondText, ThirdText and FourthText. FirstText
     ''' holds a value no comparer here sorts by.
     ''' </summary>
-    Public Structure DraftEntry
+    Public Structure ScheduleRow
         Public FirstText As String
         Public SecondText As String
         Public ThirdText As String
@@ -213,9 +213,9 @@ Partial Public Class frmMain
     End Structure
 
     ''' <summary>
-    ''' Same text layout as DraftEntry plus a FontStyle, ordered by MessageComparer.
+    ''' Same text layout as ScheduleRow plus a FontStyle, ordered by InboxRowComparer.
     ''' </summary>
-    Public Structure GroupEntry
+    Public Structure InboxRow
         Public FirstText As String
         Public SecondText As String
         Public ThirdText As String
@@ -238,11 +238,11 @@ Partial Public Class frmMain
 
 #Region "Archive"
     ''' <summary>
-    ''' Orders ArchiveItem values across nine sortable columns with the same number, date and text
+    ''' Orders SentRow values across nine sortable columns with the same number, date and text
     ''' rules as the comparers above.
     ''' </summary>
-    Public NotInheritable Class DraftComparer
-        Implements IComparer(Of ArchiveItem)
+    Public NotInheritable Class SentRowComparer
+        Implements IComparer(Of SentRow)
 
         Private _sortOrder As SortOrder
         Private ReadOnly _columnIndex As Integer
@@ -256,7 +256,7 @@ Partial Public Class frmMain
         ''' Column n reads the field two places along: 0 reads SecondText, 3 FifthText and 8
         ''' TenthText. FirstText is never compared.
         ''' </summary>
-        Public Function Compare(ByVal x As ArchiveItem, ByVal y As ArchiveItem) As Integer Implements IComparer(Of ArchiveItem).Compare
+        Public Function Compare(ByVal x As SentRow, ByVal y As SentRow) As Integer Implements IComparer(Of SentRow).Compare
             Dim result As Integer
             ' Every case has the same shape. Ascending compares x to y, and any other order
             ' compares y to x, each trying numeric, then date, then culture-sensitive text.
@@ -423,10 +423,10 @@ Partial Public Class frmMain
     End Class
 
     ''' <summary>
-    ''' Ten text fields. SecondText to TenthText match DraftComparer columns 0 to 8; a Nothing field
+    ''' Ten text fields. SecondText to TenthText match SentRowComparer columns 0 to 8; a Nothing field
     ''' throws once the text comparison reaches it on the left-hand side.
     ''' </summary>
-    Public Structure ArchiveItem
+    Public Structure SentRow
         Public FirstText As String
         Public SecondText As String
         Public ThirdText As String
@@ -454,8 +454,8 @@ Partial Public Class frmMain
 #End Region
 
 #Region "Inbox"
-    Partial Public NotInheritable Class ColumnComparer
-        Implements IComparer(Of InboxMessage)
+    Partial Public NotInheritable Class UnsentRowComparer
+        Implements IComparer(Of UnsentRow)
 
         Private _sortOrder As SortOrder
         Private ReadOnly _columnIndex As Integer

@@ -4,10 +4,10 @@ Partial Public Class frmMain
 #Region "Column Sorter"
 
     ''' <summary>
-    ''' One message row held as display strings. Every sortable field is text, so ColumnComparer
+    ''' One message row held as display strings. Every sortable field is text, so UnsentRowComparer
     ''' decides on each comparison whether to order it as a number, a date or text.
     ''' </summary>
-    Public Structure InboxMessage
+    Public Structure UnsentRow
         ''' <summary>
         ''' Key has no column index and Compare never reads it, so it cannot be sorted on.
         ''' </summary>
@@ -44,15 +44,15 @@ Partial Public Class frmMain
 
     End Structure
 
-    Partial Public NotInheritable Class ColumnComparer
-        Implements IComparer(Of InboxMessage)
+    Partial Public NotInheritable Class UnsentRowComparer
+        Implements IComparer(Of UnsentRow)
 
         ''' <summary>
         ''' Every column applies the same three rules in order: by value if both strings are
         ''' numeric, by date if both are dates, otherwise as text under the current culture. A pair
         ''' where only one side passes a test falls through to the next rule.
         ''' </summary>
-        Public Function Compare(ByVal x As InboxMessage, ByVal y As InboxMessage) As Integer Implements IComparer(Of InboxMessage).Compare
+        Public Function Compare(ByVal x As UnsentRow, ByVal y As UnsentRow) As Integer Implements IComparer(Of UnsentRow).Compare
             Dim returnVal As Integer = 0
             Select Case _columnIndex
                 Case 0

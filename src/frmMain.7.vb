@@ -26,7 +26,7 @@ Partial Public Class frmMain
                     ' One extra count query runs per row, keyed by column 0 converted to Integer.
                     ' The result becomes the third field of the entry.
                     Dim tempCount As Long = Conn.PBCContactDetailCount(CInt(ClsTempContDetail(0)))
-                    GroupItems.Add(New CallLogEntry(CStr(ClsTempContDetail(0)), CStr(ClsTempContDetail(1)), tempCount.ToString))
+                    GroupItems.Add(New GroupRow(CStr(ClsTempContDetail(0)), CStr(ClsTempContDetail(1)), tempCount.ToString))
                     strTemp = String.Empty
                 End While
             End If
@@ -80,7 +80,7 @@ Partial Public Class frmMain
                     Else
                         encoding = StringResolver.ResolveString(1411211361)
                     End If
-                    OutboxItems.Add(New DetailRow(CStr(tmpData(0)), CStr(tmpData(1)), CStr(tmpData(2)), CStr(tmpData(3)), CStr(tmpData(4)), CStr(tmpData(6)), encoding, UsedPort, NotifyReport))
+                    OutboxItems.Add(New OutboxRow(CStr(tmpData(0)), CStr(tmpData(1)), CStr(tmpData(2)), CStr(tmpData(3)), CStr(tmpData(4)), CStr(tmpData(6)), encoding, UsedPort, NotifyReport))
                 End While
             End If
             tmpData.Close()
@@ -144,7 +144,7 @@ Partial Public Class frmMain
                     End If
                     ' Rows with column 4 false are drawn bold and the others regular. A null value
                     ' makes CBool throw, which ends the load at that row.
-                    InboxItems.Add(New GroupEntry(CStr(PBCData(0)), strText, PBCData(2).ToString, CStr(PBCData(3)), If(CBool(PBCData(4)), FontStyle.Regular, FontStyle.Bold)))
+                    InboxItems.Add(New InboxRow(CStr(PBCData(0)), strText, PBCData(2).ToString, CStr(PBCData(3)), If(CBool(PBCData(4)), FontStyle.Regular, FontStyle.Bold)))
                 End While
             End If
             PBCData.Close()
@@ -196,7 +196,7 @@ Partial Public Class frmMain
                     Else
                         strText = ContactInfoData(StringResolver.ResolveString(1411211395)).ToString
                     End If
-                    MissedCallItems.Add(New ContactRecord2(CStr(ContactInfoData(0)), strText, ContactInfoData(2).ToString))
+                    MissedCallItems.Add(New MissedCallRow(CStr(ContactInfoData(0)), strText, ContactInfoData(2).ToString))
                 End While
             End If
             ContactInfoData.Close()
@@ -224,7 +224,7 @@ Partial Public Class frmMain
 #Region "Load Inbox Msg List"
 
     ''' <summary>
-    ''' Rows come from LoadItemById(1) and go to SentItems as ArchiveItem, shown in the fourth list
+    ''' Rows come from LoadItemById(1) and go to SentItems as SentRow, shown in the fourth list
     ''' view.
     ''' </summary>
     Private Sub LoadSentMessages()
@@ -274,7 +274,7 @@ Partial Public Class frmMain
                     strRead = If(CBool(ContactInfoData(9)), StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324))
                     strType = If(CBool(ContactInfoData(10)), StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324))
 
-                    SentItems.Add(New ArchiveItem(CStr(ContactInfoData(0)), CStr(ContactInfoData(1)), strText, strContent, _
+                    SentItems.Add(New SentRow(CStr(ContactInfoData(0)), CStr(ContactInfoData(1)), strText, strContent, _
                     ContactInfoData(11).ToString, CStr(ContactInfoData(5)), ContactInfoData(6).ToString, strStatus, strRead, strType))
                 End While
             End If
@@ -294,7 +294,7 @@ Partial Public Class frmMain
 #Region "Load Sent item List"
 
     ''' <summary>
-    ''' Rows come from LoadItemById(0) and go to UnsentItems as InboxMessage, shown in the third list
+    ''' Rows come from LoadItemById(0) and go to UnsentItems as UnsentRow, shown in the third list
     ''' view. Unlike the fourth view, it carries column 12 and leaves out columns 6 and 11.
     ''' </summary>
     Private Sub LoadUnsentMessages()
@@ -337,7 +337,7 @@ Partial Public Class frmMain
                     strRead = If(CBool(ContactInfoData(9)), StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324))
                     strType = If(CBool(ContactInfoData(10)), StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324))
                     strGroup = CStr(ContactInfoData(12))
-                    UnsentItems.Add(New InboxMessage(CStr(ContactInfoData(0)), CStr(ContactInfoData(1)), strText, strContent, _
+                    UnsentItems.Add(New UnsentRow(CStr(ContactInfoData(0)), CStr(ContactInfoData(1)), strText, strContent, _
                     CStr(ContactInfoData(5)), strStatus, strRead, strType, strGroup))
                 End While
             End If
@@ -361,21 +361,21 @@ Partial Public Class frmMain
     ''' for the row at an index of its list, so its VirtualListSize must follow that list's Count.
     ''' </summary>
     Private Sub InitializeListViews()
-        MissedCallItems = New List(Of ContactRecord2)
-        InboxItems = New List(Of GroupEntry)
-        OutboxItems = New List(Of DetailRow)
-        UnsentItems = New List(Of InboxMessage)
-        SentItems = New List(Of ArchiveItem)
-        FailedItems = New List(Of ContactEntry)
+        MissedCallItems = New List(Of MissedCallRow)
+        InboxItems = New List(Of InboxRow)
+        OutboxItems = New List(Of OutboxRow)
+        UnsentItems = New List(Of UnsentRow)
+        SentItems = New List(Of SentRow)
+        FailedItems = New List(Of FailedRow)
         ContactItems = New List(Of ContactRow)
-        GroupItems = New List(Of CallLogEntry)
-        ScheduleItems = New List(Of DraftEntry)
-        KeywordItems = New List(Of AddressRow)
+        GroupItems = New List(Of GroupRow)
+        ScheduleItems = New List(Of ScheduleRow)
+        KeywordItems = New List(Of KeywordRow)
     End Sub
 
     ''' <summary>
     ''' Rows come from LoadItemById(2), the messages whose send failed, and go to FailedItems as
-    ''' ContactEntry, shown in the failed list view with the modem's error after the send time.
+    ''' FailedRow, shown in the failed list view with the modem's error after the send time.
     ''' </summary>
     Private Sub LoadFailedMessages()
         Try
@@ -395,7 +395,7 @@ Partial Public Class frmMain
                         Case 16 : strStatus = StringResolver.ResolveString(1411211347)
                         Case Else : strStatus = StringResolver.ResolveString(1411211361)
                     End Select
-                    FailedItems.Add(New ContactEntry(CStr(ContactInfoData(0)), CStr(ContactInfoData(1)), strText, _
+                    FailedItems.Add(New FailedRow(CStr(ContactInfoData(0)), CStr(ContactInfoData(1)), strText, _
                     ContactInfoData(3).ToString & If(ContactInfoData(4) = 32, StringResolver.ResolveString(1411211461) & ContactInfoData(13), String.Empty), _
                     ContactInfoData(11).ToString, CStr(ContactInfoData(5)), ContactInfoData(6).ToString, ContactInfoData(StringResolver.ResolveString(1411197060)).ToString, strStatus, _
                     If(CBool(ContactInfoData(9)), StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324)), _
@@ -410,7 +410,7 @@ Partial Public Class frmMain
 
     ''' <summary>
     ''' The auto-reply keywords: each row is a keyword, its reply and the WAP push address sent with
-    ''' it, kept in KeywordItems as AddressRow with the record id as Code.
+    ''' it, kept in KeywordItems as KeywordRow with the record id as Code.
     ''' </summary>
     Private Sub LoadKeywords()
         Try
@@ -420,7 +420,7 @@ Partial Public Class frmMain
             Dim service As New UserProfileService
             Using reader As OleDbDataReader = service.GetProfiles()
                 While reader.Read
-                    KeywordItems.Add(New AddressRow(reader(0).ToString, reader(1).ToString, reader(2).ToString, reader(3).ToString))
+                    KeywordItems.Add(New KeywordRow(reader(0).ToString, reader(1).ToString, reader(2).ToString, reader(3).ToString))
                 End While
             End Using
             autoreplyListView.VirtualListSize = KeywordItems.Count
@@ -430,7 +430,7 @@ Partial Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' Every schedule, kept in ScheduleItems as DraftEntry: its id, its action, when it falls (the
+    ''' Every schedule, kept in ScheduleItems as ScheduleRow: its id, its action, when it falls (the
     ''' date of a one-time schedule, else how often) and its time.
     ''' </summary>
     Private Sub LoadSchedules()
@@ -440,7 +440,7 @@ Partial Public Class frmMain
 
             Using reader As OleDbDataReader = New ModalStore().LoadAllEntries()
                 While reader.Read
-                    ScheduleItems.Add(New DraftEntry(reader(0).ToString, reader(1).ToString, _
+                    ScheduleItems.Add(New ScheduleRow(reader(0).ToString, reader(1).ToString, _
                     If(CInt(reader(2)) = 0, DateAdd(DateInterval.Day, CDbl(reader(3)), New DateTime(1970, 1, 1)).ToShortDateString, AppHelper.Resources2.GetString({"msg4", "msg19", "msg136"}(CInt(reader(2)) - 1))), _
                     CDate(reader(4)).ToShortTimeString))
                 End While

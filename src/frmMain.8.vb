@@ -193,7 +193,7 @@ Partial Public Class frmMain
                         End If
 
                         ' The suffix is appended to the stored text only on that same coding path.
-                        SentItems.Add(New ArchiveItem(messageId.ToString, recipientGroup, phoneNumber, CStr(messageText & IIf(codingType = StringResolver.ResolveString(1411210273), StringResolver.ResolveString(1411211461) & messageSuffix, String.Empty)), deviceName, scheduledDate.ToString, sentTime.ToString, codingName, If(reportFlag, StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324)), If(extraFlag, StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324))))
+                        SentItems.Add(New SentRow(messageId.ToString, recipientGroup, phoneNumber, CStr(messageText & IIf(codingType = StringResolver.ResolveString(1411210273), StringResolver.ResolveString(1411211461) & messageSuffix, String.Empty)), deviceName, scheduledDate.ToString, sentTime.ToString, codingName, If(reportFlag, StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324)), If(extraFlag, StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324))))
 
                         RefreshSentView()
                         sentCount += 1
@@ -233,7 +233,7 @@ Partial Public Class frmMain
                             failedCodingName = StringResolver.ResolveString(1411211361)
                         End If
 
-                        FailedItems.Add(New ContactEntry(messageId.ToString, recipientGroup, phoneNumber, CStr(messageText & IIf(codingType = StringResolver.ResolveString(1411210273), StringResolver.ResolveString(1411211461) & messageSuffix, String.Empty)), deviceName, scheduledDate.ToString, sentTime.ToString, modem.GetLastError(), failedCodingName, If(reportFlag, StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324)), If(extraFlag, StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324))))
+                        FailedItems.Add(New FailedRow(messageId.ToString, recipientGroup, phoneNumber, CStr(messageText & IIf(codingType = StringResolver.ResolveString(1411210273), StringResolver.ResolveString(1411211461) & messageSuffix, String.Empty)), deviceName, scheduledDate.ToString, sentTime.ToString, modem.GetLastError(), failedCodingName, If(reportFlag, StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324)), If(extraFlag, StringResolver.ResolveString(1411211319), StringResolver.ResolveString(1411211324))))
                         RefreshFailedView()
                     End If
 

@@ -225,16 +225,16 @@ Partial Public Class frmMain
    ''' wait event, the scheduler form or the string tables is created by its declaration, so each
    ''' must be assigned before its first use.
    ''' </summary>
-   Private MissedCallItems As List(Of ContactRecord2)
-   Private InboxItems As List(Of GroupEntry)
-   Private OutboxItems As List(Of DetailRow)
-   Private UnsentItems As List(Of InboxMessage)
-   Private SentItems As List(Of ArchiveItem)
-   Private FailedItems As List(Of ContactEntry)
+   Private MissedCallItems As List(Of MissedCallRow)
+   Private InboxItems As List(Of InboxRow)
+   Private OutboxItems As List(Of OutboxRow)
+   Private UnsentItems As List(Of UnsentRow)
+   Private SentItems As List(Of SentRow)
+   Private FailedItems As List(Of FailedRow)
    Private ContactItems As List(Of ContactRow)
-   Private GroupItems As List(Of CallLogEntry)
-   Private ScheduleItems As List(Of DraftEntry)
-   Private KeywordItems As List(Of AddressRow)
+   Private GroupItems As List(Of GroupRow)
+   Private ScheduleItems As List(Of ScheduleRow)
+   Private KeywordItems As List(Of KeywordRow)
    Private _currentIndex As Integer
    Private _progressValue As Integer
    Private _isAutoreplyEnabled As Boolean
