@@ -676,10 +676,10 @@ Partial Public Class frmMain
     ''' as not found.
     ''' </summary>
     Private Sub InboxSearchItem(ByVal sender As Object, ByVal e As System.Windows.Forms.SearchForVirtualItemEventArgs)
-        Dim searchState As New ImportSearchState
-        searchState.ImportSearchArgs = e
+        Dim searchState As New InboxSearchState
+        searchState.InboxSearchArgs = e
         Try
-            searchState.ImportSearchArgs.Index = InboxItems.FindIndex(searchState.ImportSearchArgs.StartIndex, AddressOf searchState.MatchesImportText)
+            searchState.InboxSearchArgs.Index = InboxItems.FindIndex(searchState.InboxSearchArgs.StartIndex, AddressOf searchState.MatchesInboxText)
         Catch ex As Exception
             AppHelper.ReportError(StringResolver.ResolveString(1411188288) + ex.Message + Environment.NewLine + Environment.NewLine + ex.StackTrace)
         End Try
@@ -699,10 +699,10 @@ Partial Public Class frmMain
         End Try
     End Sub
     Private Sub OutboxSearchItem(ByVal sender As Object, ByVal e As System.Windows.Forms.SearchForVirtualItemEventArgs)
-        Dim searchState As New DetailSearchState
-        searchState.DraftSearchArgs = e
+        Dim searchState As New OutboxSearchState
+        searchState.OutboxSearchArgs = e
         Try
-            searchState.DraftSearchArgs.Index = OutboxItems.FindIndex(searchState.DraftSearchArgs.StartIndex, AddressOf searchState.MatchesDraftText)
+            searchState.OutboxSearchArgs.Index = OutboxItems.FindIndex(searchState.OutboxSearchArgs.StartIndex, AddressOf searchState.MatchesOutboxText)
         Catch ex As Exception
             AppHelper.ReportError(StringResolver.ResolveString(1411188288) + ex.Message + Environment.NewLine + Environment.NewLine + ex.StackTrace)
         End Try

@@ -44,13 +44,13 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub UnsentSearchItem(ByVal sender As Object, _
             ByVal e As System.Windows.Forms.SearchForVirtualItemEventArgs)
-        Dim search As New InboxSearchState()
-        search.InboxSearchArgs = e
+        Dim search As New UnsentSearchState()
+        search.UnsentSearchArgs = e
         Try
             ' The search state object carries the event args into the predicate, because
             ' Predicate(Of T) takes only the entry.
-            search.InboxSearchArgs.Index = UnsentItems.FindIndex(search.InboxSearchArgs.StartIndex, _
-                New Predicate(Of UnsentRow)(AddressOf search.MatchesInboxText))
+            search.UnsentSearchArgs.Index = UnsentItems.FindIndex(search.UnsentSearchArgs.StartIndex, _
+                New Predicate(Of UnsentRow)(AddressOf search.MatchesUnsentText))
         Catch ex As Exception
             AppHelper.AppendLog((StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace))
         End Try
@@ -101,11 +101,11 @@ Partial Public Class frmMain
 #Region " Private Sub SentSearchItem"
     Private Sub SentSearchItem(ByVal sender As Object, _
             ByVal e As System.Windows.Forms.SearchForVirtualItemEventArgs)
-        Dim search As New OutboxSearchState()
-        search.OutboxSearchArgs = e
+        Dim search As New SentSearchState()
+        search.SentSearchArgs = e
         Try
-            search.OutboxSearchArgs.Index = SentItems.FindIndex(search.OutboxSearchArgs.StartIndex, _
-                New Predicate(Of SentRow)(AddressOf search.MatchesOutboxText))
+            search.SentSearchArgs.Index = SentItems.FindIndex(search.SentSearchArgs.StartIndex, _
+                New Predicate(Of SentRow)(AddressOf search.MatchesSentText))
         Catch ex As Exception
             AppHelper.AppendLog((StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace))
         End Try
@@ -153,7 +153,7 @@ Partial Public Class frmMain
 #Region " Private Sub FailedSearchItem"
     Private Sub FailedSearchItem(ByVal sender As Object, _
             ByVal e As System.Windows.Forms.SearchForVirtualItemEventArgs)
-        Dim search As New PrefixFilterRow()
+        Dim search As New FailedSearchState()
         search.SearchArgs = e
         Try
             search.SearchArgs.Index = FailedItems.FindIndex(search.SearchArgs.StartIndex, _
@@ -205,7 +205,7 @@ Partial Public Class frmMain
 #Region " Private Sub ContactSearchItem"
     Private Sub ContactSearchItem(ByVal sender As Object, _
             ByVal e As System.Windows.Forms.SearchForVirtualItemEventArgs)
-        Dim search As New PrefixFilterContact()
+        Dim search As New ContactSearchState()
         search.SearchArgs = e
         Try
             search.SearchArgs.Index = ContactItems.FindIndex(search.SearchArgs.StartIndex, _
@@ -252,7 +252,7 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub GroupSearchItem(ByVal sender As Object, _
             ByVal e As System.Windows.Forms.SearchForVirtualItemEventArgs)
-        Dim search As New PrefixFilterLog()
+        Dim search As New GroupSearchState()
         search.SearchArgs = e
         search.SearchArgs.Index = GroupItems.FindIndex(search.SearchArgs.StartIndex, _
             New Predicate(Of GroupRow)(AddressOf search.MatchesPrefix))
@@ -289,7 +289,7 @@ Partial Public Class frmMain
 #Region " Private Sub ScheduleSearchItem"
     Private Sub ScheduleSearchItem(ByVal sender As Object, _
             ByVal e As System.Windows.Forms.SearchForVirtualItemEventArgs)
-        Dim search As New PhonebookSearchState()
+        Dim search As New ScheduleSearchState()
         search.SearchArgs = e
         Try
             search.SearchArgs.Index = ScheduleItems.FindIndex(search.SearchArgs.StartIndex, _
@@ -333,7 +333,7 @@ Partial Public Class frmMain
 #Region " Private Sub KeywordSearchItem"
     Private Sub KeywordSearchItem(ByVal sender As Object, _
             ByVal e As System.Windows.Forms.SearchForVirtualItemEventArgs)
-        Dim search As New PrefixFilterAddress()
+        Dim search As New KeywordSearchState()
         search.SearchArgs = e
         Try
             search.SearchArgs.Index = KeywordItems.FindIndex(search.SearchArgs.StartIndex, _
@@ -416,11 +416,11 @@ Partial Public Class frmMain
 #Region " Private Sub MissedCallSearchItem"
     Private Sub MissedCallSearchItem(ByVal sender As Object, _
             ByVal e As System.Windows.Forms.SearchForVirtualItemEventArgs)
-        Dim search As New ContactSearchState()
-        search.ContactSearchArgs = e
+        Dim search As New MissedCallSearchState()
+        search.MissedCallSearchArgs = e
         Try
-            search.ContactSearchArgs.Index = MissedCallItems.FindIndex(search.ContactSearchArgs.StartIndex, _
-                New Predicate(Of MissedCallRow)(AddressOf search.MatchesContactName))
+            search.MissedCallSearchArgs.Index = MissedCallItems.FindIndex(search.MissedCallSearchArgs.StartIndex, _
+                New Predicate(Of MissedCallRow)(AddressOf search.MatchesMissedCallNumber))
         Catch ex As Exception
             AppHelper.AppendLog((StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace))
         End Try
@@ -725,43 +725,31 @@ Partial Public Class frmMain
     End Sub
 #End Region
 
-#Region " Class ImportSearchState"
+#Region " Class InboxSearchState"
     ''' <summary>
     ''' Each search state class keeps the args of one SearchForVirtualItem event so its method can
     ''' act as the FindIndex predicate. Each match is a current-culture, case-insensitive prefix
     ''' test on one field.
     ''' </summary>
-    Friend NotInheritable Class ImportSearchState
-        Public ImportSearchArgs As SearchForVirtualItemEventArgs
+    Friend NotInheritable Class InboxSearchState
+        Public InboxSearchArgs As SearchForVirtualItemEventArgs
 
-        Public Function MatchesImportText(ByVal entry As InboxRow) As Boolean
+        Public Function MatchesInboxText(ByVal entry As InboxRow) As Boolean
             Return entry _
                 .SecondText _
-                .StartsWith(ImportSearchArgs.Text, StringComparison.CurrentCultureIgnoreCase)
+                .StartsWith(InboxSearchArgs.Text, StringComparison.CurrentCultureIgnoreCase)
         End Function
     End Class
 #End Region
 
-#Region " Class ContactSearchState"
-    Friend NotInheritable Class ContactSearchState
-        Public ContactSearchArgs As SearchForVirtualItemEventArgs
+#Region " Class MissedCallSearchState"
+    Friend NotInheritable Class MissedCallSearchState
+        Public MissedCallSearchArgs As SearchForVirtualItemEventArgs
 
-        Public Function MatchesContactName(ByVal entry As MissedCallRow) As Boolean
+        Public Function MatchesMissedCallNumber(ByVal entry As MissedCallRow) As Boolean
             Return entry _
                 .Value _
-                .StartsWith(ContactSearchArgs.Text, StringComparison.CurrentCultureIgnoreCase)
-        End Function
-    End Class
-#End Region
-
-#Region " Class DetailSearchState"
-    Friend NotInheritable Class DetailSearchState
-        Public DraftSearchArgs As SearchForVirtualItemEventArgs
-
-        Public Function MatchesDraftText(ByVal entry As OutboxRow) As Boolean
-            Return entry _
-                .Name _
-                .StartsWith(DraftSearchArgs.Text, StringComparison.CurrentCultureIgnoreCase)
+                .StartsWith(MissedCallSearchArgs.Text, StringComparison.CurrentCultureIgnoreCase)
         End Function
     End Class
 #End Region
@@ -770,32 +758,44 @@ Partial Public Class frmMain
     Friend NotInheritable Class OutboxSearchState
         Public OutboxSearchArgs As SearchForVirtualItemEventArgs
 
-        Public Function MatchesOutboxText(ByVal entry As SentRow) As Boolean
+        Public Function MatchesOutboxText(ByVal entry As OutboxRow) As Boolean
             Return entry _
-                .SecondText _
+                .Name _
                 .StartsWith(OutboxSearchArgs.Text, StringComparison.CurrentCultureIgnoreCase)
         End Function
     End Class
 #End Region
 
-#Region " Class InboxSearchState"
-    Friend NotInheritable Class InboxSearchState
-        Public InboxSearchArgs As SearchForVirtualItemEventArgs
+#Region " Class SentSearchState"
+    Friend NotInheritable Class SentSearchState
+        Public SentSearchArgs As SearchForVirtualItemEventArgs
 
-        ''' <summary>
-        ''' Matches on Timestamp, the first column of the inbox list, rather than on the message
-        ''' body.
-        ''' </summary>
-        Public Function MatchesInboxText(ByVal entry As UnsentRow) As Boolean
+        Public Function MatchesSentText(ByVal entry As SentRow) As Boolean
             Return entry _
-                .Timestamp _
-                .StartsWith(InboxSearchArgs.Text, StringComparison.CurrentCultureIgnoreCase)
+                .SecondText _
+                .StartsWith(SentSearchArgs.Text, StringComparison.CurrentCultureIgnoreCase)
         End Function
     End Class
 #End Region
 
-#Region " Class PrefixFilterRow"
-    Partial Friend NotInheritable Class PrefixFilterRow
+#Region " Class UnsentSearchState"
+    Friend NotInheritable Class UnsentSearchState
+        Public UnsentSearchArgs As SearchForVirtualItemEventArgs
+
+        ''' <summary>
+        ''' Matches on Timestamp, the first column of the unsent list, rather than on the message
+        ''' body.
+        ''' </summary>
+        Public Function MatchesUnsentText(ByVal entry As UnsentRow) As Boolean
+            Return entry _
+                .Timestamp _
+                .StartsWith(UnsentSearchArgs.Text, StringComparison.CurrentCultureIgnoreCase)
+        End Function
+    End Class
+#End Region
+
+#Region " Class FailedSearchState"
+    Partial Friend NotInheritable Class FailedSearchState
         Public SearchArgs As SearchForVirtualItemEventArgs
     End Class
 #End Region

@@ -4,7 +4,7 @@ Partial Public Class frmMain
 #Region "Lists"
 
 #Region "Search Helpers"
-    Partial Friend NotInheritable Class PrefixFilterRow
+    Partial Friend NotInheritable Class FailedSearchState
 
         ''' <summary>
         ''' Matches Name as a case-insensitive prefix under the current culture, so "an" matches
@@ -17,10 +17,10 @@ Partial Public Class frmMain
     End Class
 
     ''' <summary>
-    ''' Uses the same matching rule as PrefixFilterRow, but matches on the Sender field of a
+    ''' Uses the same matching rule as FailedSearchState, but matches on the Sender field of a
     ''' ContactRow.
     ''' </summary>
-    Friend NotInheritable Class PrefixFilterContact
+    Friend NotInheritable Class ContactSearchState
         Public SearchArgs As SearchForVirtualItemEventArgs
 
         Public Function MatchesPrefix(ByVal entry As ContactRow) As Boolean
@@ -31,7 +31,7 @@ Partial Public Class frmMain
     ''' <summary>
     ''' Matches on SecondText of a GroupRow, using the same case-insensitive prefix rule.
     ''' </summary>
-    Friend NotInheritable Class PrefixFilterLog
+    Friend NotInheritable Class GroupSearchState
         Public SearchArgs As SearchForVirtualItemEventArgs
 
         Public Function MatchesPrefix(ByVal entry As GroupRow) As Boolean
@@ -40,9 +40,9 @@ Partial Public Class frmMain
     End Class
 
     ''' <summary>
-    ''' Matches on SecondText of a ScheduleRow, in the same way as PrefixFilterLog.
+    ''' Matches on SecondText of a ScheduleRow, in the same way as GroupSearchState.
     ''' </summary>
-    Friend NotInheritable Class PhonebookSearchState
+    Friend NotInheritable Class ScheduleSearchState
         Public SearchArgs As SearchForVirtualItemEventArgs
 
         Public Function MatchesPrefix(ByVal entry As ScheduleRow) As Boolean
@@ -53,7 +53,7 @@ Partial Public Class frmMain
     ''' <summary>
     ''' Matches on Name only. Code, Amount and Comment are never searched by this filter.
     ''' </summary>
-    Friend NotInheritable Class PrefixFilterAddress
+    Friend NotInheritable Class KeywordSearchState
         Public SearchArgs As SearchForVirtualItemEventArgs
 
         Public Function MatchesPrefix(ByVal entry As KeywordRow) As Boolean
