@@ -52,7 +52,7 @@ Friend NotInheritable Class CacheHolder
         End Try
     End Sub
 
-    Public Sub dq(ByVal p_number As String)
+    Public Sub AddSent(ByVal p_number As String)
         Try
             Me.m_pTag.AddSent(p_number)
         Catch ex As Exception
@@ -159,7 +159,7 @@ Friend NotInheritable Class MessageRepositoryHolder
         End Try
     End Function
 
-    Public Function et() As Integer
+    Public Function CountMessages() As Integer
         Try
             Return Me.m_pAccess.CountMessages()
         Catch ex As Exception
@@ -167,7 +167,7 @@ Friend NotInheritable Class MessageRepositoryHolder
         End Try
     End Function
 
-    Public Function ccj() As DataSet
+    Public Function LoadMessageSet() As DataSet
         Try
             Return Me.m_pAccess.LoadMessageSet()
         Catch ex As Exception
@@ -175,11 +175,11 @@ Friend NotInheritable Class MessageRepositoryHolder
         End Try
     End Function
 
-    Public Sub es(ByVal Value As Integer)
+    Public Sub SetMode(ByVal Value As Integer)
         Me.m_iMode = Value
     End Sub
 
-    Public Sub es(ByRef p_data As DataSet)
+    Public Sub FillMessages(ByRef p_data As DataSet)
         Try
             If Me.m_iMode = 0 Then
                 Exit Sub

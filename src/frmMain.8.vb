@@ -161,7 +161,7 @@ Partial Public Class frmMain
                         End With
 
                         Dim cacheHolder As CacheHolder = New CacheHolder
-                        cacheHolder.dq(phoneNumber)
+                        cacheHolder.AddSent(phoneNumber)
 
                         ' An error while reading or updating the matching contactListView row is ignored
                         ' so the send loop goes on. Subitem 5 is a running count, so "3" becomes
@@ -462,7 +462,7 @@ Partial Public Class frmMain
             initCommand = String.Empty
             calendar = New GregorianCalendar
             repository = New MessageRepositoryHolder
-            _currentIndex = repository.et()
+            _currentIndex = repository.CountMessages()
             profiles = New ProfileGateway
 
             Using profileReader As OleDbDataReader = profiles.LoadAll()
@@ -587,7 +587,7 @@ Partial Public Class frmMain
             End If
 
             boldFont = New Font(inboxListView.Font, FontStyle.Bold)
-            messageData = repository.ccj()
+            messageData = repository.LoadMessageSet()
 
             If modem.GetMessageCount() > 0 Then
                 messageCount = modem.GetMessageCount()
@@ -667,14 +667,14 @@ Partial Public Class frmMain
                 End If
             End If
 
-            ' es(1) is called before es(messageData) writes the gathered rows back.
-            repository.es(1)
-            repository.es(messageData)
+            ' SetMode(1) is called before FillMessages(messageData) writes the gathered rows back.
+            repository.SetMode(1)
+            repository.FillMessages(messageData)
             SetSecondaryStatusText(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411210473)))
 
             If messageCount > 0 Then
-                ' Invoke runs LoadInbox on the UI thread with the index read from et() at
-                ' the start.
+                ' Invoke runs LoadInbox on the UI thread with the index read from CountMessages()
+                ' at the start.
                 Me.Invoke(New Action(Of Integer, String)(AddressOf LoadInbox), _currentIndex, String.Empty)
             End If
 

@@ -92,9 +92,9 @@ Public Class DataTests
     <Test>
     Public Sub AMessageSentToAContactIsCounted()
         Dim ann As ImportRow = AddContact("Ann", "+4912345", String.Empty)
-        ' frmMain counts each message sent to the number (dq) in the list's columns 5 and 6.
+        ' frmMain counts each message sent to the number (AddSent) in the list's columns 5 and 6.
         Dim book As New CacheHolder
-        book.dq("+4912345")
+        book.AddSent("+4912345")
         Using dr = New Database().GetContacts(String.Empty, 0)
             Assert.That(dr.Read(), [Is].True)
             Assert.That({dr(0), dr(1), dr(2), dr(3), dr(5)}, [Is].EqualTo({ann.Id, "+4912345", "Ann", "Ann@example.org", 1}))
