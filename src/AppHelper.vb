@@ -19,13 +19,13 @@ Friend Module AppHelper
     Private ReadOnly m_pLogLock As New Object
 
     ''' <summary>
-    ''' The COPYDATASTRUCT that another running copy sends with WM_COPYDATA; qf is its text.
+    ''' The COPYDATASTRUCT that another running copy sends with WM_COPYDATA; lpData is its text.
     ''' </summary>
     <StructLayout(LayoutKind.Sequential)> _
     Public Structure CopyDataPayload
         Public dwData As IntPtr
         Public cbData As Integer
-        <MarshalAs(UnmanagedType.LPStr)> Public qf As String
+        <MarshalAs(UnmanagedType.LPStr)> Public lpData As String
     End Structure
 
     ''' <summary>

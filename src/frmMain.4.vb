@@ -393,7 +393,7 @@ Partial Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' Messages with this number carry a CopyDataPayload in lParam; its qf text is split into
+    ''' Messages with this number carry a CopyDataPayload in lParam; its lpData text is split into
     ''' tokens and run as commands like command-line arguments. All other messages go to the base
     ''' handler.
     ''' </summary>
@@ -404,7 +404,7 @@ Partial Public Class frmMain
 
             Case WM_Restore
                 Dim cd As New AppHelper.CopyDataPayload
-                Dim data = CType(m.GetLParam(cd.GetType), AppHelper.CopyDataPayload).qf
+                Dim data = CType(m.GetLParam(cd.GetType), AppHelper.CopyDataPayload).lpData
                 Dim topics = Split(data, StringResolver.ResolveString(1411212577))
 
                 ProcessCommands(topics)
