@@ -2,7 +2,7 @@
 
 Friend NotInheritable Class MessageRepository
 
-    Public Sub InsertMessage(ByRef p_sender As Message2)
+    Public Sub InsertMessage(ByRef p_sender As MessageRecord)
         Try
             Dim parameters(1) As OleDb.OleDbParameter
             parameters(0) = New OleDb.OleDbParameter(StringResolver.ResolveString(1411200374), p_sender.GetIsPublished())
@@ -23,7 +23,7 @@ Friend NotInheritable Class MessageRepository
         End Try
     End Function
 
-    Public Sub DeleteMessage(ByRef p_sender As Message2)
+    Public Sub DeleteMessage(ByRef p_sender As MessageRecord)
         Try
             Dim parameters(0) As OleDb.OleDbParameter
             parameters(0) = New OleDb.OleDbParameter(StringResolver.ResolveString(1411202297), OleDb.OleDbType.Integer)

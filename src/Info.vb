@@ -285,7 +285,7 @@ End Class
 
 #Region "Message"
 
-Friend NotInheritable Class Message2
+Friend NotInheritable Class MessageRecord
 
     Private m_iId As Integer
     Private m_sTitle As String

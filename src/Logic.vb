@@ -118,7 +118,7 @@ Friend NotInheritable Class MessageRepositoryHolder
         Me.m_pAccess = New MessageRepository
     End Sub
 
-    Public Sub DeleteMessage(ByRef p_sender As Message2)
+    Public Sub DeleteMessage(ByRef p_sender As MessageRecord)
         Try
             Me.m_pAccess.DeleteMessage(p_sender)
         Catch ex As Exception

@@ -471,7 +471,7 @@ Partial Public Class frmMain
         EditSchedule(False) 'adds a new schedule through the scheduler dialog
     End Sub
 
-    Private Sub OnReloadClick2(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnDeleteScheduleClick(ByVal sender As Object, ByVal e As System.EventArgs)
         DeleteSelectedSchedules()
         RefreshScheduleState()
     End Sub
@@ -565,11 +565,11 @@ Partial Public Class frmMain
         SortListView(failedListView, e.Column, ListCommand.Failed)
     End Sub
 
-    Private Sub OnSortAscendingClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnSelectAllSchedulesClick(ByVal sender As Object, ByVal e As System.EventArgs)
         SetAllSelected(schedulerListView, True)
     End Sub
 
-    Private Sub OnSortDescendingClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnUnselectAllSchedulesClick(ByVal sender As Object, ByVal e As System.EventArgs)
         SetAllSelected(schedulerListView, False)
     End Sub
 
@@ -612,7 +612,7 @@ Partial Public Class frmMain
         Next
     End Sub
 
-    Private Sub OnTimerTick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnInboxTimerTick(ByVal sender As Object, ByVal e As System.EventArgs)
 
         ' Busy ticks do not advance the counter, so busy time does not count toward the interval.
         If _isBusy Then

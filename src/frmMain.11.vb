@@ -155,7 +155,7 @@ Partial Public Class frmMain
     ''' A keyword row selected in the list goes into the editor, and the next save updates it. When
     ''' the row is unselected the editor is cleared for a new keyword.
     ''' </summary>
-    Private Sub FillTemplateDetails(ByVal isSelected As Boolean, ByVal index As Integer)
+    Private Sub FillKeywordEditor(ByVal isSelected As Boolean, ByVal index As Integer)
         If Not isSelected Then
             ClearInputFields()
             Return
@@ -235,18 +235,18 @@ Partial Public Class frmMain
             AppHelper.ReportError(StringResolver.ResolveString(1411188288) + ex.Message + Environment.NewLine + Environment.NewLine + ex.StackTrace)
         End Try
     End Sub
-    Private Sub OnClearClick2(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnNewKeywordClick(ByVal sender As Object, ByVal e As System.EventArgs)
         ClearInputFields()
     End Sub
-    Private Sub OnRefreshClick4(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnDeleteKeywordClick(ByVal sender As Object, ByVal e As System.EventArgs)
         DeleteSelectedKeywords()
         UpdateKeywordButtons()
     End Sub
     Private Sub OnKeywordColumnClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs)
         SortListView(autoreplyListView, e.Column, ListCommand.Keywords)
     End Sub
-    Private Sub OnItemSelectionChanged2(ByVal sender As Object, ByVal e As System.Windows.Forms.ListViewItemSelectionChangedEventArgs)
-        FillTemplateDetails(e.IsSelected, e.ItemIndex)
+    Private Sub OnKeywordSelectionChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.ListViewItemSelectionChangedEventArgs)
+        FillKeywordEditor(e.IsSelected, e.ItemIndex)
     End Sub
     ''' <summary>
     ''' Each row returned is loaded into the compose fields and sent on its own with SendMessages,
@@ -403,23 +403,23 @@ Partial Public Class frmMain
         LoadConfigFromDb()
         RefreshRetryState()
     End Sub
-    Private Sub OnNewClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnNewKeywordItemClick(ByVal sender As Object, ByVal e As System.EventArgs)
         ClearInputFields()
     End Sub
-    Private Sub OnReloadClick3(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnDeleteKeywordItemClick(ByVal sender As Object, ByVal e As System.EventArgs)
         DeleteSelectedKeywords()
         UpdateKeywordButtons()
     End Sub
-    Private Sub OnLoadInboxClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnSelectAllKeywordsClick(ByVal sender As Object, ByVal e As System.EventArgs)
         SetAllSelected(autoreplyListView, True)
     End Sub
-    Private Sub OnLoadOutboxClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnUnselectAllKeywordsClick(ByVal sender As Object, ByVal e As System.EventArgs)
         SetAllSelected(autoreplyListView, False)
     End Sub
-    Private Sub OnStartClick2(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnAutoreplyToggled(ByVal sender As Object, ByVal e As System.EventArgs)
         ToggleOption()
     End Sub
-    Private Sub OnStopClick2(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnKeywordSettingsClick(ByVal sender As Object, ByVal e As System.EventArgs)
         RefreshMessageStatus()
     End Sub
     ''' <summary>
@@ -446,7 +446,7 @@ Partial Public Class frmMain
                     ' The flag is cleared before the callback runs, so a callback that leads back
                     ' here cannot fire it twice. A Nothing callback is skipped.
                     _callbackPending = False
-                    _completionCallback2?.Invoke()
+                    _pollReadFinished?.Invoke()
                 End If
             End If
         Catch ex As Exception
@@ -454,13 +454,13 @@ Partial Public Class frmMain
         End Try
     End Sub
     ''' <summary>
-    ''' Runs on SendSMSComplete. _errorCount is read and decremented under MonitorLock. Only the
+    ''' Runs on SendSMSComplete. _errorCount is read and decremented under SendLock. Only the
     ''' call that brings it to zero does the wrap-up: it clears the busy flag, shows the summary,
     ''' hides the status strip and calls SetControlsEnabled(False).
     ''' </summary>
     Private Sub OnOperationsDrained() Handles Me.SendSMSComplete
         Try
-            Monitor.Enter(MonitorLock)
+            Monitor.Enter(SendLock)
             _errorCount -= 1
 
             If _errorCount = 0 Then
@@ -488,9 +488,9 @@ Partial Public Class frmMain
                     StartSendThread()
                 End If
             End If
-            Monitor.Exit(MonitorLock)
+            Monitor.Exit(SendLock)
         Catch ex As Exception
-            If Monitor.IsEntered(MonitorLock) Then Monitor.Exit(MonitorLock)
+            If Monitor.IsEntered(SendLock) Then Monitor.Exit(SendLock)
             AppHelper.ReportError(StringResolver.ResolveString(1411188288) + ex.Message + Environment.NewLine + Environment.NewLine + ex.StackTrace)
         End Try
     End Sub

@@ -361,12 +361,12 @@ Partial Public Class frmMain
     End Sub
 #End Region
 
-#Region " Private Sub OnRestartInLanguageOne"
+#Region " Private Sub OnEnglishMenuItemClick"
     ''' <summary>
     ''' The language setting is saved before the process exits, so the restarted instance starts
     ''' with the new value.
     ''' </summary>
-    Private Sub OnRestartInLanguageOne(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnEnglishMenuItemClick(ByVal sender As Object, ByVal e As EventArgs)
         Try
             My.Settings.Language = StringResolver.ResolveString(1411208542)
             My.Settings.Save()
@@ -456,13 +456,13 @@ Partial Public Class frmMain
     End Sub
 #End Region
 
-#Region " Private Sub OnSettingsClick4"
+#Region " Private Sub OnMissedCallSettingsClick"
     ''' <summary>
     ''' Tab index 2 must exist on the settings tab control. The three reload calls run after the
     ''' modal dialog closes, so changes made there are in effect before the delay state is
     ''' refreshed.
     ''' </summary>
-    Private Sub OnSettingsClick4(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnMissedCallSettingsClick(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim settingsForm As New frmSettings
         settingsForm.TabControl1.SelectTab(2)
         settingsForm.ShowDialog()
@@ -472,13 +472,13 @@ Partial Public Class frmMain
     End Sub
 #End Region
 
-#Region " Private Sub OnTimerTick2"
+#Region " Private Sub OnMissedCallTimerTick"
     ''' <summary>
     ''' Runs once per missCallTimer interval and starts a receive after missCallTimer.Tag ticks. Ticks that arrive
     ''' while _isBusy is set return before counting, so they do not move the next receive closer.
     ''' With Tag 5 and no busy ticks, the receive starts on the fifth tick.
     ''' </summary>
-    Private Sub OnTimerTick2(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnMissedCallTimerTick(ByVal sender As Object, ByVal e As System.EventArgs)
         Try
             If _isBusy Then
                 Return
@@ -507,14 +507,14 @@ Partial Public Class frmMain
     End Sub
 #End Region
 
-#Region " Private Sub OnEnableSelectionClick2"
-    Private Sub OnEnableSelectionClick2(ByVal sender As Object, ByVal e As System.EventArgs)
+#Region " Private Sub OnSelectAllMissedCallsClick"
+    Private Sub OnSelectAllMissedCallsClick(ByVal sender As Object, ByVal e As System.EventArgs)
         SetAllSelected(missCallListView, True)
     End Sub
 #End Region
 
-#Region " Private Sub OnDisableSelectionClick2"
-    Private Sub OnDisableSelectionClick2(ByVal sender As Object, ByVal e As System.EventArgs)
+#Region " Private Sub OnUnselectAllMissedCallsClick"
+    Private Sub OnUnselectAllMissedCallsClick(ByVal sender As Object, ByVal e As System.EventArgs)
         SetAllSelected(missCallListView, False)
     End Sub
 #End Region
@@ -663,8 +663,8 @@ Partial Public Class frmMain
     End Sub
 #End Region
 
-#Region " Private Sub OnRestartInLanguageTwo"
-    Private Sub OnRestartInLanguageTwo(ByVal sender As Object, ByVal e As EventArgs)
+#Region " Private Sub OnArabicMenuItemClick"
+    Private Sub OnArabicMenuItemClick(ByVal sender As Object, ByVal e As EventArgs)
         Try
             My.Settings.Language = StringResolver.ResolveString(1411208577)
             My.Settings.Save()

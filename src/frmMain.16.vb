@@ -216,14 +216,14 @@ Partial Public Class frmMain
 
 #End Region
 
-    Private Delegate Sub BoolPairHandler(ByVal first As Boolean, ByVal second As Boolean)
-    Private Delegate Sub ErrorCallback(ByVal first As Integer, ByVal second As Integer)
-    Private Delegate Sub IntHandler(ByVal value As Integer)
-    Public Delegate Sub CompletionCallback()
-    Public Delegate Sub CompletionCallback2()
+    Private Delegate Sub StatusStripVisibleHandler(ByVal first As Boolean, ByVal second As Boolean)
+    Private Delegate Sub ProgressRangeHandler(ByVal first As Integer, ByVal second As Integer)
+    Private Delegate Sub ProgressValueHandler(ByVal value As Integer)
+    Public Delegate Sub ReadMissCallCompleteHandler()
+    Public Delegate Sub ReadPollSmsCompleteHandler()
     Public Delegate Sub ReadSmsCompleteHandler()
     Public Delegate Sub SendSmsCompleteHandler()
-    Private Delegate Sub CompletionCallback3(ByVal first As Integer, ByVal second As Integer, ByVal text As String)
+    Private Delegate Sub SetSubItemTextHandler(ByVal first As Integer, ByVal second As Integer, ByVal text As String)
     Private Delegate Sub ListViewAddItemHandler(ByVal text As String, ByVal index As Integer, ByVal firstSubItem As String, ByVal secondSubItem As String)
     Private Delegate Sub ActionHandler()
 

@@ -32,8 +32,8 @@ Partial Public Class frmMain
    ''' <summary>
    ''' These lock objects are Shared, so every frmMain instance uses the same lock.
    ''' </summary>
-   Public Shared MonitorLock As New Object
-   Public Shared MonitorLock2 As New Object
+   Public Shared SendLock As New Object
+   Public Shared ResultLock As New Object
 
 
 #End Region
@@ -54,10 +54,10 @@ Partial Public Class frmMain
          Me.InitializeComponent()
          ' Each worker ends by calling its delegate; each delegate raises the event whose handler
          ' finishes that job.
-         _failureCallback = Sub() RaiseEvent SendSMSComplete()
+         _sendFinished = Sub() RaiseEvent SendSMSComplete()
          _receiveFinished = Sub() RaiseEvent ReadSMSComplete()
-         _completionCallback3 = Sub() RaiseEvent ReadMissCallComplete()
-         _completionCallback2 = Sub() RaiseEvent ReadPollSMSComplete()
+         _missCallReadFinished = Sub() RaiseEvent ReadMissCallComplete()
+         _pollReadFinished = Sub() RaiseEvent ReadPollSMSComplete()
 
          ' This check runs after InitializeComponent because the panels it switches to
          ' right-to-left must already exist.
@@ -185,19 +185,19 @@ Partial Public Class frmMain
    Private _isBusy As Boolean = False
    Private _currentState As ModemState = ModemState.Normal
 
-   Private _commandCallback As New BoolPairHandler(AddressOf SetStatusStripVisible)
-   Private _responseCallback As New IntHandler(AddressOf SetProgressValue)
-   Private _errorCallback As New ErrorCallback(AddressOf SetProgressRange)
-   Private _portReader As New ActionHandler(AddressOf InitializeListColumns)
-   Private _portWriter As New ListViewAddItemHandler(AddressOf AddListViewItem)
-   Private _completionCallback As New CompletionCallback3(AddressOf SetListViewSubItemText)
+   Private _setStatusStripVisibleHandler As New StatusStripVisibleHandler(AddressOf SetStatusStripVisible)
+   Private _setProgressValueHandler As New ProgressValueHandler(AddressOf SetProgressValue)
+   Private _setProgressRangeHandler As New ProgressRangeHandler(AddressOf SetProgressRange)
+   Private _initializeListColumnsHandler As New ActionHandler(AddressOf InitializeListColumns)
+   Private _addListViewItemHandler As New ListViewAddItemHandler(AddressOf AddListViewItem)
+   Private _setSubItemTextHandler As New SetSubItemTextHandler(AddressOf SetListViewSubItemText)
 
-   Private _logAction As New Action(Of String)(AddressOf SetStatusText)
-   Private _displayAction As New Action(Of String)(AddressOf SetSecondaryStatusText)
+   Private _setStatusTextAction As New Action(Of String)(AddressOf SetStatusText)
+   Private _setSecondaryStatusTextAction As New Action(Of String)(AddressOf SetSecondaryStatusText)
 
-   Private _refreshInvoker As New MethodInvoker(AddressOf RefreshSentView)
-   Private _locationInvoker As New MethodInvoker(AddressOf RefreshUnsentView)
-   Private _loadInvoker As New MethodInvoker(AddressOf RefreshFailedView)
+   Private _refreshSentViewInvoker As New MethodInvoker(AddressOf RefreshSentView)
+   Private _refreshUnsentViewInvoker As New MethodInvoker(AddressOf RefreshUnsentView)
+   Private _refreshFailedViewInvoker As New MethodInvoker(AddressOf RefreshFailedView)
 
    Private _enableAction As New Action(Of Boolean)(AddressOf SetControlsEnabled)
 

@@ -56,10 +56,10 @@ Partial Public Class frmMain
     Friend WithEvents SignalLabel As Label
 #End Region
 #Region "Event"
-    Public Event ReadPollSMSComplete As CompletionCallback2
+    Public Event ReadPollSMSComplete As ReadPollSmsCompleteHandler
     Public Event SendSMSComplete As SendSmsCompleteHandler
     Public Event ReadSMSComplete As ReadSmsCompleteHandler
-    Public Event ReadMissCallComplete As CompletionCallback
+    Public Event ReadMissCallComplete As ReadMissCallCompleteHandler
 #End Region
 
 #Region "Private Method"
@@ -84,7 +84,7 @@ Partial Public Class frmMain
 
         Try
             If (statusStrip1.InvokeRequired) Then
-                statusStrip1.Invoke(_commandCallback, progressVisible, statusVisible)
+                statusStrip1.Invoke(_setStatusStripVisibleHandler, progressVisible, statusVisible)
                 Return
             End If
 
@@ -100,7 +100,7 @@ Partial Public Class frmMain
 
         Try
             If (statusStrip1.InvokeRequired) Then
-                statusStrip1.Invoke(_errorCallback, minimum, maximum)
+                statusStrip1.Invoke(_setProgressRangeHandler, minimum, maximum)
                 Return
             End If
 
@@ -118,7 +118,7 @@ Partial Public Class frmMain
 
         Try
             If (statusStrip1.InvokeRequired) Then
-                statusStrip1.Invoke(_responseCallback, value)
+                statusStrip1.Invoke(_setProgressValueHandler, value)
                 Return
             End If
 
@@ -135,7 +135,7 @@ Partial Public Class frmMain
 
         Try
             If (InvokeRequired) Then
-                Invoke(_portReader)
+                Invoke(_initializeListColumnsHandler)
                 Return
             End If
 
@@ -155,7 +155,7 @@ Partial Public Class frmMain
     Private Sub AddListViewItem(ByVal text As String, ByVal index As Integer, ByVal content As String, ByVal status As String)
 
         If (progressListView.InvokeRequired) Then
-            progressListView.Invoke(_portWriter, text, index, content, status)
+            progressListView.Invoke(_addListViewItemHandler, text, index, content, status)
             Return
         End If
 
@@ -170,7 +170,7 @@ Partial Public Class frmMain
     Private Sub SetListViewSubItemText(ByVal itemIndex As Integer, ByVal subItemIndex As Integer, ByVal text As String)
 
         If (progressListView.InvokeRequired) Then
-            progressListView.Invoke(_completionCallback, itemIndex, subItemIndex, text)
+            progressListView.Invoke(_setSubItemTextHandler, itemIndex, subItemIndex, text)
             Return
         End If
 
@@ -180,7 +180,7 @@ Partial Public Class frmMain
     Private Sub SetStatusText(ByVal message As String)
 
         If (InvokeRequired) Then
-            Invoke(_logAction, message)
+            Invoke(_setStatusTextAction, message)
             Return
         End If
 
@@ -190,7 +190,7 @@ Partial Public Class frmMain
     Private Sub SetSecondaryStatusText(ByVal message As String)
 
         If (InvokeRequired) Then
-            Invoke(_displayAction, message)
+            Invoke(_setSecondaryStatusTextAction, message)
             Return
         End If
 
@@ -200,7 +200,7 @@ Partial Public Class frmMain
     Private Sub RefreshSentView()
 
         If (InvokeRequired) Then
-            Invoke(_refreshInvoker)
+            Invoke(_refreshSentViewInvoker)
             Return
         End If
 
@@ -219,7 +219,7 @@ Partial Public Class frmMain
     Private Sub RefreshUnsentView()
 
         If (InvokeRequired) Then
-            Invoke(_locationInvoker)
+            Invoke(_refreshUnsentViewInvoker)
             Return
         End If
 
@@ -234,7 +234,7 @@ Partial Public Class frmMain
     Private Sub RefreshFailedView()
 
         If (InvokeRequired) Then
-            Invoke(_loadInvoker)
+            Invoke(_refreshFailedViewInvoker)
             Return
         End If
 
@@ -398,11 +398,11 @@ Partial Public Class frmMain
     ''' handler.
     ''' </summary>
     Protected Overrides Sub DefWndProc(ByRef m As Message)
-        Const WM_Restore As Integer = &H4A
+        Const WM_COPYDATA As Integer = &H4A
 
         Select Case m.Msg
 
-            Case WM_Restore
+            Case WM_COPYDATA
                 Dim cd As New AppHelper.CopyDataPayload
                 Dim data = CType(m.GetLParam(cd.GetType), AppHelper.CopyDataPayload).lpData
                 Dim topics = Split(data, StringResolver.ResolveString(1411212577))

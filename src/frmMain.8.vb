@@ -36,7 +36,7 @@ Partial Public Class frmMain
             ' Each worker takes the next row of _groupTable under the lock, so two workers never
             ' share a modem row. The row used is the value after the increment, so a counter at 0
             ' gives row 1 to the first worker.
-            SyncLock MonitorLock
+            SyncLock SendLock
                 _groupTableTicks += 1
                 groupIndex = CInt(_groupTableTicks)
                 portName = _groupTable(groupIndex, 1)
@@ -104,7 +104,7 @@ Partial Public Class frmMain
                 ' The lock is taken once per row and released on both branches below. A pause
                 ' waits with the lock held, so every other worker also stops at this Enter until
                 ' the event is set.
-                Monitor.Enter(MonitorLock)
+                Monitor.Enter(SendLock)
                 If _isPaused Then
                     _pauseEvent.WaitOne()
                 End If
@@ -121,11 +121,11 @@ Partial Public Class frmMain
                     extraFlag = CBool(_contactTable(rowIndex, 11))
                     messageSuffix = _contactTable(rowIndex, 12)
                     contactName = _contactTable(rowIndex, 13)
-                    ' Changing the status under MonitorLock claims the row, so no other worker
+                    ' Changing the status under SendLock claims the row, so no other worker
                     ' reading the same table sends it again.
                     _contactTable(rowIndex, 0) = StringResolver.ResolveString(1411193264)
                     SetListViewSubItemText(groupIndex, 1, CStr(IIf(contactName = String.Empty, phoneNumber, contactName & StringResolver.ResolveString(1411210286) & phoneNumber & StringResolver.ResolveString(1411212469))))
-                    Monitor.Exit(MonitorLock)
+                    Monitor.Exit(SendLock)
 
                     ' One coding value takes the path that also sends messageSuffix and calls
                     ' SendPreparedMessage(). Every other value must parse as an integer for
@@ -141,9 +141,9 @@ Partial Public Class frmMain
 
                     sentTime = Now
 
-                    ' MonitorLock2 serializes the recording of results from all workers: the
+                    ' ResultLock serializes the recording of results from all workers: the
                     ' database save, the list updates and the progress value.
-                    Monitor.Enter(MonitorLock2)
+                    Monitor.Enter(ResultLock)
                     ' A result of 0 counts as success for the send just made. Any other value goes
                     ' to the failure branch, which stores GetLastError() as the record's slug.
                     If modem.GetResults() = 0 Then
@@ -249,24 +249,24 @@ Partial Public Class frmMain
                             Exit For
                         End If
                     Next
-                    Monitor.Exit(MonitorLock2)
+                    Monitor.Exit(ResultLock)
                 Else
-                    Monitor.Exit(MonitorLock)
+                    Monitor.Exit(SendLock)
                 End If
             Next
 
             SetListViewSubItemText(groupIndex, 1, Replace(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411210296)).Replace(StringResolver.ResolveString(1411186851), portName), StringResolver.ResolveString(1411190879), Now.ToLongTimeString.ToString, 1, -1))
         Catch ex As Exception
             ' A row that fails midway leaves its lock to the other workers.
-            If Monitor.IsEntered(MonitorLock) Then Monitor.Exit(MonitorLock)
-            If Monitor.IsEntered(MonitorLock2) Then Monitor.Exit(MonitorLock2)
+            If Monitor.IsEntered(SendLock) Then Monitor.Exit(SendLock)
+            If Monitor.IsEntered(ResultLock) Then Monitor.Exit(ResultLock)
             Dim errorText As String = StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace
             AppHelper.ReportError(errorText)
         Finally
             ' This runs on every exit, including the early Returns after a failed connection. The
-            ' modem is always disposed and _failureCallback always fires.
+            ' modem is always disposed and _sendFinished always fires.
             modem.Dispose()
-            _failureCallback?.Invoke()
+            _sendFinished?.Invoke()
         End Try
     End Sub
 
@@ -703,9 +703,9 @@ Partial Public Class frmMain
     Private Sub StartReceiveThread()
         Try
             ' This is the same guard as above but on _pendingCount, and the thread started runs
-            ' InitializeModem.
+            ' ReadMissedCallsWorker.
             If _pendingCount > 0 Or _errorCount > 0 Then Exit Sub
-            Dim worker As Thread = New Thread(AddressOf InitializeModem)
+            Dim worker As Thread = New Thread(AddressOf ReadMissedCallsWorker)
             _pendingCount = 1
             worker.IsBackground = True
             worker.CurrentUICulture = New CultureInfo(AppHelper.DefaultCulture)

@@ -9,14 +9,14 @@ Partial Public Class frmMain
 
     Private Declare Function SendMessageA Lib "user32" Alias "SendMessageA" (ByVal hwnd As IntPtr, ByVal wMsg As Integer, ByVal wParam As Integer, ByVal lParam As String) As Integer
 
-    Private Sub InitializeModem()
+    Private Sub ReadMissedCallsWorker()
         Dim gsmCommand As New ConfigLoader
         Dim gsmReader As OleDbDataReader
         Dim strSms, strDeviceName, strPortName As String
         Dim strPortSet As String
         Dim strBaud As String
         Dim intMissCall As Integer
-        Dim callback As CompletionCallback
+        Dim callback As ReadMissCallCompleteHandler
 
         Try
             strSms = String.Empty
@@ -100,7 +100,7 @@ Partial Public Class frmMain
                     setSettings.TabControl1.SelectTab(2)
                     setSettings.ShowDialog()
 
-                    callback = _completionCallback3
+                    callback = _missCallReadFinished
                     If callback IsNot Nothing Then callback.Invoke()
                     Exit Sub
                 End If
@@ -121,7 +121,7 @@ Partial Public Class frmMain
                     SetStatusText(Replace(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212258)).Replace(StringResolver.ResolveString(1411186851), strDeviceName), StringResolver.ResolveString(1411190879), Now.ToLongTimeString().ToString()))
                 Else
                     SetSecondaryStatusText(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212273)))
-                    callback = _completionCallback3
+                    callback = _missCallReadFinished
                     If callback IsNot Nothing Then callback.Invoke()
                     Exit Sub
                 End If
@@ -130,7 +130,7 @@ Partial Public Class frmMain
                 SetStatusText(Replace(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212258)).Replace(StringResolver.ResolveString(1411186851), strDeviceName), StringResolver.ResolveString(1411190879), Now.ToLongTimeString().ToString()))
             Else
                 SetSecondaryStatusText(Replace(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411210244)).Replace(StringResolver.ResolveString(1411186851), strDeviceName), StringResolver.ResolveString(1411190879), gsmCommand.GetLastError()))
-                callback = _completionCallback3
+                callback = _missCallReadFinished
                 If callback IsNot Nothing Then callback.Invoke()
                 Exit Sub
             End If
@@ -143,7 +143,7 @@ Partial Public Class frmMain
             If gsmCommand.GetResults() <> 0 Then
                 SetSecondaryStatusText(gsmCommand.GetLastError())
                 Me.Enabled = True
-                callback = _completionCallback3
+                callback = _missCallReadFinished
                 If callback IsNot Nothing Then callback.Invoke()
                 Exit Sub
             End If
@@ -160,7 +160,7 @@ Partial Public Class frmMain
             If gsmCommand.GetResults() <> 0 Then
                 SetSecondaryStatusText(gsmCommand.GetLastError())
                 Me.Enabled = True
-                callback = _completionCallback3
+                callback = _missCallReadFinished
                 If callback IsNot Nothing Then callback.Invoke()
                 Exit Sub
             End If
@@ -255,7 +255,7 @@ Partial Public Class frmMain
             ' object is always disposed here.
             gsmCommand.Dispose()
 
-            callback = _completionCallback3
+            callback = _missCallReadFinished
             If callback IsNot Nothing Then callback.Invoke()
         End Try
 
@@ -322,7 +322,7 @@ Partial Public Class frmMain
         Try
             If MessageBox.Show("Are you sure you want to delete the selected Sms(s)?", Application.ProductName, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
 
-                Dim convErase As New Message2
+                Dim convErase As New MessageRecord
                 Dim delConversation As New MessageRepositoryHolder
 
                 For i As Integer = inboxListView.SelectedIndices.Count - 1 To 0 Step -1
@@ -524,19 +524,19 @@ Partial Public Class frmMain
         End Try
     End Sub
 
-    Private Sub PasteSnippetOne(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PasteNameSnippet(ByVal sender As System.Object, ByVal e As System.EventArgs)
         messageTextBox.Paste(StringResolver.ResolveString(1411211838))
     End Sub
 
-    Private Sub PasteSnippetTwo(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PasteMobileSnippet(ByVal sender As System.Object, ByVal e As System.EventArgs)
         messageTextBox.Paste(StringResolver.ResolveString(1411211843))
     End Sub
 
-    Private Sub PasteSnippetThree(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PasteEmailSnippet(ByVal sender As System.Object, ByVal e As System.EventArgs)
         messageTextBox.Paste(StringResolver.ResolveString(1411211853))
     End Sub
 
-    Private Sub PasteSnippetFour(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PasteExtraInfoSnippet(ByVal sender As System.Object, ByVal e As System.EventArgs)
         messageTextBox.Paste(StringResolver.ResolveString(1411211856))
     End Sub
 

@@ -756,25 +756,25 @@ Partial Class frmMain
         'nameMenuItem
         '
         Me.nameMenuItem.Name = "nameMenuItem"
-        AddHandler Me.nameMenuItem.Click, AddressOf Me.PasteSnippetOne
+        AddHandler Me.nameMenuItem.Click, AddressOf Me.PasteNameSnippet
         Me.nameMenuItem.Text = "Name"
         '
         'mobileMenuItem
         '
         Me.mobileMenuItem.Name = "mobileMenuItem"
-        AddHandler Me.mobileMenuItem.Click, AddressOf Me.PasteSnippetTwo
+        AddHandler Me.mobileMenuItem.Click, AddressOf Me.PasteMobileSnippet
         Me.mobileMenuItem.Text = "Mobile"
         '
         'emailMenuItem
         '
         Me.emailMenuItem.Name = "emailMenuItem"
-        AddHandler Me.emailMenuItem.Click, AddressOf Me.PasteSnippetThree
+        AddHandler Me.emailMenuItem.Click, AddressOf Me.PasteEmailSnippet
         Me.emailMenuItem.Text = "Email"
         '
         'extraInfoMenuItem
         '
         Me.extraInfoMenuItem.Name = "extraInfoMenuItem"
-        AddHandler Me.extraInfoMenuItem.Click, AddressOf Me.PasteSnippetFour
+        AddHandler Me.extraInfoMenuItem.Click, AddressOf Me.PasteExtraInfoSnippet
         Me.extraInfoMenuItem.Text = "Extra info"
         '
         'unicodeButton
@@ -2102,7 +2102,7 @@ Partial Class frmMain
         'deleteScheduleButton
         '
         Me.deleteScheduleButton.Name = "deleteScheduleButton"
-        AddHandler Me.deleteScheduleButton.Click, AddressOf Me.OnReloadClick2
+        AddHandler Me.deleteScheduleButton.Click, AddressOf Me.OnDeleteScheduleClick
         Me.deleteScheduleButton.Text = "Delete"
         '
         'scheduleContextMenu
@@ -2125,19 +2125,19 @@ Partial Class frmMain
         'deleteScheduleItem
         '
         Me.deleteScheduleItem.Name = "deleteScheduleItem"
-        AddHandler Me.deleteScheduleItem.Click, AddressOf Me.OnReloadClick2
+        AddHandler Me.deleteScheduleItem.Click, AddressOf Me.OnDeleteScheduleClick
         Me.deleteScheduleItem.Text = "Delete"
         '
         'selectAllSchedulerItem
         '
         Me.selectAllSchedulerItem.Name = "selectAllSchedulerItem"
-        AddHandler Me.selectAllSchedulerItem.Click, AddressOf Me.OnSortAscendingClick
+        AddHandler Me.selectAllSchedulerItem.Click, AddressOf Me.OnSelectAllSchedulesClick
         Me.selectAllSchedulerItem.Text = "Select all"
         '
         'unselectAllSchedulerItem
         '
         Me.unselectAllSchedulerItem.Name = "unselectAllSchedulerItem"
-        AddHandler Me.unselectAllSchedulerItem.Click, AddressOf Me.OnSortDescendingClick
+        AddHandler Me.unselectAllSchedulerItem.Click, AddressOf Me.OnUnselectAllSchedulesClick
         Me.unselectAllSchedulerItem.Text = "Unselect all"
         '
         'toolStripSeparator6
@@ -2163,19 +2163,19 @@ Partial Class frmMain
         'newKeywordButton
         '
         Me.newKeywordButton.Name = "newKeywordButton"
-        AddHandler Me.newKeywordButton.Click, AddressOf Me.OnClearClick2
+        AddHandler Me.newKeywordButton.Click, AddressOf Me.OnNewKeywordClick
         Me.newKeywordButton.Text = "New keyword"
         '
         'deleteKeywordButton
         '
         Me.deleteKeywordButton.Name = "deleteKeywordButton"
-        AddHandler Me.deleteKeywordButton.Click, AddressOf Me.OnRefreshClick4
+        AddHandler Me.deleteKeywordButton.Click, AddressOf Me.OnDeleteKeywordClick
         Me.deleteKeywordButton.Text = "Delete"
         '
         'autoreplyButton
         '
         Me.autoreplyButton.Name = "autoreplyButton"
-        AddHandler Me.autoreplyButton.Click, AddressOf Me.OnStartClick2
+        AddHandler Me.autoreplyButton.Click, AddressOf Me.OnAutoreplyToggled
         Me.autoreplyButton.Text = "Auto reply"
         '
         'autoreplyPanel
@@ -2247,7 +2247,7 @@ Partial Class frmMain
         Me.autoreplyListView.Location = New System.Drawing.Point(0, 61)
         Me.autoreplyListView.Name = "autoreplyListView"
         AddHandler Me.autoreplyListView.ColumnClick, AddressOf Me.OnKeywordColumnClick
-        AddHandler Me.autoreplyListView.ItemSelectionChanged, AddressOf Me.OnItemSelectionChanged2
+        AddHandler Me.autoreplyListView.ItemSelectionChanged, AddressOf Me.OnKeywordSelectionChanged
         AddHandler Me.autoreplyListView.KeyDown, AddressOf Me.HandleKeywordDelete
         AddHandler Me.autoreplyListView.RetrieveVirtualItem, AddressOf Me.KeywordRetrieveItem
         AddHandler Me.autoreplyListView.SearchForVirtualItem, AddressOf Me.KeywordSearchItem
@@ -2265,13 +2265,13 @@ Partial Class frmMain
         'selectAllKeywordItem
         '
         Me.selectAllKeywordItem.Name = "selectAllKeywordItem"
-        AddHandler Me.selectAllKeywordItem.Click, AddressOf Me.OnLoadInboxClick
+        AddHandler Me.selectAllKeywordItem.Click, AddressOf Me.OnSelectAllKeywordsClick
         Me.selectAllKeywordItem.Text = "Select all"
         '
         'unselectAllKeywordItem
         '
         Me.unselectAllKeywordItem.Name = "unselectAllKeywordItem"
-        AddHandler Me.unselectAllKeywordItem.Click, AddressOf Me.OnLoadOutboxClick
+        AddHandler Me.unselectAllKeywordItem.Click, AddressOf Me.OnUnselectAllKeywordsClick
         Me.unselectAllKeywordItem.Text = "Unselect all"
         '
         'toolStripSeparator7
@@ -2281,25 +2281,25 @@ Partial Class frmMain
         'newKeywordItem
         '
         Me.newKeywordItem.Name = "newKeywordItem"
-        AddHandler Me.newKeywordItem.Click, AddressOf Me.OnNewClick
+        AddHandler Me.newKeywordItem.Click, AddressOf Me.OnNewKeywordItemClick
         Me.newKeywordItem.Text = "New keyword"
         '
         'deleteKeywordItem
         '
         Me.deleteKeywordItem.Name = "deleteKeywordItem"
-        AddHandler Me.deleteKeywordItem.Click, AddressOf Me.OnReloadClick3
+        AddHandler Me.deleteKeywordItem.Click, AddressOf Me.OnDeleteKeywordItemClick
         Me.deleteKeywordItem.Text = "Delete"
         '
         'settingsKeywordButton
         '
         Me.settingsKeywordButton.Name = "settingsKeywordButton"
-        AddHandler Me.settingsKeywordButton.Click, AddressOf Me.OnStopClick2
+        AddHandler Me.settingsKeywordButton.Click, AddressOf Me.OnKeywordSettingsClick
         Me.settingsKeywordButton.Text = "Settings"
         '
         'inboxTimer
         '
         Me.inboxTimer.Interval = 60000
-        AddHandler Me.inboxTimer.Tick, AddressOf Me.OnTimerTick
+        AddHandler Me.inboxTimer.Tick, AddressOf Me.OnInboxTimerTick
         '
         'modemProgressTabControl
         '
@@ -2474,7 +2474,7 @@ Partial Class frmMain
         'englishToolStripMenuItem
         '
         Me.englishToolStripMenuItem.Name = "englishToolStripMenuItem"
-        AddHandler Me.englishToolStripMenuItem.Click, AddressOf Me.OnRestartInLanguageOne
+        AddHandler Me.englishToolStripMenuItem.Click, AddressOf Me.OnEnglishMenuItemClick
         Me.englishToolStripMenuItem.Text = "English"
         '
         'missCallListView
@@ -2527,7 +2527,7 @@ Partial Class frmMain
         'settingsMissCallButton
         '
         Me.settingsMissCallButton.Name = "settingsMissCallButton"
-        AddHandler Me.settingsMissCallButton.Click, AddressOf Me.OnSettingsClick4
+        AddHandler Me.settingsMissCallButton.Click, AddressOf Me.OnMissedCallSettingsClick
         Me.settingsMissCallButton.Text = "Settings"
         '
         'pollMissCallButton
@@ -2549,7 +2549,7 @@ Partial Class frmMain
         'missCallTimer
         '
         Me.missCallTimer.Interval = 60000
-        AddHandler Me.missCallTimer.Tick, AddressOf Me.OnTimerTick2
+        AddHandler Me.missCallTimer.Tick, AddressOf Me.OnMissedCallTimerTick
         '
         'missCallContextMenu
         '
@@ -2559,13 +2559,13 @@ Partial Class frmMain
         'selectAllMissCallItem
         '
         Me.selectAllMissCallItem.Name = "selectAllMissCallItem"
-        AddHandler Me.selectAllMissCallItem.Click, AddressOf Me.OnEnableSelectionClick2
+        AddHandler Me.selectAllMissCallItem.Click, AddressOf Me.OnSelectAllMissedCallsClick
         Me.selectAllMissCallItem.Text = "Select all"
         '
         'unselectAllMissCallItem
         '
         Me.unselectAllMissCallItem.Name = "unselectAllMissCallItem"
-        AddHandler Me.unselectAllMissCallItem.Click, AddressOf Me.OnDisableSelectionClick2
+        AddHandler Me.unselectAllMissCallItem.Click, AddressOf Me.OnUnselectAllMissedCallsClick
         Me.unselectAllMissCallItem.Text = "Unselect all"
         '
         'toolStripMenuItem7
@@ -2611,7 +2611,7 @@ Partial Class frmMain
         'arabicToolStripMenuItem
         '
         Me.arabicToolStripMenuItem.Name = "arabicToolStripMenuItem"
-        AddHandler Me.arabicToolStripMenuItem.Click, AddressOf Me.OnRestartInLanguageTwo
+        AddHandler Me.arabicToolStripMenuItem.Click, AddressOf Me.OnArabicMenuItemClick
         Me.arabicToolStripMenuItem.Text = "Arabic"
         '
         'modemInfoPanel

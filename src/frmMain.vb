@@ -252,10 +252,10 @@ Partial Public Class frmMain
    Private _deliveryReport As Boolean
    Private _retryCount As Integer
    Private _maxRetries As Integer
-   Private _completionCallback2 As CompletionCallback2
-   Private _failureCallback As SendSmsCompleteHandler
+   Private _pollReadFinished As ReadPollSmsCompleteHandler
+   Private _sendFinished As SendSmsCompleteHandler
    Private _receiveFinished As ReadSmsCompleteHandler
-   Private _completionCallback3 As CompletionCallback
+   Private _missCallReadFinished As ReadMissCallCompleteHandler
    Private _autoRefreshTicks As Long
    ''' <summary>
    ''' These are Public, so other forms can read and write them directly. Until assigned, each

@@ -24,14 +24,14 @@ Public Class frmSearch
 
     Private Sub txtSearch_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSearch.TextChanged
         Try
-            RaiseEvent TextChange(spLikeSolution(Me.txtSearch.Text))
+            RaiseEvent TextChange(EscapeLikePattern(Me.txtSearch.Text))
         Catch ex As Exception
             ' An exception thrown by a listener is logged here, not passed on.
             AppHelper.AppendLog(ADMIN_LOG_DESCRIPTION & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
         End Try
     End Sub
 
-    Public Function spLikeSolution(ByVal pSearch As String) As String
+    Public Function EscapeLikePattern(ByVal pSearch As String) As String
 
         ' Update: 01/10/2007
         ' Date: 31/08/2007

@@ -181,11 +181,11 @@ Public Class MainJobsTests
         ' (frmMain.11.vb:473), so the summary fails and is reported.
         GetType(frmMain).GetField("_errorCount", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(_main, 1)
         GetType(frmMain).GetField("_columnCount", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(_main, 1)
-        CType(Field("_failureCallback"), frmMain.SendSmsCompleteHandler).Invoke()
+        CType(Field("_sendFinished"), frmMain.SendSmsCompleteHandler).Invoke()
         Dim taken As Boolean
         Dim worker As New Thread(Sub()
-                                     taken = Monitor.TryEnter(frmMain.MonitorLock, 1000)
-                                     If taken Then Monitor.Exit(frmMain.MonitorLock)
+                                     taken = Monitor.TryEnter(frmMain.SendLock, 1000)
+                                     If taken Then Monitor.Exit(frmMain.SendLock)
                                  End Sub)
         worker.Start()
         worker.Join()
@@ -196,7 +196,7 @@ Public Class MainJobsTests
     <Test>
     Public Sub EachMissedCallReadEndsInItsHandlerSoTheNextCanStart()
         Dim ends As Integer = 0
-        Dim counted As frmMain.CompletionCallback = Sub() Interlocked.Increment(ends)
+        Dim counted As frmMain.ReadMissCallCompleteHandler = Sub() Interlocked.Increment(ends)
         AddHandler _main.ReadMissCallComplete, counted
         Try
             OpenFolder(_main, 1411213132)
@@ -213,7 +213,7 @@ Public Class MainJobsTests
     <Test>
     Public Sub TheInboxPollReadsAgainOnceItsReadHasEnded()
         Dim polls As Integer = 0
-        Dim counted As frmMain.CompletionCallback2 = Sub() Interlocked.Increment(polls)
+        Dim counted As frmMain.ReadPollSmsCompleteHandler = Sub() Interlocked.Increment(polls)
         AddHandler _main.ReadPollSMSComplete, counted
         ' What RefreshRetryState sets from a stored count of one tick, with a short tick.
         _main.inboxTimer.Interval = 300
