@@ -11,9 +11,9 @@ Friend NotInheritable Class ProfileRecord
     ''' </summary>
     Private _key As Integer
     Private _level As Integer
-    Private _flagOne As Boolean
-    Private _flagTwo As Boolean
-    Private _flagThree As Boolean
+    Private _alert As Boolean
+    Private _deliveryReport As Boolean
+    Private _concatenate As Boolean
     Private _count As Integer
     ''' <summary>
     ''' Code, owner, tag and summary are bound with size 50; label is bound with size 255.
@@ -59,28 +59,28 @@ Friend NotInheritable Class ProfileRecord
         _level = value
     End Sub
 
-    Public Function GetFlagOne() As Boolean
-        Return _flagOne
+    Public Function GetAlert() As Boolean
+        Return _alert
     End Function
 
-    Public Sub SetFlagOne(ByVal value As Boolean)
-        _flagOne = value
+    Public Sub SetAlert(ByVal value As Boolean)
+        _alert = value
     End Sub
 
-    Public Function GetFlagTwo() As Boolean
-        Return _flagTwo
+    Public Function GetDeliveryReport() As Boolean
+        Return _deliveryReport
     End Function
 
-    Public Sub SetFlagTwo(ByVal value As Boolean)
-        _flagTwo = value
+    Public Sub SetDeliveryReport(ByVal value As Boolean)
+        _deliveryReport = value
     End Sub
 
-    Public Function GetFlagThree() As Boolean
-        Return _flagThree
+    Public Function GetConcatenate() As Boolean
+        Return _concatenate
     End Function
 
-    Public Sub SetFlagThree(ByVal value As Boolean)
-        _flagThree = value
+    Public Sub SetConcatenate(ByVal value As Boolean)
+        _concatenate = value
     End Sub
 
     Public Function GetCount() As Integer

@@ -348,9 +348,9 @@ Partial Public Class frmMain
                 _dbReader.Close()
             End If
 
-            Dim set1 As New ModalStore
+            Dim store As New ModalStore
 
-            _dbReader = set1.LoadDailySummary()
+            _dbReader = store.LoadDailySummary()
 
         Catch ex As Exception
             Dim ex_str As String = StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace

@@ -559,12 +559,12 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub OnCheckUpdateClick(ByVal sender As Object, ByVal e As System.EventArgs)
         Try
-            Dim uth As New Thread(AddressOf CheckForUpdate)
-            uth.IsBackground = True
+            Dim updateThread As New Thread(AddressOf CheckForUpdate)
+            updateThread.IsBackground = True
             ' The thread's UI culture is set to AppHelper.DefaultCulture so resource strings read
             ' on it use that culture.
-            uth.CurrentUICulture = New CultureInfo(AppHelper.DefaultCulture)
-            uth.Start()
+            updateThread.CurrentUICulture = New CultureInfo(AppHelper.DefaultCulture)
+            updateThread.Start()
         Catch ex As Exception
             AppHelper.AppendLog((StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace))
         End Try

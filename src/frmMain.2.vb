@@ -154,22 +154,22 @@ Partial Public Class frmMain
          schedulerToolStrip.Renderer = myRenderer
          missCallToolStrip.Renderer = myRenderer
 
-         ' Point is a value type, so each Location assignment gets its own copy, and reusing p1
-         ' links no toolstrips together.
-         Dim p1 As New Point(0, -8)
+         ' Point is a value type, so each Location assignment gets its own copy, and reusing
+         ' toolStripOrigin links no toolstrips together.
+         Dim toolStripOrigin As New Point(0, -8)
 
-         composeToolStrip.Location = p1
+         composeToolStrip.Location = toolStripOrigin
          composeMiddleToolStrip.Location = New Point(0, 111)
-         contactToolStrip.Location = p1
-         failedToolStrip.Location = p1
-         groupToolStrip.Location = p1
-         outboxToolStrip.Location = p1
-         unsentToolStrip.Location = p1
-         sentToolStrip.Location = p1
-         inboxToolStrip.Location = p1
-         autoreplyToolStrip.Location = p1
-         schedulerToolStrip.Location = p1
-         missCallToolStrip.Location = p1
+         contactToolStrip.Location = toolStripOrigin
+         failedToolStrip.Location = toolStripOrigin
+         groupToolStrip.Location = toolStripOrigin
+         outboxToolStrip.Location = toolStripOrigin
+         unsentToolStrip.Location = toolStripOrigin
+         sentToolStrip.Location = toolStripOrigin
+         inboxToolStrip.Location = toolStripOrigin
+         autoreplyToolStrip.Location = toolStripOrigin
+         schedulerToolStrip.Location = toolStripOrigin
+         missCallToolStrip.Location = toolStripOrigin
       Catch ex As Exception
          AppHelper.ReportError(StringResolver.ResolveString(1411188288) & _
             ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)

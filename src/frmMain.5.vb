@@ -52,18 +52,18 @@ Partial Public Class frmMain
                     Case Else   'Don´t compare further below if value doesn´t fit the exact match
                         Value = String.Empty
                         ' InStr is 1-based and finds only the first separator. If it sits at
-                        ' position 4, P1 is characters 0 to 2 and Value starts at index 4. Any
+                        ' position 4, switchKey is characters 0 to 2 and Value starts at index 4. Any
                         ' later separators stay inside Value.
                         Dim EqualPos As Long = InStr(CmdLine, StringResolver.ResolveString(1411212690))
 
                         If EqualPos > 0 Then
-                            Dim P1 As String = CmdLine.Substring(0, EqualPos - 1)
+                            Dim switchKey As String = CmdLine.Substring(0, EqualPos - 1)
                             Value = CmdLine.Substring(EqualPos)
 
                             ' Keys compare case-sensitively against the original text, unlike the
                             ' plain switches above. An unknown key with a separator is silently
                             ' ignored.
-                            Select Case P1
+                            Select Case switchKey
                                 Case StringResolver.ResolveString(1411212714)
                                     toContactTextBox.Text = Value
                                 Case StringResolver.ResolveString(1411212729)

@@ -169,8 +169,8 @@ Public Class frmScheduler
             ' A record loads only for a positive ID. A zero ID means a new entry, and saving then
             ' leaves the ID unset.
             If mintID > 0 Then
-                Dim vb6 As New ModalStore
-                Dim dr As OleDb.OleDbDataReader = vb6.LoadEntryById(mintID)
+                Dim store As New ModalStore
+                Dim dr As OleDb.OleDbDataReader = store.LoadEntryById(mintID)
 
                 While dr.Read
                     ' Column 1 is read by position. Any value other than Send or Receive selects

@@ -69,7 +69,7 @@ Partial Public Class frmSettings
     ''' Activated fires every time this form regains focus, not only on first show, so the scan is
     ''' guarded by the AutoDetect flag and runs once per time the flag is set.
     ''' </summary>
-    Private Sub OnAutoDetectLinkClicked(sender As Object, e As EventArgs) Handles Me.Activated
+    Private Sub AutoDetectOnActivated(sender As Object, e As EventArgs) Handles Me.Activated
         If CBool(AutoDetect) Then
             ' The flag is cleared before ScanDevices is called, so an activation raised while the
             ' scan runs does not start a second scan.

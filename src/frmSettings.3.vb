@@ -326,9 +326,9 @@ Partial Public Class frmSettings
             With oProfile
                 .SetKey(System.Convert.ToInt32(Me.txtSMSDelay.Text.Trim))
                 .SetLevel(System.Convert.ToInt32(Me.txtSMSRetry.Text.Trim))
-                .SetFlagOne(chkAlert.Checked)
-                .SetFlagTwo(chkDeliveryReport.Checked)
-                .SetFlagThree(chkConcatenate.Checked)
+                .SetAlert(chkAlert.Checked)
+                .SetDeliveryReport(chkDeliveryReport.Checked)
+                .SetConcatenate(chkConcatenate.Checked)
                 ''Character Set
                 Select Case Me.cboCharacter.SelectedIndex
                     Case 0
@@ -446,7 +446,7 @@ Partial Public Class frmSettings
     ''' <param name="pSender">System.Object</param>
     ''' <param name="pE">System.Windows.Forms.KeyPressEventArgs</param>
     ''' <remarks>None</remarks>
-    Private Sub OnNumericKeyPress(ByVal pSender As Object, ByVal pE As System.Windows.Forms.KeyPressEventArgs) Handles txtTimeout.KeyPress
+    Private Sub OnTimeoutKeyPress(ByVal pSender As Object, ByVal pE As System.Windows.Forms.KeyPressEventArgs) Handles txtTimeout.KeyPress
         pE.KeyChar = Chr(FilterKeyCode(Asc(pE.KeyChar)))
     End Sub
 
@@ -456,7 +456,7 @@ Partial Public Class frmSettings
     ''' <param name="pSender">System.Object</param>
     ''' <param name="pE">System.Windows.Forms.KeyPressEventArgs</param>
     ''' <remarks>None</remarks>
-    Private Sub OnDelayKeyPress(ByVal pSender As System.Object, ByVal pE As System.Windows.Forms.KeyPressEventArgs) Handles txtSMSC.KeyPress
+    Private Sub OnSmscKeyPress(ByVal pSender As System.Object, ByVal pE As System.Windows.Forms.KeyPressEventArgs) Handles txtSMSC.KeyPress
         pE.KeyChar = Chr(FilterKeyCode(Asc(pE.KeyChar)))
     End Sub
 
@@ -466,7 +466,7 @@ Partial Public Class frmSettings
     ''' <param name="pSender">System.Object</param>
     ''' <param name="pE">System.Windows.Forms.KeyPressEventArgs</param>
     ''' <remarks>None</remarks>
-    Private Sub OnRetryKeyPress(ByVal pSender As System.Object, ByVal pE As System.Windows.Forms.KeyPressEventArgs) Handles txtSMSDelay.KeyPress
+    Private Sub OnDelayKeyPress(ByVal pSender As System.Object, ByVal pE As System.Windows.Forms.KeyPressEventArgs) Handles txtSMSDelay.KeyPress
         pE.KeyChar = Chr(FilterKeyCode(Asc(pE.KeyChar)))
     End Sub
 
@@ -476,7 +476,7 @@ Partial Public Class frmSettings
     ''' <param name="pSender">System.Object</param>
     ''' <param name="pE">System.Windows.Forms.KeyPressEventArgs</param>
     ''' <remarks>None</remarks>
-    Private Sub OnValidityKeyPress(ByVal pSender As System.Object, ByVal pE As System.Windows.Forms.KeyPressEventArgs) Handles txtSMSRetry.KeyPress
+    Private Sub OnRetryKeyPress(ByVal pSender As System.Object, ByVal pE As System.Windows.Forms.KeyPressEventArgs) Handles txtSMSRetry.KeyPress
         pE.KeyChar = Chr(FilterKeyCode(Asc(pE.KeyChar)))
     End Sub
 
@@ -486,7 +486,7 @@ Partial Public Class frmSettings
     ''' <param name="pSender">System.Object</param>
     ''' <param name="pE">System.Windows.Forms.KeyPressEventArgs</param>
     ''' <remarks>None</remarks>
-    Private Sub OnCountKeyPress(ByVal pSender As System.Object, ByVal pE As System.Windows.Forms.KeyPressEventArgs) Handles txtValidityPeriod.KeyPress
+    Private Sub OnValidityKeyPress(ByVal pSender As System.Object, ByVal pE As System.Windows.Forms.KeyPressEventArgs) Handles txtValidityPeriod.KeyPress
         pE.KeyChar = Chr(FilterKeyCode(Asc(pE.KeyChar)))
     End Sub
 
@@ -532,7 +532,7 @@ Partial Public Class frmSettings
     ''' <param name="pSender">System.Object</param>
     ''' <param name="pE">System.EventArgs</param>
     ''' <remarks>None</remarks>
-    Private Sub UpdateDelayEnabled(ByVal pSender As System.Object, ByVal pE As System.EventArgs) Handles chkPoll.CheckedChanged
+    Private Sub UpdatePollEnabled(ByVal pSender As System.Object, ByVal pE As System.EventArgs) Handles chkPoll.CheckedChanged
 
         If chkPoll.Checked = True Then
             txtPoll.Enabled = True
@@ -549,7 +549,7 @@ Partial Public Class frmSettings
     ''' <param name="pSender">System.Object</param>
     ''' <param name="pE">System.Windows.Forms.KeyPressEventArgs</param>
     ''' <remarks>None</remarks>
-    Private Sub OnPortKeyPress(ByVal pSender As System.Object, ByVal pE As System.Windows.Forms.KeyPressEventArgs) Handles txtWPExpiry.KeyPress, txtPoll.KeyPress, txtPollMissCalls.KeyPress, txtPin.KeyPress
+    Private Sub OnNumericKeyPress(ByVal pSender As System.Object, ByVal pE As System.Windows.Forms.KeyPressEventArgs) Handles txtWPExpiry.KeyPress, txtPoll.KeyPress, txtPollMissCalls.KeyPress, txtPin.KeyPress
         pE.KeyChar = Chr(FilterKeyCode(Asc(pE.KeyChar)))
     End Sub
 
