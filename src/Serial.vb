@@ -122,7 +122,7 @@ Finish:
         On Error GoTo Finish
         data = _port.ReadExisting()
 Finish:
-        Return data.ToString()
+        Return data
     End Function
 
     ''' <summary>

@@ -145,8 +145,7 @@ Partial Public Class frmMain
             Exit Sub
 
         Catch ex As Exception
-            Dim ex_str As String = StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace
-            AppHelper.AppendLog(ex_str)
+            AppHelper.AppendLog(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
             Exit Sub
 
         Finally
@@ -252,8 +251,7 @@ Partial Public Class frmMain
             End If
             Exit Sub
         Catch ex As Exception
-            Dim ex_str As String = StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace
-            AppHelper.AppendLog(ex_str)
+            AppHelper.AppendLog(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
             Exit Sub
         Finally
             If Not IsNothing(conn) Then
@@ -353,8 +351,7 @@ Partial Public Class frmMain
             _dbReader = store.LoadDailySummary()
 
         Catch ex As Exception
-            Dim ex_str As String = StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace
-            AppHelper.AppendLog(ex_str)
+            AppHelper.AppendLog(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
         End Try
     End Sub
 
@@ -403,8 +400,7 @@ Partial Public Class frmMain
             queryTimer.Enabled = True
 
         Catch ex As Exception
-            Dim ex_str As String = StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace
-            AppHelper.AppendLog(ex_str)
+            AppHelper.AppendLog(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
         End Try
     End Sub
 
@@ -454,8 +450,7 @@ Partial Public Class frmMain
             End If
 
         Catch ex As Exception
-            Dim ex_str As String = StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace
-            AppHelper.AppendLog(ex_str)
+            AppHelper.AppendLog(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
         End Try
     End Sub
 
@@ -520,8 +515,7 @@ Partial Public Class frmMain
             StartScheduler()
 
         Catch ex As Exception
-            Dim ex_str As String = StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace
-            AppHelper.AppendLog(ex_str)
+            AppHelper.AppendLog(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
         End Try
     End Sub
 
@@ -673,8 +667,7 @@ Partial Public Class frmMain
             End If
 
         Catch ex As Exception
-            Dim ex_str As String = StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace
-            AppHelper.AppendLog(ex_str)
+            AppHelper.AppendLog(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
         End Try
 
         Return NumCount
@@ -708,8 +701,7 @@ Partial Public Class frmMain
             End If
 
         Catch ex As Exception
-            Dim ex_str As String = StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace
-            AppHelper.AppendLog(ex_str)
+            AppHelper.AppendLog(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
         End Try
 
         Return NumCount
@@ -940,8 +932,7 @@ Partial Public Class frmMain
                 End If
             End Using
         Catch ex As Exception
-            Dim ex_str As String = StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace
-            AppHelper.AppendLog(ex_str)
+            AppHelper.AppendLog(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
         End Try
     End Sub
 
@@ -965,8 +956,7 @@ Partial Public Class frmMain
                 End If
             End Using
         Catch ex As Exception
-            Dim ex_str As String = StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace
-            AppHelper.AppendLog(ex_str)
+            AppHelper.AppendLog(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
         End Try
     End Sub
 

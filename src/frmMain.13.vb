@@ -149,7 +149,6 @@ Partial Public Class frmMain
         ''' as text. A pair where only one side is numeric or a date falls through to text.
         ''' </summary>
         Public Function Compare(ByVal x As MissedCallRow, ByVal y As MissedCallRow) As Integer Implements IComparer(Of MissedCallRow).Compare
-            Dim result As Integer
             Select Case _columnIndex
                 Case 0
                     ' Only SortOrder.Ascending sorts ascending. Descending and None both take
@@ -207,7 +206,7 @@ Partial Public Class frmMain
                 ' Any other column index returns 0. Every pair then compares equal, so this
                 ' comparer does not decide the order of rows after the sort.
                 Case Else
-                    Return result
+                    Return 0
             End Select
         End Function
     End Class
@@ -228,7 +227,6 @@ Partial Public Class frmMain
         End Sub
 
         Public Function Compare(ByVal x As KeywordRow, ByVal y As KeywordRow) As Integer Implements IComparer(Of KeywordRow).Compare
-            Dim result As Integer
             Select Case _columnIndex
                 Case 0
                     If _sortOrder = SortOrder.Ascending Then
@@ -285,7 +283,7 @@ Partial Public Class frmMain
                         End If
                     End If
                 Case Else
-                    Return result
+                    Return 0
             End Select
         End Function
     End Class
@@ -306,7 +304,6 @@ Partial Public Class frmMain
         End Sub
 
         Public Function Compare(ByVal x As OutboxRow, ByVal y As OutboxRow) As Integer Implements IComparer(Of OutboxRow).Compare
-            Dim result As Integer
             Select Case _columnIndex
                 Case 0
                     If _sortOrder = SortOrder.Ascending Then
@@ -455,7 +452,7 @@ Partial Public Class frmMain
                         End If
                     End If
                 Case Else
-                    Return result
+                    Return 0
             End Select
         End Function
     End Class

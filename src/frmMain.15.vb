@@ -14,7 +14,6 @@ Partial Public Class frmMain
         ''' entries with equal keys keep no guaranteed relative order.
         ''' </summary>
         Public Function Compare(ByVal x As ScheduleRow, ByVal y As ScheduleRow) As Integer Implements IComparer(Of ScheduleRow).Compare
-            Dim result As Integer
             ' A field is compared as a number only when both sides pass IsNumeric. It is compared
             ' as a date only when both pass IsDate, and otherwise as text. A number paired with a
             ' non-number falls through to text, so ascending "10" sorts before "9a" but after "9".
@@ -84,10 +83,10 @@ Partial Public Class frmMain
                     End If
                     Return y.FourthText.CompareTo(x.FourthText)
                 Case Else
-                    ' result is never assigned and stays 0, so any column index outside 0 to 2
-                    ' makes every pair compare equal. The resulting order is then left to whatever
+                    ' Any column index outside 0 to 2 returns 0 and makes every pair compare
+                    ' equal. The resulting order is then left to whatever
                     ' sort calls this.
-                    Return result
+                    Return 0
             End Select
         End Function
     End Class
@@ -115,7 +114,6 @@ Partial Public Class frmMain
         ''' Style takes no part in this ordering; only the text fields are compared.
         ''' </summary>
         Public Function Compare(ByVal x As InboxRow, ByVal y As InboxRow) As Integer Implements IComparer(Of InboxRow).Compare
-            Dim result As Integer
             Select Case _columnIndex
                 Case 0
                     If _sortOrder = SortOrder.Ascending Then
@@ -169,9 +167,8 @@ Partial Public Class frmMain
                     End If
                     Return y.FourthText.CompareTo(x.FourthText)
                 Case Else
-                    ' Column indexes outside 0 to 2 return 0 for every pair, since result is never
-                    ' assigned.
-                    Return result
+                    ' Column indexes outside 0 to 2 return 0 for every pair.
+                    Return 0
             End Select
         End Function
     End Class
@@ -257,7 +254,6 @@ Partial Public Class frmMain
         ''' TenthText. FirstText is never compared.
         ''' </summary>
         Public Function Compare(ByVal x As SentRow, ByVal y As SentRow) As Integer Implements IComparer(Of SentRow).Compare
-            Dim result As Integer
             ' Every case has the same shape. Ascending compares x to y, and any other order
             ' compares y to x, each trying numeric, then date, then culture-sensitive text.
             Select Case _columnIndex
@@ -415,9 +411,8 @@ Partial Public Class frmMain
                     End If
                     Return y.TenthText.CompareTo(x.TenthText)
                 Case Else
-                    ' result is never assigned, so indexes outside 0 to 8 return 0 and every pair
-                    ' compares equal.
-                    Return result
+                    ' Indexes outside 0 to 8 return 0, and every pair compares equal.
+                    Return 0
             End Select
         End Function
     End Class

@@ -85,7 +85,7 @@ Partial Public Class frmMain
                     Case 0
                         ' Replace with start 1 and count -1 replaces every occurrence of the
                         ' second placeholder, here with the current time.
-                        SetListViewSubItemText(groupIndex, 1, Replace(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212258)).Replace(StringResolver.ResolveString(1411186851), portName), StringResolver.ResolveString(1411190879), Now.ToLongTimeString.ToString, 1, -1))
+                        SetListViewSubItemText(groupIndex, 1, Replace(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212258)).Replace(StringResolver.ResolveString(1411186851), portName), StringResolver.ResolveString(1411190879), Now.ToLongTimeString, 1, -1))
                     Case Else
                         SetListViewSubItemText(groupIndex, 1, AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212273)))
                         Return
@@ -93,7 +93,7 @@ Partial Public Class frmMain
             Else
                 connected = modem.AutoConnect()
                 If connected Then
-                    SetListViewSubItemText(groupIndex, 1, Replace(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212258)).Replace(StringResolver.ResolveString(1411186851), portName), StringResolver.ResolveString(1411190879), Now.ToLongTimeString.ToString, 1, -1))
+                    SetListViewSubItemText(groupIndex, 1, Replace(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212258)).Replace(StringResolver.ResolveString(1411186851), portName), StringResolver.ResolveString(1411190879), Now.ToLongTimeString, 1, -1))
                 Else
                     SetListViewSubItemText(groupIndex, 1, Replace(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411210244)).Replace(StringResolver.ResolveString(1411186851), portName), StringResolver.ResolveString(1411190879), modem.GetLastError(), 1, -1))
                     Return
@@ -255,13 +255,12 @@ Partial Public Class frmMain
                 End If
             Next
 
-            SetListViewSubItemText(groupIndex, 1, Replace(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411210296)).Replace(StringResolver.ResolveString(1411186851), portName), StringResolver.ResolveString(1411190879), Now.ToLongTimeString.ToString, 1, -1))
+            SetListViewSubItemText(groupIndex, 1, Replace(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411210296)).Replace(StringResolver.ResolveString(1411186851), portName), StringResolver.ResolveString(1411190879), Now.ToLongTimeString, 1, -1))
         Catch ex As Exception
             ' A row that fails midway leaves its lock to the other workers.
             If Monitor.IsEntered(SendLock) Then Monitor.Exit(SendLock)
             If Monitor.IsEntered(ResultLock) Then Monitor.Exit(ResultLock)
-            Dim errorText As String = StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace
-            AppHelper.ReportError(errorText)
+            AppHelper.ReportError(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
         Finally
             ' This runs on every exit, including the early Returns after a failed connection. The
             ' modem is always disposed and _sendFinished always fires.
@@ -322,8 +321,7 @@ Partial Public Class frmMain
             LoadUnsentMessages()
             Return True
         Catch ex As Exception
-            Dim errorText As String = StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace
-            AppHelper.ReportError(errorText)
+            AppHelper.ReportError(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
         End Try
     End Function
 
@@ -404,8 +402,7 @@ Partial Public Class frmMain
                 worker.Start()
             Next
         Catch ex As Exception
-            Dim errorText As String = StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace
-            AppHelper.ReportError(errorText)
+            AppHelper.ReportError(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
         End Try
     End Sub
 
@@ -425,8 +422,7 @@ Partial Public Class frmMain
             worker.CurrentUICulture = New CultureInfo(AppHelper.DefaultCulture)
             worker.Start()
         Catch ex As Exception
-            Dim errorText As String = StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace
-            AppHelper.ReportError(errorText)
+            AppHelper.ReportError(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
         End Try
     End Sub
 
@@ -541,14 +537,14 @@ Partial Public Class frmMain
                 modem.Connect(initCommand)
                 Select Case modem.GetResults()
                     Case 0
-                        SetStatusText(Replace(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212258)).Replace(StringResolver.ResolveString(1411186851), portName), StringResolver.ResolveString(1411190879), Now.ToLongTimeString.ToString, 1, -1))
+                        SetStatusText(Replace(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212258)).Replace(StringResolver.ResolveString(1411186851), portName), StringResolver.ResolveString(1411190879), Now.ToLongTimeString, 1, -1))
                     Case Else
                         SetSecondaryStatusText(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212273)))
                         Exit Sub
                 End Select
             ElseIf modem.AutoConnect() Then
                 SetSecondaryStatusText(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212115)) & portName)
-                SetStatusText(Replace(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212258)).Replace(StringResolver.ResolveString(1411186851), portName), StringResolver.ResolveString(1411190879), Now.ToLongTimeString.ToString, 1, -1))
+                SetStatusText(Replace(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212258)).Replace(StringResolver.ResolveString(1411186851), portName), StringResolver.ResolveString(1411190879), Now.ToLongTimeString, 1, -1))
             Else
                 SetSecondaryStatusText(Replace(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411210244)).Replace(StringResolver.ResolveString(1411186851), portName), StringResolver.ResolveString(1411190879), modem.GetLastError(), 1, -1))
                 Exit Sub
@@ -683,15 +679,14 @@ Partial Public Class frmMain
             If messageCount > 0 Then
                 ' Three placeholders are filled here: the port, the current time and the message
                 ' count.
-                SetStatusText(Replace(Replace(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411210482)).Replace(StringResolver.ResolveString(1411210496), portName), StringResolver.ResolveString(1411186851), Now.ToLongTimeString.ToString, 1, -1), StringResolver.ResolveString(1411190879), messageCount.ToString, 1, -1))
+                SetStatusText(Replace(Replace(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411210482)).Replace(StringResolver.ResolveString(1411210496), portName), StringResolver.ResolveString(1411186851), Now.ToLongTimeString, 1, -1), StringResolver.ResolveString(1411190879), messageCount.ToString, 1, -1))
             Else
                 SetStatusText(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411210522)))
             End If
 
             SetSecondaryStatusText(String.Empty)
         Catch ex As Exception
-            Dim errorText As String = StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace
-            AppHelper.ReportError(errorText)
+            AppHelper.ReportError(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
         Finally
             ' This runs on every exit, including the early Exit Subs, so the modem is disposed and
             ' _receiveFinished fires each time.
@@ -711,8 +706,7 @@ Partial Public Class frmMain
             worker.CurrentUICulture = New CultureInfo(AppHelper.DefaultCulture)
             worker.Start()
         Catch ex As Exception
-            Dim errorText As String = StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace
-            AppHelper.ReportError(errorText)
+            AppHelper.ReportError(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
         End Try
     End Sub
 

@@ -118,7 +118,7 @@ Partial Public Class frmMain
                 ' GetResults returns 0 on success. Any other value is followed by GetLastError for
                 ' the message.
                 If gsmCommand.GetResults() = 0 Then
-                    SetStatusText(Replace(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212258)).Replace(StringResolver.ResolveString(1411186851), strDeviceName), StringResolver.ResolveString(1411190879), Now.ToLongTimeString().ToString()))
+                    SetStatusText(Replace(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212258)).Replace(StringResolver.ResolveString(1411186851), strDeviceName), StringResolver.ResolveString(1411190879), Now.ToLongTimeString()))
                 Else
                     SetSecondaryStatusText(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212273)))
                     callback = _missCallReadFinished
@@ -127,7 +127,7 @@ Partial Public Class frmMain
                 End If
             ElseIf gsmCommand.AutoConnect() Then
                 SetSecondaryStatusText(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212115)) + strDeviceName)
-                SetStatusText(Replace(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212258)).Replace(StringResolver.ResolveString(1411186851), strDeviceName), StringResolver.ResolveString(1411190879), Now.ToLongTimeString().ToString()))
+                SetStatusText(Replace(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411212258)).Replace(StringResolver.ResolveString(1411186851), strDeviceName), StringResolver.ResolveString(1411190879), Now.ToLongTimeString()))
             Else
                 SetSecondaryStatusText(Replace(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411210244)).Replace(StringResolver.ResolveString(1411186851), strDeviceName), StringResolver.ResolveString(1411190879), gsmCommand.GetLastError()))
                 callback = _missCallReadFinished
@@ -234,7 +234,7 @@ Partial Public Class frmMain
             If intMissCall > 0 Then
                 ' The resolved placeholders are replaced with the device name, the time and the
                 ' count of new missed calls.
-                SetStatusText(Replace(Replace(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411210482)).Replace(StringResolver.ResolveString(1411210496), strDeviceName), StringResolver.ResolveString(1411186851), Now.ToLongTimeString().ToString()), StringResolver.ResolveString(1411190879), intMissCall.ToString()))
+                SetStatusText(Replace(Replace(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411210482)).Replace(StringResolver.ResolveString(1411210496), strDeviceName), StringResolver.ResolveString(1411186851), Now.ToLongTimeString()), StringResolver.ResolveString(1411190879), intMissCall.ToString()))
             Else
                 SetStatusText(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411210522)))
             End If
@@ -247,8 +247,7 @@ Partial Public Class frmMain
 
             ' Exceptions are only written to the log. The user sees just the status text already
             ' set.
-            Dim strMessage As String = "EXECEPTION TEXT: " + ex.Message + Environment.NewLine + Environment.NewLine + ex.StackTrace
-            AppHelper.AppendLog(strMessage)
+            AppHelper.AppendLog("EXECEPTION TEXT: " + ex.Message + Environment.NewLine + Environment.NewLine + ex.StackTrace)
 
         Finally
             ' Finally runs on every exit, including each Exit Sub in the Try block, so the device
@@ -518,8 +517,7 @@ Partial Public Class frmMain
 
         Catch ex As Exception
 
-            Dim strMessage As String = "EXECEPTION TEXT: " + ex.Message + Environment.NewLine + Environment.NewLine + ex.StackTrace
-            AppHelper.AppendLog(strMessage)
+            AppHelper.AppendLog("EXECEPTION TEXT: " + ex.Message + Environment.NewLine + Environment.NewLine + ex.StackTrace)
 
         End Try
     End Sub

@@ -199,8 +199,7 @@ Partial Public Class frmSettings
             Call PopulateLists()
 
         Catch ex As Exception
-            Dim strMessage As String = StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace
-            AppHelper.ReportError(strMessage)
+            AppHelper.ReportError(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
         Finally
             ' Only the last reader assigned is disposed here. The earlier ones are closed
             ' explicitly after use.
@@ -415,8 +414,7 @@ Partial Public Class frmSettings
             Me.DialogResult = System.Windows.Forms.DialogResult.OK
             Me.Close()
         Catch ex As Exception
-            Dim strError As String = StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace
-            AppHelper.ReportError(strError)
+            AppHelper.ReportError(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
         End Try
     End Sub
 
@@ -641,8 +639,7 @@ Partial Public Class frmSettings
             ' The panel is hidden only on the success path. After an exception it stays visible.
             pnlModemDetect.Visible = False
         Catch ex As Exception
-            Dim strMessage As String = StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace
-            AppHelper.ReportError(strMessage)
+            AppHelper.ReportError(StringResolver.ResolveString(1411188288) & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
         Finally
             oPort.Dispose()
             ' This runs after an exception too, so a scan that failed before finding a port still
