@@ -278,16 +278,14 @@ skipadd:
     End Sub
 
     Private Sub btnBrowse_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BrowseButton.Click
-        Dim objOpenFile As OpenFileDialog = Me.FileDialog
-        objOpenFile.DefaultExt = "csv"
-        objOpenFile.Filter = AppHelper.Resources2.GetString("supd_f_excel")
-        objOpenFile.FilterIndex = 1
-        objOpenFile.FileName = String.Empty
+        Me.FileDialog.DefaultExt = "csv"
+        Me.FileDialog.Filter = AppHelper.Resources2.GetString("supd_f_excel")
+        Me.FileDialog.FilterIndex = 1
+        Me.FileDialog.FileName = String.Empty
         ' Cancelling keeps any file chosen earlier.
-        If objOpenFile.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
+        If Me.FileDialog.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
             Exit Sub
         End If
-        objOpenFile = Nothing
         FileNameTextBox.Text = Me.FileDialog.FileName
 
     End Sub

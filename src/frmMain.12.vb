@@ -353,7 +353,6 @@ Partial Public Class frmMain
     Private Sub OnShowResumeClick(ByVal sender As Object, ByVal e As System.EventArgs)
         _isPaused = True
         _pauseEvent.Reset()
-        Dim resumeForm As New frmResume()
         My.Forms.frmResume.ShowDialog()
         ' Runs only after ShowDialog returns, so waiting threads resume once the dialog is closed.
         _pauseEvent.Set()

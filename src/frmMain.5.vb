@@ -18,7 +18,6 @@ Partial Public Class frmMain
         Dim SendMode As Boolean = False
         Dim ErrorMode As Boolean = False
         Dim AlertMode As Boolean = False
-        Dim IgnoreAlert As Boolean = False
         Dim TakeFile As Boolean = False
         Dim SpoolFile As Boolean = False
 
@@ -81,8 +80,7 @@ Partial Public Class frmMain
                                 Case StringResolver.ResolveString(1411212830)
                                     ' A missing or unreadable file throws into the handler below
                                     ' and stops all further processing.
-                                    Dim FileContent As String = My.Computer.FileSystem.ReadAllText(Value)
-                                    messageTextBox.Text = FileContent
+                                    messageTextBox.Text = My.Computer.FileSystem.ReadAllText(Value)
                                 Case StringResolver.ResolveString(1411212840)
                                     ErrorString = Value
                                     SpoolFile = True

@@ -7,7 +7,6 @@ Partial Public Class frmMain
 #Region "Outbox Msg and Template Msg"
     Private Sub LoadGroups()
         Try
-            Dim strTemp As String = String.Empty
             groupListBox.Items.Clear()
             groupListView.Columns.Clear()
             groupListView.Columns.Add(AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213254)), 330, HorizontalAlignment.Left)
@@ -27,7 +26,6 @@ Partial Public Class frmMain
                     ' The result becomes the third field of the entry.
                     Dim tempCount As Long = Conn.PBCContactDetailCount(CInt(ClsTempContDetail(0)))
                     GroupItems.Add(New GroupRow(CStr(ClsTempContDetail(0)), CStr(ClsTempContDetail(1)), tempCount.ToString))
-                    strTemp = String.Empty
                 End While
             End If
             ClsTempContDetail.Close()

@@ -436,7 +436,6 @@ Partial Public Class frmMain
             Dim receivedTime As DateTime
             Dim calendar As GregorianCalendar
             Dim previousCount As Integer
-            Dim boldFont As Font
             Dim repository As MessageRepositoryHolder
             Dim registrations As RegistrationService
             Dim profiles As ProfileGateway
@@ -582,7 +581,6 @@ Partial Public Class frmMain
                 Exit Sub
             End If
 
-            boldFont = New Font(inboxListView.Font, FontStyle.Bold)
             messageData = repository.LoadMessageSet()
 
             If modem.GetMessageCount() > 0 Then

@@ -12,14 +12,13 @@ Partial Public Class frmMain
     Private Sub ReadMissedCallsWorker()
         Dim gsmCommand As New ConfigLoader
         Dim gsmReader As OleDbDataReader
-        Dim strSms, strDeviceName, strPortName As String
+        Dim strDeviceName, strPortName As String
         Dim strPortSet As String
         Dim strBaud As String
         Dim intMissCall As Integer
         Dim callback As ReadMissCallCompleteHandler
 
         Try
-            strSms = String.Empty
             strDeviceName = String.Empty
             strPortName = String.Empty
 
@@ -165,7 +164,6 @@ Partial Public Class frmMain
                 Exit Sub
             End If
 
-            Dim fntOld As New Font(inboxListView.Font, FontStyle.Bold)
             ' The data set is read before the new MissedCalls rows are added to it. ProcessDataSet
             ' below then handles the existing and new rows together.
             Dim gsmData As DataSet = gsmStorage.ReadAll()
@@ -477,18 +475,14 @@ Partial Public Class frmMain
         Dim encoder As UnicodeEncoding
 
         Try
-            Dim opnFileDialog As OpenFileDialog = openFileDialog1
             ' Replace changes every occurrence of "bin" in the path, not only the last folder.
-            opnFileDialog.InitialDirectory = Replace(My.Application.Info.DirectoryPath, "bin", StringResolver.ResolveString(1411210958)) + StringResolver.ResolveString(1411210988)
-            opnFileDialog.DefaultExt = "txt"
-            opnFileDialog.Filter = "All files (*.*)|*.*"
-            opnFileDialog.FilterIndex = 1
-            opnFileDialog.FileName = String.Empty
-            If opnFileDialog.ShowDialog() = Windows.Forms.DialogResult.Cancel Then Exit Sub
-            opnFileDialog = Nothing
+            openFileDialog1.InitialDirectory = Replace(My.Application.Info.DirectoryPath, "bin", StringResolver.ResolveString(1411210958)) + StringResolver.ResolveString(1411210988)
+            openFileDialog1.DefaultExt = "txt"
+            openFileDialog1.Filter = "All files (*.*)|*.*"
+            openFileDialog1.FilterIndex = 1
+            openFileDialog1.FileName = String.Empty
+            If openFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then Exit Sub
             strUniCode = String.Empty
-            ' openFileDialog1 is the same dialog object as opnFileDialog, so the chosen name is
-            ' still there after the local is cleared.
             strFileName = openFileDialog1.FileName
             sw = New IO.BinaryReader(IO.File.OpenRead(strFileName))
             ' The whole file is read at once. CInt limits the length to Int32.

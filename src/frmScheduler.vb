@@ -263,8 +263,7 @@ Public Class frmScheduler
     As Long)
 
         Dim obc As New EntryRecord
-        Dim c = obc
-        With c
+        With obc
 
             .SetEntryName(strType)
             .SetEntrySize(CInt(lngMode))
@@ -274,7 +273,6 @@ Public Class frmScheduler
             .SetEntryRank(CInt(lngMonthDay))
         End With
         SetPendingEntry(obc)
-        c = Nothing
 
     End Sub
 
@@ -297,8 +295,7 @@ Public Class frmScheduler
         Try
 
             Dim obc As New EntryRecord
-            Dim c = obc
-            With c
+            With obc
                 .SetEntryId(mintID)
                 .SetEntryName(strType)
                 .SetEntrySize(CInt(lngMode))
@@ -309,7 +306,6 @@ Public Class frmScheduler
             End With
 
             SetPendingEntry(obc)
-            c = Nothing
         Catch ex As Exception
             AppHelper.ReportError(AppHelper.Resources2.GetString("msg1") & ex.Message & Environment.NewLine & Environment.NewLine & ex.StackTrace)
         End Try

@@ -229,10 +229,10 @@ Partial Public Class frmSettings
     ''' <remarks>None</remarks>
     Private Sub SaveSettings(ByVal pSender As Object, ByVal pE As System.EventArgs) Handles btnApplySettings.Click
         Dim lngActionType As Long
-        Dim strState, strMessage As String
+        Dim strState As String
 
         Try
-            strState = String.Empty : strMessage = String.Empty
+            strState = String.Empty
 
             Dim oGateway As New ProfileGateway
             Dim oProfile As New ProfileRecord
