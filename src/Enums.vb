@@ -1,6 +1,7 @@
 ''' <summary>
 ''' The state frmMain keeps in one field: the edition the stored licence gives (the Baud names are
-''' the same editions under the names frmMain.9 uses), and the class of the message to send.
+''' the same editions under the names the missed-call read uses), and the class of the message
+''' to send.
 ''' </summary>
 Friend Enum ModemState
     Normal

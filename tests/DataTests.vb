@@ -125,7 +125,7 @@ Public Class DataTests
         End Using
     End Sub
 
-    ' As frmSettings.SaveSettings writes the two rules, then as frmMain.8 and frmMain.9 read them.
+    ' As frmSettings.SaveSettings writes the two rules, then as the read workers read them.
     <Test>
     Public Sub RegistrationRulesSavedBySettingsAreReadByTheModemFilters()
         Dim service As New RegistrationService

@@ -178,7 +178,7 @@ Public Class MainJobsTests
     <Test>
     Public Sub TheEndOfASendRunFreesTheSendLockEvenWhenItsSummaryFails()
         ' The last worker of a run of one message ends. Its summary text is a hidden resource key
-        ' (frmMain.11.vb:473), so the summary fails and is reported.
+        ' (frmMain.Toolbars.vb, OnOperationsDrained), so the summary fails and is reported.
         GetType(frmMain).GetField("_errorCount", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(_main, 1)
         GetType(frmMain).GetField("_columnCount", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(_main, 1)
         CType(Field("_sendFinished"), frmMain.SendSmsCompleteHandler).Invoke()

@@ -3,7 +3,7 @@ Imports LannoRel
 
 ''' <summary>
 ''' The settings dialog, shown under Xvfb on a new database. Its load stops at the first hidden SQL
-''' statement (frmSettings.3.vb, LoadSettings), so its lists stay empty.
+''' statement (frmSettings.LoadSave.vb, LoadSettings), so its lists stay empty.
 ''' </summary>
 <TestFixture, Apartment(Threading.ApartmentState.STA)>
 Public Class SettingsTests
