@@ -1,6 +1,6 @@
 Public Class frmAbout
 
-    Private Sub btnOK_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles OkButton.Click
+    Private Sub OkButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles OkButton.Click
         ' Closes the Form
         Me.Close()
     End Sub
@@ -35,11 +35,11 @@ Public Class frmAbout
         SupportLink.Text &= LCGSMSUI.cInfo.cSupport
         CopyrightLabel.Text = LCGSMSUI.cInfo.cCopyright
     End Sub
-    Private Sub lblWebsite_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles WebsiteLink.LinkClicked
+    Private Sub WebsiteLink_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles WebsiteLink.LinkClicked
         Diagnostics.Process.Start(LCGSMSUI.cInfo.cWebsite)
     End Sub
 
-    Private Sub lblSupport_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles SupportLink.LinkClicked
+    Private Sub SupportLink_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles SupportLink.LinkClicked
         Diagnostics.Process.Start(LCGSMSUI.cInfo.cSupport)
     End Sub
 End Class

@@ -38,7 +38,7 @@ Public Class frmExportSMS
     End Sub
 
 
-    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CancelButton.Click
+    Private Sub CancelButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CancelButton.Click
         'Close the export form.
         Close()
     End Sub
@@ -51,7 +51,7 @@ Public Class frmExportSMS
         Panel1.BringToFront()
     End Sub
 
-    Private Sub btnNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NextButton.Click
+    Private Sub NextButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NextButton.Click
         ' A file name is required only when leaving page 3; the box is read-only, so only Browse
         ' can fill it.
         If (page = 3 And FileNameBox.TextLength = 0) Then
@@ -92,7 +92,7 @@ Public Class frmExportSMS
         End Select
     End Sub
 
-    Private Sub btnBack_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BackButton.Click
+    Private Sub BackButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BackButton.Click
         If (page - 1 = 1) Then
             BackButton.Enabled = False
         Else
@@ -105,7 +105,7 @@ Public Class frmExportSMS
         HidePages()
     End Sub
 
-    Private Sub btnExport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExportButton.Click
+    Private Sub ExportButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExportButton.Click
 
         Dim swFile As IO.StreamWriter
         Try
@@ -175,7 +175,7 @@ Public Class frmExportSMS
         End Try
     End Sub
 
-    Private Sub btnBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BrowseButton.Click
+    Private Sub BrowseButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BrowseButton.Click
         With SaveDialog
             .AddExtension = True
             .DefaultExt = "txt"

@@ -31,7 +31,7 @@ Public Class frmImportAddressBook
 
     End Sub
 
-    Private Sub cmdCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CancelBtn.Click
+    Private Sub CancelBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CancelBtn.Click
         Me.Close()
     End Sub
 
@@ -43,7 +43,7 @@ Public Class frmImportAddressBook
         Page1Panel.BringToFront()
     End Sub
 
-    Private Sub btnNext_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles NextButton.Click
+    Private Sub NextButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles NextButton.Click
         If CurrentPage = 1 And FileNameTextBox.Text.Length = 0 Then
             MessageBox.Show(AppHelper.Resources2.GetString("tx_vldt_imprt_ab"), Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information)
             BrowseButton.Focus()
@@ -162,19 +162,19 @@ Public Class frmImportAddressBook
     ''' Changing the separator raises CheckedChanged on both the old and the new radio, so the
     ''' columns are re-read twice.
     ''' </summary>
-    Private Sub rdComma_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CommaRadio.CheckedChanged
+    Private Sub CommaRadio_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CommaRadio.CheckedChanged
         MapColumns()
     End Sub
 
-    Private Sub rdSemiColon_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SemiColonRadio.CheckedChanged
+    Private Sub SemiColonRadio_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SemiColonRadio.CheckedChanged
         MapColumns()
     End Sub
 
-    Private Sub rdTab_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabRadio.CheckedChanged
+    Private Sub TabRadio_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabRadio.CheckedChanged
         MapColumns()
     End Sub
 
-    Private Sub btnImport_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ImportButton.Click
+    Private Sub ImportButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ImportButton.Click
         Try
             Dim strFileName As String = FileNameTextBox.Text
             Dim FieldSeparator As String
@@ -263,7 +263,7 @@ skipadd:
 
     End Sub
 
-    Private Sub btnBack_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BackButton.Click
+    Private Sub BackButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BackButton.Click
         ' Back is disabled once page 1 is reached.
         If CurrentPage - 1 = 1 Then
             BackButton.Enabled = False
@@ -277,7 +277,7 @@ skipadd:
         ShowPage()
     End Sub
 
-    Private Sub btnBrowse_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BrowseButton.Click
+    Private Sub BrowseButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BrowseButton.Click
         Me.FileDialog.DefaultExt = "csv"
         Me.FileDialog.Filter = AppHelper.Resources2.GetString("supd_f_excel")
         Me.FileDialog.FilterIndex = 1
@@ -290,7 +290,7 @@ skipadd:
 
     End Sub
 
-    Private Sub rdSpace_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SpaceRadio.CheckedChanged
+    Private Sub SpaceRadio_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SpaceRadio.CheckedChanged
         MapColumns()
     End Sub
 

@@ -33,10 +33,10 @@ Partial Class frmMain
     Friend WithEvents deleteFailedItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents resendFailedItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents bottomMessagesPanel As RightToLeftLayoutPanel
-    Friend WithEvents messageReadOnlyLabel2 As System.Windows.Forms.Label
-    Friend WithEvents messageReadOnlyLabel1 As System.Windows.Forms.Label
-    Friend WithEvents messageDetailsLabel2 As System.Windows.Forms.Label
-    Friend WithEvents messageDetailsLabel1 As System.Windows.Forms.Label
+    Friend WithEvents messageDateLabel As System.Windows.Forms.Label
+    Friend WithEvents messageNumberLabel As System.Windows.Forms.Label
+    Friend WithEvents messageDateCaptionLabel As System.Windows.Forms.Label
+    Friend WithEvents messageNumberCaptionLabel As System.Windows.Forms.Label
     Friend WithEvents modemStatusLabel As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents profileNameLabel2 As System.Windows.Forms.Label
     Friend WithEvents label14 As System.Windows.Forms.Label

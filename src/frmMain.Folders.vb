@@ -119,8 +119,8 @@ Partial Public Class frmMain
 
                     ' The label is the localized resource text followed by a fixed suffix token
                     ' that is not localized.
-                    messageDetailsLabel1.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213095)) & StringResolver.ResolveString(1411212690)
-                    messageDetailsLabel2.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213112)) & StringResolver.ResolveString(1411212690)
+                    messageNumberCaptionLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213095)) & StringResolver.ResolveString(1411212690)
+                    messageDateCaptionLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213112)) & StringResolver.ResolveString(1411212690)
 
                     modeLabel.Tag = StringResolver.ResolveString(1411212886)
                     Call UpdateInboxButtons()
@@ -202,8 +202,8 @@ Partial Public Class frmMain
                     schedulerListView.Visible = False
                     missCallListView.Visible = False
 
-                    messageDetailsLabel1.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213165)) & StringResolver.ResolveString(1411212690)
-                    messageDetailsLabel2.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213159)) & StringResolver.ResolveString(1411212690)
+                    messageNumberCaptionLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213165)) & StringResolver.ResolveString(1411212690)
+                    messageDateCaptionLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213159)) & StringResolver.ResolveString(1411212690)
 
                     modeLabel.Tag = StringResolver.ResolveString(1411212920)
                     Call RefreshOutboxState()
@@ -234,8 +234,8 @@ Partial Public Class frmMain
                     schedulerListView.Visible = False
                     missCallListView.Visible = False
 
-                    messageDetailsLabel1.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213165)) & StringResolver.ResolveString(1411212690)
-                    messageDetailsLabel2.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213159)) & StringResolver.ResolveString(1411212690)
+                    messageNumberCaptionLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213165)) & StringResolver.ResolveString(1411212690)
+                    messageDateCaptionLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213159)) & StringResolver.ResolveString(1411212690)
                     unsentToolStrip.BringToFront()
 
                     modeLabel.Tag = StringResolver.ResolveString(1411187138)
@@ -265,8 +265,8 @@ Partial Public Class frmMain
                     schedulerListView.Visible = False
                     missCallListView.Visible = False
 
-                    messageDetailsLabel1.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213165)) & StringResolver.ResolveString(1411212690)
-                    messageDetailsLabel2.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213159)) & StringResolver.ResolveString(1411212690)
+                    messageNumberCaptionLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213165)) & StringResolver.ResolveString(1411212690)
+                    messageDateCaptionLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213159)) & StringResolver.ResolveString(1411212690)
                     sentToolStrip.BringToFront()
 
                     modeLabel.Tag = StringResolver.ResolveString(1411212461)
@@ -296,8 +296,8 @@ Partial Public Class frmMain
                     schedulerListView.Visible = False
                     missCallListView.Visible = False
 
-                    messageDetailsLabel1.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213165)) & StringResolver.ResolveString(1411212690)
-                    messageDetailsLabel2.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213159)) & StringResolver.ResolveString(1411212690)
+                    messageNumberCaptionLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213165)) & StringResolver.ResolveString(1411212690)
+                    messageDateCaptionLabel.Text = AppHelper.Resources2.GetString(StringResolver.ResolveString(1411213159)) & StringResolver.ResolveString(1411212690)
                     failedToolStrip.BringToFront()
 
                     modeLabel.Tag = StringResolver.ResolveString(1411187153)
@@ -424,8 +424,8 @@ Partial Public Class frmMain
     ''' selected clears them.
     ''' </summary>
     Private Sub ShowMessageDetails(ByVal isSelected As Boolean, ByVal number As String, ByVal text As String, ByVal sentOn As String)
-        messageReadOnlyLabel1.Text = If(isSelected, number, Nothing)
-        messageReadOnlyLabel2.Text = If(isSelected, sentOn, Nothing)
+        messageNumberLabel.Text = If(isSelected, number, Nothing)
+        messageDateLabel.Text = If(isSelected, sentOn, Nothing)
         inboxReadOnlyRichTextBox.Text = If(isSelected, text, Nothing)
     End Sub
 

@@ -822,8 +822,8 @@ Partial Public Class frmMain
         If failedListView.Items.Count = 0 Then
             enabled = False
             inboxReadOnlyRichTextBox.Text = Nothing
-            messageReadOnlyLabel1.Text = Nothing
-            messageReadOnlyLabel2.Text = Nothing
+            messageNumberLabel.Text = Nothing
+            messageDateLabel.Text = Nothing
         Else
             enabled = True
         End If
@@ -875,8 +875,8 @@ Partial Public Class frmMain
         If inboxListView.Items.Count = 0 Then
             enabled = False
             inboxReadOnlyRichTextBox.Text = Nothing
-            messageReadOnlyLabel1.Text = Nothing
-            messageReadOnlyLabel2.Text = Nothing
+            messageNumberLabel.Text = Nothing
+            messageDateLabel.Text = Nothing
         Else
             enabled = True
         End If

@@ -45,8 +45,8 @@ Partial Public Class frmMain
             forwardOutboxButton.Enabled = False
             deleteOutboxButton.Enabled = False
             inboxReadOnlyRichTextBox.Text = Nothing
-            messageReadOnlyLabel1.Text = Nothing
-            messageReadOnlyLabel2.Text = Nothing
+            messageNumberLabel.Text = Nothing
+            messageDateLabel.Text = Nothing
         Else
             forwardOutboxItem.Enabled = True
             deleteOutboxItem.Enabled = True
@@ -84,8 +84,8 @@ Partial Public Class frmMain
             forwardSentButton.Enabled = False
             deleteSentButton.Enabled = False
             inboxReadOnlyRichTextBox.Text = Nothing
-            messageReadOnlyLabel1.Text = Nothing
-            messageReadOnlyLabel2.Text = Nothing
+            messageNumberLabel.Text = Nothing
+            messageDateLabel.Text = Nothing
         Else
             forwardSentItem.Enabled = True
             deleteSentItem.Enabled = True
@@ -105,8 +105,8 @@ Partial Public Class frmMain
             forwardUnsentButton.Enabled = False
             deleteUnsentButton.Enabled = False
             inboxReadOnlyRichTextBox.Text = Nothing
-            messageReadOnlyLabel1.Text = Nothing
-            messageReadOnlyLabel2.Text = Nothing
+            messageNumberLabel.Text = Nothing
+            messageDateLabel.Text = Nothing
         Else
             forwardUnsentItem.Enabled = True
             deleteUnsentItem.Enabled = True

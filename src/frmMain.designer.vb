@@ -254,10 +254,10 @@ Partial Class frmMain
         Me.deleteFailedItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.resendFailedItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.bottomMessagesPanel = New LannoRel.RightToLeftLayoutPanel()
-        Me.messageReadOnlyLabel2 = New System.Windows.Forms.Label()
-        Me.messageReadOnlyLabel1 = New System.Windows.Forms.Label()
-        Me.messageDetailsLabel2 = New System.Windows.Forms.Label()
-        Me.messageDetailsLabel1 = New System.Windows.Forms.Label()
+        Me.messageDateLabel = New System.Windows.Forms.Label()
+        Me.messageNumberLabel = New System.Windows.Forms.Label()
+        Me.messageDateCaptionLabel = New System.Windows.Forms.Label()
+        Me.messageNumberCaptionLabel = New System.Windows.Forms.Label()
         Me.modemStatusLabel = New System.Windows.Forms.ToolStripStatusLabel()
         Me.profileNameLabel2 = New System.Windows.Forms.Label()
         Me.label14 = New System.Windows.Forms.Label()
@@ -1536,10 +1536,10 @@ Partial Class frmMain
         'bottomMessagesPanel
         '
         Me.bottomMessagesPanel.Controls.Add(Me.inboxReadOnlyRichTextBox)
-        Me.bottomMessagesPanel.Controls.Add(Me.messageDetailsLabel1)
-        Me.bottomMessagesPanel.Controls.Add(Me.messageReadOnlyLabel1)
-        Me.bottomMessagesPanel.Controls.Add(Me.messageDetailsLabel2)
-        Me.bottomMessagesPanel.Controls.Add(Me.messageReadOnlyLabel2)
+        Me.bottomMessagesPanel.Controls.Add(Me.messageNumberCaptionLabel)
+        Me.bottomMessagesPanel.Controls.Add(Me.messageNumberLabel)
+        Me.bottomMessagesPanel.Controls.Add(Me.messageDateCaptionLabel)
+        Me.bottomMessagesPanel.Controls.Add(Me.messageDateLabel)
         Me.bottomMessagesPanel.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.bottomMessagesPanel.Location = New System.Drawing.Point(0, 494)
         Me.bottomMessagesPanel.Name = "bottomMessagesPanel"
@@ -1547,43 +1547,43 @@ Partial Class frmMain
         Me.bottomMessagesPanel.TabIndex = 13
         Me.bottomMessagesPanel.Visible = False
         '
-        'messageReadOnlyLabel2
+        'messageDateLabel
         '
-        Me.messageReadOnlyLabel2.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.messageDateLabel.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.messageReadOnlyLabel2.Location = New System.Drawing.Point(100, 30)
-        Me.messageReadOnlyLabel2.Name = "messageReadOnlyLabel2"
-        Me.messageReadOnlyLabel2.Size = New System.Drawing.Size(668, 18)
-        Me.messageReadOnlyLabel2.TabIndex = 4
-        Me.messageReadOnlyLabel2.Text = ""
+        Me.messageDateLabel.Location = New System.Drawing.Point(100, 30)
+        Me.messageDateLabel.Name = "messageDateLabel"
+        Me.messageDateLabel.Size = New System.Drawing.Size(668, 18)
+        Me.messageDateLabel.TabIndex = 4
+        Me.messageDateLabel.Text = ""
         '
-        'messageReadOnlyLabel1
+        'messageNumberLabel
         '
-        Me.messageReadOnlyLabel1.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.messageNumberLabel.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.messageReadOnlyLabel1.Location = New System.Drawing.Point(100, 8)
-        Me.messageReadOnlyLabel1.Name = "messageReadOnlyLabel1"
-        Me.messageReadOnlyLabel1.Size = New System.Drawing.Size(668, 18)
-        Me.messageReadOnlyLabel1.TabIndex = 2
-        Me.messageReadOnlyLabel1.Text = ""
+        Me.messageNumberLabel.Location = New System.Drawing.Point(100, 8)
+        Me.messageNumberLabel.Name = "messageNumberLabel"
+        Me.messageNumberLabel.Size = New System.Drawing.Size(668, 18)
+        Me.messageNumberLabel.TabIndex = 2
+        Me.messageNumberLabel.Text = ""
         '
-        'messageDetailsLabel2
+        'messageDateCaptionLabel
         '
-        Me.messageDetailsLabel2.AutoSize = True
-        Me.messageDetailsLabel2.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.messageDetailsLabel2.Location = New System.Drawing.Point(8, 30)
-        Me.messageDetailsLabel2.Name = "messageDetailsLabel2"
-        Me.messageDetailsLabel2.TabIndex = 3
-        Me.messageDetailsLabel2.Text = "Date:"
+        Me.messageDateCaptionLabel.AutoSize = True
+        Me.messageDateCaptionLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.messageDateCaptionLabel.Location = New System.Drawing.Point(8, 30)
+        Me.messageDateCaptionLabel.Name = "messageDateCaptionLabel"
+        Me.messageDateCaptionLabel.TabIndex = 3
+        Me.messageDateCaptionLabel.Text = "Date:"
         '
-        'messageDetailsLabel1
+        'messageNumberCaptionLabel
         '
-        Me.messageDetailsLabel1.AutoSize = True
-        Me.messageDetailsLabel1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.messageDetailsLabel1.Location = New System.Drawing.Point(8, 8)
-        Me.messageDetailsLabel1.Name = "messageDetailsLabel1"
-        Me.messageDetailsLabel1.TabIndex = 1
-        Me.messageDetailsLabel1.Text = "From:"
+        Me.messageNumberCaptionLabel.AutoSize = True
+        Me.messageNumberCaptionLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.messageNumberCaptionLabel.Location = New System.Drawing.Point(8, 8)
+        Me.messageNumberCaptionLabel.Name = "messageNumberCaptionLabel"
+        Me.messageNumberCaptionLabel.TabIndex = 1
+        Me.messageNumberCaptionLabel.Text = "From:"
         '
         'modemStatusLabel
         '

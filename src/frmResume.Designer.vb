@@ -23,14 +23,14 @@ Partial Class frmResume
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmResume))
-        Me.Button1 = New System.Windows.Forms.Button
+        Me.resumeButton = New System.Windows.Forms.Button
         Me.SuspendLayout()
         '
-        'Button1
+        'resumeButton
         '
-        resources.ApplyResources(Me.Button1, "Button1")
-        Me.Button1.Name = "Button1"
-        Me.Button1.UseVisualStyleBackColor = True
+        resources.ApplyResources(Me.resumeButton, "Button1")
+        Me.resumeButton.Name = "Button1"
+        Me.resumeButton.UseVisualStyleBackColor = True
         '
         'frmResume
         '
@@ -38,10 +38,10 @@ Partial Class frmResume
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.White
         Me.ControlBox = False
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.resumeButton)
         Me.Name = "frmResume"
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents resumeButton As System.Windows.Forms.Button
 End Class

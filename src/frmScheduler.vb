@@ -27,11 +27,11 @@ Public Class frmScheduler
         End If
     End Sub
 
-    Private Sub btnCancel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CancelBtn.Click
+    Private Sub CancelBtn_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CancelBtn.Click
         Me.Close()
     End Sub
 
-    Private Sub btnOk_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles OkBtn.Click
+    Private Sub OkBtn_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles OkBtn.Click
         Dim strMode As String
 
         If SendRadio.Checked = True Then
@@ -315,7 +315,7 @@ Public Class frmScheduler
     ''' Only the panel for the chosen type is shown. The daily type needs no "on" label because it
     ''' has no date part.
     ''' </summary>
-    Private Sub cboType_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TypeCombo.SelectedIndexChanged
+    Private Sub TypeCombo_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TypeCombo.SelectedIndexChanged
         Select Case TypeCombo.SelectedIndex
             Case 0
                 ' Date

@@ -158,7 +158,7 @@ Public Class MainJobsTests
                                     Dim dialog As frmResume = OpenForm(Of frmResume)()
                                     If dialog IsNot Nothing AndAlso dialog.Visible AndAlso whilePaused Is Nothing Then
                                         whilePaused = {CBool(Field("_isPaused")), pauseEvent.WaitOne(0)}
-                                        dialog.Button1.PerformClick()
+                                        dialog.resumeButton.PerformClick()
                                     End If
                                 End Sub
         closer.Start()
