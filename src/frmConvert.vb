@@ -45,7 +45,7 @@ Public Class frmConvert
         Dim objConn As New OleDbConnection
         ' The ProductVersion folder is removed from the per-user data path, so the working copy
         ' goes in the folder shared by every version.
-        Dim strBkup As String = Replace(Application.UserAppDataPath, Application.ProductVersion, String.Empty) & "\" & "backup.mdb"
+        Dim strBkup As String = AppHelper.DataFolder() & "\" & "backup.mdb"
 
         If txtFileName.Text.Length = 0 Then
             MessageBox.Show(Replace(AppHelper.Resources2.GetString("MSG79"), vbCrLf, " "), Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, AppHelper.MessageOptions)
@@ -184,7 +184,7 @@ Public Class frmConvert
             objConn.Close()
             AppHelper.Database.Dispose()
             ' Any file already at the destination is overwritten.
-            System.IO.File.Copy(strBkup, Replace(Application.UserAppDataPath, Application.ProductVersion, String.Empty) & StringResolver.ResolveString(1411189673), True)
+            System.IO.File.Copy(strBkup, AppHelper.DataFolder() & StringResolver.ResolveString(1411189673), True)
             System.IO.File.Delete(strBkup)
             MessageBox.Show(AppHelper.Resources2.GetString("MSG59"), Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, AppHelper.MessageOptions)
             ' Restart starts a new instance, which loads the converted file.

@@ -28,13 +28,13 @@ Partial Public Class frmMain
         ' empty.
         Select Case characterToolStripComboBox.SelectedIndex
             Case 0
-                SmsType = 7 'sent items
+                SmsType = 7
                 SmsTypeText = StringResolver.ResolveString(1411211337)
             Case 1
-                SmsType = 8 'drafts
+                SmsType = 8
                 SmsTypeText = StringResolver.ResolveString(1411211359)
             Case 2
-                SmsType = 16 'outbox
+                SmsType = 16
                 SmsTypeText = StringResolver.ResolveString(1411211347)
         End Select
 

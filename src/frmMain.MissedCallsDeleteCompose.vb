@@ -533,7 +533,7 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub ToggleExtraPanel(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        ' The quick-send button is shown only for the third port selector entry.
+        ' unicodeButton is shown only for the third coding entry (16).
         If characterToolStripComboBox.SelectedIndex = 2 Then
             unicodeButton.Visible = True
         Else
