@@ -1,6 +1,6 @@
-#Region "Import Row"
+#Region "Contact Record"
 
-Friend NotInheritable Class ImportRow
+Friend NotInheritable Class ContactRecord
 
     Private m_iId As Integer
     Private m_sCode As String
@@ -95,11 +95,11 @@ End Class
 
 #End Region
 
-#Region "Cache Tag"
+#Region "Contact Repository"
 
-Friend NotInheritable Class CacheTag
+Friend NotInheritable Class ContactRepository
 
-    Public Sub InsertContact(ByRef p_sender As ImportRow)
+    Public Sub InsertContact(ByRef p_sender As ContactRecord)
         Try
             Dim parameters(5) As OleDb.OleDbParameter
             parameters(0) = New OleDb.OleDbParameter("Mobile", p_sender.Mobile)
@@ -116,7 +116,7 @@ Friend NotInheritable Class CacheTag
         End Try
     End Sub
 
-    Public Sub UpdateContact(ByRef p_sender As ImportRow)
+    Public Sub UpdateContact(ByRef p_sender As ContactRecord)
         Try
             Dim parameters(6) As OleDb.OleDbParameter
             parameters(0) = New OleDb.OleDbParameter("Mobile", p_sender.Mobile)
@@ -133,7 +133,7 @@ Friend NotInheritable Class CacheTag
     End Sub
 
     ' The import counts a contact refused with the text of "mobile_exists" as ignored.
-    Public Sub EnsureContactUnique(ByRef p_sender As ImportRow, ByVal p_isUpdate As Boolean)
+    Public Sub EnsureContactUnique(ByRef p_sender As ContactRecord, ByVal p_isUpdate As Boolean)
         Try
             Dim parameters(1) As OleDb.OleDbParameter
             parameters(0) = New OleDb.OleDbParameter("Mobile", p_sender.Mobile)
@@ -146,7 +146,7 @@ Friend NotInheritable Class CacheTag
         End Try
     End Sub
 
-    Public Function CountContact(ByRef p_sender As ImportRow) As Integer
+    Public Function CountContact(ByRef p_sender As ContactRecord) As Integer
         Try
             Dim parameters(1) As OleDb.OleDbParameter
             parameters(0) = New OleDb.OleDbParameter("Name", p_sender.Name)
@@ -157,7 +157,7 @@ Friend NotInheritable Class CacheTag
         End Try
     End Function
 
-    Public Sub DeleteContact(ByRef p_sender As ImportRow)
+    Public Sub DeleteContact(ByRef p_sender As ContactRecord)
         Try
             Dim parameters(0) As OleDb.OleDbParameter
             parameters(0) = New OleDb.OleDbParameter("ID", p_sender.Id)
@@ -200,9 +200,9 @@ End Class
 
 #End Region
 
-#Region "Error Info"
+#Region "Group Record"
 
-Friend NotInheritable Class ErrorInfo
+Friend NotInheritable Class GroupRecord
 
     Private m_iCode As Integer
     Private m_sMessage As String
@@ -219,9 +219,9 @@ End Class
 
 #End Region
 
-#Region "Session"
+#Region "Group Repository"
 
-Friend NotInheritable Class Session
+Friend NotInheritable Class GroupRepository
 
     ' The group is made if there is none of that name.
     Public Sub InsertMember(ByRef p_group As String, ByRef p_contactId As Integer)
@@ -242,7 +242,7 @@ Friend NotInheritable Class Session
         End Try
     End Sub
 
-    Public Sub DeleteGroup(ByRef p_sender As ErrorInfo)
+    Public Sub DeleteGroup(ByRef p_sender As GroupRecord)
         Try
             Dim parameters(0) As OleDb.OleDbParameter
             parameters(0) = New OleDb.OleDbParameter("ID", p_sender.GetId())

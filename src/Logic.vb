@@ -1,12 +1,12 @@
-#Region "Holders"
+#Region "Contact, Group and Message Bll"
 
-Friend NotInheritable Class CacheHolder
+Friend NotInheritable Class ContactService
 
-    Private m_pTag As CacheTag
+    Private m_pTag As ContactRepository
     Private m_iMode As Integer
 
     Sub New()
-        Me.m_pTag = New CacheTag
+        Me.m_pTag = New ContactRepository
     End Sub
 
     Public Property Active() As Integer
@@ -22,7 +22,7 @@ Friend NotInheritable Class CacheHolder
         Me.m_iMode = Value
     End Sub
 
-    Public Sub AddContact(ByRef p_sender As ImportRow)
+    Public Sub AddContact(ByRef p_sender As ContactRecord)
         Try
             If Me.m_iMode = 0 Then
                 Me.m_pTag.EnsureContactUnique(p_sender, False)
@@ -36,7 +36,7 @@ Friend NotInheritable Class CacheHolder
         End Try
     End Sub
 
-    Public Function ContainsContact(ByRef p_sender As ImportRow) As Boolean
+    Public Function ContainsContact(ByRef p_sender As ContactRecord) As Boolean
         Try
             Return Me.m_pTag.CountContact(p_sender) > 0
         Catch ex As Exception
@@ -44,7 +44,7 @@ Friend NotInheritable Class CacheHolder
         End Try
     End Function
 
-    Public Sub DeleteRow(ByRef p_sender As ImportRow)
+    Public Sub DeleteRow(ByRef p_sender As ContactRecord)
         Try
             Me.m_pTag.DeleteContact(p_sender)
         Catch ex As Exception
@@ -62,13 +62,13 @@ Friend NotInheritable Class CacheHolder
 
 End Class
 
-Friend NotInheritable Class SessionHolder
+Friend NotInheritable Class GroupService
 
-    Private m_pSession As Session
+    Private m_pSession As GroupRepository
     Private m_iMode As Integer
 
     Sub New()
-        Me.m_pSession = New Session
+        Me.m_pSession = New GroupRepository
     End Sub
 
     Public Sub AddMember(ByVal p_group As String, ByVal p_contactId As Integer)
@@ -83,7 +83,7 @@ Friend NotInheritable Class SessionHolder
         End Try
     End Sub
 
-    Public Sub DeleteEntry(ByRef p_sender As ErrorInfo)
+    Public Sub DeleteEntry(ByRef p_sender As GroupRecord)
         Try
             Me.m_pSession.DeleteGroup(p_sender)
         Catch ex As Exception
@@ -527,10 +527,10 @@ End Class
 
 Friend NotInheritable Class Database
 
-    Private m_pAccess As CacheTag
+    Private m_pAccess As ContactRepository
 
     Sub New()
-        Me.m_pAccess = New CacheTag
+        Me.m_pAccess = New ContactRepository
     End Sub
 
     Public Function GetContacts(ByVal p_filter As String, ByVal p_mode As Integer) As OleDb.OleDbDataReader
@@ -546,11 +546,11 @@ End Class
 Friend NotInheritable Class InboxQuery
 
     Private m_pAccess As MessageRepository
-    Private m_pGroups As Session
+    Private m_pGroups As GroupRepository
 
     Sub New()
         Me.m_pAccess = New MessageRepository
-        Me.m_pGroups = New Session
+        Me.m_pGroups = New GroupRepository
     End Sub
 
     Public Function ReadSMSFolder() As OleDb.OleDbDataReader

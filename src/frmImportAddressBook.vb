@@ -183,9 +183,9 @@ Public Class frmImportAddressBook
             Dim strEmail As String = String.Empty
             Dim strExtra As String = String.Empty
             Dim strGroup As String = String.Empty
-            Dim oAddressBook As New CacheHolder
-            Dim oGroup As New SessionHolder
-            Dim objData As New ImportRow
+            Dim oAddressBook As New ContactService
+            Dim oGroup As New GroupService
+            Dim objData As New ContactRecord
             If LineNoTextBox.Text.Length = 0 Then
                 MessageBox.Show(AppHelper.Resources2.GetString("ab_vldt_lno"))
                 Exit Sub

@@ -217,11 +217,11 @@ Partial Public Class frmMain
             adapter.Fill(dset, StringResolver.ResolveString(1411209574))
             If Not IsNothing(dset) Then
 
-                ' A single ImportRow is reused for every row. Its fields are overwritten on each
+                ' A single ContactRecord is reused for every row. Its fields are overwritten on each
                 ' pass, so the duplicate check sees only the current row's name and number.
-                Dim mbr As New ImportRow
-                Dim mbrList As New CacheHolder
-                Dim newSfx As New SessionHolder
+                Dim mbr As New ContactRecord
+                Dim mbrList As New ContactService
+                Dim newSfx As New GroupService
                 For i As Integer = 0 To dset.Tables(0).Rows.Count - 1
                     mbr.Name = dset.Tables(0).Rows(i).Item(0).ToString
                     mbr.Number = dset.Tables(0).Rows(i).Item(1).ToString

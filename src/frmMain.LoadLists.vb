@@ -15,7 +15,7 @@ Partial Public Class frmMain
             ' loaders.
             groupListView.VirtualListSize = 0
             GroupItems.Clear()
-            Dim Conn As New SessionHolder
+            Dim Conn As New GroupService
             Dim ClsTempContDetail As OleDbDataReader = Conn.GetTemplateDetailList
             If ClsTempContDetail.HasRows Then
                 While ClsTempContDetail.Read

@@ -262,8 +262,8 @@ Partial Public Class frmMain
         Try
             If MessageBox.Show("Are you sure you want to delete the selected Block No's?", Application.ProductName, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
 
-                Dim deleteBlocklist As New ImportRow
-                Dim delBlocklist As New CacheHolder
+                Dim deletedContact As New ContactRecord
+                Dim contactService As New ContactService
 
                 ' Selected indices are walked from last to first, so RemoveAt does not shift the
                 ' positions still to be handled.
@@ -277,8 +277,8 @@ Partial Public Class frmMain
 
                     ' Tag holds the database id. The database row is deleted before the in-memory
                     ' item, so an exception stops the loop with later items untouched.
-                    deleteBlocklist.SetId(Convert.ToInt32(contactListView.Items(contactListView.SelectedIndices(i)).Tag))
-                    delBlocklist.DeleteRow(deleteBlocklist)
+                    deletedContact.SetId(Convert.ToInt32(contactListView.Items(contactListView.SelectedIndices(i)).Tag))
+                    contactService.DeleteRow(deletedContact)
                     ContactItems.RemoveAt(contactListView.SelectedIndices(i))
                 Next
                 ' Setting VirtualListSize clears the selection, so it is set once the loop has read
@@ -296,15 +296,15 @@ Partial Public Class frmMain
         Try
             If MessageBox.Show("Are you sure you want to delete the selected No's?", Application.ProductName, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
 
-                Dim callSigdelete As New ErrorInfo
-                Dim delSignature As New SessionHolder
+                Dim deletedGroup As New GroupRecord
+                Dim groupService As New GroupService
 
                 For i As Integer = groupListView.SelectedIndices.Count - 1 To 0 Step -1
 
                     ' groupListBox feeds number completion for toGroupTextBox.
                     groupListBox.Items.Remove(groupListView.Items(groupListView.SelectedIndices(i)).SubItems(0).Text)
-                    callSigdelete.SetId(Convert.ToInt32(groupListView.Items(groupListView.SelectedIndices(i)).Tag))
-                    delSignature.DeleteEntry(callSigdelete)
+                    deletedGroup.SetId(Convert.ToInt32(groupListView.Items(groupListView.SelectedIndices(i)).Tag))
+                    groupService.DeleteEntry(deletedGroup)
                     GroupItems.RemoveAt(groupListView.SelectedIndices(i))
                 Next
                 groupListView.VirtualListSize = GroupItems.Count

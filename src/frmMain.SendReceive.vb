@@ -160,8 +160,8 @@ Partial Public Class frmMain
                             itemManager.SaveItem(record)
                         End With
 
-                        Dim cacheHolder As CacheHolder = New CacheHolder
-                        cacheHolder.AddSent(phoneNumber)
+                        Dim contactService As ContactService = New ContactService
+                        contactService.AddSent(phoneNumber)
 
                         ' An error while reading or updating the matching contactListView row is ignored
                         ' so the send loop goes on. Subitem 5 is a running count, so "3" becomes

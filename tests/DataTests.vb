@@ -91,9 +91,9 @@ Public Class DataTests
 
     <Test>
     Public Sub AMessageSentToAContactIsCounted()
-        Dim ann As ImportRow = AddContact("Ann", "+4912345", String.Empty)
+        Dim ann As ContactRecord = AddContact("Ann", "+4912345", String.Empty)
         ' frmMain counts each message sent to the number (AddSent) in the list's columns 5 and 6.
-        Dim book As New CacheHolder
+        Dim book As New ContactService
         book.AddSent("+4912345")
         Using dr = New Database().GetContacts(String.Empty, 0)
             Assert.That(dr.Read(), [Is].True)
@@ -105,11 +105,11 @@ Public Class DataTests
 
     <Test>
     Public Sub GroupMembersAreCounted()
-        Dim ann As ImportRow = AddContact("Ann", "+491", "Friends")
+        Dim ann As ContactRecord = AddContact("Ann", "+491", "Friends")
         AddContact("Bob", "+492", "Friends")
         AddContact("Cid", "+493", String.Empty)
 
-        Dim groups As New SessionHolder
+        Dim groups As New GroupService
         Dim groupId As Integer
         Using dr = groups.GetTemplateDetailList()
             Assert.That(dr.Read(), [Is].True)

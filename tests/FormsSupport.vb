@@ -56,16 +56,16 @@ Friend Module FormsSupport
     ''' <summary>
     ''' Adds a contact as the address book import does, as a member of the group named, if any.
     ''' </summary>
-    Public Function AddContact(ByVal name As String, ByVal mobile As String, ByVal group As String) As LannoRel.ImportRow
-        Dim row As New LannoRel.ImportRow
+    Public Function AddContact(ByVal name As String, ByVal mobile As String, ByVal group As String) As LannoRel.ContactRecord
+        Dim row As New LannoRel.ContactRecord
         row.Name = name
         row.Mobile = mobile
         row.Email = name & "@example.org"
         row.Extra = String.Empty
-        Dim book As New LannoRel.CacheHolder
+        Dim book As New LannoRel.ContactService
         book.Active = 0
         book.AddContact(row)
-        Dim groups As New LannoRel.SessionHolder
+        Dim groups As New LannoRel.GroupService
         groups.AddMember(group, row.GroupID)
         Return row
     End Function
