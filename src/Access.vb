@@ -265,7 +265,7 @@ End Class
 
 #Region "Registration Access"
 
-Friend NotInheritable Class ProfileCommands
+Friend NotInheritable Class RegistrationRepository
 
     Public Sub InsertProfile(ByRef p_sender As Registration)
         Try
@@ -427,47 +427,46 @@ Friend NotInheritable Class ScheduleRepository
     ' hold no field.
     Private Const SelectEntries As String = "SELECT ID, ScheduleMode, ScheduleType, dtDate, TimeOfSchedule, SchedulerMonthDay, QueryLeft, Status, NULL, NULL, NULL, NULL, WeekDays FROM Scheduler"
 
-    ' The description is stored as QueryLeft.
-    Public Sub InsertEntry(ByRef p_sender As EntryRecord)
+    Public Sub InsertEntry(ByRef p_sender As ScheduleRecord)
         Try
             Dim parameters(7) As OleDb.OleDbParameter
-            parameters(0) = New OleDb.OleDbParameter("ScheduleMode", p_sender.GetEntryName())
-            parameters(1) = New OleDb.OleDbParameter("ScheduleType", p_sender.GetEntrySize())
-            parameters(2) = New OleDb.OleDbParameter("dtDate", p_sender.GetEntryCount())
-            parameters(3) = New OleDb.OleDbParameter("TimeOfSchedule", p_sender.GetEntryDate())
-            parameters(4) = New OleDb.OleDbParameter("SchedulerMonthDay", p_sender.GetEntryRank())
-            parameters(5) = New OleDb.OleDbParameter("QueryLeft", p_sender.GetEntryDescription())
-            parameters(6) = New OleDb.OleDbParameter("Status", p_sender.GetEntryStatus())
-            parameters(7) = New OleDb.OleDbParameter("WeekDays", p_sender.GetEntryCategory())
+            parameters(0) = New OleDb.OleDbParameter("ScheduleMode", p_sender.GetScheduleMode())
+            parameters(1) = New OleDb.OleDbParameter("ScheduleType", p_sender.GetScheduleType())
+            parameters(2) = New OleDb.OleDbParameter("dtDate", p_sender.GetScheduleDay())
+            parameters(3) = New OleDb.OleDbParameter("TimeOfSchedule", p_sender.GetScheduleTime())
+            parameters(4) = New OleDb.OleDbParameter("SchedulerMonthDay", p_sender.GetMonthDay())
+            parameters(5) = New OleDb.OleDbParameter("QueryLeft", p_sender.GetQueryLeft())
+            parameters(6) = New OleDb.OleDbParameter("Status", p_sender.GetStatus())
+            parameters(7) = New OleDb.OleDbParameter("WeekDays", p_sender.GetWeekDays())
             If AppHelper.Database.ExecuteNonQuery("INSERT INTO Scheduler (ScheduleMode, ScheduleType, dtDate, TimeOfSchedule, SchedulerMonthDay, QueryLeft, Status, WeekDays) VALUES (?, ?, ?, ?, ?, ?, ?, ?)", parameters) = 1 Then
-                p_sender.SetEntryId(AppHelper.Database.ExecuteScalar(Of Integer)("SELECT last_insert_rowid()", New OleDb.OleDbParameter() {}))
+                p_sender.SetId(AppHelper.Database.ExecuteScalar(Of Integer)("SELECT last_insert_rowid()", New OleDb.OleDbParameter() {}))
             End If
         Catch ex As Exception
             Throw
         End Try
     End Sub
 
-    ' frmScheduler's edit holds no description or status: they stay.
-    Public Sub UpdateEntry(ByRef p_sender As EntryRecord)
+    ' frmScheduler's edit holds no QueryLeft or status: they stay.
+    Public Sub UpdateEntry(ByRef p_sender As ScheduleRecord)
         Try
             Dim parameters(6) As OleDb.OleDbParameter
-            parameters(0) = New OleDb.OleDbParameter("ScheduleMode", p_sender.GetEntryName())
-            parameters(1) = New OleDb.OleDbParameter("ScheduleType", p_sender.GetEntrySize())
-            parameters(2) = New OleDb.OleDbParameter("dtDate", p_sender.GetEntryCount())
-            parameters(3) = New OleDb.OleDbParameter("TimeOfSchedule", p_sender.GetEntryDate())
-            parameters(4) = New OleDb.OleDbParameter("SchedulerMonthDay", p_sender.GetEntryRank())
-            parameters(5) = New OleDb.OleDbParameter("WeekDays", p_sender.GetEntryCategory())
-            parameters(6) = New OleDb.OleDbParameter("ID", p_sender.GetEntryId())
+            parameters(0) = New OleDb.OleDbParameter("ScheduleMode", p_sender.GetScheduleMode())
+            parameters(1) = New OleDb.OleDbParameter("ScheduleType", p_sender.GetScheduleType())
+            parameters(2) = New OleDb.OleDbParameter("dtDate", p_sender.GetScheduleDay())
+            parameters(3) = New OleDb.OleDbParameter("TimeOfSchedule", p_sender.GetScheduleTime())
+            parameters(4) = New OleDb.OleDbParameter("SchedulerMonthDay", p_sender.GetMonthDay())
+            parameters(5) = New OleDb.OleDbParameter("WeekDays", p_sender.GetWeekDays())
+            parameters(6) = New OleDb.OleDbParameter("ID", p_sender.GetId())
             AppHelper.Database.ExecuteNonQuery("UPDATE Scheduler SET ScheduleMode = ?, ScheduleType = ?, dtDate = ?, TimeOfSchedule = ?, SchedulerMonthDay = ?, WeekDays = ? WHERE ID = ?", parameters)
         Catch ex As Exception
             Throw
         End Try
     End Sub
 
-    Public Sub DeleteEntry(ByRef p_sender As EntryRecord)
+    Public Sub DeleteEntry(ByRef p_sender As ScheduleRecord)
         Try
             Dim parameters(0) As OleDb.OleDbParameter
-            parameters(0) = New OleDb.OleDbParameter("ID", p_sender.GetEntryId())
+            parameters(0) = New OleDb.OleDbParameter("ID", p_sender.GetId())
             AppHelper.Database.ExecuteNonQuery("DELETE FROM Scheduler WHERE ID = ?", parameters)
         Catch ex As Exception
             Throw

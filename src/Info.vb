@@ -667,90 +667,90 @@ End Class
 
 #End Region
 
-#Region "Entry Record"
+#Region "Schedule Record"
 
-Friend NotInheritable Class EntryRecord
+Friend NotInheritable Class ScheduleRecord
 
-    Private m_iEntryId As Integer
-    Private m_sEntryName As String
-    Private m_iEntrySize As Integer
-    Private m_dEntryDate As System.DateTime
-    Private m_iEntryCount As Integer
-    Private m_sEntryCategory As String
-    Private m_iEntryRank As Integer
-    Private m_sEntryDescription As String
-    Private m_iEntryStatus As Integer
+    Private m_iId As Integer
+    Private m_sScheduleMode As String
+    Private m_iScheduleType As Integer
+    Private m_dScheduleTime As System.DateTime
+    Private m_iScheduleDay As Integer
+    Private m_sWeekDays As String
+    Private m_iMonthDay As Integer
+    Private m_sQueryLeft As String
+    Private m_iStatus As Integer
 
-    Public Function GetEntryId() As Integer
-        Return Me.m_iEntryId
+    Public Function GetId() As Integer
+        Return Me.m_iId
     End Function
 
-    Public Sub SetEntryId(ByVal Value As Integer)
-        Me.m_iEntryId = Value
+    Public Sub SetId(ByVal Value As Integer)
+        Me.m_iId = Value
     End Sub
 
-    Public Function GetEntryName() As String
-        Return Me.m_sEntryName
+    Public Function GetScheduleMode() As String
+        Return Me.m_sScheduleMode
     End Function
 
-    Public Sub SetEntryName(ByVal Value As String)
-        Me.m_sEntryName = Value
+    Public Sub SetScheduleMode(ByVal Value As String)
+        Me.m_sScheduleMode = Value
     End Sub
 
-    Public Function GetEntrySize() As Integer
-        Return Me.m_iEntrySize
+    Public Function GetScheduleType() As Integer
+        Return Me.m_iScheduleType
     End Function
 
-    Public Sub SetEntrySize(ByVal Value As Integer)
-        Me.m_iEntrySize = Value
+    Public Sub SetScheduleType(ByVal Value As Integer)
+        Me.m_iScheduleType = Value
     End Sub
 
-    Public Function GetEntryDate() As DateTime
-        Return Me.m_dEntryDate
+    Public Function GetScheduleTime() As DateTime
+        Return Me.m_dScheduleTime
     End Function
 
-    Public Sub SetEntryDate(ByVal Value As System.DateTime)
-        Me.m_dEntryDate = Value
+    Public Sub SetScheduleTime(ByVal Value As System.DateTime)
+        Me.m_dScheduleTime = Value
     End Sub
 
-    Public Function GetEntryCount() As Integer
-        Return Me.m_iEntryCount
+    Public Function GetScheduleDay() As Integer
+        Return Me.m_iScheduleDay
     End Function
 
-    Public Sub SetEntryCount(ByVal Value As Integer)
-        Me.m_iEntryCount = Value
+    Public Sub SetScheduleDay(ByVal Value As Integer)
+        Me.m_iScheduleDay = Value
     End Sub
 
-    Public Function GetEntryCategory() As String
-        Return Me.m_sEntryCategory
+    Public Function GetWeekDays() As String
+        Return Me.m_sWeekDays
     End Function
 
-    Public Sub SetEntryCategory(ByVal Value As String)
-        Me.m_sEntryCategory = Value
+    Public Sub SetWeekDays(ByVal Value As String)
+        Me.m_sWeekDays = Value
     End Sub
 
-    Public Function GetEntryRank() As Integer
-        Return Me.m_iEntryRank
+    Public Function GetMonthDay() As Integer
+        Return Me.m_iMonthDay
     End Function
 
-    Public Sub SetEntryRank(ByVal Value As Integer)
-        Me.m_iEntryRank = Value
+    Public Sub SetMonthDay(ByVal Value As Integer)
+        Me.m_iMonthDay = Value
     End Sub
 
-    Public Function GetEntryDescription() As String
-        Return Me.m_sEntryDescription
+    Public Function GetQueryLeft() As String
+        Return Me.m_sQueryLeft
     End Function
 
-    Public Sub SetEntryDescription(ByVal Value As String)
-        Me.m_sEntryDescription = Value
+    Public Sub SetQueryLeft(ByVal Value As String)
+        Me.m_sQueryLeft = Value
     End Sub
 
-    Public Function GetEntryStatus() As Integer
-        Return Me.m_iEntryStatus
+    Public Function GetStatus() As Integer
+        Return Me.m_iStatus
     End Function
 
-    Public Sub SetEntryStatus(ByVal Value As Integer)
-        Me.m_iEntryStatus = Value
+    Public Sub SetStatus(ByVal Value As Integer)
+        Me.m_iStatus = Value
     End Sub
 
 End Class

@@ -297,11 +297,11 @@ End Class
 
 Friend NotInheritable Class RegistrationService
 
-    Private m_pAccess As ProfileCommands
+    Private m_pAccess As RegistrationRepository
     Private m_iSaveMode As Integer
 
     Sub New()
-        Me.m_pAccess = New ProfileCommands
+        Me.m_pAccess = New RegistrationRepository
     End Sub
 
 #Region "Method"
@@ -462,7 +462,7 @@ End Class
 
 #Region "Schedule Bll"
 
-Friend NotInheritable Class ModalStore
+Friend NotInheritable Class ScheduleService
 
     Private m_pAccess As ScheduleRepository
     Private m_iMode As Integer
@@ -475,7 +475,7 @@ Friend NotInheritable Class ModalStore
         Me.m_iMode = Value
     End Sub
 
-    Public Sub SaveEntry(ByRef p_sender As EntryRecord)
+    Public Sub SaveEntry(ByRef p_sender As ScheduleRecord)
         Try
             If Me.m_iMode = 0 Then
                 Me.m_pAccess.InsertEntry(p_sender)
@@ -487,7 +487,7 @@ Friend NotInheritable Class ModalStore
         End Try
     End Sub
 
-    Public Sub DeleteEntry(ByRef p_sender As EntryRecord)
+    Public Sub DeleteEntry(ByRef p_sender As ScheduleRecord)
         Try
             Me.m_pAccess.DeleteEntry(p_sender)
         Catch ex As Exception

@@ -346,7 +346,7 @@ Partial Public Class frmMain
                 _dbReader.Close()
             End If
 
-            Dim store As New ModalStore
+            Dim store As New ScheduleService
 
             _dbReader = store.LoadDailySummary()
 
@@ -493,13 +493,13 @@ Partial Public Class frmMain
             End If
 
             If frm.ShowDialog() = DialogResult.OK Then
-                Dim store As New ModalStore
-                Dim entry As EntryRecord = frm.GetPendingEntry()
+                Dim store As New ScheduleService
+                Dim entry As ScheduleRecord = frm.GetPendingEntry()
                 ' New entries start with an empty description and status 0 and are saved with mode
                 ' 0. Edits are saved unchanged with mode 1.
                 If Not editExisting Then
-                    entry.SetEntryDescription(String.Empty)
-                    entry.SetEntryStatus(0)
+                    entry.SetQueryLeft(String.Empty)
+                    entry.SetStatus(0)
                     store.SetMode(0)
                     store.SaveEntry(entry)
                 Else

@@ -436,7 +436,7 @@ Partial Public Class frmMain
             schedulerListView.VirtualListSize = 0
             ScheduleItems.Clear()
 
-            Using reader As OleDbDataReader = New ModalStore().LoadAllEntries()
+            Using reader As OleDbDataReader = New ScheduleService().LoadAllEntries()
                 While reader.Read
                     ScheduleItems.Add(New ScheduleRow(reader(0).ToString, reader(1).ToString, _
                     If(CInt(reader(2)) = 0, DateAdd(DateInterval.Day, CDbl(reader(3)), New DateTime(1970, 1, 1)).ToShortDateString, AppHelper.Resources2.GetString({"msg4", "msg19", "msg136"}(CInt(reader(2)) - 1))), _

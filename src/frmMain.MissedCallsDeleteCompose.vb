@@ -449,12 +449,12 @@ Partial Public Class frmMain
         Try
             If MessageBox.Show("Are you sure you want to delete the selected Template?", Application.ProductName, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
 
-                Dim deleteTemplate As New EntryRecord
-                Dim delTemplateList As New ModalStore
+                Dim deleteTemplate As New ScheduleRecord
+                Dim delTemplateList As New ScheduleService
 
                 For i As Integer = schedulerListView.SelectedIndices.Count - 1 To 0 Step -1
 
-                    deleteTemplate.SetEntryId(Convert.ToInt32(schedulerListView.Items(schedulerListView.SelectedIndices(i)).Tag))
+                    deleteTemplate.SetId(Convert.ToInt32(schedulerListView.Items(schedulerListView.SelectedIndices(i)).Tag))
                     delTemplateList.DeleteEntry(deleteTemplate)
                     ScheduleItems.RemoveAt(schedulerListView.SelectedIndices(i))
                 Next

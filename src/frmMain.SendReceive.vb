@@ -311,9 +311,9 @@ Partial Public Class frmMain
             ' A message scheduled with the compose panel's Schedule button waits in Unsent for the
             ' entry the scheduler dialog made: that entry sends these ids (OnSchedulerTick).
             If _isAutoreplyEnabled Then
-                Dim entry As EntryRecord = _scheduler.GetPendingEntry()
-                entry.SetEntryDescription(String.Join(",", ids.ToArray()))
-                Dim store As New ModalStore
+                Dim entry As ScheduleRecord = _scheduler.GetPendingEntry()
+                entry.SetQueryLeft(String.Join(",", ids.ToArray()))
+                Dim store As New ScheduleService
                 store.SetMode(0)
                 store.SaveEntry(entry)
                 LoadSchedules()

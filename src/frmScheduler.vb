@@ -6,7 +6,7 @@ Public Class frmScheduler
     Private mstrQueryLeft As String
     Private mstrQueryRight As String
     Private mfrmParent As Form
-    Private mobjSchedule As EntryRecord
+    Private mobjSchedule As ScheduleRecord
     Private mdtScheduleDate As Date
 
     Public Sub New()
@@ -169,7 +169,7 @@ Public Class frmScheduler
             ' A record loads only for a positive ID. A zero ID means a new entry, and saving then
             ' leaves the ID unset.
             If mintID > 0 Then
-                Dim store As New ModalStore
+                Dim store As New ScheduleService
                 Dim dr As OleDb.OleDbDataReader = store.LoadEntryById(mintID)
 
                 While dr.Read
@@ -262,25 +262,25 @@ Public Class frmScheduler
     As Double, ByVal strWeekDay As String, ByVal lngMonthDay _
     As Long)
 
-        Dim obc As New EntryRecord
+        Dim obc As New ScheduleRecord
         With obc
 
-            .SetEntryName(strType)
-            .SetEntrySize(CInt(lngMode))
-            .SetEntryDate(dtTimeOfSchedule)
-            .SetEntryCount(CInt(dblDay))
-            .SetEntryCategory(strWeekDay)
-            .SetEntryRank(CInt(lngMonthDay))
+            .SetScheduleMode(strType)
+            .SetScheduleType(CInt(lngMode))
+            .SetScheduleTime(dtTimeOfSchedule)
+            .SetScheduleDay(CInt(dblDay))
+            .SetWeekDays(strWeekDay)
+            .SetMonthDay(CInt(lngMonthDay))
         End With
         SetPendingEntry(obc)
 
     End Sub
 
-    Friend Function GetPendingEntry() As EntryRecord
+    Friend Function GetPendingEntry() As ScheduleRecord
         Return mobjSchedule
     End Function
 
-    Friend Sub SetPendingEntry(ByVal value As EntryRecord)
+    Friend Sub SetPendingEntry(ByVal value As ScheduleRecord)
         mobjSchedule = value
     End Sub
 
@@ -294,15 +294,15 @@ Public Class frmScheduler
     As Long)
         Try
 
-            Dim obc As New EntryRecord
+            Dim obc As New ScheduleRecord
             With obc
-                .SetEntryId(mintID)
-                .SetEntryName(strType)
-                .SetEntrySize(CInt(lngMode))
-                .SetEntryDate(dtTimeOfSchedule)
-                .SetEntryCount(CInt(dblDay))
-                .SetEntryCategory(strWeekDay)
-                .SetEntryRank(CInt(lngMonthDay))
+                .SetId(mintID)
+                .SetScheduleMode(strType)
+                .SetScheduleType(CInt(lngMode))
+                .SetScheduleTime(dtTimeOfSchedule)
+                .SetScheduleDay(CInt(dblDay))
+                .SetWeekDays(strWeekDay)
+                .SetMonthDay(CInt(lngMonthDay))
             End With
 
             SetPendingEntry(obc)

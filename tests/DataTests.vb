@@ -17,32 +17,32 @@ Public Class DataTests
     End Sub
 
     ' As frmScheduler fills it: mode text, type code, time, day number, weekday list, month day.
-    Private Shared Function Schedule(ByVal mode As String, ByVal type As Integer, ByVal time As Date, ByVal day As Integer, ByVal weekDays As String, ByVal monthDay As Integer) As EntryRecord
-        Dim entry As New EntryRecord
-        entry.SetEntryName(mode)
-        entry.SetEntrySize(type)
-        entry.SetEntryDate(time)
-        entry.SetEntryCount(day)
-        entry.SetEntryCategory(weekDays)
-        entry.SetEntryRank(monthDay)
+    Private Shared Function Schedule(ByVal mode As String, ByVal type As Integer, ByVal time As Date, ByVal day As Integer, ByVal weekDays As String, ByVal monthDay As Integer) As ScheduleRecord
+        Dim entry As New ScheduleRecord
+        entry.SetScheduleMode(mode)
+        entry.SetScheduleType(type)
+        entry.SetScheduleTime(time)
+        entry.SetScheduleDay(day)
+        entry.SetWeekDays(weekDays)
+        entry.SetMonthDay(monthDay)
         Return entry
     End Function
 
     ' As frmMain.EditSchedule saves a new entry.
-    Private Shared Sub SaveNew(ByVal entry As EntryRecord)
-        Dim store As New ModalStore
-        entry.SetEntryDescription(String.Empty)
-        entry.SetEntryStatus(0)
+    Private Shared Sub SaveNew(ByVal entry As ScheduleRecord)
+        Dim store As New ScheduleService
+        entry.SetQueryLeft(String.Empty)
+        entry.SetStatus(0)
         store.SetMode(0)
         store.SaveEntry(entry)
     End Sub
 
     <Test>
     Public Sub ScheduleIsReadBackAsSavedAndEdited()
-        Dim entry As EntryRecord = Schedule("Receive", 2, #10:30:00 AM#, 0, "1,3,7", 0)
+        Dim entry As ScheduleRecord = Schedule("Receive", 2, #10:30:00 AM#, 0, "1,3,7", 0)
         SaveNew(entry)
-        Dim store As New ModalStore
-        Using dr = store.LoadEntryById(entry.GetEntryId())
+        Dim store As New ScheduleService
+        Using dr = store.LoadEntryById(entry.GetId())
             Assert.That(dr.Read(), [Is].True)
             Assert.That(dr(1), [Is].EqualTo("Receive"))
             Assert.That(dr("ScheduleType"), [Is].EqualTo(2))
@@ -52,11 +52,11 @@ Public Class DataTests
         End Using
 
         ' frmScheduler's edit carries the id; frmMain saves it with mode 1.
-        Dim edited As EntryRecord = Schedule("Send", 0, #8:15:00 PM#, 20000, String.Empty, 0)
-        edited.SetEntryId(entry.GetEntryId())
+        Dim edited As ScheduleRecord = Schedule("Send", 0, #8:15:00 PM#, 20000, String.Empty, 0)
+        edited.SetId(entry.GetId())
         store.SetMode(1)
         store.SaveEntry(edited)
-        Using dr = store.LoadEntryById(entry.GetEntryId())
+        Using dr = store.LoadEntryById(entry.GetId())
             Assert.That(dr.Read(), [Is].True)
             Assert.That(dr(1), [Is].EqualTo("Send"))
             Assert.That(dr("ScheduleType"), [Is].EqualTo(0))
@@ -81,7 +81,7 @@ Public Class DataTests
         SaveNew(Schedule("on another month day", 3, #6:00:00 AM#, 0, String.Empty, otherMonthDay))
 
         Dim listed As New List(Of String)
-        Using dr = New ModalStore().LoadDailySummary()
+        Using dr = New ScheduleService().LoadDailySummary()
             While dr.Read()
                 listed.Add(CStr(dr(1)))
             End While

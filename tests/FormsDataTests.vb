@@ -25,7 +25,7 @@ Public Class FormsDataTests
     ''' Opens the scheduler in full mode, chooses the type, lets the test fill in the rest and clicks
     ''' OK; returns the entry the form hands its caller, Nothing if it refused.
     ''' </summary>
-    Private Shared Function Schedule(ByVal type As Integer, ByVal fill As Action(Of LannoRel.frmScheduler), ByRef shown As List(Of String), ByRef stayedOpen As Boolean) As LannoRel.EntryRecord
+    Private Shared Function Schedule(ByVal type As Integer, ByVal fill As Action(Of LannoRel.frmScheduler), ByRef shown As List(Of String), ByRef stayedOpen As Boolean) As LannoRel.ScheduleRecord
         Using scheduler As New LannoRel.frmScheduler
             scheduler.FullMode = True
             scheduler.Show()
@@ -51,17 +51,17 @@ Public Class FormsDataTests
                                  End Sub, shown, stayedOpen)
         Dim monthly = Schedule(3, Sub(s) s.MonthDayCombo.SelectedIndex = 14, shown, stayedOpen)
 
-        Assert.That(once.GetEntryName(), [Is].EqualTo("Send"))
-        Assert.That(once.GetEntrySize(), [Is].EqualTo(0))
-        Assert.That(once.GetEntryCount(), [Is].EqualTo(10))
-        Assert.That(once.GetEntryDate().TimeOfDay, [Is].EqualTo(New TimeSpan(14, 30, 0)))
-        Assert.That(daily.GetEntryName(), [Is].EqualTo("Receive"))
-        Assert.That(daily.GetEntrySize(), [Is].EqualTo(1))
-        Assert.That(weekly.GetEntrySize(), [Is].EqualTo(2))
-        Assert.That(weekly.GetEntryCategory(), [Is].EqualTo("1,3,7"))
-        Assert.That(monthly.GetEntrySize(), [Is].EqualTo(3))
-        Assert.That(monthly.GetEntryRank(), [Is].EqualTo(15))
-        Assert.That(monthly.GetEntryDate().TimeOfDay, [Is].EqualTo(New TimeSpan(14, 30, 0)))
+        Assert.That(once.GetScheduleMode(), [Is].EqualTo("Send"))
+        Assert.That(once.GetScheduleType(), [Is].EqualTo(0))
+        Assert.That(once.GetScheduleDay(), [Is].EqualTo(10))
+        Assert.That(once.GetScheduleTime().TimeOfDay, [Is].EqualTo(New TimeSpan(14, 30, 0)))
+        Assert.That(daily.GetScheduleMode(), [Is].EqualTo("Receive"))
+        Assert.That(daily.GetScheduleType(), [Is].EqualTo(1))
+        Assert.That(weekly.GetScheduleType(), [Is].EqualTo(2))
+        Assert.That(weekly.GetWeekDays(), [Is].EqualTo("1,3,7"))
+        Assert.That(monthly.GetScheduleType(), [Is].EqualTo(3))
+        Assert.That(monthly.GetMonthDay(), [Is].EqualTo(15))
+        Assert.That(monthly.GetScheduleTime().TimeOfDay, [Is].EqualTo(New TimeSpan(14, 30, 0)))
     End Sub
 
     <Test>

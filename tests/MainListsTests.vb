@@ -21,17 +21,17 @@ Public Class MainListsTests
         Directory.CreateDirectory(_folder)
         ' Three daily schedules, and one monthly that the delete test removes with the daily Send.
         For Each schedule In {Tuple.Create("Send", 1, #9:00:00 AM#), Tuple.Create("Receive", 1, #6:30:00 PM#), Tuple.Create("Send Receive", 1, #12:00:00 PM#), Tuple.Create("Receive", 3, #8:00:00 AM#)}
-            Dim entry As New EntryRecord
-            entry.SetEntryName(schedule.Item1)
-            entry.SetEntrySize(schedule.Item2)
-            entry.SetEntryDate(schedule.Item3)
-            entry.SetEntryRank(1)
-            entry.SetEntryCategory(String.Empty)
-            entry.SetEntryDescription(String.Empty)
-            Dim store As New ModalStore
+            Dim entry As New ScheduleRecord
+            entry.SetScheduleMode(schedule.Item1)
+            entry.SetScheduleType(schedule.Item2)
+            entry.SetScheduleTime(schedule.Item3)
+            entry.SetMonthDay(1)
+            entry.SetWeekDays(String.Empty)
+            entry.SetQueryLeft(String.Empty)
+            Dim store As New ScheduleService
             store.SetMode(0)
             store.SaveEntry(entry)
-            If schedule.Item1 = "Send" OrElse schedule.Item2 = 3 Then _deletedScheduleIds.Add(entry.GetEntryId())
+            If schedule.Item1 = "Send" OrElse schedule.Item2 = 3 Then _deletedScheduleIds.Add(entry.GetId())
         Next
         ' Three contacts, and two in groups of their own that the delete test removes.
         For Each contact In {Tuple.Create("Ann", "0711", ""), Tuple.Create("Bob", "0722", ""), Tuple.Create("Carl", "0733", ""), Tuple.Create("Yves", "0788", "Older"), Tuple.Create("Zoe", "0799", "Old")}
@@ -253,7 +253,7 @@ Public Class MainListsTests
         Dim times = {#9:00:00 AM#.ToShortTimeString(), #8:00:00 AM#.ToShortTimeString()}
         Assert.That(DeleteRows(_main.schedulerListView, 2, times), [Is].Not.Contains(times(0)).And.Not.Contains(times(1)).And.Contains(#6:30:00 PM#.ToShortTimeString()))
 
-        Using contacts = New Database().GetContacts("07", 1), groups = New GroupService().GetTemplateDetailList(), schedules = New ModalStore().LoadAllEntries()
+        Using contacts = New Database().GetContacts("07", 1), groups = New GroupService().GetTemplateDetailList(), schedules = New ScheduleService().LoadAllEntries()
             Dim mobiles As New List(Of String)
             While contacts.Read()
                 mobiles.Add(contacts("Mobile").ToString())
@@ -289,7 +289,7 @@ Public Class MainListsTests
             Assert.That(_main.schedulerListView.Items.Count, [Is].EqualTo(schedules))
             Assert.That(_main.unsentListView.Items.Count, [Is].EqualTo(unsent))
             Assert.That(_main.modemStatusLabel.Text, [Is].EqualTo(status))
-            Using reader = New ModalStore().LoadAllEntries()
+            Using reader = New ScheduleService().LoadAllEntries()
                 Dim rows As Integer = 0
                 While reader.Read()
                     rows += 1
