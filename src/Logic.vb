@@ -525,7 +525,7 @@ End Class
 
 #Region "Address Book Queries"
 
-Friend NotInheritable Class Database
+Friend NotInheritable Class ContactQuery
 
     Private m_pAccess As ContactRepository
 

@@ -484,7 +484,7 @@ Partial Public Class frmMain
             contactListView.VirtualListSize = 0
             ContactItems.Clear()
 
-            Dim oContacts As New Database
+            Dim oContacts As New ContactQuery
             Dim oGroups As New MessageRepository
 
             ' An empty filter loads every contact with mode 0. Any other text is passed through

@@ -95,7 +95,7 @@ Public Class DataTests
         ' frmMain counts each message sent to the number (AddSent) in the list's columns 5 and 6.
         Dim book As New ContactService
         book.AddSent("+4912345")
-        Using dr = New Database().GetContacts(String.Empty, 0)
+        Using dr = New ContactQuery().GetContacts(String.Empty, 0)
             Assert.That(dr.Read(), [Is].True)
             Assert.That({dr(0), dr(1), dr(2), dr(3), dr(5)}, [Is].EqualTo({ann.Id, "+4912345", "Ann", "Ann@example.org", 1}))
             Assert.That(dr(6), [Is].InstanceOf(Of Date))
