@@ -2,11 +2,11 @@
 
 Friend NotInheritable Class ContactService
 
-    Private m_pTag As ContactRepository
+    Private m_pContacts As ContactRepository
     Private m_iMode As Integer
 
     Sub New()
-        Me.m_pTag = New ContactRepository
+        Me.m_pContacts = New ContactRepository
     End Sub
 
     Public Property Active() As Integer
@@ -25,11 +25,11 @@ Friend NotInheritable Class ContactService
     Public Sub AddContact(ByRef p_sender As ContactRecord)
         Try
             If Me.m_iMode = 0 Then
-                Me.m_pTag.EnsureContactUnique(p_sender, False)
-                Me.m_pTag.InsertContact(p_sender)
+                Me.m_pContacts.EnsureContactUnique(p_sender, False)
+                Me.m_pContacts.InsertContact(p_sender)
             Else
-                Me.m_pTag.EnsureContactUnique(p_sender, True)
-                Me.m_pTag.UpdateContact(p_sender)
+                Me.m_pContacts.EnsureContactUnique(p_sender, True)
+                Me.m_pContacts.UpdateContact(p_sender)
             End If
         Catch ex As Exception
             Throw
@@ -38,15 +38,15 @@ Friend NotInheritable Class ContactService
 
     Public Function ContainsContact(ByRef p_sender As ContactRecord) As Boolean
         Try
-            Return Me.m_pTag.CountContact(p_sender) > 0
+            Return Me.m_pContacts.CountContact(p_sender) > 0
         Catch ex As Exception
             Throw
         End Try
     End Function
 
-    Public Sub DeleteRow(ByRef p_sender As ContactRecord)
+    Public Sub DeleteContact(ByRef p_sender As ContactRecord)
         Try
-            Me.m_pTag.DeleteContact(p_sender)
+            Me.m_pContacts.DeleteContact(p_sender)
         Catch ex As Exception
             Throw
         End Try
@@ -54,7 +54,7 @@ Friend NotInheritable Class ContactService
 
     Public Sub AddSent(ByVal p_number As String)
         Try
-            Me.m_pTag.AddSent(p_number)
+            Me.m_pContacts.AddSent(p_number)
         Catch ex As Exception
             Throw
         End Try
@@ -64,11 +64,11 @@ End Class
 
 Friend NotInheritable Class GroupService
 
-    Private m_pSession As GroupRepository
+    Private m_pGroups As GroupRepository
     Private m_iMode As Integer
 
     Sub New()
-        Me.m_pSession = New GroupRepository
+        Me.m_pGroups = New GroupRepository
     End Sub
 
     Public Sub AddMember(ByVal p_group As String, ByVal p_contactId As Integer)
@@ -77,31 +77,31 @@ Friend NotInheritable Class GroupService
             If p_group.Length = 0 Then
                 Exit Sub
             End If
-            Me.m_pSession.InsertMember(p_group, p_contactId)
+            Me.m_pGroups.InsertMember(p_group, p_contactId)
         Catch ex As Exception
             Throw
         End Try
     End Sub
 
-    Public Sub DeleteEntry(ByRef p_sender As GroupRecord)
+    Public Sub DeleteGroup(ByRef p_sender As GroupRecord)
         Try
-            Me.m_pSession.DeleteGroup(p_sender)
+            Me.m_pGroups.DeleteGroup(p_sender)
         Catch ex As Exception
             Throw
         End Try
     End Sub
 
-    Public Function GetTemplateDetailList() As OleDb.OleDbDataReader
+    Public Function ReadGroups() As OleDb.OleDbDataReader
         Try
-            Return Me.m_pSession.ReadGroups()
+            Return Me.m_pGroups.ReadGroups()
         Catch ex As Exception
             Throw
         End Try
     End Function
 
-    Public Function PBCContactDetailCount(ByVal p_groupId As Integer) As Integer
+    Public Function CountMembers(ByVal p_groupId As Integer) As Integer
         Try
-            Return Me.m_pSession.CountMembers(p_groupId)
+            Return Me.m_pGroups.CountMembers(p_groupId)
         Catch ex As Exception
             Throw
         End Try

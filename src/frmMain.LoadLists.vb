@@ -16,7 +16,7 @@ Partial Public Class frmMain
             groupListView.VirtualListSize = 0
             GroupItems.Clear()
             Dim Conn As New GroupService
-            Dim ClsTempContDetail As OleDbDataReader = Conn.GetTemplateDetailList
+            Dim ClsTempContDetail As OleDbDataReader = Conn.ReadGroups
             If ClsTempContDetail.HasRows Then
                 While ClsTempContDetail.Read
                     ' groupListBox gets column 1 in the same order as GroupItems, so index i
@@ -24,7 +24,7 @@ Partial Public Class frmMain
                     groupListBox.Items.Add(ClsTempContDetail(1))
                     ' One extra count query runs per row, keyed by column 0 converted to Integer.
                     ' The result becomes the third field of the entry.
-                    Dim tempCount As Long = Conn.PBCContactDetailCount(CInt(ClsTempContDetail(0)))
+                    Dim tempCount As Long = Conn.CountMembers(CInt(ClsTempContDetail(0)))
                     GroupItems.Add(New GroupRow(CStr(ClsTempContDetail(0)), CStr(ClsTempContDetail(1)), tempCount.ToString))
                 End While
             End If

@@ -278,7 +278,7 @@ Partial Public Class frmMain
                     ' Tag holds the database id. The database row is deleted before the in-memory
                     ' item, so an exception stops the loop with later items untouched.
                     deletedContact.SetId(Convert.ToInt32(contactListView.Items(contactListView.SelectedIndices(i)).Tag))
-                    contactService.DeleteRow(deletedContact)
+                    contactService.DeleteContact(deletedContact)
                     ContactItems.RemoveAt(contactListView.SelectedIndices(i))
                 Next
                 ' Setting VirtualListSize clears the selection, so it is set once the loop has read
@@ -304,7 +304,7 @@ Partial Public Class frmMain
                     ' groupListBox feeds number completion for toGroupTextBox.
                     groupListBox.Items.Remove(groupListView.Items(groupListView.SelectedIndices(i)).SubItems(0).Text)
                     deletedGroup.SetId(Convert.ToInt32(groupListView.Items(groupListView.SelectedIndices(i)).Tag))
-                    groupService.DeleteEntry(deletedGroup)
+                    groupService.DeleteGroup(deletedGroup)
                     GroupItems.RemoveAt(groupListView.SelectedIndices(i))
                 Next
                 groupListView.VirtualListSize = GroupItems.Count

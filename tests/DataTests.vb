@@ -111,13 +111,13 @@ Public Class DataTests
 
         Dim groups As New GroupService
         Dim groupId As Integer
-        Using dr = groups.GetTemplateDetailList()
+        Using dr = groups.ReadGroups()
             Assert.That(dr.Read(), [Is].True)
             Assert.That(dr(1), [Is].EqualTo("Friends"))
             groupId = CInt(dr(0))
             Assert.That(dr.Read(), [Is].False)
         End Using
-        Assert.That(groups.PBCContactDetailCount(groupId), [Is].EqualTo(2))
+        Assert.That(groups.CountMembers(groupId), [Is].EqualTo(2))
         Assert.That(New InboxQuery().GetGroupCount(), [Is].EqualTo(1))
         Using dr = New MessageRepository().GetGroupsForID(ann.Id)
             Assert.That(dr.Read(), [Is].True)

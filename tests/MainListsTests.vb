@@ -253,7 +253,7 @@ Public Class MainListsTests
         Dim times = {#9:00:00 AM#.ToShortTimeString(), #8:00:00 AM#.ToShortTimeString()}
         Assert.That(DeleteRows(_main.schedulerListView, 2, times), [Is].Not.Contains(times(0)).And.Not.Contains(times(1)).And.Contains(#6:30:00 PM#.ToShortTimeString()))
 
-        Using contacts = New ContactQuery().GetContacts("07", 1), groups = New GroupService().GetTemplateDetailList(), schedules = New ScheduleService().LoadAllEntries()
+        Using contacts = New ContactQuery().GetContacts("07", 1), groups = New GroupService().ReadGroups(), schedules = New ScheduleService().LoadAllEntries()
             Dim mobiles As New List(Of String)
             While contacts.Read()
                 mobiles.Add(contacts("Mobile").ToString())
