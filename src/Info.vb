@@ -204,15 +204,15 @@ End Class
 
 Friend NotInheritable Class GroupRecord
 
-    Private m_iCode As Integer
+    Private m_iId As Integer
     Private m_sMessage As String
 
     Public Function GetId() As Integer
-        Return Me.m_iCode
+        Return Me.m_iId
     End Function
 
     Public Sub SetId(ByVal Value As Integer)
-        Me.m_iCode = Value
+        Me.m_iId = Value
     End Sub
 
 End Class
